@@ -1,6 +1,5 @@
 ' スタブ: メーカーのライブラリ clsCommDB（共通ＤＢ）の代わり (stand-in for the maker's clsCommDB library).
 ' Oracle の代わりに PostgreSQL へ Npgsql でつなぐ。接続先は環境変数 MATE_DB で指定する。
-Imports Npgsql
 
 Namespace clsCommDB
 

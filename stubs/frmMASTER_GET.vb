@@ -5,7 +5,7 @@ Namespace frmMASTER_GET
         Inherits Form
 
         Public mobjCmn As clsCommDB.mclsCommDB
-        Public mcnnMate As Npgsql.NpgsqlConnection
+        Public mcnnMate As NpgsqlConnection
         Public mintInMaster As Integer
         Public mintInMasterSub As Integer
         Public mintInKaisya As Integer
