@@ -13,10 +13,46 @@ Namespace cls共通
         Public mintStart月日付 As Integer
         Public mintEnd月日付 As Integer
 
+        '開始・終了日付（yyyyMMdd）が属する年月度（yyyyMM）を求める（締日 1～28 以外は月末締め）
         Public Function Fnc日付範囲取得() As Boolean
+            Try
+                mintStart年月度 = Fnc年月度(mintStartDate)
+                mintEnd年月度 = Fnc年月度(mintEndDate)
+            Catch ex As ArgumentOutOfRangeException
+                Return False
+            End Try
+            Return True
         End Function
 
+        '開始年月度の初日と終了年月度の締日（yyyyMMdd）を求める
         Public Function Fnc年月範囲取得() As Boolean
+            Dim dteStart As Date
+            Dim dteEnd As Date
+
+            Try
+                dteStart = New Date(mintStart年月度 \ 100, mintStart年月度 Mod 100, 1)
+                dteEnd = New Date(mintEnd年月度 \ 100, mintEnd年月度 Mod 100, 1).AddMonths(1).AddDays(-1)
+                If mint締日 >= 1 And mint締日 <= 28 Then
+                    '前月締日の翌日から当月締日まで
+                    dteStart = dteStart.AddMonths(-1).AddDays(mint締日)
+                    dteEnd = New Date(dteEnd.Year, dteEnd.Month, mint締日)
+                End If
+            Catch ex As ArgumentOutOfRangeException
+                Return False
+            End Try
+            mintStart月日付 = dteStart.Year * 10000 + dteStart.Month * 100 + dteStart.Day
+            mintEnd月日付 = dteEnd.Year * 10000 + dteEnd.Month * 100 + dteEnd.Day
+            Return True
+        End Function
+
+        '日付（yyyyMMdd）の年月度：締日を過ぎた日は翌月度
+        Private Function Fnc年月度(ByVal intDate As Integer) As Integer
+            Dim dteDate As New Date(intDate \ 10000, (intDate \ 100) Mod 100, intDate Mod 100)
+
+            If mint締日 >= 1 And mint締日 <= 28 And dteDate.Day > mint締日 Then
+                dteDate = dteDate.AddMonths(1)
+            End If
+            Return dteDate.Year * 100 + dteDate.Month
         End Function
     End Class
 
