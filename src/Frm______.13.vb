@@ -278,7 +278,7 @@ Partial Public Class mFrmプリント範囲
 #Region "○「txt部門From」フォーカス取得処理"
 
 
-    Private Sub txt部門From_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txt部門From_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt部門From.DoubleClick
         Call subタグ処理()
 
     End Sub
@@ -287,7 +287,7 @@ Partial Public Class mFrmプリント範囲
     ''' A pending cancel, or the control's own error state, skips the fill, lookup and copy. The
     ''' flags are still reset at the end.
     ''' </summary>
-    Private Sub txt部門From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt部門From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt部門From.LostFocus
         Dim mintFlag As Integer
 
         mblnERR_On = False
@@ -325,12 +325,12 @@ Partial Public Class mFrmプリント範囲
     End Sub
 #End Region
 #Region "○「txt部門To」フォーカス取得処理"
-    Private Sub txt部門To_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txt部門To_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt部門To.DoubleClick
         Call subタグ処理()
 
     End Sub
 
-    Private Sub txt部門To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt部門To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt部門To.LostFocus
         Dim mintFlag As Integer
 
         mblnERR_On = False
@@ -373,7 +373,7 @@ Partial Public Class mFrmプリント範囲
 
 #End Region
 #Region "○「txt部門From」キーダウン処理コピー処理"
-    Private Sub txt部門From_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt部門From_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt部門From.KeyDown
 
         ' The copy is armed only when item 6 allows copying and the code is neither empty nor
         ' "0". Both Enter and Home count here; the major-category handler only reacts to
@@ -413,13 +413,13 @@ Partial Public Class mFrmプリント範囲
     ''' The combo sits as a 20x20 button while closed. It is widened to C_ComboBoxWidth at the
     ''' row's position so the list can be read.
     ''' </summary>
-    Private Sub cbo部門From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo部門From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo部門From.DropDown
 
         Me.cbo部門From.SetBounds(gudt項目Data(6).mintPosX + C_Left_A, gudt項目Data(6).mintPosY, C_ComboBoxWidth, 20)
         Me.cbo部門From.MaxDropDownItems = 10
 
     End Sub
-    Private Sub cbo部門From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo部門From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo部門From.DropDownClosed
 
         ' This shrinks the combo back to the button size at offset C_Left_B, then sends focus
         ' on to the To field.
@@ -428,7 +428,7 @@ Partial Public Class mFrmプリント範囲
         Me.txt部門To.Focus()
 
     End Sub
-    Private Sub cbo部門From_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo部門From_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo部門From.SelectionChangeCommitted
         Dim wk_row As DataRow
 
         ' SelectedIndex is used directly as the row index. The combo items must therefore be
@@ -447,7 +447,7 @@ Partial Public Class mFrmプリント範囲
         End If
 
     End Sub
-    Private Sub cbo部門To_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo部門To_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo部門To.SelectionChangeCommitted
         Dim wk_row As DataRow
 
         wk_row = Me.gdtbBumon.Rows(Me.cbo部門To.SelectedIndex)
@@ -456,12 +456,12 @@ Partial Public Class mFrmプリント範囲
         Me.lbl部門NmTo.Text = CStr(wk_row("NM"))
 
     End Sub
-    Private Sub cbo部門To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo部門To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo部門To.DropDown
         Me.cbo部門To.SetBounds(gudt項目Data(6).mintPosX + C_Left_D, gudt項目Data(6).mintPosY, C_ComboBoxWidth, 20)
         Me.cbo部門To.MaxDropDownItems = 10
 
     End Sub
-    Private Sub cbo部門To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo部門To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo部門To.DropDownClosed
 
         Me.cbo部門To.SetBounds(gudt項目Data(6).mintPosX + C_Left_E, gudt項目Data(6).mintPosY, 20, 20)
         Me.cbo部門To.Refresh()
@@ -548,10 +548,10 @@ Partial Public Class mFrmプリント範囲
     End Function
 #End Region
 #Region "○「txt大分類From」フォーカス取得処理"
-    Private Sub txt大分類From_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txt大分類From_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt大分類From.DoubleClick
         Call subタグ処理()
     End Sub
-    Private Sub txt大分類From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt大分類From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt大分類From.LostFocus
 
         mblnERR_On = False
         mconCONTROL = Me.ActiveControl()
@@ -586,11 +586,11 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
 
-    Private Sub txt大分類To_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txt大分類To_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt大分類To.DoubleClick
         Call subタグ処理()
     End Sub
 
-    Private Sub txt大分類To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt大分類To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt大分類To.LostFocus
 
         mblnERR_On = False
         mconCONTROL = Me.ActiveControl()
@@ -634,7 +634,7 @@ Partial Public Class mFrmプリント範囲
     ''' <summary>
     ''' Only Enter arms the copy here. Empty or "0" leaves it unarmed.
     ''' </summary>
-    Private Sub txt大分類From_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt大分類From_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt大分類From.KeyDown
         If gudt項目Data(4).mintCopyFlag = 1 Then
             If e.KeyCode = System.Windows.Forms.Keys.Enter Then
                 If Me.txt大分類From.Text = Nothing Then
@@ -661,25 +661,25 @@ Partial Public Class mFrmプリント範囲
     End Sub
 #End Region
 #Region "○「cbo大分類From」マウスイベント処理"
-    Private Sub cbo大分類From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo大分類From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo大分類From.DropDown
 
         Me.cbo大分類From.SetBounds(gudt項目Data(4).mintPosX + C_Left_A, gudt項目Data(4).mintPosY, C_ComboBoxWidth, 20)
         Me.cbo大分類From.MaxDropDownItems = 10
 
     End Sub
-    Private Sub cbo大分類From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo大分類From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo大分類From.DropDownClosed
 
         Me.cbo大分類From.SetBounds(gudt項目Data(4).mintPosX + C_Left_B, gudt項目Data(4).mintPosY, 20, 20)
         Me.cbo大分類From.Refresh()
         Me.txt大分類To.Focus()
 
     End Sub
-    Private Sub cbo大分類To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo大分類To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo大分類To.DropDown
         Me.cbo大分類To.SetBounds(gudt項目Data(4).mintPosX + C_Left_D, gudt項目Data(4).mintPosY, C_ComboBoxWidth, 20)
         Me.cbo大分類To.MaxDropDownItems = 10
 
     End Sub
-    Private Sub cbo大分類To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo大分類To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo大分類To.DropDownClosed
 
         Me.cbo大分類To.SetBounds(gudt項目Data(4).mintPosX + C_Left_E, gudt項目Data(4).mintPosY, 20, 20)
         Me.cbo大分類To.Refresh()
@@ -687,7 +687,7 @@ Partial Public Class mFrmプリント範囲
 
         SelectNextControl(Me.ActiveControl, True, True, True, True)
     End Sub
-    Private Sub cbo大分類From_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo大分類From_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo大分類From.SelectionChangeCommitted
         Dim wk_row As DataRow
 
         ' As with departments, the combo order must match the rows of gdtbDbnri.
@@ -704,7 +704,7 @@ Partial Public Class mFrmプリント範囲
         End If
 
     End Sub
-    Private Sub cbo大分類To_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo大分類To_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo大分類To.SelectionChangeCommitted
         Dim wk_row As DataRow
 
         wk_row = Me.gdtbDbnri.Rows(Me.cbo大分類To.SelectedIndex)

@@ -66,7 +66,7 @@ Partial Public Class mFrmプリント範囲
     '****************************************************
     '　機能：ダブルクリック処理(項目F=カラー開始)
     '****************************************************
-    Private Sub txtカラーFrom_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtカラーFrom_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtカラーFrom.DoubleClick
 
         Call subタグ処理()
 
@@ -75,7 +75,7 @@ Partial Public Class mFrmプリント範囲
     '****************************************************
     '　機能：LostFocus処理(項目F=カラー開始)
     '****************************************************
-    Private Sub txtカラーFrom_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtカラーFrom_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtカラーFrom.LostFocus
 
         mblnERR_On = False                                      'エラー解除
 
@@ -122,7 +122,7 @@ Partial Public Class mFrmプリント範囲
     '****************************************************
     '　機能：ダブルクリック処理(項目G=カラー終了)
     '****************************************************
-    Private Sub txtカラーTo_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtカラーTo_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtカラーTo.DoubleClick
 
         Call subタグ処理()
 
@@ -131,7 +131,7 @@ Partial Public Class mFrmプリント範囲
     '****************************************************
     '　機能：LostFocus処理(項目G=カラー終了)
     '****************************************************
-    Private Sub txtカラーTo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtカラーTo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtカラーTo.LostFocus
         Dim clsCommDBX As clsCommDB.mclsCommDB
 
         mblnERR_On = False                                      'エラー解除
@@ -182,7 +182,7 @@ Partial Public Class mFrmプリント範囲
     '****************************************************
     '　機能：KeyDown処理(項目F=カラー開始)
     '****************************************************
-    Private Sub txtカラーFrom_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtカラーFrom_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtカラーFrom.KeyDown
         ' Enter with the copy flag on arms the copy that LostFocus performs. An empty start or "0"
         ' never arms it.
         If gudt項目Data(17).mintCopyFlag = 1 AndAlso e.KeyCode = Keys.Enter Then
@@ -193,7 +193,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     'カラーのラベルをクリックしたとき項目番号をセット
-    Private Sub lblカラー_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lblカラー_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblカラー.MouseClick
         ' When item 17's mintToTxtFlag is 1, a click on the label does nothing.
         If gudt項目Data(17).mintToTxtFlag = 1 Then Exit Sub
         ' The tag is set on the control that currently has focus, not on the clicked label.
@@ -202,7 +202,7 @@ Partial Public Class mFrmプリント範囲
 
     End Sub
 
-    Private Sub cboカラーFrom_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboカラーFrom_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboカラーFrom.DropDown
         ' Opening the list widens the small combo to C_ComboBoxWidth at offset C_Left_A. Closing
         ' it shrinks it back.
         With Me.cboカラーFrom
@@ -213,7 +213,7 @@ Partial Public Class mFrmプリント範囲
         End With
     End Sub
 
-    Private Sub cboカラーFrom_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboカラーFrom_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboカラーFrom.DropDownClosed
         ' The combo returns to a 20 by 20 box at C_Left_B. Focus then moves to the end field
         ' rather than staying on the hidden combo.
         With Me.cboカラーFrom
@@ -225,7 +225,7 @@ Partial Public Class mFrmプリント範囲
         End With
     End Sub
 
-    Private Sub cboカラーTo_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboカラーTo_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboカラーto.DropDown
         With Me.cboカラーTo
             '幅の設定
             .SetBounds(gudt項目Data(17).mintPosX + C_Left_D, gudt項目Data(17).mintPosY, C_ComboBoxWidth, 20)
@@ -234,7 +234,7 @@ Partial Public Class mFrmプリント範囲
         End With
     End Sub
 
-    Private Sub cboカラーTo_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboカラーTo_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboカラーto.DropDownClosed
         ' After shrinking, focus goes to the end box and then on to the next control, so closing
         ' the end list leaves the colour range.
         With Me.cboカラーTo
@@ -249,7 +249,7 @@ Partial Public Class mFrmプリント範囲
         End With
     End Sub
 
-    Private Sub cboカラーFrom_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboカラーFrom_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboカラーFrom.SelectionChangeCommitted
         Dim dr As DataRow
 
         ' SelectedIndex is used as a row index, so the combo items must be in the same order as
@@ -269,7 +269,7 @@ Partial Public Class mFrmプリント範囲
 
     End Sub
 
-    Private Sub cboカラーTo_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboカラーTo_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboカラーto.SelectionChangeCommitted
         Dim dr As DataRow
 
         dr = gdtbColor.Rows(cboカラーTo.SelectedIndex)
@@ -282,7 +282,7 @@ Partial Public Class mFrmプリント範囲
     '****************************************************
     '　機能：LostFocus処理(項目J=カラー名称開始)
     '****************************************************
-    Private Sub txtカラー名称From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtカラー名称From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtカラー名称From.LostFocus
 
         mblnERR_On = False                                      'エラー解除
 
@@ -320,7 +320,7 @@ Partial Public Class mFrmプリント範囲
     '****************************************************
     '　機能：LostFocus処理(項目K=カラー名称終了)
     '****************************************************
-    Private Sub txtカラー名称To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtカラー名称To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtカラー名称To.LostFocus
         Dim clsCommDBX As clsCommDB.mclsCommDB
 
         mblnERR_On = False                                      'エラー解除
@@ -435,7 +435,7 @@ Partial Public Class mFrmプリント範囲
     '****************************************************
     '　機能：ダブルクリック処理(項目M=クラス終了)
     '****************************************************
-    Private Sub txtクラスTo_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtクラスTo_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtクラスTo.DoubleClick
 
         Call subタグ処理()
 
@@ -444,7 +444,7 @@ Partial Public Class mFrmプリント範囲
     '****************************************************
     '　機能：LostFocus処理(項目M=クラス終了)
     '****************************************************
-    Private Sub txtクラスTo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtクラスTo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtクラスTo.LostFocus
         Dim clsCommDBX As clsCommDB.mclsCommDB
 
         mblnERR_On = False                                      'エラー解除
@@ -502,7 +502,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     'クラスのラベルをクリックしたとき項目番号をセット
-    Private Sub lblクラス_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lblクラス_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblクラス.MouseClick
         If gudt項目Data(12).mintToTxtFlag = 1 Then Exit Sub
         ' The tag is set on the focused control, not on the label.
         Me.ActiveControl.Tag = 23
@@ -510,7 +510,7 @@ Partial Public Class mFrmプリント範囲
 
     End Sub
 
-    Private Sub cboクラスFrom_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboクラスFrom_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboクラスFrom.DropDown
         With Me.cboクラスFrom
             '幅の設定
             .SetBounds(gudt項目Data(12).mintPosX + C_Left_A, gudt項目Data(12).mintPosY, C_ComboBoxWidth, 20)
@@ -519,7 +519,7 @@ Partial Public Class mFrmプリント範囲
         End With
     End Sub
 
-    Private Sub cboクラスFrom_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboクラスFrom_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboクラスFrom.DropDownClosed
         With Me.cboクラスFrom
             '幅の設定
             .SetBounds(gudt項目Data(12).mintPosX + C_Left_B, gudt項目Data(12).mintPosY, 20, 20)
@@ -529,7 +529,7 @@ Partial Public Class mFrmプリント範囲
         End With
     End Sub
 
-    Private Sub cboクラスTo_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboクラスTo_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboクラスTo.DropDown
         With Me.cboクラスTo
             '幅の設定
             .SetBounds(gudt項目Data(12).mintPosX + C_Left_D, gudt項目Data(12).mintPosY, C_ComboBoxWidth, 20)
@@ -538,7 +538,7 @@ Partial Public Class mFrmプリント範囲
         End With
     End Sub
 
-    Private Sub cboクラスTo_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboクラスTo_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboクラスTo.DropDownClosed
         With Me.cboクラスTo
             '幅の設定
             .SetBounds(gudt項目Data(12).mintPosX + C_Left_E, gudt項目Data(12).mintPosY, 20, 20)
@@ -551,7 +551,7 @@ Partial Public Class mFrmプリント範囲
         End With
     End Sub
 
-    Private Sub cboクラスFrom_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboクラスFrom_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboクラスFrom.SelectionChangeCommitted
         Dim dr As DataRow
         ' The gdtbClass row order must match the combo items. An index of -1 throws.
         dr = gdtbClass.Rows(cboクラスFrom.SelectedIndex)
@@ -567,7 +567,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
 
-    Private Sub cboクラスTo_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboクラスTo_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboクラスTo.SelectionChangeCommitted
         Dim dr As DataRow
         dr = gdtbClass.Rows(cboクラスTo.SelectedIndex)
         txtクラスTo.Text = Format(CInt(dr.Item("CD")), "###0")
@@ -578,7 +578,7 @@ Partial Public Class mFrmプリント範囲
     '****************************************************
     '　機能：LostFocus処理(項目N=サイズ名称開始)
     '****************************************************
-    Private Sub txtサイズ名称From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtサイズ名称From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtサイズ名称From.LostFocus
 
         mblnERR_On = False                                      'エラー解除
 
@@ -615,7 +615,7 @@ Partial Public Class mFrmプリント範囲
     '****************************************************
     '　機能：LostFocus処理(項目O=サイズ名称終了)
     '****************************************************
-    Private Sub txtサイズ名称To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtサイズ名称To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtサイズ名称To.LostFocus
         Dim clsCommDBX As clsCommDB.mclsCommDB
 
         mblnERR_On = False                                      'エラー解除
@@ -682,7 +682,7 @@ Partial Public Class mFrmプリント範囲
     '****************************************************
     '　機能：ダブルクリック処理(項目P=テンダー開始)
     '****************************************************
-    Private Sub txtテンダーFrom_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtテンダーFrom_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtテンダーFrom.DoubleClick
 
         Call subタグ処理()
 
@@ -691,7 +691,7 @@ Partial Public Class mFrmプリント範囲
     '****************************************************
     '　機能：LostFocus処理(項目P=テンダー開始)
     '****************************************************
-    Private Sub txtテンダーFrom_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtテンダーFrom_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtテンダーFrom.LostFocus
 
         mblnERR_On = False                                      'エラー解除
 
@@ -728,7 +728,7 @@ Partial Public Class mFrmプリント範囲
     '****************************************************
     '　機能：ダブルクリック処理(項目Q=テンダー終了)
     '****************************************************
-    Private Sub txtテンダーTo_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtテンダーTo_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtテンダーTo.DoubleClick
 
         Call subタグ処理()
 
@@ -737,7 +737,7 @@ Partial Public Class mFrmプリント範囲
     '****************************************************
     '　機能：LostFocus処理(項目Q=テンダー終了)
     '****************************************************
-    Private Sub txtテンダーTo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtテンダーTo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtテンダーTo.LostFocus
         Dim clsCommDBX As clsCommDB.mclsCommDB
 
         mblnERR_On = False                                      'エラー解除
@@ -784,7 +784,7 @@ Partial Public Class mFrmプリント範囲
     '****************************************************
     '　機能：KeyDown処理(項目P=テンダー開始)
     '****************************************************
-    Private Sub txtテンダーFrom_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtテンダーFrom_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtテンダーFrom.KeyDown
         ' Same arming rule as the colour start field.
         If gudt項目Data(28).mintCopyFlag = 1 AndAlso e.KeyCode = Keys.Enter Then
             If txtテンダーFrom.Text = vbNullString Then Exit Sub
@@ -794,7 +794,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     'テンダーのラベルをクリックしたとき項目番号をセット
-    Private Sub lblテンダー_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lblテンダー_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblテンダー.MouseClick
         If gudt項目Data(28).mintToTxtFlag = 1 Then Exit Sub
         ' The tag is set on the focused control, not on the label.
         Me.ActiveControl.Tag = 35
@@ -802,7 +802,7 @@ Partial Public Class mFrmプリント範囲
 
     End Sub
 
-    Private Sub cboテンダーFrom_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboテンダーFrom_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboテンダーFrom.DropDown
         With Me.cboテンダーFrom
             '幅の設定
             .SetBounds(gudt項目Data(28).mintPosX + C_Left_A, gudt項目Data(28).mintPosY, C_ComboBoxWidth, 20)
@@ -810,7 +810,7 @@ Partial Public Class mFrmプリント範囲
         End With
     End Sub
 
-    Private Sub cboテンダーFrom_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboテンダーFrom_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboテンダーFrom.DropDownClosed
         With Me.cboテンダーFrom
             '幅の設定
             .SetBounds(gudt項目Data(28).mintPosX + C_Left_B, gudt項目Data(28).mintPosY, 20, 20)
@@ -819,7 +819,7 @@ Partial Public Class mFrmプリント範囲
         End With
     End Sub
 
-    Private Sub cboテンダーTo_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboテンダーTo_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboテンダーTo.DropDown
         With Me.cboテンダーTo
             '幅の設定
             .SetBounds(gudt項目Data(28).mintPosX + C_Left_D, gudt項目Data(28).mintPosY, C_ComboBoxWidth, 20)
@@ -827,7 +827,7 @@ Partial Public Class mFrmプリント範囲
         End With
     End Sub
 
-    Private Sub cboテンダーTo_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboテンダーTo_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboテンダーTo.DropDownClosed
         With Me.cboテンダーTo
             '幅の設定
             .SetBounds(gudt項目Data(28).mintPosX + C_Left_E, gudt項目Data(28).mintPosY, 20, 20)
@@ -838,7 +838,7 @@ Partial Public Class mFrmプリント範囲
         End With
     End Sub
 
-    Private Sub cboテンダーFrom_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboテンダーFrom_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboテンダーFrom.SelectionChangeCommitted
         Dim dr As DataRow
 
         ' The gdtbTender row order must match the combo items. An index of -1 throws.
@@ -855,7 +855,7 @@ Partial Public Class mFrmプリント範囲
 
     End Sub
 
-    Private Sub cboテンダーTo_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboテンダーTo_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboテンダーTo.SelectionChangeCommitted
         Dim dr As DataRow
 
         dr = gdtbTender.Rows(cboテンダーTo.SelectedIndex)

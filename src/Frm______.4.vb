@@ -96,7 +96,7 @@ Partial Public Class mFrmプリント範囲
 
   End Function
 
-  Private Sub txt品番From_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub txt品番From_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles txt品番From.DoubleClick
 
     subタグ処理()
 
@@ -106,7 +106,7 @@ Partial Public Class mFrmプリント範囲
   ''' The cancel flag links LostFocus events: a box left with NnsErrValue sets it, and the next
   ''' box's LostFocus then skips its lookup and only clears it.
   ''' </summary>
-  Private Sub txt品番From_LostFocus(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub txt品番From_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles txt品番From.LostFocus
 
     mblnERR_On = False '値が異常の時
     mconCONTROL = Me.ActiveControl
@@ -137,13 +137,13 @@ LostFoucs_Exit:
 
   End Sub
 
-  Private Sub txt品番To_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub txt品番To_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles txt品番to.DoubleClick
 
     subタグ処理()
 
   End Sub
 
-  Private Sub txt品番To_LostFocus(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub txt品番To_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles txt品番to.LostFocus
 
     mblnERR_On = False '値が異常の時
 
@@ -171,7 +171,7 @@ LostFoucs_Exit:
   ''' Enter or Home only arms the copy; the From-to-To copy itself happens in the following
   ''' LostFocus. An empty or "0" value never arms it.
   ''' </summary>
-  Private Sub txt品番From_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+  Private Sub txt品番From_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txt品番From.KeyDown
     If gudt項目Data(16).mintCopyFlag = 1 Then
       If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Home Then
 
@@ -188,7 +188,7 @@ LostFoucs_Exit:
     End If
   End Sub
 
-  Private Sub lbl品番_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs)
+  Private Sub lbl品番_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles lbl品番.MouseClick
     If gudt項目Data(16).mintToTxtFlag = 1 Then
     Else
       Me.ActiveControl.Tag = 16
@@ -196,22 +196,22 @@ LostFoucs_Exit:
     End If
   End Sub
 
-  Private Sub cbo品番From_DropDown(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub cbo品番From_DropDown(ByVal sender As Object, ByVal e As EventArgs) Handles cbo品番From.DropDown
   End Sub
 
-  Private Sub cbo品番From_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub cbo品番From_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs) Handles cbo品番From.DropDownClosed
   End Sub
 
-  Private Sub cbo品番To_DropDown(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub cbo品番To_DropDown(ByVal sender As Object, ByVal e As EventArgs) Handles cbo品番To.DropDown
   End Sub
 
-  Private Sub cbo品番To_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub cbo品番To_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs) Handles cbo品番To.DropDownClosed
   End Sub
 
-  Private Sub cbo品番From_SelectionChangeCommitted(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub cbo品番From_SelectionChangeCommitted(ByVal sender As Object, ByVal e As EventArgs) Handles cbo品番From.SelectionChangeCommitted
   End Sub
 
-  Private Sub cbo品番To_SelectionChangeCommitted(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub cbo品番To_SelectionChangeCommitted(ByVal sender As Object, ByVal e As EventArgs) Handles cbo品番To.SelectionChangeCommitted
   End Sub
 
   '''=========================================================
@@ -233,13 +233,13 @@ LostFoucs_Exit:
   End Function
 
 
-  Private Sub txt季節From_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub txt季節From_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles txt季節From.DoubleClick
 
     subタグ処理()
 
   End Sub
 
-  Private Sub txt季節From_LostFocus(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub txt季節From_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles txt季節From.LostFocus
 
     mblnERR_On = False '値が異常の時
     mconCONTROL = Me.ActiveControl
@@ -271,11 +271,11 @@ LostFoucs_Exit:
 
   End Sub
 
-  Private Sub txt季節To_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub txt季節To_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles txt季節To.DoubleClick
     subタグ処理()
   End Sub
 
-  Private Sub txt季節To_LostFocus(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub txt季節To_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles txt季節To.LostFocus
     Dim objCommonDB As clsCommDB.mclsCommDB
 
     mblnERR_On = False '値が異常の時
@@ -318,7 +318,7 @@ LostFoucs_Exit:
 
   End Sub
 
-  Private Sub txt季節From_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+  Private Sub txt季節From_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txt季節From.KeyDown
     If gudt項目Data(19).mintCopyFlag = 1 Then
       If e.KeyCode = Keys.Enter Then
         If txt季節From.Text() = Nothing Then
@@ -332,7 +332,7 @@ LostFoucs_Exit:
     End If
   End Sub
 
-  Private Sub lbl季節_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs)
+  Private Sub lbl季節_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles lbl季節.MouseClick
     ' Flags 10 and 11 open the multi-select dialog; otherwise the picker opens only when there is
     ' no separate To box.
     If gudt項目Data(19).mintFlag = 10 Or gudt項目Data(19).mintFlag = 11 Then
@@ -345,25 +345,25 @@ LostFoucs_Exit:
     End If
   End Sub
 
-  Private Sub cbo季節From_DropDown(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub cbo季節From_DropDown(ByVal sender As Object, ByVal e As EventArgs) Handles cbo季節From.DropDown
     ' While open, the combo is widened to C_ComboBoxWidth; on close it shrinks back to a 20x20
     ' button beside the text box.
     Me.cbo季節From.SetBounds(gudt項目Data(19).mintPosX + C_Left_A, gudt項目Data(19).mintPosY, C_ComboBoxWidth, 20)
     Me.cbo季節From.MaxDropDownItems = 10
   End Sub
 
-  Private Sub cbo季節From_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub cbo季節From_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs) Handles cbo季節From.DropDownClosed
     Me.cbo季節From.SetBounds(gudt項目Data(19).mintPosX + C_Left_B, gudt項目Data(19).mintPosY, 20, 20)
     Me.cbo季節From.Refresh()
     txt季節To.Focus()
   End Sub
 
-  Private Sub cbo季節To_DropDown(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub cbo季節To_DropDown(ByVal sender As Object, ByVal e As EventArgs) Handles cbo季節To.DropDown
     Me.cbo季節To.SetBounds(gudt項目Data(19).mintPosX + C_Left_D, gudt項目Data(19).mintPosY, C_ComboBoxWidth, 20)
     Me.cbo季節To.MaxDropDownItems = 10
   End Sub
 
-  Private Sub cbo季節To_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub cbo季節To_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs) Handles cbo季節To.DropDownClosed
     Me.cbo季節To.SetBounds(gudt項目Data(19).mintPosX + C_Left_E, gudt項目Data(19).mintPosY, 20, 20)
     Me.cbo季節To.Refresh()
     txt季節To.Focus()
@@ -371,7 +371,7 @@ LostFoucs_Exit:
     Call Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
   End Sub
 
-  Private Sub cbo季節From_SelectionChangeCommitted(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub cbo季節From_SelectionChangeCommitted(ByVal sender As Object, ByVal e As EventArgs) Handles cbo季節From.SelectionChangeCommitted
     Dim drwKisetu As DataRow
     ' SelectedIndex indexes gdtbKisetu rows directly, so the combo items must be in table row
     ' order.
@@ -387,7 +387,7 @@ LostFoucs_Exit:
     End If
   End Sub
 
-  Private Sub cbo季節To_SelectionChangeCommitted(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub cbo季節To_SelectionChangeCommitted(ByVal sender As Object, ByVal e As EventArgs) Handles cbo季節To.SelectionChangeCommitted
     Dim drwKisetu As DataRow
     drwKisetu = gdtbKisetu.Rows(cbo季節To.SelectedIndex)
     txt季節To.Text = Format(CInt(drwKisetu("CD")), "###0")
@@ -427,7 +427,7 @@ LostFoucs_Exit:
     Frm = Nothing
   End Sub
 
-  Private Sub txt年月日From_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub txt年月日From_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles txt年月日From.DoubleClick
     ' CDate needs a valid date, so text that does not parse is first replaced by the start date.
     If IsDate(txt年月日From.Text) Then
       mcl_NotUse.SelectionEnd = CDate(txt年月日From.Text)
@@ -438,7 +438,7 @@ LostFoucs_Exit:
     subタグ処理()
   End Sub
 
-  Private Sub txt年月日From_LostFocus(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub txt年月日From_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles txt年月日From.LostFocus
     mblnERR_On = False '値が異常の時
 
     mconCONTROL = Me.ActiveControl
@@ -470,7 +470,7 @@ LostFoucs_Exit:
 
   End Sub
 
-  Private Sub txt年月日From_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+  Private Sub txt年月日From_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txt年月日From.KeyDown
     If gudt項目Data(20).mintCopyFlag = 1 Then
       If e.KeyCode = Keys.Enter Then
         If (txt年月日From.Text() = Nothing) Then
@@ -487,7 +487,7 @@ LostFoucs_Exit:
     End If
   End Sub
 
-  Private Sub txt年月日To_LostFocus(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub txt年月日To_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles txt年月日To.LostFocus
     mblnERR_On = False '値が異常の時
     mconCONTROL = Me.ActiveControl
 
@@ -527,7 +527,7 @@ LostFoucs_Exit:
     If txt年月日To.NnsErrValue = True Then mblnChk_Cancel = True
   End Sub
 
-  Private Sub txt年月日to_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub txt年月日to_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles txt年月日To.DoubleClick
     If IsDate(txt年月日To.Text) Then
       mcl_NotUse.SelectionEnd = CDate(txt年月日To.Text)
     Else
@@ -537,7 +537,7 @@ LostFoucs_Exit:
     subタグ処理()
   End Sub
 
-  Private Sub lbl年月日_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs)
+  Private Sub lbl年月日_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles lbl年月日.MouseClick
 
     If gudt項目Data(20).mintToTxtFlag = 1 Then
     Else
@@ -551,11 +551,11 @@ LostFoucs_Exit:
 
   End Sub
 
-  Private Sub cbo年月日From_Click(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub cbo年月日From_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cbo年月日From.Click
     subタグ処理()
   End Sub
 
-  Private Sub cbo年月日To_Click(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub cbo年月日To_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cbo年月日To.Click
     subタグ処理()
   End Sub
 
@@ -576,11 +576,11 @@ LostFoucs_Exit:
     End If
   End Function
 
-  Private Sub txt店舗１From_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub txt店舗１From_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles txt店舗１From.DoubleClick
     subタグ処理()
   End Sub
 
-  Private Sub txt店舗１From_LostFocus(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub txt店舗１From_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles txt店舗１From.LostFocus
     mblnERR_On = False '値が異常の時
     mconCONTROL = Me.ActiveControl
 
@@ -608,11 +608,11 @@ LostFoucs_Exit:
     If txt店舗１From.NnsErrValue = True Then mblnChk_Cancel = True
   End Sub
 
-  Private Sub txt店舗１To_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub txt店舗１To_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles txt店舗１To.DoubleClick
     subタグ処理()
   End Sub
 
-  Private Sub txt店舗１To_LostFocus(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub txt店舗１To_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles txt店舗１To.LostFocus
     Dim objCommonDB As clsCommDB.mclsCommDB
 
     mblnERR_On = False '値が異常の時
@@ -651,7 +651,7 @@ LostFoucs_Exit:
     If txt店舗１To.NnsErrValue = True Then mblnChk_Cancel = True
   End Sub
 
-  Private Sub txt店舗１From_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+  Private Sub txt店舗１From_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txt店舗１From.KeyDown
     If gudt項目Data(27).mintCopyFlag = 1 Then
       If e.KeyCode = Keys.Enter Then
         If txt店舗１From.Text() = Nothing Then
@@ -665,7 +665,7 @@ LostFoucs_Exit:
     End If
   End Sub
 
-  Private Sub lbl店舗１_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs)
+  Private Sub lbl店舗１_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles lbl店舗１.MouseClick
     If gudt項目Data(27).mintFlag = 10 Or gudt項目Data(27).mintFlag = 11 Then
       Call Sub店舗１自由選択()
     Else
@@ -676,30 +676,30 @@ LostFoucs_Exit:
     End If
   End Sub
 
-  Private Sub cbo店舗１From_DropDown(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub cbo店舗１From_DropDown(ByVal sender As Object, ByVal e As EventArgs) Handles cbo店舗１from.DropDown
     Me.cbo店舗１from.SetBounds(gudt項目Data(27).mintPosX + C_Left_A, gudt項目Data(27).mintPosY, C_ComboBoxWidth, 20)
     Me.cbo店舗１from.MaxDropDownItems = 10
   End Sub
 
-  Private Sub cbo店舗１From_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub cbo店舗１From_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs) Handles cbo店舗１from.DropDownClosed
     Me.cbo店舗１from.SetBounds(gudt項目Data(27).mintPosX + C_Left_B, gudt項目Data(27).mintPosY, 20, 20)
     Me.cbo店舗１from.Refresh()
     txt店舗１To.Focus()
   End Sub
 
-  Private Sub cbo店舗１To_DropDown(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub cbo店舗１To_DropDown(ByVal sender As Object, ByVal e As EventArgs) Handles cbo店舗１To.DropDown
     Me.cbo店舗１To.SetBounds(gudt項目Data(27).mintPosX + C_Left_D, gudt項目Data(27).mintPosY, C_ComboBoxWidth, 20)
     Me.cbo店舗１To.MaxDropDownItems = 10
   End Sub
 
-  Private Sub cbo店舗１To_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub cbo店舗１To_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs) Handles cbo店舗１To.DropDownClosed
     Me.cbo店舗１To.SetBounds(gudt項目Data(27).mintPosX + C_Left_E, gudt項目Data(27).mintPosY, 20, 20)
     Me.cbo店舗１To.Refresh()
     txt店舗１To.Focus()
     Call Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
   End Sub
 
-  Private Sub cbo店舗１From_SelectionChangeCommitted(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub cbo店舗１From_SelectionChangeCommitted(ByVal sender As Object, ByVal e As EventArgs) Handles cbo店舗１from.SelectionChangeCommitted
     Dim drwTENPO As DataRow
     ' SelectedIndex indexes gdtbTenpo rows directly, so the combo items must be in table row
     ' order.
@@ -713,7 +713,7 @@ LostFoucs_Exit:
     End If
   End Sub
 
-  Private Sub cbo店舗１To_SelectionChangeCommitted(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub cbo店舗１To_SelectionChangeCommitted(ByVal sender As Object, ByVal e As EventArgs) Handles cbo店舗１To.SelectionChangeCommitted
     Dim drwTENPO As DataRow
     drwTENPO = gdtbTenpo.Rows(cbo店舗１To.SelectedIndex)
     txt店舗１To.Text = Format(CInt(drwTENPO("CD")), "####0")

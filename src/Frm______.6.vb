@@ -674,7 +674,7 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
 
-    Private Sub rbn1_7_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub rbn1_7_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbn1_7.CheckedChanged
         rbn1_1.ForeColor = Color.Black
         rbn1_2.ForeColor = Color.Black
         rbn1_3.ForeColor = Color.Black
@@ -697,7 +697,7 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
 
-    Private Sub rbn1_8_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub rbn1_8_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbn1_8.CheckedChanged
         rbn1_1.ForeColor = Color.Black
         rbn1_2.ForeColor = Color.Black
         rbn1_3.ForeColor = Color.Black

@@ -5,7 +5,7 @@ Imports System.Data.OracleClient
 Partial Public Class mFrmプリント範囲
     Inherits System.Windows.Forms.Form
 
-    Private Sub txt仕入先To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt仕入先To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt仕入先To.LostFocus
         mblnERR_On = False                      '推移メッセージ制御
         mconCONTROL = Me.ActiveControl
 
@@ -54,7 +54,7 @@ Partial Public Class mFrmプリント範囲
             mblnChk_Cancel = True
         End If
     End Sub
-    Private Sub txt仕入先From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt仕入先From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt仕入先From.KeyDown
         ' Enter or Home on a From box only raises a request. The From LostFocus handler copies
         ' From to To and then clears the flag.
         If gudt項目Data(7).mintCopyFlag <> 1 Then Exit Sub
@@ -66,7 +66,7 @@ Partial Public Class mFrmプリント範囲
             End If
         End If
     End Sub
-    Private Sub lbl仕入先_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl仕入先_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl仕入先.MouseClick
         '自由選択
         If gudt項目Data(7).mintFlag = 10 Or gudt項目Data(7).mintFlag = 11 Then
             Sub仕入先自由選択()
@@ -78,30 +78,30 @@ Partial Public Class mFrmプリント範囲
             End If
         End If
     End Sub
-    Private Sub cbo仕入先From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo仕入先From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo仕入先from.DropDown
         ' The combo is widened only while its list is open. It is shrunk back to a 20 by 20 button
         ' when the list closes.
         cbo仕入先from.SetBounds(gudt項目Data(7).mintPosX + C_Left_A, gudt項目Data(7).mintPosY, C_ComboBoxWidth, 20)
         cbo仕入先from.MaxDropDownItems = 10                 ' 版内のアイテリスト数を設定
     End Sub
-    Private Sub cbo仕入先From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo仕入先From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo仕入先from.DropDownClosed
         ' C_Left_B places the collapsed button at a different offset from the open list.
         cbo仕入先from.SetBounds(gudt項目Data(7).mintPosX + C_Left_B, gudt項目Data(7).mintPosY, 20, 20)
         cbo仕入先from.Refresh()
         txt仕入先To.Focus()
     End Sub
-    Private Sub cbo仕入先To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo仕入先To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo仕入先To.DropDown
         cbo仕入先To.SetBounds(gudt項目Data(7).mintPosX + C_Left_D, gudt項目Data(7).mintPosY, C_ComboBoxWidth, 20)
         cbo仕入先To.MaxDropDownItems = 10                   '版内のアイテリスト数を設定
     End Sub
-    Private Sub cbo仕入先To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo仕入先To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo仕入先To.DropDownClosed
         cbo仕入先To.SetBounds(gudt項目Data(7).mintPosX + C_Left_E, gudt項目Data(7).mintPosY, 20, 20)
         cbo仕入先To.Refresh()
         txt仕入先To.Focus()
         ' SelectNextControl moves focus past the To box after the list closes.
         Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
     End Sub
-    Private Sub cbo仕入先From_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo仕入先From_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo仕入先from.SelectionChangeCommitted
         Dim objData As DataRow
 
         ' SelectedIndex is used directly as a row index, so the combo items must be in the same
@@ -122,7 +122,7 @@ Partial Public Class mFrmプリント範囲
             lbl仕入先NmTo.Text = lbl仕入先NmFrom.Text
         End If
     End Sub
-    Private Sub cbo仕入先To_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo仕入先To_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo仕入先To.SelectionChangeCommitted
         Dim objData As DataRow
 
         objData = gdtbSiire.Rows(cbo仕入先To.SelectedIndex)
@@ -132,7 +132,7 @@ Partial Public Class mFrmプリント範囲
 
         txt仕入先To.Focus()
     End Sub
-    Private Sub txt年月From_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt年月From_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt年月From.DoubleClick
         ' The month text YYYY/MM becomes YYYYMM, and YYYYMM * 100 + 1 gives YYYYMM01, which is
         ' formatted as YYYY/MM/01. The calendar gets the first day of the entered month only if
         ' that is a real date.
@@ -145,7 +145,7 @@ Partial Public Class mFrmプリント範囲
         End If
         Subタグ処理()
     End Sub
-    Private Sub txt年月From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt年月From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt年月From.LostFocus
         mblnERR_On = False                  '推移メッセージ制御
         mconCONTROL = Me.ActiveControl
 
@@ -189,7 +189,7 @@ Partial Public Class mFrmプリント範囲
             mblnChk_Cancel = True
         End If
     End Sub
-    Private Sub txt年月From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt年月From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt年月From.KeyDown
         If gudt項目Data(2).mintCopyFlag <> 1 Then Exit Sub
         If e.KeyCode = Keys.Enter Then
             If txt年月From.Text <> vbNullString Then
@@ -199,7 +199,7 @@ Partial Public Class mFrmプリント範囲
             End If
         End If
     End Sub
-    Private Sub txt年月to_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt年月to_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt年月To.DoubleClick
         If IsDate(Format(CInt(Replace(txt年月To.Text, "/", "")) * 100 + 1, "0000/00/00")) Then
             mcl_NotUse.SelectionEnd = Format(CInt(Replace(txt年月To.Text, "/", "")) * 100 + 1, "0000/00/00")
         Else
@@ -207,7 +207,7 @@ Partial Public Class mFrmプリント範囲
         End If
         Subタグ処理()
     End Sub
-    Private Sub txt年月To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt年月To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt年月To.LostFocus
         mblnERR_On = False                  '推移メッセージ制御
         mconCONTROL = Me.ActiveControl
 
@@ -248,7 +248,7 @@ Partial Public Class mFrmプリント範囲
             mblnChk_Cancel = True
         End If
     End Sub
-    Private Sub lbl年月_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl年月_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl年月.MouseClick
         If gudt項目Data(2).mintToTxtFlag <> 1 Then
             If IsDate(Format(CInt(Replace(txt年月From.Text, "/", "")) * 100 + 1, "0000/00/00")) Then
                 mcl_NotUse.SelectionEnd = Format(CInt(Replace(txt年月From.Text, "/", "")) * 100 + 1, "0000/00/00")
@@ -261,10 +261,10 @@ Partial Public Class mFrmプリント範囲
             mcl_NotUse.Focus()
         End If
     End Sub
-    Private Sub cbo年月From_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo年月From_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo年月From.Click
         Subタグ処理()
     End Sub
-    Private Sub cbo年月To_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo年月To_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo年月To.Click
         Subタグ処理()
     End Sub
     ''' <summary>
@@ -290,7 +290,7 @@ Partial Public Class mFrmプリント範囲
         txt日付To.Text = Format(gobj日付管理.mintEnd月日付, "0000/00/00")
         txt日付To.Refresh()
     End Sub
-    Private Sub txt日付From_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt日付From_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt日付From.DoubleClick
         If IsDate(txt日付From.Text) Then
             mcl_NotUse.SelectionEnd = txt日付From.Text
         Else
@@ -301,7 +301,7 @@ Partial Public Class mFrmプリント範囲
         End If
         Subタグ処理()
     End Sub
-    Private Sub txt日付From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt日付From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt日付From.LostFocus
         mblnERR_On = False                  '推移メッセージ制御
         mconCONTROL = Me.ActiveControl
 
@@ -327,7 +327,7 @@ Partial Public Class mFrmプリント範囲
             mblnChk_Cancel = True
         End If
     End Sub
-    Private Sub txt日付From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt日付From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt日付From.KeyDown
         If gudt項目Data(3).mintCopyFlag <> 1 Then Exit Sub
         If e.KeyCode = Keys.Enter Then
             If txt日付From.Text <> vbNullString Then
@@ -338,7 +338,7 @@ Partial Public Class mFrmプリント範囲
             End If
         End If
     End Sub
-    Private Sub txt日付To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt日付To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt日付To.LostFocus
         mblnERR_On = False                  '推移メッセージ制御
         mconCONTROL = Me.ActiveControl
 
@@ -374,7 +374,7 @@ Partial Public Class mFrmプリント範囲
             mblnChk_Cancel = True
         End If
     End Sub
-    Private Sub txt日付to_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt日付to_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt日付To.DoubleClick
         If IsDate(txt日付To.Text) Then
             mcl_NotUse.SelectionEnd = txt日付To.Text
         Else
@@ -385,7 +385,7 @@ Partial Public Class mFrmプリント範囲
         End If
         Subタグ処理()
     End Sub
-    Private Sub lbl日付_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl日付_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl日付.MouseClick
         If gudt項目Data(3).mintToTxtFlag <> 1 Then
             If IsDate(txt日付From.Text) Then
                 mcl_NotUse.SelectionEnd = txt日付From.Text
@@ -395,10 +395,10 @@ Partial Public Class mFrmプリント範囲
             Me.ActiveControl.Tag = 5
         End If
     End Sub
-    Private Sub cbo日付From_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo日付From_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo日付From.Click
         Subタグ処理()
     End Sub
-    Private Sub cbo日付To_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo日付To_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo日付To.Click
         Subタグ処理()
     End Sub
     ''' <summary>
@@ -421,10 +421,10 @@ Partial Public Class mFrmプリント範囲
         fncBunri_Nm_Get = objData("NM").ToString
 
     End Function
-    Private Sub txt分類From_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt分類From_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt分類From.DoubleClick
         Subタグ処理()
     End Sub
-    Private Sub txt分類From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt分類From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt分類From.LostFocus
         mblnERR_On = False                  '推移メッセージ制御
         mconCONTROL = Me.ActiveControl
 
@@ -458,10 +458,10 @@ Partial Public Class mFrmプリント範囲
             mblnChk_Cancel = True
         End If
     End Sub
-    Private Sub txt分類To_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt分類To_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt分類To.DoubleClick
         Subタグ処理()
     End Sub
-    Private Sub txt分類To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt分類To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt分類To.LostFocus
         mblnERR_On = False                  '推移メッセージ制御
         mconCONTROL = Me.ActiveControl
 
@@ -502,7 +502,7 @@ Partial Public Class mFrmプリント範囲
             mblnChk_Cancel = True
         End If
     End Sub
-    Private Sub txt分類From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt分類From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt分類From.KeyDown
         If gudt項目Data(5).mintCopyFlag <> 1 Then Exit Sub
         If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Home Then
             If txt分類From.Text = vbNullString Then Exit Sub
@@ -517,27 +517,27 @@ Partial Public Class mFrmプリント範囲
             Subタグ処理()
         End If
     End Sub
-    Private Sub cbo分類From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo分類From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo分類From.DropDown
         cbo分類from.SetBounds(gudt項目Data(5).mintPosX + C_Left_A, gudt項目Data(5).mintPosY, C_ComboBoxWidth, 20)
         cbo分類from.MaxDropDownItems = 10                 ' 版内のアイテリスト数を設定
     End Sub
-    Private Sub cbo分類From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo分類From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo分類From.DropDownClosed
         cbo分類from.SetBounds(gudt項目Data(5).mintPosX + C_Left_B, gudt項目Data(5).mintPosY, 20, 20)
         cbo分類from.Refresh()
         txt分類To.Focus()
     End Sub
-    Private Sub cbo分類To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo分類To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo分類To.DropDown
         cbo分類To.SetBounds(gudt項目Data(5).mintPosX + C_Left_D, gudt項目Data(5).mintPosY, C_ComboBoxWidth, 20)
         cbo分類To.MaxDropDownItems = 10                   '版内のアイテリスト数を設定
     End Sub
-    Private Sub cbo分類To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo分類To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo分類To.DropDownClosed
         cbo分類To.SetBounds(gudt項目Data(5).mintPosX + C_Left_E, gudt項目Data(5).mintPosY, 20, 20)
         cbo分類To.Refresh()
         cbo分類To.Focus()
         ' Focus is set on the combo first so that SelectNextControl starts from it.
         Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
     End Sub
-    Private Sub cbo分類From_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo分類From_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo分類From.SelectionChangeCommitted
         Dim objData As DataRow
 
         ' SelectedIndex is used as the row index into gdtbBunri, so the combo list and the table
@@ -555,7 +555,7 @@ Partial Public Class mFrmプリント範囲
             lbl分類NmTo.Text = lbl分類NmFrom.Text
         End If
     End Sub
-    Private Sub cbo分類To_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo分類To_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo分類To.SelectionChangeCommitted
         Dim objData As DataRow
 
         objData = gdtbBunri.Rows(cbo分類To.SelectedIndex)

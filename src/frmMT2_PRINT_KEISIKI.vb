@@ -111,12 +111,12 @@ Partial Public Class mFrmプリント範囲
 #End Region
 
 #Region "商品Fromタグ位置"
-    Private Sub txt商品From_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt商品From_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt商品From.DoubleClick
         subタグ処理()
     End Sub
 #End Region
 
-    Private Sub txt商品From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt商品From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt商品From.LostFocus
 
         mblnERR_On = False
         mconCONTROL = Me.ActiveControl
@@ -159,12 +159,12 @@ Partial Public Class mFrmプリント範囲
 
     End Sub
 #Region "商品Toタグ位置"
-    Private Sub txt商品To_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt商品To_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt商品To.DoubleClick
         subタグ処理()
     End Sub
 #End Region
 
-    Private Sub txt商品To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt商品To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt商品To.LostFocus
 
         mblnERR_On = False
         mconCONTROL = Me.ActiveControl
@@ -204,7 +204,7 @@ Partial Public Class mFrmプリント範囲
 
     End Sub
 
-    Private Sub txt商品From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt商品From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt商品From.KeyDown
         ' Pressing Enter only arms the From-to-To copy. The copy itself happens in LostFocus, and
         ' only when item 9's copy flag is 1 and From is neither empty nor "0".
         If gudt項目Data(9).mintCopyFlag = 1 AndAlso e.KeyCode = Keys.Enter AndAlso txt商品From.Text <> Nothing AndAlso txt商品From.Text <> "0" Then
@@ -212,7 +212,7 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
 
-    Private Sub lbl商品_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl商品_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl商品.MouseClick
         ' The label click only acts when item 9's mintToTxtFlag is not 1. The control's Tag is set
         ' before subタグ処理 runs.
         If gudt項目Data(9).mintToTxtFlag <> 1 Then
@@ -221,7 +221,7 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
 
-    Private Sub cbo商品From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo商品From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cbo商品From.DropDown
         subgdtbSyohn_Nm_Get条件()
         subGdtbSyohn_To_cbo商品()
         ' While open, the combo is widened to C_ComboBoxWidth. On close it is shrunk back to 20 by
@@ -230,21 +230,21 @@ Partial Public Class mFrmプリント範囲
         Cbo商品From.MaxDropDownItems = 10
     End Sub
 
-    Private Sub cbo商品From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo商品From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cbo商品From.DropDownClosed
         Cbo商品From.SetBounds(gudt項目Data(9).mintPosX + C_Left_B, gudt項目Data(9).mintPosY, 20, 20)
         Cbo商品From.Refresh()
         ' After a From selection, entry continues in the To text box.
         txt商品To.Focus()
     End Sub
 
-    Private Sub cbo商品To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo商品To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo商品To.DropDown
         subgdtbSyohn_Nm_Get条件()
         subGdtbSyohn_To_cbo商品()
         cbo商品To.SetBounds(gudt項目Data(9).mintPosX + C_Left_D, gudt項目Data(9).mintPosY, C_ComboBoxWidth, 20)
         cbo商品To.MaxDropDownItems = 10
     End Sub
 
-    Private Sub cbo商品To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo商品To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo商品To.DropDownClosed
         cbo商品To.SetBounds(gudt項目Data(9).mintPosX + C_Left_E, gudt項目Data(9).mintPosY, 20, 20)
         ' Focus is placed on To and then moved to the next tab stop, wrapping if needed, so
         ' closing the To combo leaves the cursor past txt商品To.
@@ -258,7 +258,7 @@ Partial Public Class mFrmプリント範囲
 
     End Sub
 
-    Private Sub cbo商品From_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo商品From_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cbo商品From.SelectionChangeCommitted
         Dim drwSTR As DataRow
         If Cbo商品From.SelectedIndex < 0 Then Exit Sub
         ' The combo's SelectedIndex is used directly as a row index into gdtbSyohn, so the combo
@@ -277,7 +277,7 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
 
-    Private Sub cbo商品To_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo商品To_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo商品To.SelectionChangeCommitted
         Dim drwSTR As DataRow
         If cbo商品To.SelectedIndex < 0 Then Exit Sub
         drwSTR = gdtbSyohn.Rows(cbo商品To.SelectedIndex)
@@ -354,7 +354,7 @@ Partial Public Class mFrmプリント範囲
 
     '------------日付-------------
 #Region "日付２Fromコピー     Add 2011/08/25"
-    Private Sub txt年月日２From_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt年月日２From_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt年月日２From.DoubleClick
         '追加
         If IsDate(txt年月日２From.Text) = True Then
             mcl_NotUse.SelectionEnd = txt年月日２From.Text
@@ -369,7 +369,7 @@ Partial Public Class mFrmプリント範囲
         subタグ処理()
     End Sub
 
-    Private Sub txt年月日２From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt年月日２From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt年月日２From.LostFocus
 
         mblnERR_On = False      '2014/09/05 個別対応 Add
         mconCONTROL = Me.ActiveControl
@@ -398,14 +398,14 @@ Partial Public Class mFrmプリント範囲
 
     End Sub
 
-    Private Sub txt年月日２From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt年月日２From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt年月日２From.KeyDown
         ' An all-zero date such as "0000/00/00" becomes 0 once the slashes are removed, so it
         ' never arms the copy.
         If gudt項目Data(21).mintCopyFlag = 1 AndAlso e.KeyCode = Keys.Enter AndAlso txt年月日２From.Text <> Nothing AndAlso CInt(Replace(txt年月日２From.Text, "/", "")) <> 0 Then
             mblnFromTo = True
         End If
     End Sub
-    Private Sub txt年月日２To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt年月日２To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt年月日２To.LostFocus
 
         mblnERR_On = False      '2014/09/05 個別対応 Add
         mconCONTROL = Me.ActiveControl
@@ -443,7 +443,7 @@ Partial Public Class mFrmプリント範囲
 
 #Region "日付2Toコピー     Add 2011/08/25"
 
-    Private Sub txt年月日２to_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt年月日２to_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt年月日２To.DoubleClick
         '追加
         If IsDate(txt年月日２To.Text) = True Then
             mcl_NotUse.SelectionEnd = txt年月日２To.Text
@@ -459,7 +459,7 @@ Partial Public Class mFrmプリント範囲
     ''' Unlike the product label, this only sets the calendar's selection and the Tag. It does not
     ''' call subタグ処理.
     ''' </summary>
-    Private Sub lbl年月日２_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl年月日２_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl年月日２.MouseClick
 
         If gudt項目Data(21).mintToTxtFlag <> 1 Then
             If IsDate(txt年月日２From.Text) = True Then
@@ -472,15 +472,15 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
 
-    Private Sub cbo年月日２From_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo年月日２From_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo年月日２From.Click
         subタグ処理()
     End Sub
 
-    Private Sub cbo年月日２To_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo年月日２To_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo年月日２To.Click
         subタグ処理()
     End Sub
 #Region "日付３Fromコピー     Add 2011/08/25"
-    Private Sub txt年月日３From_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt年月日３From_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt年月日３From.DoubleClick
 
         '追加
         If IsDate(txt年月日３From.Text) = True Then
@@ -493,7 +493,7 @@ Partial Public Class mFrmプリント範囲
         subタグ処理()
     End Sub
 
-    Private Sub txt年月日３From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt年月日３From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt年月日３From.LostFocus
 
         mblnERR_On = False      '2014/09/05 個別対応 Add
         mconCONTROL = Me.ActiveControl
@@ -520,12 +520,12 @@ Partial Public Class mFrmプリント範囲
 
     End Sub
 
-    Private Sub txt年月日３From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt年月日３From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt年月日３From.KeyDown
         If gudt項目Data(22).mintCopyFlag = 1 AndAlso e.KeyCode = Keys.Enter AndAlso txt年月日３From.Text <> Nothing AndAlso CInt(Replace(txt年月日３From.Text, "/", "")) <> 0 Then
             mblnFromTo = True
         End If
     End Sub
-    Private Sub txt年月日３To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt年月日３To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt年月日３To.LostFocus
 
         mblnERR_On = False      '2014/09/05 個別対応 Add
         mconCONTROL = Me.ActiveControl
@@ -560,7 +560,7 @@ Partial Public Class mFrmプリント範囲
 
 #Region "3Toコピー     Add 2011/08/25"
 
-    Private Sub txt年月日３to_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt年月日３to_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt年月日３To.DoubleClick
 
         '追加
         If IsDate(txt年月日３To.Text) = True Then
@@ -574,7 +574,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
 #End Region
 
-    Private Sub lbl年月日３_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl年月日３_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl年月日３.MouseClick
 
         If gudt項目Data(22).mintToTxtFlag <> 1 Then
             If IsDate(txt年月日３From.Text) = True Then
@@ -586,15 +586,15 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
 
-    Private Sub cbo年月日３From_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo年月日３From_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo年月日３From.Click
         subタグ処理()
     End Sub
 
-    Private Sub cbo年月日３To_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo年月日３To_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo年月日３To.Click
         subタグ処理()
     End Sub
 #Region "日付4Fromコピー     Add 2011/08/25"
-    Private Sub txt年月日４From_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt年月日４From_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt年月日４From.DoubleClick
 
         '追加
         If IsDate(txt年月日４From.Text) = True Then
@@ -606,7 +606,7 @@ Partial Public Class mFrmプリント範囲
         subタグ処理()
     End Sub
 
-    Private Sub txt年月日４From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt年月日４From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt年月日４From.LostFocus
 
         mblnERR_On = False      '2014/09/05 個別対応 Add
         mconCONTROL = Me.ActiveControl
@@ -630,12 +630,12 @@ Partial Public Class mFrmプリント範囲
         End If
 
     End Sub
-    Private Sub txt年月日４From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt年月日４From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt年月日４From.KeyDown
         If gudt項目Data(23).mintCopyFlag = 1 AndAlso e.KeyCode = Keys.Enter AndAlso txt年月日４From.Text <> Nothing AndAlso CInt(Replace(txt年月日４From.Text, "/", "")) <> 0 Then
             mblnFromTo = True
         End If
     End Sub
-    Private Sub txt年月日４To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt年月日４To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt年月日４To.LostFocus
 
         mblnERR_On = False      '2014/09/05 個別対応 Add
         mconCONTROL = Me.ActiveControl

@@ -19,7 +19,7 @@ Partial Public Class mFrmプリント範囲
     Public WithEvents cbo担当者From As System.Windows.Forms.ComboBox
 
     '担当者入力欄でキーが押されたときのイベント
-    Private Sub txt担当者From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt担当者From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt担当者From.KeyDown
         'コピーフラグが"1"以外の時は処理終了
         If gudt項目Data(11).mintCopyFlag = 1 Then
             'キーダウンイベントの検出
@@ -40,7 +40,7 @@ Partial Public Class mFrmプリント範囲
     '   [機能]  マウスで押された時の範囲指定かどうかの設定を行う(ラベル用）
     '   [備考]　
     '----------------------------------------------------------------------------------------------
-    Private Sub lbl担当者_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl担当者_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl担当者.MouseClick
 
         '担当者ラベルをマウスで押された時の処理
         '範囲指定チェック
@@ -51,26 +51,26 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
 
-    Private Sub cbo担当者From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo担当者From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo担当者From.DropDown
         ' While open, the From combo widens to 202 px at PosX+152. For example, PosX 10 gives X
         ' 162.
         cbo担当者From.SetBounds(gudt項目Data(11).mintPosX + C_Left_A, gudt項目Data(11).mintPosY, C_ComboBoxWidth, 20)   'サイズ変更
         cbo担当者From.MaxDropDownItems = 10   '表示数変更
     End Sub
 
-    Private Sub cbo担当者From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo担当者From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo担当者From.DropDownClosed
         ' When closed, it shrinks to a 20 px arrow at PosX+335, which is 345 for PosX 10.
         cbo担当者From.SetBounds(gudt項目Data(11).mintPosX + C_Left_B, gudt項目Data(11).mintPosY, 20, 20)              'サイズを元に戻す
         cbo担当者From.Refresh()
         txt担当者To.Focus()
     End Sub
 
-    Private Sub cbo担当者To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo担当者To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo担当者To.DropDown
         cbo担当者To.SetBounds(gudt項目Data(11).mintPosX + C_Left_D, gudt項目Data(11).mintPosY, C_ComboBoxWidth, 20)   'サイズ変更
         cbo担当者To.MaxDropDownItems = 10   '表示数変更
     End Sub
 
-    Private Sub cbo担当者To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo担当者To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo担当者To.DropDownClosed
         cbo担当者To.SetBounds(gudt項目Data(11).mintPosX + C_Left_E, gudt項目Data(11).mintPosY, 20, 20)              'サイズを元に戻す
         cbo担当者To.Refresh()
         ' Focus is set on the To text box first so that SelectNextControl moves on past it.
@@ -79,7 +79,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
 
-    Private Sub cbo担当者From_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo担当者From_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo担当者From.SelectionChangeCommitted
         Dim drw担当者 As DataRow
 
         ' SelectedIndex is used directly as a row index, so the combo items must be in the same
@@ -98,7 +98,7 @@ Partial Public Class mFrmプリント範囲
 
     End Sub
 
-    Private Sub cbo担当者To_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo担当者To_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo担当者To.SelectionChangeCommitted
         Dim drw担当者 As DataRow
 
         drw担当者 = gdtbTanto.Rows(cbo担当者To.SelectedIndex)

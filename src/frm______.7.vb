@@ -129,7 +129,7 @@ Partial Public Class mFrmプリント範囲
     ''' <summary>
     ''' No Handles clause here, so this runs only if it is attached elsewhere.
     ''' </summary>
-    Private Sub rbn2_7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbn2_7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbn2_7.CheckedChanged
         rbn2_1.ForeColor = Color.Black
         rbn2_2.ForeColor = Color.Black
         rbn2_3.ForeColor = Color.Black
@@ -155,7 +155,7 @@ Partial Public Class mFrmプリント範囲
 
     End Sub
 
-    Private Sub rbn2_8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbn2_8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbn2_8.CheckedChanged
         rbn2_1.ForeColor = Color.Black
         rbn2_2.ForeColor = Color.Black
         rbn2_3.ForeColor = Color.Black
@@ -344,7 +344,7 @@ Partial Public Class mFrmプリント範囲
     ''' <summary>
     ''' Uses named constants for the key code where the other buttons in this group use literals.
     ''' </summary>
-    Private Sub rbn3_7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbn3_7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbn3_7.CheckedChanged
 
         rbn3_1.ForeColor = Color.Black
         rbn3_2.ForeColor = Color.Black
@@ -371,7 +371,7 @@ Partial Public Class mFrmプリント範囲
 
     End Sub
 
-    Private Sub rbn3_8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbn3_8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbn3_8.CheckedChanged
 
         rbn3_1.ForeColor = Color.Black
         rbn3_2.ForeColor = Color.Black
@@ -797,11 +797,11 @@ Partial Public Class mFrmプリント範囲
 
     End Function
 
-    Private Sub txtサイズFrom_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtサイズFrom_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtサイズFrom.DoubleClick
         Call subタグ処理()
     End Sub
 
-    Private Sub txtサイズFrom_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtサイズFrom_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtサイズFrom.LostFocus
 
         mblnERR_On = False
 
@@ -841,7 +841,7 @@ Partial Public Class mFrmプリント範囲
 
     End Sub
 
-    Private Sub txtサイズTo_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtサイズTo_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtサイズTo.DoubleClick
 
         Call subタグ処理()
 

@@ -7,7 +7,7 @@ Partial Public Class mFrmプリント範囲
     Inherits System.Windows.Forms.Form
 
     '２００７／０１／２３　売単価入力要求⑱
-    Private Sub txt年月日４to_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt年月日４to_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt年月日４To.DoubleClick
         '２００７／０１／２３　売単価入力要求⑱
         If IsDate(txt年月日４To.Text) Then
             ' A valid date is shown in the calendar as it is. Otherwise the box is reset to
@@ -23,7 +23,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     '２００７／０１／２３　売単価入力要求⑱
-    Private Sub lbl年月日４_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl年月日４_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl年月日４.MouseClick
         ' When mintToTxtFlag is 1, the click leaves the calendar and tag unchanged.
         If (gudt項目Data(23).mintToTxtFlag <> 1) Then
             If IsDate(txt年月日４From.Text) Then
@@ -38,17 +38,17 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     '年月日４開始日付コンボボックスクリック処理２００７／０２／０２
-    Private Sub cbo年月日４From_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbo年月日４From_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo年月日４From.Click
         subタグ処理()
     End Sub
 
     '年月日４終了日付コンボボックスクリック処理２００７／０２／０２
-    Private Sub cbo年月日４To_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbo年月日４To_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo年月日４To.Click
         subタグ処理()
     End Sub
 
     '２００７／０１／２３　売単価入力要求⑱
-    Private Sub txt年月日５From_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt年月日５From_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt年月日５From.DoubleClick
         '２００７／０１／２３　売単価入力要求⑱
         If IsDate(txt年月日５From.Text) Then
             mcl_NotUse.SelectionEnd = CDate(txt年月日５From.Text)
@@ -60,7 +60,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     '2007/07/09  日付の入力チェックを追加
-    Private Sub txt年月日５From_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txt年月日５From_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt年月日５From.LostFocus
 
         ' Each LostFocus starts by clearing the error flag and recording the control that is
         ' receiving focus. Every branch below may set the flag again.
@@ -102,7 +102,7 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
 
-    Private Sub txt年月日５From_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt年月日５From_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt年月日５From.KeyDown
         If gudt項目Data(24).mintCopyFlag = 1 Then
             If e.KeyCode = Keys.Enter Then
                 If txt年月日５From.Text = vbNullString Then
@@ -124,7 +124,7 @@ Partial Public Class mFrmプリント範囲
 
     '２００７／０２／０７　終了日付が開始日付より小さい場合
     '　　　　　　　　　　　エラー処理
-    Private Sub txt年月日５To_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txt年月日５To_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt年月日５To.LostFocus
 
         mblnERR_On = False
         mconCONTROL = Me.ActiveControl
@@ -173,7 +173,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     '２００７／０１／２３　売単価入力要求⑱
-    Private Sub txt年月日５to_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt年月日５to_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt年月日５To.DoubleClick
         '２００７／０１／２３　売単価入力要求⑱
         If IsDate(txt年月日５To.Text) Then
             mcl_NotUse.SelectionEnd = CDate(txt年月日５To.Text)
@@ -185,7 +185,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     '２００７／０１／２３　売単価入力要求⑱
-    Private Sub lbl年月日５_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl年月日５_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl年月日５.MouseClick
         If (gudt項目Data(24).mintToTxtFlag <> 1) Then
             If IsDate(txt年月日５From.Text) Then
                 mcl_NotUse.SelectionEnd = CDate(txt年月日５From.Text)
@@ -197,12 +197,12 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     '年月日５開始日付コンボボックスクリック処理２００７／０２／０２
-    Private Sub cbo年月日５From_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbo年月日５From_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo年月日５From.Click
         subタグ処理()
     End Sub
 
     '年月日５終了日付コンボボックスクリック処理２００７／０２／０２
-    Private Sub cbo年月日５To_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbo年月日５To_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo年月日５To.Click
         subタグ処理()
     End Sub
 
@@ -227,12 +227,12 @@ Partial Public Class mFrmプリント範囲
     End Function
 
     '２００７／０２／０７
-    Private Sub txt店舗From_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt店舗From_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt店舗From.DoubleClick
         subタグ処理()
     End Sub
 
     '２００７／０２／０７
-    Private Sub txt店舗From_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txt店舗From_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt店舗From.LostFocus
 
         mblnERR_On = False
         mconCONTROL = Me.ActiveControl
@@ -271,12 +271,12 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     '２００７／０２／０７
-    Private Sub txt店舗To_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt店舗To_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt店舗To.DoubleClick
         subタグ処理()
     End Sub
 
     '２００７／０２／０７
-    Private Sub txt店舗To_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txt店舗To_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt店舗To.LostFocus
 
         mblnERR_On = False
         mconCONTROL = Me.ActiveControl
@@ -324,7 +324,7 @@ Partial Public Class mFrmプリント範囲
 
     End Sub
 
-    Private Sub txt店舗From_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt店舗From_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt店舗From.KeyDown
         ' Enter sets up the copy only when copying is on for this item and the code is neither
         ' empty nor "0".
         If gudt項目Data(1).mintCopyFlag = 1 Then
@@ -362,7 +362,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     '２００７／０２／０７
-    Private Sub cbo店舗From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo店舗From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗From.DropDown
         ' While the list is open the combo is widened to C_ComboBoxWidth at offset C_Left_A.
         ' When closed it shrinks back to a 20x20 button at C_Left_B.
         cbo店舗From.SetBounds(gudt項目Data(1).mintPosX + C_Left_A, gudt項目Data(1).mintPosY, C_ComboBoxWidth, 20)       '20071122変更
@@ -370,7 +370,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     '２００７／０２／０７
-    Private Sub cbo店舗From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo店舗From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗From.DropDownClosed
         cbo店舗From.SetBounds(gudt項目Data(1).mintPosX + C_Left_B, gudt項目Data(1).mintPosY, 20, 20)     '20071122変更
         cbo店舗From.Refresh()
         ' Closing the From list moves focus to the To text box.
@@ -378,13 +378,13 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     '２００７／０２／０７
-    Private Sub cbo店舗To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo店舗To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗To.DropDown
         cbo店舗To.SetBounds(gudt項目Data(1).mintPosX + C_Left_D, gudt項目Data(1).mintPosY, C_ComboBoxWidth, 20)       '20071122変更
         cbo店舗To.MaxDropDownItems = 10       '09.02.16
     End Sub
 
     '２００７／０２／０７
-    Private Sub cbo店舗To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo店舗To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗To.DropDownClosed
         cbo店舗To.SetBounds(gudt項目Data(1).mintPosX + C_Left_E, gudt項目Data(1).mintPosY, 20, 20)     '20071122変更
         cbo店舗To.Refresh()
         txt店舗To.Focus()
@@ -393,7 +393,7 @@ Partial Public Class mFrmプリント範囲
         Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
     End Sub
 
-    Private Sub cbo店舗From_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo店舗From_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗From.SelectionChangeCommitted
         Dim dataRow As DataRow
 
         ' SelectedIndex is used directly as a row index. The combo items must match the
@@ -413,7 +413,7 @@ Partial Public Class mFrmプリント範囲
 
     End Sub
 
-    Private Sub cbo店舗To_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo店舗To_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗To.SelectionChangeCommitted
         Dim dataRow As DataRow
 
         dataRow = gdtbTenpo.Rows(cbo店舗To.SelectedIndex)
@@ -537,12 +537,12 @@ Partial Public Class mFrmプリント範囲
     End Function
 
     '２００６／１１／２７
-    Private Sub txt得意先From_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt得意先From_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt得意先From.DoubleClick
         subタグ処理()
     End Sub
 
     '２００６／１１／２７
-    Private Sub txt得意先From_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txt得意先From_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt得意先From.LostFocus
 
         mblnERR_On = False
         mconCONTROL = Me.ActiveControl
@@ -580,12 +580,12 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     '２００６／１１／２７
-    Private Sub txt得意先To_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt得意先To_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt得意先To.DoubleClick
         subタグ処理()
     End Sub
 
     '２００６／１１／２７
-    Private Sub txt得意先To_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txt得意先To_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt得意先To.LostFocus
 
         mblnERR_On = False
         mconCONTROL = Me.ActiveControl
@@ -630,7 +630,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     '２００６／１１／２７
-    Private Sub txt得意先From_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt得意先From_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt得意先From.KeyDown
         If gudt項目Data(10).mintCopyFlag = 1 Then
             If e.KeyCode = Keys.Enter Then
                 If txt得意先From.Text = vbNullString Then
@@ -647,7 +647,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     '２００６／１１／２７
-    Private Sub lbl得意先_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl得意先_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl得意先.MouseClick
 
         ' Unlike the store label, the customer label has no 99999 condition.
         If gudt項目Data(10).mintFlag = 10 Or gudt項目Data(10).mintFlag = 11 Then      '自由選択ボタン使用時
@@ -662,12 +662,12 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     '２００６／１１／２８
-    Private Sub cbo得意先From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo得意先From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo得意先From.DropDown
         cbo得意先From.SetBounds(gudt項目Data(10).mintPosX + C_Left_A, gudt項目Data(10).mintPosY, C_ComboBoxWidth, 20)       '幅開く
         cbo得意先From.MaxDropDownItems = 10       '09.02.16
     End Sub
     '２００６／１１／２８
-    Private Sub cbo得意先From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo得意先From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo得意先From.DropDownClosed
         cbo得意先From.SetBounds(gudt項目Data(10).mintPosX + C_Left_B, gudt項目Data(10).mintPosY, 20, 20)     '幅狭く
         cbo得意先From.Refresh()
         txt得意先To.Focus()
@@ -675,12 +675,12 @@ Partial Public Class mFrmプリント範囲
 
 
     '２００６／１１／２８
-    Private Sub cbo得意先To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo得意先To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo得意先to.DropDown
         cbo得意先to.SetBounds(gudt項目Data(10).mintPosX + C_Left_D, gudt項目Data(10).mintPosY, C_ComboBoxWidth, 20)       '幅開く
         cbo得意先to.MaxDropDownItems = 10       '09.02.16
     End Sub
     '２００６／１１／２８
-    Private Sub cbo得意先To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo得意先To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo得意先to.DropDownClosed
         cbo得意先to.SetBounds(gudt項目Data(10).mintPosX + C_Left_E, gudt項目Data(10).mintPosY, 20, 20)     '幅狭く
         cbo得意先to.Refresh()
         txt得意先To.Focus()
@@ -688,7 +688,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     '２００６／１１／２８
-    Private Sub cbo得意先From_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo得意先From_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo得意先From.SelectionChangeCommitted
         Dim dataRow As DataRow
 
         ' Same rule as the store combo: SelectedIndex must line up with the gdtbKmf rows.
@@ -710,7 +710,7 @@ Partial Public Class mFrmプリント範囲
 
     End Sub
 
-    Private Sub cbo得意先To_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbo得意先To_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo得意先to.SelectionChangeCommitted
         Dim dataRow As DataRow
 
         dataRow = gdtbKmf.Rows(cbo得意先to.SelectedIndex)
@@ -736,11 +736,11 @@ Partial Public Class mFrmプリント範囲
         End If
     End Function
 
-    Private Sub txt担当者From_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt担当者From_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt担当者From.DoubleClick
         subタグ処理()
     End Sub
 
-    Private Sub txt担当者From_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txt担当者From_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt担当者From.LostFocus
 
         mblnERR_On = False
         mconCONTROL = Me.ActiveControl
@@ -773,11 +773,11 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
 
-    Private Sub txt担当者To_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt担当者To_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt担当者To.DoubleClick
         subタグ処理()
     End Sub
 
-    Private Sub txt担当者To_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txt担当者To_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt担当者To.LostFocus
 
         mblnERR_On = False
         mconCONTROL = Me.ActiveControl

@@ -22,7 +22,7 @@ Partial Public Class mFrmプリント範囲
     Public WithEvents txtサイズFrom As NnsTextBox.NnsTextBox
     Public WithEvents lblサイズNmFrom As System.Windows.Forms.Label
 
-    Private Sub txtサイズTo_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtサイズTo_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtサイズTo.LostFocus
         Dim objCommDB As clsCommDB.mclsCommDB
 
         mblnERR_On = False '移動制御(1997/05/22)
@@ -69,7 +69,7 @@ Partial Public Class mFrmプリント範囲
             mblnChk_Cancel = True
         End If
     End Sub
-    Private Sub txtサイズFrom_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtサイズFrom_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtサイズFrom.KeyDown
         ' This only arms the From-to-To copy. The flag must be set on Enter, before LostFocus,
         ' because the From box's LostFocus is what reads mblnFromTo. An empty From or a From of
         ' "0" never arms it.
@@ -83,7 +83,7 @@ Partial Public Class mFrmプリント範囲
             End If
         End If
     End Sub
-    Private Sub lblサイズ_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lblサイズ_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblサイズ.MouseClick
         If (gudt項目Data(18).mintToTxtFlag <> 1) Then
             ' Tags come in pairs, one pair per item: tags 2n-1 and 2n belong to gudt項目Data(n). Tag
             ' 35 is the pair that subメモ設定 maps to item 18.
@@ -91,23 +91,23 @@ Partial Public Class mFrmプリント範囲
             subタグ処理()
         End If
     End Sub
-    Private Sub cboサイズFrom_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboサイズFrom_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboサイズFrom.DropDown
         ' The combo is widened only while its list is open. For a mintPosX of 10, the From list
         ' opens at x = 162 and closes back to x = 345.
         cboサイズFrom.SetBounds(gudt項目Data(18).mintPosX + C_Left_A, gudt項目Data(18).mintPosY, C_ComboBoxWidth, 20)
         cboサイズFrom.MaxDropDownItems = 10
     End Sub
-    Private Sub cboサイズFrom_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboサイズFrom_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboサイズFrom.DropDownClosed
         cboサイズFrom.SetBounds(gudt項目Data(18).mintPosX + C_Left_B, gudt項目Data(18).mintPosY, 20, 20)
         cboサイズFrom.Refresh()
         '開始コードセット
         txtサイズTo.Focus()
     End Sub
-    Private Sub cboサイズTo_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboサイズTo_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboサイズTo.DropDown
         cboサイズTo.SetBounds(gudt項目Data(18).mintPosX + C_Left_D, gudt項目Data(18).mintPosY, C_ComboBoxWidth, 20)
         cboサイズTo.MaxDropDownItems = 10
     End Sub
-    Private Sub cboサイズTo_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboサイズTo_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboサイズTo.DropDownClosed
         cboサイズTo.SetBounds(gudt項目Data(18).mintPosX + C_Left_E, gudt項目Data(18).mintPosY, 20, 20)
         cboサイズTo.Refresh()
         '終了コードセット
@@ -116,7 +116,7 @@ Partial Public Class mFrmプリント範囲
         ' box in tab order.
         Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
     End Sub
-    Private Sub cboサイズFrom_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboサイズFrom_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboサイズFrom.SelectionChangeCommitted
         Dim rowTENPO As DataRow
 
         ' The list position is used as the row index. The combo items must therefore stay in the
@@ -136,7 +136,7 @@ Partial Public Class mFrmプリント範囲
         End If
 
     End Sub
-    Private Sub cboサイズTo_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboサイズTo_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboサイズTo.SelectionChangeCommitted
         Dim rowTENPO As DataRow
 
         rowTENPO = gdtbSize.Rows(cboサイズTo.SelectedIndex)
@@ -263,10 +263,10 @@ Partial Public Class mFrmプリント範囲
         End If
         Return strName
     End Function
-    Private Sub txtメーカーFrom_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtメーカーFrom_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtメーカーFrom.DoubleClick
         subタグ処理()
     End Sub
-    Private Sub txtメーカーFrom_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtメーカーFrom_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtメーカーFrom.LostFocus
         mblnERR_On = False '移動制御(1997/05/22)
         mconCONTROL = Me.ActiveControl '移動制御(1997/05/22)
 
@@ -297,10 +297,10 @@ Partial Public Class mFrmプリント範囲
             mblnChk_Cancel = True
         End If
     End Sub
-    Private Sub txtメーカーTo_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtメーカーTo_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtメーカーTo.DoubleClick
         subタグ処理()
     End Sub
-    Private Sub txtメーカーTo_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtメーカーTo_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtメーカーTo.LostFocus
         Dim objCommDB As clsCommDB.mclsCommDB
 
         mblnERR_On = False '移動制御(1997/05/22)
@@ -338,7 +338,7 @@ Partial Public Class mFrmプリント範囲
             mblnChk_Cancel = True
         End If
     End Sub
-    Private Sub txtメーカーFrom_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtメーカーFrom_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtメーカーFrom.KeyDown
         If gudt項目Data(8).mintCopyFlag = 1 Then
             ' Unlike the other rows, the maker row also arms the copy on Home.
             If (e.KeyCode = System.Windows.Forms.Keys.Enter) Or (e.KeyCode = System.Windows.Forms.Keys.Home) Then
@@ -350,7 +350,7 @@ Partial Public Class mFrmプリント範囲
             End If
         End If
     End Sub
-    Private Sub lblメーカー_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lblメーカー_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblメーカー.MouseClick
         ' A flag of 10 or 11 opens free selection. Otherwise the memo tag is set only when
         ' mintToTxtFlag is 0.
         If (gudt項目Data(8).mintFlag = 10) Or (gudt項目Data(8).mintFlag = 11) Then
@@ -362,28 +362,28 @@ Partial Public Class mFrmプリント範囲
             End If
         End If
     End Sub
-    Private Sub cboメーカーFrom_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboメーカーFrom_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboメーカーFrom.DropDown
         cboメーカーFrom.SetBounds(gudt項目Data(8).mintPosX + C_Left_A, gudt項目Data(8).mintPosY, C_ComboBoxWidth, 20)
         cboメーカーFrom.MaxDropDownItems = 10
     End Sub
-    Private Sub cboメーカーFrom_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboメーカーFrom_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboメーカーFrom.DropDownClosed
         cboメーカーFrom.SetBounds(gudt項目Data(8).mintPosX + C_Left_B, gudt項目Data(8).mintPosY, 20, 20)
         cboメーカーFrom.Refresh()
         '終了コードセット
         txtメーカーTo.Focus()
     End Sub
-    Private Sub cboメーカーTo_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboメーカーTo_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboメーカーTo.DropDown
         cboメーカーTo.SetBounds(gudt項目Data(8).mintPosX + C_Left_D, gudt項目Data(8).mintPosY, C_ComboBoxWidth, 20)
         cboメーカーTo.MaxDropDownItems = 10
     End Sub
-    Private Sub cboメーカーTo_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboメーカーTo_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboメーカーTo.DropDownClosed
         cboメーカーTo.SetBounds(gudt項目Data(8).mintPosX + C_Left_E, gudt項目Data(8).mintPosY, 20, 20)
         cboメーカーTo.Refresh()
         '終了コードセット
         txtメーカーTo.Focus()
         Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
     End Sub
-    Private Sub cboメーカーFrom_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboメーカーFrom_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboメーカーFrom.SelectionChangeCommitted
         Dim rowMAKER As DataRow
         rowMAKER = gdtbMaker.Rows(cboメーカーFrom.SelectedIndex)
         txtメーカーFrom.Text = Format(CInt(rowMAKER("CD")), "########0")
@@ -395,7 +395,7 @@ Partial Public Class mFrmプリント範囲
             lblメーカーNmTo.Text = lblメーカーNmFrom.Text
         End If
     End Sub
-    Private Sub cboメーカーTo_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboメーカーTo_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboメーカーTo.SelectionChangeCommitted
         Dim rowMAKER As DataRow
         rowMAKER = gdtbMaker.Rows(cboメーカーTo.SelectedIndex)
         txtメーカーTo.Text = Format(CInt(rowMAKER("CD")), "########0")
@@ -514,13 +514,13 @@ Partial Public Class mFrmプリント範囲
             End If
         End If
     End Sub
-    Private Sub lblレジ_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lblレジ_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblレジ.MouseClick
         If (gudt項目Data(15).mintToTxtFlag <> 1) Then
             Me.ActiveControl.Tag = C_レジF
             subタグ処理()
         End If
     End Sub
-    Private Sub cboレジFrom_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboレジFrom_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboレジFrom.DropDown
         ' Both register routines run each time the list opens, before it is resized. This keeps
         ' the list in step with gdtbRegmf, whose rows are indexed by position when a pick is made.
         subgdtbRegmf_Nm_Get条件()
@@ -528,27 +528,27 @@ Partial Public Class mFrmプリント範囲
         cboレジFrom.SetBounds(gudt項目Data(15).mintPosX + C_Left_A, gudt項目Data(15).mintPosY, C_ComboBoxWidth, 20)
         cboレジFrom.MaxDropDownItems = 10
     End Sub
-    Private Sub cboレジFrom_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboレジFrom_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboレジFrom.DropDownClosed
         cboレジFrom.SetBounds(gudt項目Data(15).mintPosX + C_Left_B, gudt項目Data(15).mintPosY, 20, 20)
         cboレジFrom.Refresh()
         '開始コードセット
         txtレジTo.Focus()
     End Sub
 
-    Private Sub cboレジTo_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboレジTo_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboレジTo.DropDown
         subgdtbRegmf_Nm_Get条件()
         subGdtbRegmf_To_cboレジ()
         cboレジTo.SetBounds(gudt項目Data(15).mintPosX + C_Left_D, gudt項目Data(15).mintPosY, C_ComboBoxWidth, 20)
         cboレジTo.MaxDropDownItems = 10
     End Sub
-    Private Sub cboレジTo_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboレジTo_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboレジTo.DropDownClosed
         cboレジTo.SetBounds(gudt項目Data(15).mintPosX + C_Left_E, gudt項目Data(15).mintPosY, 20, 20)
         cboレジTo.Refresh()
         '終了コードセット
         txtレジTo.Focus()
         Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
     End Sub
-    Private Sub cboレジFrom_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboレジFrom_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboレジFrom.SelectionChangeCommitted
         Dim rowREGMF As DataRow
         rowREGMF = gdtbRegmf.Rows(cboレジFrom.SelectedIndex)
         txtレジFrom.Text = Format(CLng(rowREGMF("CD")), "################0")
@@ -561,7 +561,7 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
 
-    Private Sub cboレジTo_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboレジTo_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboレジTo.SelectionChangeCommitted
         Dim rowREGMF As DataRow
         rowREGMF = gdtbRegmf.Rows(cboレジTo.SelectedIndex)
         txtレジTo.Text = Format(CLng(rowREGMF("CD")), "################0")
@@ -650,10 +650,10 @@ Jump:
         End If
         fncSiire_Nm_Get = strName
     End Function
-    Private Sub txt仕入先From_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt仕入先From_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt仕入先From.DoubleClick
         subタグ処理()
     End Sub
-    Private Sub txt仕入先From_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txt仕入先From_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt仕入先From.LostFocus
         mblnERR_On = False '移動制御(1997/05/22)
         mconCONTROL = Me.ActiveControl '移動制御(1997/05/22)
 
@@ -683,7 +683,7 @@ Jump:
             mblnChk_Cancel = True
         End If
     End Sub
-    Private Sub txt仕入先To_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt仕入先To_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt仕入先To.DoubleClick
         subタグ処理()
     End Sub
 End Class
