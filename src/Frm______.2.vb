@@ -40,7 +40,7 @@ Partial Public Class mFrmプリント範囲
         Me.txt季節From.Nnsﾏｲﾅｽ = False
         Me.txt季節From.Size = New System.Drawing.Size(183, 28)
         Me.txt季節From.TabIndex = 443
-        Me.txt季節From.Tag = "35"
+        Me.txt季節From.Tag = "37"
         Me.txt季節From.Text = "12345678901234"
         Me.txt季節From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.txt季節From.Visible = False

@@ -797,7 +797,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub lblテンダー_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblテンダー.MouseClick
         If gudt項目Data(28).mintToTxtFlag = 1 Then Exit Sub
         ' The tag is set on the focused control, not on the label.
-        Me.ActiveControl.Tag = 35
+        Me.ActiveControl.Tag = 55
         Call subタグ処理()
 
     End Sub

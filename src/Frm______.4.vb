@@ -191,7 +191,7 @@ LostFoucs_Exit:
   Private Sub lbl品番_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles lbl品番.MouseClick
     If gudt項目Data(16).mintToTxtFlag = 1 Then
     Else
-      Me.ActiveControl.Tag = 16
+      Me.ActiveControl.Tag = 31
       subタグ処理()
     End If
   End Sub
@@ -670,7 +670,7 @@ LostFoucs_Exit:
       Call Sub店舗１自由選択()
     Else
       If gudt項目Data(27).mintToTxtFlag = 0 Then
-        Me.ActiveControl.Tag = 1
+        Me.ActiveControl.Tag = 53
         subタグ処理()
       End If
     End If

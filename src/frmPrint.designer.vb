@@ -440,7 +440,7 @@ Partial Public Class mFrmプリント範囲
         txt品番to.Nnsﾏｲﾅｽ = False
         txt品番to.Size = New System.Drawing.Size(183, 28)
         txt品番to.TabIndex = 417
-        txt品番to.Tag = "30"
+        txt品番to.Tag = "32"
         txt品番to.Text = "12345678901234"
         txt品番to.Visible = False
         '
@@ -496,7 +496,7 @@ Partial Public Class mFrmプリント範囲
         txt品番From.Nnsﾏｲﾅｽ = False
         txt品番From.Size = New System.Drawing.Size(183, 28)
         txt品番From.TabIndex = 416
-        txt品番From.Tag = "29"
+        txt品番From.Tag = "31"
         txt品番From.Text = "12345678901234"
         txt品番From.Visible = False
         '
@@ -595,7 +595,7 @@ Partial Public Class mFrmプリント範囲
         txtカラーTo.Nnsﾏｲﾅｽ = False
         txtカラーTo.Size = New System.Drawing.Size(183, 28)
         txtカラーTo.TabIndex = 426
-        txtカラーTo.Tag = "32"
+        txtカラーTo.Tag = "34"
         txtカラーTo.Text = "12345678901234"
         txtカラーTo.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         txtカラーTo.Visible = False
@@ -652,7 +652,7 @@ Partial Public Class mFrmプリント範囲
         txtカラーFrom.Nnsﾏｲﾅｽ = False
         txtカラーFrom.Size = New System.Drawing.Size(183, 28)
         txtカラーFrom.TabIndex = 425
-        txtカラーFrom.Tag = "31"
+        txtカラーFrom.Tag = "33"
         txtカラーFrom.Text = "12345678901234"
         txtカラーFrom.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         txtカラーFrom.Visible = False
@@ -737,7 +737,7 @@ Partial Public Class mFrmプリント範囲
         txtサイズTo.Nnsﾏｲﾅｽ = False
         txtサイズTo.Size = New System.Drawing.Size(183, 28)
         txtサイズTo.TabIndex = 435
-        txtサイズTo.Tag = "34"
+        txtサイズTo.Tag = "36"
         txtサイズTo.Text = "12345678901234"
         txtサイズTo.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         txtサイズTo.Visible = False
@@ -794,7 +794,7 @@ Partial Public Class mFrmプリント範囲
         txtサイズFrom.Nnsﾏｲﾅｽ = False
         txtサイズFrom.Size = New System.Drawing.Size(183, 28)
         txtサイズFrom.TabIndex = 434
-        txtサイズFrom.Tag = "33"
+        txtサイズFrom.Tag = "35"
         txtサイズFrom.Text = "12345678901234"
         txtサイズFrom.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         txtサイズFrom.Visible = False
@@ -909,7 +909,7 @@ Partial Public Class mFrmプリント範囲
         txt季節To.Nnsﾏｲﾅｽ = False
         txt季節To.Size = New System.Drawing.Size(183, 28)
         txt季節To.TabIndex = 444
-        txt季節To.Tag = "36"
+        txt季節To.Tag = "38"
         txt季節To.Text = "12345678901234"
         txt季節To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         txt季節To.Visible = False

@@ -654,7 +654,7 @@ Partial Public Class mFrmプリント範囲
             Call Sub得意先自由選択()
         Else
             If gudt項目Data(10).mintToTxtFlag = 0 Then      'テキスト有り時
-                Me.ActiveControl.Tag = 11      '選択コード＝得意先
+                Me.ActiveControl.Tag = 19      '選択コード＝得意先
                 Call subタグ処理()
             End If
         End If

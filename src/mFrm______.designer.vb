@@ -211,7 +211,7 @@ Partial Class mFrmプリント範囲
         Me.txtカラー名称To.Nnsﾏｲﾅｽ = False
         Me.txtカラー名称To.Size = New System.Drawing.Size(183, 28)
         Me.txtカラー名称To.TabIndex = 505
-        Me.txtカラー名称To.Tag = "30"
+        Me.txtカラー名称To.Tag = "50"
         Me.txtカラー名称To.Text = "12345678901234"
         Me.txtカラー名称To.Visible = False
         '
@@ -267,7 +267,7 @@ Partial Class mFrmプリント範囲
         Me.txtカラー名称From.Nnsﾏｲﾅｽ = False
         Me.txtカラー名称From.Size = New System.Drawing.Size(183, 28)
         Me.txtカラー名称From.TabIndex = 504
-        Me.txtカラー名称From.Tag = "29"
+        Me.txtカラー名称From.Tag = "49"
         Me.txtカラー名称From.Text = "12345678901234"
         Me.txtカラー名称From.Visible = False
         '
@@ -295,7 +295,7 @@ Partial Class mFrmプリント範囲
         Me.txtサイズ名称To.Nnsﾏｲﾅｽ = False
         Me.txtサイズ名称To.Size = New System.Drawing.Size(183, 28)
         Me.txtサイズ名称To.TabIndex = 509
-        Me.txtサイズ名称To.Tag = "30"
+        Me.txtサイズ名称To.Tag = "52"
         Me.txtサイズ名称To.Text = "12345678901234"
         Me.txtサイズ名称To.Visible = False
         '
@@ -351,7 +351,7 @@ Partial Class mFrmプリント範囲
         Me.txtサイズ名称From.Nnsﾏｲﾅｽ = False
         Me.txtサイズ名称From.Size = New System.Drawing.Size(183, 28)
         Me.txtサイズ名称From.TabIndex = 508
-        Me.txtサイズ名称From.Tag = "29"
+        Me.txtサイズ名称From.Tag = "51"
         Me.txtサイズ名称From.Text = "12345678901234"
         Me.txtサイズ名称From.Visible = False
         '
