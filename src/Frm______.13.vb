@@ -37,12 +37,15 @@ Partial Public Class mFrmプリント範囲
         Public Xml年月日３ As String
         Public Xml年月日４ As String
         Public Xml年月日５ As String
+        Public Xmlカラー名称 As String
+        Public Xmlサイズ名称 As String
         Public Xml店舗１ As String
         Public Xmlテンダー As String
         Public Xmlチェック1 As String
         Public Xmlチェック2 As String
         Public Xmlラジオ1 As String
         Public Xmlラジオ2 As String
+        Public Xmlラジオ3 As String
         Public Xml帳票ヘッダーA As String
         Public Xml帳票ヘッダーB As String
         Public Xml帳票ヘッダーC As String
