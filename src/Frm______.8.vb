@@ -193,7 +193,7 @@ Partial Public Class mFrmプリント範囲
         If gudt項目Data(2).mintCopyFlag <> 1 Then Exit Sub
         If e.KeyCode = Keys.Enter Then
             If txt年月From.Text <> vbNullString Then
-                If Not IsDate(Format(CInt(Replace(txt年月From.Text, "/", "")) * 100 + 1, "0000/00/00")) Then
+                If IsDate(Format(CInt(Replace(txt年月From.Text, "/", "")) * 100 + 1, "0000/00/00")) Then
                     mblnFromTo = True
                 End If
             End If

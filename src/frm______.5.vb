@@ -226,7 +226,7 @@ Partial Public Class mFrmプリント範囲
                         If gudt項目Data(4).mintFlag = 1 Then
                             .mblnInCond1_Flag = True
                             .mstrInCond1_Name = Replace(lbl大分類.Text, "*", "")
-                            If txt分類To.Visible = False Then
+                            If txt大分類To.Visible = False Then
                                 .mlngInCond1_From = CLng(txt大分類From.Text)
                                 .mlngInCond1_To = CLng(txt大分類From.Text)
                             Else

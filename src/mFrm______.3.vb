@@ -474,7 +474,7 @@ Partial Public Class mFrmプリント範囲
 
 
                     Case 40
-                        txt年月日２To.Focus()
+                        txt年月日To.Focus()
                         SelectNextControl(txt年月日To, True, True, True, True)
                         SelectNextControl(ActiveControl, False, True, True, True)
 
