@@ -1,0 +1,138 @@
+' 仕事ごとに１つのテスト（DESIGN の 1～11）。例の帳票プログラムと同じように画面を開いて操作する。
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Class JobTests
+
+    '1. 開く：定義の行・チェック／ラジオ・ヘッダー・Ｆキー名・初期値と名称、ShownGo と Disp_New_Go
+    <Fact>
+    Public Sub Job01_開くと定義どおりに並ぶ()
+        Using host As New FormHost
+            With host.mfrm
+                Assert.True(.txt店舗From.Visible)
+                Assert.Equal("*店舗:", .lbl店舗.Text)
+                Assert.Equal(New Point(10 + 152, 250), .txt部門From.Location)
+                Assert.Equal(7, .txt部門From.TabIndex)
+                Assert.False(.txt仕入先To.Visible)
+                Assert.False(.txt得意先From.Visible)
+                Assert.Equal("本店", .lbl店舗NmFrom.Text)
+                Assert.Equal("2026/12", .txt年月From.Text)
+                Assert.Equal("2026/11/21", .txt日付From.Text)
+                Assert.Equal("出力条件", .gbox_chk_1.Text)
+                Assert.True(.chk2_1.Checked)
+                Assert.True(.rbn2_6.Checked)
+                Assert.Equal("テスト帳票", .CntHP.mcntHP_NAME(1))
+                Assert.Equal("山田太郎", .CntHP.mcntHP_NAME(9))
+                Assert.Equal("印刷", .CntFP.mcntFPstrFkey(5))
+            End With
+            Assert.Contains("Disp_New_Go", host.mlstEvent)
+            Assert.Equal("ShownGo", host.mlstEvent.Last)
+        End Using
+    End Sub
+
+    '2. コード範囲：入力したコードの名称をマスタから出す
+    <Fact>
+    Public Sub Job02_コードを入れると名称が出る()
+        Using host As New FormHost
+            host.subType(host.mfrm.txt部門From, "111")
+            host.subType(host.mfrm.txtメーカーTo, "1002")
+            Assert.Equal("野菜", host.mfrm.lbl部門NmFrom.Text)
+            Assert.Equal("サクラ化学", host.mfrm.lblメーカーNmTo.Text)
+        End Using
+    End Sub
+
+    '3. 年月と日付：年月の範囲から開始・終了日付、Home でカレンダーを開き選んだ日を書く
+    <Fact>
+    Public Sub Job03_年月から日付とカレンダー()
+        Using host As New FormHost
+            host.subType(host.mfrm.txt年月From, "202603")
+            Assert.Equal("2026/02/21", host.mfrm.txt日付From.Text)
+
+            FormHost.subAnswer(Of Frmプリント範囲.mFrmMCalender)(
+                Sub(frm)
+                    frm.mclMCalender1.SelectionEnd = #2026/07/07#
+                    FormHost.fncInvoke(frm, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                End Sub)
+            host.mfrm.txt日付To.Focus()
+            host.subKey(Keys.Home)
+            Assert.Equal("2026/07/07", host.mfrm.txt日付To.Text)
+        End Using
+    End Sub
+
+    '4. コンボ：マスタの一覧を出し、選ぶとコードと名称を書く
+    <Fact>
+    Public Sub Job04_コンボで選ぶ()
+        Using host As New FormHost
+            Assert.Equal(5, host.mfrm.cbo部門From.Items.Count)
+            host.subPick(host.mfrm.cbo部門From, 2)
+            Assert.Equal("121", host.mfrm.txt部門From.Text)
+            Assert.Equal("牛肉", host.mfrm.lbl部門NmFrom.Text)
+            Assert.Equal("121", host.mfrm.txt部門To.Text)
+        End Using
+    End Sub
+
+    '7. 出力条件：チェックとラジオ（赤表示、日付／期間の切り替え）、ホストへ Rbn／Chk イベント
+    <Fact>
+    Public Sub Job07_チェックとラジオ()
+        Using host As New FormHost
+            host.mfrm.rbn1_2.Checked = True
+            host.mfrm.chk1_1.Checked = True
+            host.mfrm.rbn2_1.Enabled = True
+            host.mfrm.rbn2_1.Checked = True
+            Assert.Equal(Color.Red, host.mfrm.rbn1_2.ForeColor)
+            Assert.Equal(Color.Black, host.mfrm.rbn1_1.ForeColor)
+            Assert.False(host.mfrm.txt年月From.Visible)
+            Assert.False(host.mfrm.txt日付To.Visible)
+            Assert.Contains("Rbn1Chg 32", host.mlstEvent)
+            Assert.Contains("Chk1Chg 1", host.mlstEvent)
+            Assert.Contains("Rbn2Chg 41", host.mlstEvent)
+        End Using
+    End Sub
+
+    '8. Ｆキー：印刷は Out(5)、中止で初期値に戻り、終了で閉じる
+    <Fact>
+    Public Sub Job08_Fキー()
+        Using host As New FormHost
+            host.subType(host.mfrm.txt部門From, "111")
+            host.subFkey(5)
+            host.subKey(Keys.Shift Or Keys.F5)
+            Assert.Equal({"Out 5", "Out 17"}, host.mlstEvent.Where(Function(s) s.StartsWith("Out")).ToArray)
+            host.subFkey(3)
+            Assert.Equal("0", host.mfrm.txt部門From.Text)
+            host.subKey(Keys.F1)
+            Assert.True(host.mfrm.IsDisposed)
+        End Using
+    End Sub
+
+    '10. フォーカス：入るとその行のメモと Got、離れると Lost、変わると Txtchg
+    <Fact>
+    Public Sub Job10_フォーカスとイベント()
+        Using host As New FormHost
+            host.mlstEvent.Clear()
+            host.mfrm.txt部門From.Focus()
+            host.mfrm.txt部門From.Text = "112"
+            host.mfrm.txtメーカーFrom.Focus()
+            Application.DoEvents()
+            Assert.Equal({"Got 11", "Txtchg 11", "Lost 11", "Got 15"}, host.mlstEvent.SkipWhile(Function(s) s <> "Got 11").Take(4).ToArray)
+            Assert.Equal("メーカーメモ", host.mfrm.lblMemo1.Text)
+        End Using
+    End Sub
+
+    '11. ホストが呼ぶ公開メソッド
+    <Fact>
+    Public Sub Job11_公開メソッド()
+        Using host As New FormHost
+            With host.mfrm
+                Assert.Equal("ミドリ製紙", .fncmaker_Nm_Get(1001))
+                .sub部門To_Off()
+                Assert.False(.txt部門To.Visible)
+                .txt年月To.Text = "2027/01"
+                .subEYyyyMm_To_EDate()
+                Assert.Equal("2027/01/20", .txt日付To.Text)
+                .sub担当者変更(3, False)
+                Assert.Equal("鈴木一郎", .CntHP.mcntHP_NAME(9))
+                Assert.Equal(3, .glngIni担当者)
+            End With
+        End Using
+    End Sub
+
+End Class
