@@ -8,7 +8,7 @@ Namespace Frmメーカー選択
     End Structure
 
     Public Class mFrmメーカー選択
-        Inherits Form
+        Inherits Frm店舗選択.mFrm自由選択
 
         Public gobjcommDB As clsCommDB.mclsCommDB
         Public mintメーカー選択 As Integer
@@ -20,6 +20,24 @@ Namespace Frmメーカー選択
         Public mblnOutFlag As Boolean
         Public mintmaker_Max As Integer
         Public mudtmaker_SET() As MAKER_SET
+
+        Protected Overrides Sub Sub一覧読込()
+            mblnOutFlag = False
+            'mintGroup_S/E は呼び出し元が分類の範囲を渡すが、メーカーマスタに分類の列がないため絞らない
+            Sub一覧作成(gobjcommDB, mstr名称, mintメーカー選択,
+                        "SELECT cd, nm FROM maker WHERE cd BETWEEN @p0 AND @p1 ORDER BY cd", mintmaker_S, mintmaker_E)
+        End Sub
+
+        Protected Overrides Sub Sub結果設定()
+            mblnOutFlag = True
+            mintmaker_Max = mdtb一覧.Rows.Count
+            ReDim mudtmaker_SET(mintmaker_Max - 1)
+            For i As Integer = 0 To mintmaker_Max - 1
+                mudtmaker_SET(i).blnSEL = mclb一覧.GetItemChecked(i)
+                mudtmaker_SET(i).intCd = CInt(mdtb一覧.Rows(i)("cd"))
+                mudtmaker_SET(i).strNM = mdtb一覧.Rows(i)("nm").ToString
+            Next
+        End Sub
     End Class
 
 End Namespace

@@ -8,7 +8,7 @@ Namespace Frm仕入先選択
     End Structure
 
     Public Class mFrm仕入先選択
-        Inherits Form
+        Inherits Frm店舗選択.mFrm自由選択
 
         Public gobjcommDB As clsCommDB.mclsCommDB
         Public mint仕入先選択 As Integer
@@ -20,6 +20,24 @@ Namespace Frm仕入先選択
         Public mblnOutFlag As Boolean
         Public mintSiire_Max As Integer
         Public mudtSiire_SET() As SIIRE_SET
+
+        Protected Overrides Sub Sub一覧読込()
+            mblnOutFlag = False
+            'mintGroup_S/E は呼び出し元が分類の範囲を渡すが、仕入先マスタに分類の列がないため絞らない
+            Sub一覧作成(gobjcommDB, mstr名称, mint仕入先選択,
+                        "SELECT cd, nm FROM siire WHERE cd BETWEEN @p0 AND @p1 ORDER BY cd", mintSiire_S, mintSiire_E)
+        End Sub
+
+        Protected Overrides Sub Sub結果設定()
+            mblnOutFlag = True
+            mintSiire_Max = mdtb一覧.Rows.Count
+            ReDim mudtSiire_SET(mintSiire_Max - 1)
+            For i As Integer = 0 To mintSiire_Max - 1
+                mudtSiire_SET(i).blnSEL = mclb一覧.GetItemChecked(i)
+                mudtSiire_SET(i).intCd = CInt(mdtb一覧.Rows(i)("cd"))
+                mudtSiire_SET(i).strNM = mdtb一覧.Rows(i)("nm").ToString
+            Next
+        End Sub
     End Class
 
 End Namespace

@@ -27,6 +27,46 @@ Namespace cls共通
     Public Class mFrmPassWord
         Inherits Form
         Public mintPassWord As Integer
+
+        Private mtxtPassWord As New TextBox
+
+        Public Sub New()
+            Dim btnOK As New Button
+            Dim btnキャンセル As New Button
+
+            Text = "パスワード入力"
+            ClientSize = New Size(260, 80)
+            StartPosition = FormStartPosition.CenterParent
+            mtxtPassWord.PasswordChar = "*"c
+            mtxtPassWord.SetBounds(10, 10, 240, 24)
+            btnOK.Text = "ＯＫ"
+            btnOK.SetBounds(80, 44, 80, 26)
+            btnキャンセル.Text = "キャンセル"
+            btnキャンセル.SetBounds(170, 44, 80, 26)
+            btnキャンセル.DialogResult = DialogResult.Cancel
+            Controls.Add(mtxtPassWord)
+            Controls.Add(btnOK)
+            Controls.Add(btnキャンセル)
+            AcceptButton = btnOK
+            CancelButton = btnキャンセル
+            AddHandler btnOK.Click, AddressOf SubOK_Click
+        End Sub
+
+        '表示のたびに入力を消す（キャンセル時は 0 のまま）
+        Protected Overrides Sub OnVisibleChanged(ByVal e As EventArgs)
+            MyBase.OnVisibleChanged(e)
+            If Visible Then
+                mintPassWord = 0
+                mtxtPassWord.Text = ""
+                ActiveControl = mtxtPassWord
+            End If
+        End Sub
+
+        'Enter／ＯＫ：入力した数値（数値でなければ 0）
+        Private Sub SubOK_Click(ByVal sender As Object, ByVal e As EventArgs)
+            Integer.TryParse(mtxtPassWord.Text, mintPassWord)
+            DialogResult = DialogResult.OK
+        End Sub
     End Class
 
 End Namespace
