@@ -1,0 +1,127 @@
+' 仕事が拠り所にする規則と誤りの道筋
+Public Class RuleTests
+
+    '開始が終了より大きい：メッセージ 16 をＦキーパネルに出し、終了にとどまる（店舗・部門・日付）
+    <Fact>
+    Public Sub 範囲の逆転はメッセージ16でとどまる()
+        Using host As New FormHost
+            With host.mfrm
+                For Each txt In {New With {.From = host.mfrm.txt店舗From, .To = host.mfrm.txt店舗To, .F = "3", .T = "2"},
+                                 New With {.From = host.mfrm.txt部門From, .To = host.mfrm.txt部門To, .F = "211", .T = "111"},
+                                 New With {.From = host.mfrm.txt日付From, .To = host.mfrm.txt日付To, .F = "2026/12/20", .T = "2026/12/01"}}
+                    host.subType(txt.From, txt.F)
+                    .CntFP.mcntFPstrMsg = ""
+                    host.subType(txt.To, txt.T)
+                    Assert.Equal("開始コードが終了コードより大きいです。", .CntFP.mcntFPstrMsg)
+                    Assert.Same(txt.To, .ActiveControl)
+                    Assert.True(.mblnERR_On)
+                    host.subType(txt.To, txt.F)
+                    Assert.Equal("", .CntFP.mcntFPstrMsg)
+                Next
+            End With
+        End Using
+    End Sub
+
+    '空にした項目は初期値に戻り、名称も引き直す
+    <Fact>
+    Public Sub 空の項目は初期値に戻る()
+        Using host As New FormHost
+            host.subType(host.mfrm.txt店舗From, "")
+            Assert.True(host.mfrm.mblnERR_On)
+            host.subType(host.mfrm.txt部門To, "")
+            Assert.Equal("1", host.mfrm.txt店舗From.Text)
+            Assert.Equal("本店", host.mfrm.lbl店舗NmFrom.Text)
+            Assert.Equal("9999", host.mfrm.txt部門To.Text)
+        End Using
+    End Sub
+
+    'コピーフラグ：Enter で開始を終了へ写す（フラグのない行は写さない）
+    <Fact>
+    Public Sub コピーフラグの行だけEnterで写す()
+        Using host As New FormHost
+            With host.mfrm
+                .txt部門From.Text = "112"
+                host.subEnter(.txt部門From)
+                Assert.Equal("112", .txt部門To.Text)
+                Assert.Equal("果物", .lbl部門NmTo.Text)
+                .txt年月From.Text = "202605"
+                host.subEnter(.txt年月From)
+                Assert.Equal("2026/05", .txt年月To.Text)
+                .txtメーカーFrom.Text = "1001"
+                host.subEnter(.txtメーカーFrom)
+                Assert.Equal("999999999", .txtメーカーTo.Text)
+            End With
+        End Using
+    End Sub
+
+    '処理店舗が 99999 でなければ、その店舗で固定する
+    <Fact>
+    Public Sub 単一店舗は固定される()
+        Using host As New FormHost(, Sub(frm) frm.gintIni処理店舗 = 2)
+            Assert.False(host.mfrm.txt店舗From.Enabled)
+            Assert.Equal("2", host.mfrm.txt店舗From.Text)
+            Assert.Equal("2", host.mfrm.txt店舗To.Text)
+            Assert.Equal("駅前店", host.mfrm.lbl店舗NmFrom.Text)
+        End Using
+    End Sub
+
+    '年月度は締日の翌日から（締日 20：12/21 は翌月度）、締日 0 は暦月
+    <Fact>
+    Public Sub 年月は締日をまたいで日付になる()
+        Using host As New FormHost(, Sub(frm) frm.gintSTART_Date = 20261221)
+            Assert.Equal("2027/01", host.mfrm.txt年月From.Text)
+            Assert.Equal("2026/12/21", host.mfrm.txt日付From.Text)
+            Assert.Equal("2027/01/20", host.mfrm.txt日付To.Text)
+        End Using
+        Using host As New FormHost(, Sub(frm) frm.gint締日 = 0)
+            Assert.Equal("2026/12/01", host.mfrm.txt日付From.Text)
+            Assert.Equal("2026/12/31", host.mfrm.txt日付To.Text)
+        End Using
+    End Sub
+
+    'エラー表示中のＦキーは受け付けず、エラーの項目へ戻る
+    <Fact>
+    Public Sub エラー表示中のFキーは断る()
+        Using host As New FormHost
+            host.subType(host.mfrm.txt部門From, "211")
+            host.subType(host.mfrm.txt部門To, "111")
+            host.subFkey(5)
+            host.subKey(Keys.F12)
+            Assert.DoesNotContain(host.mlstEvent, Function(s) s.StartsWith("Out"))
+            Assert.Same(host.mfrm.txt部門To, host.mfrm.ActiveControl)
+        End Using
+    End Sub
+
+    'ラジオ：第３群は定義があるときだけ出る。コマンド引数があるとき、選ばれていない並び順は使えない
+    <Fact>
+    Public Sub ラジオの群と並び順の固定()
+        Dim dicDef = FormHost.fncDef()
+        Using host As New FormHost
+            Assert.NotEqual("", host.mfrm.gudtCommandData(1).mstrConnand)
+            Assert.False(host.mfrm.rbn2_1.Enabled)
+            Assert.True(host.mfrm.rbn2_6.Enabled)
+            Assert.False(host.mfrm.gbox_rbn_3.Visible)
+        End Using
+        dicDef("Xmlラジオ3") = "1,出力,620,340,385,52,1,10,20,画面,1,1,200,20,印刷,0"
+        Using host As New FormHost(dicDef)
+            Assert.True(host.mfrm.gbox_rbn_3.Visible)
+            Assert.Equal("印刷", host.mfrm.rbn3_2.Text)
+            host.mfrm.rbn3_2.Checked = True
+            Assert.Contains("Rbn3Chg 52", host.mlstEvent)
+        End Using
+    End Sub
+
+    '定義に無い行・フラグ 0 の行は出ない
+    <Fact>
+    Public Sub 定義に無い行とフラグ0の行は出ない()
+        Dim dicDef = FormHost.fncDef()
+        dicDef.Remove("Xml仕入先")
+        dicDef("Xmlメーカー") = "メーカー:,0,0,10,350,6,1,7,6,0,,1,0,999999999,9,0,,"
+        Using host As New FormHost(dicDef)
+            Assert.False(host.mfrm.txt仕入先From.Visible)
+            Assert.False(host.mfrm.txtメーカーFrom.Visible)
+            Assert.True(host.mfrm.txt部門From.Visible)
+        End Using
+    End Sub
+
+End Class
