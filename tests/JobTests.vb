@@ -70,6 +70,36 @@ Public Class JobTests
         End Using
     End Sub
 
+    '5. マスター参照：Home でその行の参照コードの一覧を、画面が渡す条件（店舗・部門）で絞って開き、選んだ行を書く
+    <Fact>
+    Public Sub Job05_Homeでマスター参照()
+        Dim lst一覧 As New List(Of String)
+
+        Using host As New FormHost
+            FormHost.subAnswer(Of frmMASTER_GET.mfrmMASTER_GET)(
+                Sub(frm)
+                    lst一覧.AddRange(frm.Controls.OfType(Of ListView).First.Items.Cast(Of ListViewItem).Select(Function(itm) itm.Text))
+                    FormHost.subPickList(frm, "4901234567900")
+                End Sub)
+            host.mfrm.txt商品From.Focus()
+            host.subKey(Keys.Home)
+            Assert.Equal({"4901234567894", "4901234567900", "4901234567924"}, lst一覧.ToArray)
+            Assert.Equal("4901234567900", host.mfrm.txt商品From.Text)
+            Assert.Equal("りんご（本店）", host.mfrm.lbl商品NmFrom.Text)
+            Assert.Equal("4901234567900", host.mfrm.txt商品To.Text)
+        End Using
+    End Sub
+
+    '6. 自由選択：項目名のクリックで選択画面を開き、選んだ名称を行に出す
+    <Fact>
+    Public Sub Job06_自由選択()
+        Using host As New FormHost
+            FormHost.subAnswer(Of Frm季節選択.mFrm季節選択)(Sub(frm) FormHost.subPickChecks(frm, 0, 1))
+            host.subClick(host.mfrm.lbl季節)
+            Assert.Equal("春,夏,", host.mfrm.lbl季節NmFrom.Text)
+        End Using
+    End Sub
+
     '7. 出力条件：チェックとラジオ（赤表示、日付／期間の切り替え）、ホストへ Rbn／Chk イベント
     <Fact>
     Public Sub Job07_チェックとラジオ()
@@ -100,6 +130,22 @@ Public Class JobTests
             Assert.Equal("0", host.mfrm.txt部門From.Text)
             host.subKey(Keys.F1)
             Assert.True(host.mfrm.IsDisposed)
+        End Using
+    End Sub
+
+    '9. 担当者変更：担当キーで担当者一覧、パスワードのある担当者は入力させ、ヘッダーに出す
+    <Fact>
+    Public Sub Job09_担当者変更()
+        Using host As New FormHost
+            FormHost.subAnswer(Of frmMASTER_GET.mfrmMASTER_GET)(Sub(frm) FormHost.subPickList(frm, "2"))
+            FormHost.subAnswer(Of cls共通.mFrmPassWord)(
+                Sub(frm)
+                    frm.Controls.OfType(Of TextBox).First.Text = "1234"
+                    frm.AcceptButton.PerformClick()
+                End Sub)
+            host.subFkey(13)
+            Assert.Equal("2", host.mfrm.CntHP.mcntHP_NAME(8))
+            Assert.Equal("佐藤花子", host.mfrm.CntHP.mcntHP_NAME(9))
         End Using
     End Sub
 

@@ -1,14 +1,17 @@
 ' 仕事が拠り所にする規則と誤りの道筋
 Public Class RuleTests
 
-    '開始が終了より大きい：メッセージ 16 をＦキーパネルに出し、終了にとどまる（店舗・部門・日付）
+    '開始が終了より大きい：メッセージ 16 をＦキーパネルに出し、終了にとどまる（店舗・部門・日付・カラー名称の文字）
     <Fact>
     Public Sub 範囲の逆転はメッセージ16でとどまる()
-        Using host As New FormHost
+        Dim dicDef = FormHost.fncDef()
+        dicDef("Xmlカラー名称") = "カラー名称:,1,0,10,550,10,1,0,10,0,,1,,,15,0,,"
+        Using host As New FormHost(dicDef)
             With host.mfrm
                 For Each txt In {New With {.From = host.mfrm.txt店舗From, .To = host.mfrm.txt店舗To, .F = "3", .T = "2"},
                                  New With {.From = host.mfrm.txt部門From, .To = host.mfrm.txt部門To, .F = "211", .T = "111"},
-                                 New With {.From = host.mfrm.txt日付From, .To = host.mfrm.txt日付To, .F = "2026/12/20", .T = "2026/12/01"}}
+                                 New With {.From = host.mfrm.txt日付From, .To = host.mfrm.txt日付To, .F = "2026/12/20", .T = "2026/12/01"},
+                                 New With {.From = host.mfrm.txtカラー名称From, .To = host.mfrm.txtカラー名称To, .F = "BLUE", .T = "AQUA"}}
                     host.subType(txt.From, txt.F)
                     .CntFP.mcntFPstrMsg = ""
                     host.subType(txt.To, txt.T)
@@ -108,6 +111,68 @@ Public Class RuleTests
             Assert.Equal("印刷", host.mfrm.rbn3_2.Text)
             host.mfrm.rbn3_2.Checked = True
             Assert.Contains("Rbn3Chg 52", host.mlstEvent)
+        End Using
+    End Sub
+
+    '部門で End：先に分類の一覧、選んだ分類の部門の一覧
+    <Fact>
+    Public Sub 部門のEndは分類から部門へ()
+        Dim lst部門 As New List(Of String)
+
+        Using host As New FormHost
+            FormHost.subAnswer(Of frmMASTER_GET.mfrmMASTER_GET)(
+                Sub(frm)
+                    FormHost.subAnswer(Of frmMASTER_GET.mfrmMASTER_GET)(
+                        Sub(frm2)
+                            lst部門.AddRange(frm2.Controls.OfType(Of ListView).First.Items.Cast(Of ListViewItem).Select(Function(itm) itm.Text))
+                            FormHost.subPickList(frm2, "112")
+                        End Sub)
+                    FormHost.subPickList(frm, "11")
+                End Sub)
+            host.mfrm.txt部門From.Focus()
+            host.subKey(Keys.End)
+            Assert.Equal({"111", "112"}, lst部門.ToArray)
+            Assert.Equal("112", host.mfrm.txt部門From.Text)
+        End Using
+    End Sub
+
+    '商品：条件での取得中は待ちの表示、一覧は処理店舗の商品。MATE 2 は店舗別商品の参照画面。複数店舗では参照しない
+    <Fact>
+    Public Sub 商品は単一店舗で参照する()
+        Dim blnWait As Boolean
+        Dim blnMaster As Boolean
+
+        FormHost.subAnswer(Of Frmプリント範囲.Frmプリント範囲_Wait)(Sub(frm) blnWait = True)
+        Using host As New FormHost(, Sub(frm) frm.gintIniMATE = 2)
+            Assert.True(blnWait)
+            Assert.Equal(3, host.mfrm.Cbo商品From.Items.Count)
+            FormHost.subAnswer(Of frmMT2_SYOHN_GET.mFrmMT2_SYOHN_GET)(Sub(frm) FormHost.subPickList(frm, "4901234567924"))
+            host.mfrm.txt商品To.Focus()
+            host.subKey(Keys.Home)
+            Assert.Equal("洗濯洗剤（本店）", host.mfrm.lbl商品NmTo.Text)
+
+            host.subType(host.mfrm.txt店舗To, "2")
+            FormHost.subAnswer(Of frmMASTER_GET.mfrmMASTER_GET)(Sub(frm) blnMaster = True)
+            host.mfrm.gintIniMATE = 0
+            host.mfrm.txt商品From.Focus()
+            host.subKey(Keys.Home)
+            Assert.False(blnMaster)
+        End Using
+    End Sub
+
+    '担当者のパスワード違いはメッセージ 32、ヘッダーは変わらない
+    <Fact>
+    Public Sub 担当者のパスワード違い()
+        Using host As New FormHost
+            FormHost.subAnswer(Of cls共通.mFrmPassWord)(
+                Sub(frm)
+                    frm.Controls.OfType(Of TextBox).First.Text = "1111"
+                    frm.AcceptButton.PerformClick()
+                End Sub)
+            FormHost.subAnswer(Of Form)(Sub(frm) frm.Close(), "警告")
+            host.mfrm.sub担当者変更(2, True)
+            Assert.Equal("パスワードが違います。", host.mfrm.CntFP.mcntFPstrMsg)
+            Assert.Equal("山田太郎", host.mfrm.CntHP.mcntHP_NAME(9))
         End Using
     End Sub
 
