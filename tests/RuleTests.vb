@@ -176,6 +176,23 @@ Public Class RuleTests
         End Using
     End Sub
 
+    '単一値の行では項目名のクリックでその行の参照を開き、その行に書く（得意先・テンダー）
+    <Fact>
+    Public Sub 項目名のクリックはその行を参照する()
+        Dim dicDef = FormHost.fncDef()
+        dicDef("Xml得意先") = "得意先:,1,0,10,550,10,1,9,10,0,,0,0,9999999999999,13,0,,"
+        dicDef("Xmlテンダー") = "テンダー:,1,0,10,600,11,1,1307,11,0,,0,0,9999,4,0,,"
+        Using host As New FormHost(dicDef)
+            FormHost.subAnswer(Of frmMASTER_GET.mfrmMASTER_GET)(Sub(frm) FormHost.subPickList(frm, "2"))
+            host.subClick(host.mfrm.lbl得意先)
+            FormHost.subAnswer(Of frmMASTER_GET.mfrmMASTER_GET)(Sub(frm) FormHost.subPickList(frm, "2"))
+            host.subClick(host.mfrm.lblテンダー)
+            Assert.Equal("高橋物産", host.mfrm.lbl得意先NmFrom.Text)
+            Assert.Equal("クレジット", host.mfrm.lblテンダーNmFrom.Text)
+            Assert.Equal("1", host.mfrm.txt店舗From.Text)
+        End Using
+    End Sub
+
     '定義に無い行・フラグ 0 の行は出ない
     <Fact>
     Public Sub 定義に無い行とフラグ0の行は出ない()
