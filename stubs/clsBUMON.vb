@@ -18,18 +18,12 @@ Namespace clsBUMON
 
         '分類に属する最小の部門コード（無ければ -1）
         Public Function FncBUNRI_From_Get(ByVal intKaisya As Integer, ByVal intBunri As Integer) As Integer
-            Dim dtbWork As New DataTable
-
-            mobjCommDB.FncSQL_Fill(dtbWork, "SELECT COALESCE(MIN(cd), -1) FROM bumon WHERE kaisya = @p0 AND bunri = @p1", intKaisya, intBunri)
-            Return CInt(dtbWork.Rows(0)(0))
+            Return CInt(mobjCommDB.FncSQL_Value("SELECT COALESCE(MIN(cd), -1) FROM bumon WHERE kaisya = @p0 AND bunri = @p1", intKaisya, intBunri))
         End Function
 
         '分類に属する最大の部門コード（無ければ -1）
         Public Function FncBUNRI_To_Get(ByVal intKaisya As Integer, ByVal intBunri As Integer) As Integer
-            Dim dtbWork As New DataTable
-
-            mobjCommDB.FncSQL_Fill(dtbWork, "SELECT COALESCE(MAX(cd), -1) FROM bumon WHERE kaisya = @p0 AND bunri = @p1", intKaisya, intBunri)
-            Return CInt(dtbWork.Rows(0)(0))
+            Return CInt(mobjCommDB.FncSQL_Value("SELECT COALESCE(MAX(cd), -1) FROM bumon WHERE kaisya = @p0 AND bunri = @p1", intKaisya, intBunri))
         End Function
     End Class
 

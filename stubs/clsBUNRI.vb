@@ -18,18 +18,12 @@ Namespace clsBUNRI
 
         '大分類に属する最小の分類コード（無ければ -1）
         Public Function FncDBNRI_From_Get(ByVal intKaisya As Integer, ByVal intDbnri As Integer) As Integer
-            Dim dtbWork As New DataTable
-
-            mobjCommDB.FncSQL_Fill(dtbWork, "SELECT COALESCE(MIN(cd), -1) FROM bunri WHERE kaisya = @p0 AND dbnri = @p1", intKaisya, intDbnri)
-            Return CInt(dtbWork.Rows(0)(0))
+            Return CInt(mobjCommDB.FncSQL_Value("SELECT COALESCE(MIN(cd), -1) FROM bunri WHERE kaisya = @p0 AND dbnri = @p1", intKaisya, intDbnri))
         End Function
 
         '大分類に属する最大の分類コード（無ければ -1）
         Public Function FncDBNRI_To_Get(ByVal intKaisya As Integer, ByVal intDbnri As Integer) As Integer
-            Dim dtbWork As New DataTable
-
-            mobjCommDB.FncSQL_Fill(dtbWork, "SELECT COALESCE(MAX(cd), -1) FROM bunri WHERE kaisya = @p0 AND dbnri = @p1", intKaisya, intDbnri)
-            Return CInt(dtbWork.Rows(0)(0))
+            Return CInt(mobjCommDB.FncSQL_Value("SELECT COALESCE(MAX(cd), -1) FROM bunri WHERE kaisya = @p0 AND dbnri = @p1", intKaisya, intDbnri))
         End Function
     End Class
 

@@ -23,13 +23,12 @@ Namespace clsCommDB
 
         'メッセージマスタから区分・番号のメッセージを mstrMsg_1 に取得する
         Public Function FncGET_MSG(ByVal intKbn As Integer, ByVal intNo As Integer) As Boolean
-            Dim dtbMsg As New DataTable
+            Dim objMsg As Object = FncSQL_Value("SELECT msg FROM msg WHERE kbn = @p0 AND no = @p1", intKbn, intNo)
 
-            FncSQL_Fill(dtbMsg, "SELECT msg FROM msg WHERE kbn = @p0 AND no = @p1", intKbn, intNo)
-            If dtbMsg.Rows.Count = 0 Then
+            If objMsg Is Nothing Then
                 Return False
             End If
-            mstrMsg_1 = CStr(dtbMsg.Rows(0)(0))
+            mstrMsg_1 = objMsg.ToString
             Return True
         End Function
 
@@ -43,6 +42,17 @@ Namespace clsCommDB
                     Return adp.Fill(dtbTable)
                 End Using
             End Using
+        End Function
+
+        '各マスタクラス共通：SQL の１行目・１列目の値（行が無ければ Nothing）
+        Friend Function FncSQL_Value(ByVal strSQL As String, ByVal ParamArray objPrm() As Object) As Object
+            Dim dtbWork As New DataTable
+
+            FncSQL_Fill(dtbWork, strSQL, objPrm)
+            If dtbWork.Rows.Count = 0 Then
+                Return Nothing
+            End If
+            Return dtbWork.Rows(0)(0)
         End Function
     End Class
 

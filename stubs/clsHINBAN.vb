@@ -15,28 +15,18 @@ Namespace clsHINBAN
 
         'メーカー mintMAKER の品番 mstrHINBAN の名称を取得する。無ければ False
         Public Function Fnc品番_Check() As Boolean
-            Dim dtbWork As New DataTable
+            Dim objNm As Object = mobjCommDB.FncSQL_Value("SELECT nm FROM hinban WHERE kaisya = @p0 AND maker = @p1 AND cd = @p2", mintKAISYA, mintMAKER, mstrHINBAN)
 
-            mstrHINBAN_NM = ""
-            mobjCommDB.FncSQL_Fill(dtbWork, "SELECT nm FROM hinban WHERE kaisya = @p0 AND maker = @p1 AND cd = @p2", mintKAISYA, mintMAKER, mstrHINBAN)
-            If dtbWork.Rows.Count = 0 Then
-                Return False
-            End If
-            mstrHINBAN_NM = dtbWork.Rows(0)("nm").ToString
-            Return True
+            mstrHINBAN_NM = If(objNm Is Nothing, "", objNm.ToString)
+            Return objNm IsNot Nothing
         End Function
 
         'メーカー指定無し：品番 mstrHINBAN をメーカーの若い順に探す。無ければ False
         Public Function Fnc品番_Check_2() As Boolean
-            Dim dtbWork As New DataTable
+            Dim objNm As Object = mobjCommDB.FncSQL_Value("SELECT nm FROM hinban WHERE kaisya = @p0 AND cd = @p1 ORDER BY maker LIMIT 1", mintKAISYA, mstrHINBAN)
 
-            mstrHINBAN_NM = ""
-            mobjCommDB.FncSQL_Fill(dtbWork, "SELECT nm FROM hinban WHERE kaisya = @p0 AND cd = @p1 ORDER BY maker LIMIT 1", mintKAISYA, mstrHINBAN)
-            If dtbWork.Rows.Count = 0 Then
-                Return False
-            End If
-            mstrHINBAN_NM = dtbWork.Rows(0)("nm").ToString
-            Return True
+            mstrHINBAN_NM = If(objNm Is Nothing, "", objNm.ToString)
+            Return objNm IsNot Nothing
         End Function
     End Class
 

@@ -35,15 +35,10 @@ Namespace clsSYOHN
 
         '店舗 mintTenpo の商品 mlngCd の名称を mstrSyohn_Name に取得する。無ければ False
         Public Function fncSyohn_Check() As Boolean
-            Dim dtbWork As New DataTable
+            Dim objNm As Object = mobjCommDB.FncSQL_Value("SELECT nm FROM syohn WHERE kaisya = @p0 AND tenpo = @p1 AND cd = @p2", mintKaisya, mintTenpo, mlngCd)
 
-            mstrSyohn_Name = ""
-            mobjCommDB.FncSQL_Fill(dtbWork, "SELECT nm FROM syohn WHERE kaisya = @p0 AND tenpo = @p1 AND cd = @p2", mintKaisya, mintTenpo, mlngCd)
-            If dtbWork.Rows.Count = 0 Then
-                Return False
-            End If
-            mstrSyohn_Name = dtbWork.Rows(0)("nm").ToString
-            Return True
+            mstrSyohn_Name = If(objNm Is Nothing, "", objNm.ToString)
+            Return objNm IsNot Nothing
         End Function
 
         '商品構造体を空の１件（添字 0）に戻す
@@ -53,17 +48,13 @@ Namespace clsSYOHN
 
         'mudtSYOHN(0) の会社・店舗・コードの商品名称を mstrNM に取得する。無ければ False
         Public Function fnc商品_get() As Boolean
-            Dim dtbWork As New DataTable
+            Dim objNm As Object
 
             With mudtSYOHN(0)
-                .mstrNM = ""
-                mobjCommDB.FncSQL_Fill(dtbWork, "SELECT nm FROM syohn WHERE kaisya = @p0 AND tenpo = @p1 AND cd = @p2", .mintKAISYA, .mintTENPO, .mlngCD)
-                If dtbWork.Rows.Count = 0 Then
-                    Return False
-                End If
-                .mstrNM = dtbWork.Rows(0)("nm").ToString
+                objNm = mobjCommDB.FncSQL_Value("SELECT nm FROM syohn WHERE kaisya = @p0 AND tenpo = @p1 AND cd = @p2", .mintKAISYA, .mintTENPO, .mlngCD)
+                .mstrNM = If(objNm Is Nothing, "", objNm.ToString)
             End With
-            Return True
+            Return objNm IsNot Nothing
         End Function
     End Class
 
