@@ -303,6 +303,7 @@ Partial Public Class mFrmプリント範囲
     '----------------------------------------------------------------------------------------------
     Private Sub mFrmプリント範囲_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         Dim intKey As Integer
+        Dim conActive As Control
 
         Select Case e.KeyCode
             Case Keys.F1 To Keys.F12
@@ -312,10 +313,17 @@ Partial Public Class mFrmプリント範囲
                 End If
                 e.Handled = True
                 If Fkey(intKey) Then
+                    'パネルのボタンと同じく、先に入力中の項目からフォーカスを外して LostFocus の検査を通す
+                    conActive = ActiveControl
+                    CntFP.Focus()
                     Call CntFP_cntFkey_Down(intKey)
+                    If Not IsDisposed AndAlso CntFP.ContainsFocus Then
+                        conActive.Focus()
+                    End If
                 End If
             Case Keys.Home
-                Call subタグ処理()
+                '参照はボックスの KeyDown（From→To の写しの準備）の後に開く
+                BeginInvoke(New MethodInvoker(AddressOf subタグ処理))
             Case Keys.End
                 If ActiveControl Is txt部門From Or ActiveControl Is txt部門To Then
                     mintTag = CInt(ActiveControl.Tag)

@@ -95,6 +95,42 @@ Public Class RuleTests
         End Using
     End Sub
 
+    'キーボードのＦキーも、ボタンと同じく先に項目を離れて検査を通し、終われば項目へ戻る
+    <Fact>
+    Public Sub キーボードのFキーは項目の検査の後()
+        Using host As New FormHost
+            With host.mfrm
+                .txt店舗From.Text = "3"
+                host.subEnter(.txt店舗From)
+                .txt店舗To.Text = "1"
+                host.subKey(Keys.F5)
+                Assert.DoesNotContain(host.mlstEvent, Function(s) s.StartsWith("Out"))
+                Assert.Equal("開始コードが終了コードより大きいです。", .CntFP.mcntFPstrMsg)
+                .txt店舗To.Text = "3"
+                .txt部門From.Text = ""
+                host.subEnter(.txt部門From)
+                host.subKey(Keys.F5)
+                Assert.Equal({"Out 5"}, host.mlstEvent.Where(Function(s) s.StartsWith("Out")).ToArray)
+                Assert.Same(.txt部門To, .ActiveControl)
+            End With
+        End Using
+    End Sub
+
+    'Home：参照はボックスの KeyDown の後に開くので、写しの準備が残らない（コピーフラグのないメーカーは写さない）
+    <Fact>
+    Public Sub Homeの参照の後に写しが残らない()
+        Using host As New FormHost
+            With host.mfrm
+                FormHost.subAnswer(Of frmMASTER_GET.mfrmMASTER_GET)(Sub(frm) FormHost.subPickList(frm, "112"))
+                .txt部門From.Focus()
+                host.subKey(Keys.Home)
+                Assert.Equal("112", .txt部門From.Text)
+                host.subType(.txtメーカーFrom, "1001")
+                Assert.Equal("999999999", .txtメーカーTo.Text)
+            End With
+        End Using
+    End Sub
+
     'ラジオ：第３群は定義があるときだけ出る。コマンド引数があるとき、選ばれていない並び順は使えない
     <Fact>
     Public Sub ラジオの群と並び順の固定()
