@@ -44,6 +44,7 @@ Namespace Frm店舗選択
 
         Friend mclb一覧 As New CheckedListBox
         Friend mdtb一覧 As New DataTable
+        Private mlst選択 As List(Of String)                 '前回のＯＫでチェックしていた行のコード（最初のＯＫまでは Nothing）
 
         Friend Sub New()
             Dim pnlボタン As New Panel
@@ -81,7 +82,7 @@ Namespace Frm店舗選択
             If Visible Then Sub一覧読込()
         End Sub
 
-        'SQL（列 cd, nm）で一覧を作る。選択モード 10 は全行チェック済み、11 は全行未チェックで始める
+        'SQL（列 cd, nm）で一覧を作る。前回のＯＫのチェックを付け直す（最初のＯＫまでは選択モード 10 で全行チェック、11 で未チェック）
         Friend Sub Sub一覧作成(ByVal objCommDB As clsCommDB.mclsCommDB, ByVal str名称 As String, ByVal int選択 As Integer,
                               ByVal strSQL As String, ByVal ParamArray objPrm() As Object)
             Text = str名称
@@ -89,13 +90,15 @@ Namespace Frm店舗選択
             objCommDB.FncSQL_Fill(mdtb一覧, strSQL, objPrm)
             mclb一覧.Items.Clear()
             For Each drw As DataRow In mdtb一覧.Rows
-                mclb一覧.Items.Add(drw("cd").ToString & "  " & drw("nm").ToString, int選択 = 10)
+                mclb一覧.Items.Add(drw("cd").ToString & "  " & drw("nm").ToString,
+                                   If(mlst選択 Is Nothing, int選択 = 10, mlst選択.Contains(drw("cd").ToString)))
             Next
             ActiveControl = mclb一覧
         End Sub
 
         Private Sub SubOK_Click(ByVal sender As Object, ByVal e As EventArgs)
             Sub結果設定()
+            mlst選択 = mclb一覧.CheckedIndices.Cast(Of Integer).Select(Function(i) mdtb一覧.Rows(i)("cd").ToString).ToList
             DialogResult = DialogResult.OK
         End Sub
     End Class

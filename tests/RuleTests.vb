@@ -131,6 +131,24 @@ Public Class RuleTests
         End Using
     End Sub
 
+    '自由選択の画面は前回のＯＫのチェックで開く（キャンセルはその前のＯＫのまま）
+    <Fact>
+    Public Sub 自由選択は前回のOKを覚える()
+        Using host As New FormHost
+            FormHost.subAnswer(Of Frm季節選択.mFrm季節選択)(Sub(frm) FormHost.subPickChecks(frm, 1, 3))
+            host.subClick(host.mfrm.lbl季節)
+            FormHost.subAnswer(Of Frm季節選択.mFrm季節選択)(
+                Sub(frm)
+                    frm.Controls.OfType(Of CheckedListBox).First.SetItemChecked(0, True)
+                    frm.CancelButton.PerformClick()
+                End Sub)
+            host.subClick(host.mfrm.lbl季節)
+            FormHost.subAnswer(Of Frm季節選択.mFrm季節選択)(Sub(frm) frm.AcceptButton.PerformClick())
+            host.subClick(host.mfrm.lbl季節)
+            Assert.Equal("夏,冬,", host.mfrm.lbl季節NmFrom.Text)
+        End Using
+    End Sub
+
     'ラジオ：第３群は定義があるときだけ出る。コマンド引数があるとき、選ばれていない並び順は使えない
     <Fact>
     Public Sub ラジオの群と並び順の固定()
