@@ -402,8 +402,10 @@ Partial Public Class mFrmプリント範囲
         Else
             ' Tag 11 is passed to subタグ処理 only when the row has no To text field.
             If gudt項目Data(6).mintToTxtFlag = 0 Then
+                Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
                 Me.ActiveControl.Tag = 11
                 Call subタグ処理()
+                conFocus.Tag = objTag
             End If
         End If
 
@@ -602,6 +604,7 @@ Partial Public Class mFrmプリント範囲
         Else
             If txt大分類To.Text = Nothing Then
                 txt大分類To.Text = CStr(gudt項目Data(4).mlngInitTo)
+                lbl大分類NmTo.Text = fncDbnri_Nm_Get(CInt(txt大分類To.Text))
                 mblnERR_On = True
             Else
                 lbl大分類NmTo.Text = fncDbnri_Nm_Get(CInt(txt大分類To.Text))
@@ -657,8 +660,10 @@ Partial Public Class mFrmプリント範囲
         If gudt項目Data(4).mintToTxtFlag = 1 Then
         Else
             ' Otherwise the click passes tag 7 to subタグ処理.
+            Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
             Me.ActiveControl.Tag = 7
             Call subタグ処理()
+            conFocus.Tag = objTag
         End If
 
     End Sub

@@ -336,7 +336,7 @@ Partial Public Class mFrmプリント範囲
         Me.txt仕入先To.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt仕入先To.ImeMode = System.Windows.Forms.ImeMode.Disable
         Me.txt仕入先To.Location = New System.Drawing.Point(204, 336)
-        Me.txt仕入先To.MaxLength = 5
+        Me.txt仕入先To.MaxLength = 6
         Me.txt仕入先To.Name = "txt仕入先To"
         Me.txt仕入先To.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.数字のみ
         Me.txt仕入先To.NnsDecimal = 0
@@ -378,7 +378,7 @@ Partial Public Class mFrmプリント範囲
         Me.txt仕入先From.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt仕入先From.ImeMode = System.Windows.Forms.ImeMode.Disable
         Me.txt仕入先From.Location = New System.Drawing.Point(180, 328)
-        Me.txt仕入先From.MaxLength = 4
+        Me.txt仕入先From.MaxLength = 6
         Me.txt仕入先From.Name = "txt仕入先From"
         Me.txt仕入先From.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.数字のみ
         Me.txt仕入先From.NnsDecimal = 0

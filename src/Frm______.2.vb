@@ -466,7 +466,7 @@ Partial Public Class mFrmプリント範囲
         Me.lbl年月日３.Size = New System.Drawing.Size(150, 28)
         Me.lbl年月日３.TabIndex = 471
         Me.lbl年月日３.Tag = "3"
-        Me.lbl年月日３.Text = "年月日４:"
+        Me.lbl年月日３.Text = "年月日３:"
         Me.lbl年月日３.TextAlign = System.Drawing.ContentAlignment.BottomRight
         Me.lbl年月日３.Visible = False
         '

@@ -147,6 +147,7 @@ Partial Public Class mFrmプリント範囲
                 '未入力時
                 If txtカラーTo.Text = vbNullString Then
                     txtカラーTo.Text = gudt項目Data(17).mlngInitTo
+                    lblカラーNmTo.Text = fncColor_Nm_Get(CInt(txtカラーTo.Text))
                     mblnERR_On = True
                 Else
                     lblカラーNmTo.Text = fncColor_Nm_Get(CInt(txtカラーTo.Text))
@@ -197,8 +198,10 @@ Partial Public Class mFrmプリント範囲
         ' When item 17's mintToTxtFlag is 1, a click on the label does nothing.
         If gudt項目Data(17).mintToTxtFlag = 1 Then Exit Sub
         ' The tag is set on the control that currently has focus, not on the clicked label.
+        Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
         Me.ActiveControl.Tag = 33
         Call subタグ処理()
+        conFocus.Tag = objTag
 
     End Sub
 
@@ -460,6 +463,7 @@ Partial Public Class mFrmプリント範囲
                 '未入力時
                 If txtクラスTo.Text = vbNullString Then
                     txtクラスTo.Text = gudt項目Data(12).mlngInitTo
+                    lblクラスNmTo.Text = fncclass_Nm_Get(CInt(txtクラスTo.Text))
                     mblnERR_On = True
                 Else
                     lblクラスNmTo.Text = fncclass_Nm_Get(CInt(txtクラスTo.Text))
@@ -505,8 +509,10 @@ Partial Public Class mFrmプリント範囲
     Private Sub lblクラス_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblクラス.MouseClick
         If gudt項目Data(12).mintToTxtFlag = 1 Then Exit Sub
         ' The tag is set on the focused control, not on the label.
+        Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
         Me.ActiveControl.Tag = 23
         Call subタグ処理()
+        conFocus.Tag = objTag
 
     End Sub
 
@@ -753,6 +759,7 @@ Partial Public Class mFrmプリント範囲
                 '未入力時
                 If txtテンダーTo.Text = vbNullString Then
                     txtテンダーTo.Text = gudt項目Data(28).mlngInitTo
+                    lblテンダーNmTo.Text = fncTender_Nm_Get(CInt(txtテンダーTo.Text))
                     mblnERR_On = True
                 Else
                     lblテンダーNmTo.Text = fncTender_Nm_Get(CInt(txtテンダーTo.Text))
@@ -797,8 +804,10 @@ Partial Public Class mFrmプリント範囲
     Private Sub lblテンダー_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblテンダー.MouseClick
         If gudt項目Data(28).mintToTxtFlag = 1 Then Exit Sub
         ' The tag is set on the focused control, not on the label.
+        Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
         Me.ActiveControl.Tag = 55
         Call subタグ処理()
+        conFocus.Tag = objTag
 
     End Sub
 

@@ -191,8 +191,10 @@ LostFoucs_Exit:
   Private Sub lbl品番_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles lbl品番.MouseClick
     If gudt項目Data(16).mintToTxtFlag = 1 Then
     Else
+      Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
       Me.ActiveControl.Tag = 31
       subタグ処理()
+      conFocus.Tag = objTag
     End If
   End Sub
 
@@ -288,6 +290,7 @@ LostFoucs_Exit:
 
     If txt季節To.Text = Nothing Then
       txt季節To.Text = gudt項目Data(19).mlngInitTo
+      lbl季節NmTo.Text = fncKisetu_Nm_Get(CInt(txt季節To.Text))
       mblnERR_On = True 'これを入れないと底が抜ける
     Else
       lbl季節NmTo.Text = fncKisetu_Nm_Get(CInt(txt季節To.Text))
@@ -339,8 +342,10 @@ LostFoucs_Exit:
       Call Sub季節自由選択()
     Else
       If gudt項目Data(19).mintToTxtFlag = 0 Then
+        Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
         Me.ActiveControl.Tag = 37
         subタグ処理()
+        conFocus.Tag = objTag
       End If
     End If
   End Sub
@@ -546,7 +551,10 @@ LostFoucs_Exit:
       Else
         mcl_NotUse.SelectionEnd = CDate(Format(gintSTART_Date, "0000/00/00"))
       End If
-      Me.ActiveControl.Tag = 20
+      Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
+      Me.ActiveControl.Tag = 39
+      subタグ処理()
+      conFocus.Tag = objTag
     End If
 
   End Sub
@@ -670,8 +678,10 @@ LostFoucs_Exit:
       Call Sub店舗１自由選択()
     Else
       If gudt項目Data(27).mintToTxtFlag = 0 Then
+        Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
         Me.ActiveControl.Tag = 53
         subタグ処理()
+        conFocus.Tag = objTag
       End If
     End If
   End Sub

@@ -354,6 +354,7 @@ Partial Public Class mFrmプリント範囲
                 ' ShowDialog blocks until the wait form closes, so the query starts only after
                 ' that.
                 Frm.ShowDialog()
+                Frm.Dispose()
                 Frm = Nothing
                 .FncSQL_DataTable_Get_条件_100(gdtbSyohn, intw店舗, intw分類from, intW分類to, intw部門from, intw部門to) 'DB使用版
             End With

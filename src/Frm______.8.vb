@@ -73,8 +73,10 @@ Partial Public Class mFrmプリント範囲
         Else
             ' When To is not shown as a text box, the tag is set to 13 and Subタグ処理 is run.
             If gudt項目Data(7).mintToTxtFlag = 0 Then
+                Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
                 Me.ActiveControl.Tag = 13
                 Subタグ処理()
+                conFocus.Tag = objTag
             End If
         End If
     End Sub
@@ -256,8 +258,10 @@ Partial Public Class mFrmプリント範囲
                 mcl_NotUse.SelectionEnd = Format(Int(gintSTART_Date), "0000/00/00")
             End If
             ' The tag is set before Subタグ処理 runs. The calendar gets focus afterwards.
+            Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
             Me.ActiveControl.Tag = 3
             Subタグ処理()
+            conFocus.Tag = objTag
             mcl_NotUse.Focus()
         End If
     End Sub
@@ -392,7 +396,10 @@ Partial Public Class mFrmプリント範囲
             Else
                 mcl_NotUse.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
             End If
+            Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
             Me.ActiveControl.Tag = 5
+            Subタグ処理()
+            conFocus.Tag = objTag
         End If
     End Sub
     Private Sub cbo日付From_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo日付From.Click
@@ -513,8 +520,10 @@ Partial Public Class mFrmプリント範囲
     End Sub
     Private Sub lbl分類_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl分類.MouseClick
         If gudt項目Data(5).mintToTxtFlag <> 1 Then
+            Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
             Me.ActiveControl.Tag = 9
             Subタグ処理()
+            conFocus.Tag = objTag
         End If
     End Sub
     Private Sub cbo分類From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo分類From.DropDown

@@ -171,6 +171,7 @@ Partial Public Class mFrmプリント範囲
         If Not (mblnChk_Cancel = True Or txt商品To.NnsErrValue) Then
             If txt商品To.Text = Nothing Then
                 txt商品To.Text = gudt項目Data(9).mlngInitTo     'UPD 2010/03/04
+                lbl商品NmTo.Text = fncSyohn_Nm_Get((txt商品To.Text))
                 mblnERR_On = True   'ADD 2005/03/16
             Else
                 gobjJAN管理.mlngInJAN = txt商品To.Text
@@ -216,8 +217,10 @@ Partial Public Class mFrmプリント範囲
         ' The label click only acts when item 9's mintToTxtFlag is not 1. The control's Tag is set
         ' before subタグ処理 runs.
         If gudt項目Data(9).mintToTxtFlag <> 1 Then
+            Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
             Me.ActiveControl.Tag = 17   'UPD 2010/03/04
             subタグ処理()
+            conFocus.Tag = objTag
         End If
     End Sub
 
@@ -456,8 +459,8 @@ Partial Public Class mFrmプリント範囲
     End Sub
 #End Region
     ''' <summary>
-    ''' Unlike the product label, this only sets the calendar's selection and the Tag. It does not
-    ''' call subタグ処理.
+    ''' Like the product label, this sets the calendar's selection and the Tag, then calls
+    ''' subタグ処理.
     ''' </summary>
     Private Sub lbl年月日２_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl年月日２.MouseClick
 
@@ -467,8 +470,10 @@ Partial Public Class mFrmプリント範囲
             Else
                 mcl_NotUse.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
             End If
-            ' The date 2 and date 3 labels both set Tag 20.
-            Me.ActiveControl.Tag = 20   'UPD 2010/03/04
+            Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
+            Me.ActiveControl.Tag = 41   'UPD 2010/03/04
+            subタグ処理()
+            conFocus.Tag = objTag
         End If
     End Sub
 
@@ -582,7 +587,10 @@ Partial Public Class mFrmプリント範囲
             Else
                 mcl_NotUse.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
             End If
-            Me.ActiveControl.Tag = 20   'UPD 2010/03/04
+            Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
+            Me.ActiveControl.Tag = 43   'UPD 2010/03/04
+            subタグ処理()
+            conFocus.Tag = objTag
         End If
     End Sub
 

@@ -485,7 +485,7 @@ Partial Public Class mFrmプリント範囲
         txt品番From.NnsErrValue = False
         txt品番From.NnsExitCheck = True
         txt品番From.NnsFormat = "###0"
-        txt品番From.NnsMaxByte = 4
+        txt品番From.NnsMaxByte = 15
         txt品番From.NnsMaxValue = New Decimal(New Integer() {9999, 0, 0, 0})
         txt品番From.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         txt品番From.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.なし

@@ -46,8 +46,10 @@ Partial Public Class mFrmプリント範囲
         '範囲指定チェック
         If gudt項目Data(11).mintToTxtFlag <> 1 Then
             ' subタグ処理 runs with the active control tagged 21.
+            Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
             Me.ActiveControl.Tag = 21 '担当者タグの呼び出し
             subタグ処理()
+            conFocus.Tag = objTag
         End If
     End Sub
 
@@ -173,10 +175,10 @@ Partial Public Class mFrmプリント範囲
         blnRtn = False
 
 ' Retries until the code shown in the header passes fncTANTO_Check. Each pass calls sub担当者変更 with
-' blnCheck False, so no password is asked for.
+' blnCheck True, so a staff member with a password must type it.
 PassWordInput:
         'パスワードの確認
-        Call sub担当者変更(lngTanto_CD, False)
+        Call sub担当者変更(lngTanto_CD, True)
 
         gobjTanto.mintKAISYA = gintIni会社
         ' The header code is read back rather than lngTanto_CD, because sub担当者変更 changes the

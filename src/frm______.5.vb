@@ -145,7 +145,7 @@ Partial Public Class mFrmプリント範囲
                     ' A single maker code goes with the flag False. That happens when the item has
                     ' no To box or when From equals To. An unset maker item and a real span both
                     ' go with the flag True.
-                    If gudt項目Data(8).mintToTxtFlag = 0 Or _
+                    If gudt項目Data(8).mintToTxtFlag = 0 OrElse _
                        CInt(txtメーカーFrom.Text) = CInt(txtメーカーTo.Text) Then
                         .mblnInCond1_Flag = False
                         .mstrInCond1_Name = Replace(gudt項目Data(8).mstrName, "*", "")

@@ -661,10 +661,9 @@ Partial Public Class mFrmプリント範囲
         ' block instead of throwing.
         If gudt項目Data.Length > 27 Then
             If gudt項目Data(27).mintFlag = 1 Then
-                ' If item 1 already sorted gdtbTenpo above, this sorts and replaces it again, and
-                ' the first table is cleared by that call while the item 1 boxes are still bound
-                ' to it.
-                If gintDispSort_03 = 1 Then
+                ' If item 1 already sorted gdtbTenpo above, the table is bound as it is: sorting
+                ' again would clear the table that the item 1 boxes are still bound to.
+                If gintDispSort_03 = 1 And gudt項目Data(1).mintFlag <> 1 Then
                     Call SubCboBox_Sort(gdtbTenpo)
                 End If
                 cbo店舗１from.DataSource = gdtbTenpo

@@ -32,8 +32,11 @@ Partial Public Class mFrmプリント範囲
                 mcl_NotUse.SelectionEnd = CDate(Format(gintSTART_Date, "0000/00/00"))
             End If
             ' The tag is written to the control that has focus, not to the clicked label. Code
-            ' 20 selects the date lookup in subタグ処理.
-            Me.ActiveControl.Tag = 20      '選択コード＝日付４
+            ' 45 selects the date 4 lookup in subタグ処理.
+            Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
+            Me.ActiveControl.Tag = 45      '選択コード＝日付４
+            subタグ処理()
+            conFocus.Tag = objTag
         End If
     End Sub
 
@@ -192,7 +195,10 @@ Partial Public Class mFrmプリント範囲
             Else
                 mcl_NotUse.SelectionEnd = CDate(Format(gintSTART_Date, "0000/00/00"))
             End If
-            Me.ActiveControl.Tag = 20
+            Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
+            Me.ActiveControl.Tag = 47
+            subタグ処理()
+            conFocus.Tag = objTag
         End If
     End Sub
 
@@ -353,8 +359,10 @@ Partial Public Class mFrmプリント範囲
                 Call Sub店舗自由選択()
             Else
                 If gudt項目Data(1).mintToTxtFlag = 0 Then      'テキスト有り時
+                    Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
                     Me.ActiveControl.Tag = 1      '選択コード=店舗
                     Call subタグ処理()
+                    conFocus.Tag = objTag
                 End If
             End If
         End If
@@ -597,6 +605,7 @@ Partial Public Class mFrmプリント範囲
 
             If txt得意先To.Text = vbNullString Then
                 txt得意先To.Text = gudt項目Data(10).mlngInitTo
+                lbl得意先NmTo.Text = fnckmf_Nm_Get(txt得意先To.Text)
                 mblnERR_On = True
             Else
                 lbl得意先NmTo.Text = fnckmf_Nm_Get(txt得意先To.Text)
@@ -654,8 +663,10 @@ Partial Public Class mFrmプリント範囲
             Call Sub得意先自由選択()
         Else
             If gudt項目Data(10).mintToTxtFlag = 0 Then      'テキスト有り時
+                Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
                 Me.ActiveControl.Tag = 19      '選択コード＝得意先
                 Call subタグ処理()
+                conFocus.Tag = objTag
             End If
         End If
 
@@ -789,6 +800,7 @@ Partial Public Class mFrmプリント範囲
 
             If txt担当者To.Text = vbNullString Then
                 txt担当者To.Text = gudt項目Data(11).mlngInitTo
+                lbl担当者NmTo.Text = fncTanto_Nm_Get(txt担当者To.Text)
                 mblnERR_On = True
             Else
                 lbl担当者NmTo.Text = fncTanto_Nm_Get(txt担当者To.Text)

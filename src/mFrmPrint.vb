@@ -35,6 +35,7 @@ Partial Public Class mFrmプリント範囲
 
             If txtサイズTo.Text = Nothing Then
                 txtサイズTo.Text = gudt項目Data(18).mlngInitTo
+                lblサイズNmTo.Text = fncSize_Nm_Get(CInt(txtサイズTo.Text))
                 mblnERR_On = True
             Else
                 lblサイズNmTo.Text = fncSize_Nm_Get(CInt(txtサイズTo.Text))
@@ -87,8 +88,10 @@ Partial Public Class mFrmプリント範囲
         If (gudt項目Data(18).mintToTxtFlag <> 1) Then
             ' Tags come in pairs, one pair per item: tags 2n-1 and 2n belong to gudt項目Data(n). Tag
             ' 35 is the pair that subメモ設定 maps to item 18.
+            Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
             Me.ActiveControl.Tag = 35
             subタグ処理()
+            conFocus.Tag = objTag
         End If
     End Sub
     Private Sub cboサイズFrom_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboサイズFrom.DropDown
@@ -357,8 +360,10 @@ Partial Public Class mFrmプリント範囲
             Subメーカー自由選択()
         Else
             If gudt項目Data(8).mintToTxtFlag = 0 Then
+                Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
                 Me.ActiveControl.Tag = 15
                 subタグ処理()
+                conFocus.Tag = objTag
             End If
         End If
     End Sub
@@ -475,6 +480,7 @@ Partial Public Class mFrmプリント範囲
             subgdtbRegmf_Nm_Get条件()
             If txtレジTo.Text = Nothing Then
                 txtレジTo.Text = gudt項目Data(15).mlngInitTo
+                lblレジNmTo.Text = fncRegmf_Nm_Get(CLng(txtレジTo.Text))
                 mblnERR_On = True '移動制御(1997/05/22)
             Else
                 lblレジNmTo.Text = fncRegmf_Nm_Get(CLng(txtレジTo.Text))
@@ -516,8 +522,10 @@ Partial Public Class mFrmプリント範囲
     End Sub
     Private Sub lblレジ_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblレジ.MouseClick
         If (gudt項目Data(15).mintToTxtFlag <> 1) Then
+            Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
             Me.ActiveControl.Tag = C_レジF
             subタグ処理()
+            conFocus.Tag = objTag
         End If
     End Sub
     Private Sub cboレジFrom_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboレジFrom.DropDown

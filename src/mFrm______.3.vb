@@ -519,6 +519,7 @@ Partial Public Class mFrmプリント範囲
 
         End With
 
+        frmMClnd.Dispose()
         frmMClnd = Nothing
 
         ' Repaints the form once the modal popup has closed over it.

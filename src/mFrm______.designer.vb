@@ -143,7 +143,7 @@ Partial Class mFrmプリント範囲
         Me.lbl年月日５.Size = New System.Drawing.Size(150, 28)
         Me.lbl年月日５.TabIndex = 500
         Me.lbl年月日５.Tag = "3"
-        Me.lbl年月日５.Text = "年月日４:"
+        Me.lbl年月日５.Text = "年月日５:"
         Me.lbl年月日５.TextAlign = System.Drawing.ContentAlignment.BottomRight
         Me.lbl年月日５.Visible = False
         '

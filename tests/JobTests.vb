@@ -56,6 +56,28 @@ Public Class JobTests
             host.subKey(Keys.Home)
             Assert.Equal("2026/07/07", host.mfrm.txt日付To.Text)
         End Using
+
+        '終了のない日付行は項目名のクリックで開く。年月日の終了で取り消すとその項目に戻る
+        Dim dicDef = FormHost.fncDef()
+        dicDef("Xml日付") = "日付:,1,0,10,200,3,1,900,3,0,,0,0,99999999,10,0,,"
+        dicDef("Xml年月日") = "年月日:,1,0,10,550,10,1,900,10,0,,1,20261201,20261231,10,0,,"
+        dicDef("Xml年月日_xFF12_") = "年月日２:,1,0,10,600,11,1,900,11,0,,1,20261201,20261231,10,0,,"
+        Using host As New FormHost(dicDef)
+            FormHost.subAnswer(Of Frmプリント範囲.mFrmMCalender)(
+                Sub(frm)
+                    frm.mclMCalender1.SelectionEnd = #2026/08/08#
+                    FormHost.fncInvoke(frm, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                End Sub)
+            host.subClick(host.mfrm.lbl日付)
+            Assert.Equal("2026/08/08", host.mfrm.txt日付From.Text)
+
+            FormHost.subAnswer(Of Frmプリント範囲.mFrmMCalender)(Sub(frm) FormHost.fncInvoke(frm, "OnKeyDown", New KeyEventArgs(Keys.Escape)))
+            host.mfrm.txt年月日To.Focus()
+            host.mlstEvent.Clear()
+            host.subKey(Keys.Home)
+            Assert.DoesNotContain("Got 42", host.mlstEvent)
+            Assert.Same(host.mfrm.txt年月日To, host.mfrm.ActiveControl)
+        End Using
     End Sub
 
     '4. コンボ：マスタの一覧を出し、選ぶとコードと名称を書く
@@ -67,6 +89,14 @@ Public Class JobTests
             Assert.Equal("121", host.mfrm.txt部門From.Text)
             Assert.Equal("牛肉", host.mfrm.lbl部門NmFrom.Text)
             Assert.Equal("121", host.mfrm.txt部門To.Text)
+        End Using
+
+        '店舗と店舗１を名称順に並べても、店舗の一覧は空にならない
+        Dim dicDef = FormHost.fncDef()
+        dicDef("Xml店舗_xFF11_") = "店舗１:,1,0,10,550,10,1,1,10,0,,1,1,3,5,0,,"
+        Using host As New FormHost(dicDef, Sub(frm) frm.gintDispSort_03 = 1)
+            Assert.Equal(3, host.mfrm.cbo店舗From.Items.Count)
+            Assert.Equal(3, host.mfrm.cbo店舗１from.Items.Count)
         End Using
     End Sub
 
@@ -87,6 +117,22 @@ Public Class JobTests
             Assert.Equal("4901234567900", host.mfrm.txt商品From.Text)
             Assert.Equal("りんご（本店）", host.mfrm.lbl商品NmFrom.Text)
             Assert.Equal("4901234567900", host.mfrm.txt商品To.Text)
+        End Using
+
+        '分類の一覧は、終了のない大分類の開始だけで絞る
+        lst一覧.Clear()
+        Dim dicDef = FormHost.fncDef()
+        dicDef("Xml大分類") = "大分類:,1,0,10,550,10,1,2,10,0,,0,1,99,2,0,,"
+        dicDef("Xml分類") = "分類:,1,0,10,600,11,1,6,11,0,,1,0,99,2,0,,"
+        Using host As New FormHost(dicDef)
+            FormHost.subAnswer(Of frmMASTER_GET.mfrmMASTER_GET)(
+                Sub(frm)
+                    lst一覧.AddRange(frm.Controls.OfType(Of ListView).First.Items.Cast(Of ListViewItem).Select(Function(itm) itm.Text))
+                    FormHost.subPickList(frm, "12")
+                End Sub)
+            host.mfrm.txt分類From.Focus()
+            host.subKey(Keys.Home)
+            Assert.Equal({"11", "12"}, lst一覧.ToArray)
         End Using
     End Sub
 
@@ -177,6 +223,15 @@ Public Class JobTests
                 .sub担当者変更(3, False)
                 Assert.Equal("鈴木一郎", .CntHP.mcntHP_NAME(9))
                 Assert.Equal(3, .glngIni担当者)
+                'パスワードのある担当者はチェックでもパスワードを聞く（違えばヘッダーはそのまま）
+                FormHost.subAnswer(Of cls共通.mFrmPassWord)(
+                    Sub(frm)
+                        frm.Controls.OfType(Of TextBox).First.Text = "1111"
+                        frm.AcceptButton.PerformClick()
+                    End Sub)
+                FormHost.subAnswer(Of Form)(Sub(frm) frm.Close(), "警告")
+                .sub担当者チェック(2)
+                Assert.Equal("鈴木一郎", .CntHP.mcntHP_NAME(9))
             End With
         End Using
     End Sub

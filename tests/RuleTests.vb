@@ -237,6 +237,7 @@ Public Class RuleTests
         dicDef("Xml得意先") = "得意先:,1,0,10,550,10,1,9,10,0,,0,0,9999999999999,13,0,,"
         dicDef("Xmlテンダー") = "テンダー:,1,0,10,600,11,1,1307,11,0,,0,0,9999,4,0,,"
         Using host As New FormHost(dicDef)
+            host.mfrm.txt店舗From.Focus()
             FormHost.subAnswer(Of frmMASTER_GET.mfrmMASTER_GET)(Sub(frm) FormHost.subPickList(frm, "2"))
             host.subClick(host.mfrm.lbl得意先)
             FormHost.subAnswer(Of frmMASTER_GET.mfrmMASTER_GET)(Sub(frm) FormHost.subPickList(frm, "2"))
@@ -244,6 +245,11 @@ Public Class RuleTests
             Assert.Equal("高橋物産", host.mfrm.lbl得意先NmFrom.Text)
             Assert.Equal("クレジット", host.mfrm.lblテンダーNmFrom.Text)
             Assert.Equal("1", host.mfrm.txt店舗From.Text)
+            'クリックの時にフォーカスのあった項目は、その後も自分の行を参照する
+            FormHost.subAnswer(Of frmMASTER_GET.mfrmMASTER_GET)(Sub(frm) FormHost.subPickList(frm, "2"))
+            host.mfrm.txt店舗From.Focus()
+            host.subKey(Keys.Home)
+            Assert.Equal("2", host.mfrm.txt店舗From.Text)
         End Using
     End Sub
 
