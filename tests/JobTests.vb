@@ -108,7 +108,7 @@ Public Class JobTests
         Using host As New FormHost
             FormHost.subAnswer(Of frmMASTER_GET.mfrmMASTER_GET)(
                 Sub(frm)
-                    lst一覧.AddRange(frm.Controls.OfType(Of ListView).First.Items.Cast(Of ListViewItem).Select(Function(itm) itm.Text))
+                    lst一覧.AddRange(FormHost.fnc一覧(frm))
                     FormHost.subPickList(frm, "4901234567900")
                 End Sub)
             host.mfrm.txt商品From.Focus()
@@ -127,7 +127,7 @@ Public Class JobTests
         Using host As New FormHost(dicDef)
             FormHost.subAnswer(Of frmMASTER_GET.mfrmMASTER_GET)(
                 Sub(frm)
-                    lst一覧.AddRange(frm.Controls.OfType(Of ListView).First.Items.Cast(Of ListViewItem).Select(Function(itm) itm.Text))
+                    lst一覧.AddRange(FormHost.fnc一覧(frm))
                     FormHost.subPickList(frm, "12")
                 End Sub)
             host.mfrm.txt分類From.Focus()
@@ -184,11 +184,7 @@ Public Class JobTests
     Public Sub Job09_担当者変更()
         Using host As New FormHost
             FormHost.subAnswer(Of frmMASTER_GET.mfrmMASTER_GET)(Sub(frm) FormHost.subPickList(frm, "2"))
-            FormHost.subAnswer(Of cls共通.mFrmPassWord)(
-                Sub(frm)
-                    frm.Controls.OfType(Of TextBox).First.Text = "1234"
-                    frm.AcceptButton.PerformClick()
-                End Sub)
+            FormHost.subAnswerPassWord("1234")
             host.subFkey(13)
             Assert.Equal("2", host.mfrm.CntHP.mcntHP_NAME(8))
             Assert.Equal("佐藤花子", host.mfrm.CntHP.mcntHP_NAME(9))
@@ -224,11 +220,7 @@ Public Class JobTests
                 Assert.Equal("鈴木一郎", .CntHP.mcntHP_NAME(9))
                 Assert.Equal(3, .glngIni担当者)
                 'パスワードのある担当者はチェックでもパスワードを聞く（違えばヘッダーはそのまま）
-                FormHost.subAnswer(Of cls共通.mFrmPassWord)(
-                    Sub(frm)
-                        frm.Controls.OfType(Of TextBox).First.Text = "1111"
-                        frm.AcceptButton.PerformClick()
-                    End Sub)
+                FormHost.subAnswerPassWord("1111")
                 FormHost.subAnswer(Of Form)(Sub(frm) frm.Close(), "警告")
                 .sub担当者チェック(2)
                 Assert.Equal("鈴木一郎", .CntHP.mcntHP_NAME(9))

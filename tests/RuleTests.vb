@@ -178,7 +178,7 @@ Public Class RuleTests
                 Sub(frm)
                     FormHost.subAnswer(Of frmMASTER_GET.mfrmMASTER_GET)(
                         Sub(frm2)
-                            lst部門.AddRange(frm2.Controls.OfType(Of ListView).First.Items.Cast(Of ListViewItem).Select(Function(itm) itm.Text))
+                            lst部門.AddRange(FormHost.fnc一覧(frm2))
                             FormHost.subPickList(frm2, "112")
                         End Sub)
                     FormHost.subPickList(frm, "11")
@@ -218,11 +218,7 @@ Public Class RuleTests
     <Fact>
     Public Sub 担当者のパスワード違い()
         Using host As New FormHost
-            FormHost.subAnswer(Of cls共通.mFrmPassWord)(
-                Sub(frm)
-                    frm.Controls.OfType(Of TextBox).First.Text = "1111"
-                    frm.AcceptButton.PerformClick()
-                End Sub)
+            FormHost.subAnswerPassWord("1111")
             FormHost.subAnswer(Of Form)(Sub(frm) frm.Close(), "警告")
             host.mfrm.sub担当者変更(2, True)
             Assert.Equal("パスワードが違います。", host.mfrm.CntFP.mcntFPstrMsg)
