@@ -931,11 +931,11 @@ Partial Class mFrmプリント範囲
         Me.chk1_3.TabIndex = 3
         Me.chk1_3.Tag = "0"
         Me.chk1_3.Text = "CheckBox3"
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
-        InitializeComponentPart6()
-        InitializeComponentPart7()
+        InitializeComponent仕入先メーカー年月()
+        InitializeComponent商品得意先担当者()
+        InitializeComponentレジ品番カラーサイズ()
+        InitializeComponent季節年月日()
+        InitializeComponent名称店舗１テンダー()
+        InitializeComponentコントロール追加()
     End Sub
 End Class

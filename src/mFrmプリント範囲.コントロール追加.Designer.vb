@@ -5,7 +5,7 @@ Partial Class mFrmプリント範囲
     'Windows フォーム デザイナを使用して変更できます。  
     'コード エディタを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart7()
+    Private Sub InitializeComponentコントロール追加()
         Me.Controls.Add(Me.lbl年月日２NmFrom)
         Me.Controls.Add(Me.cbo年月日２To)
         Me.Controls.Add(Me.lbl年月日２)

@@ -5,7 +5,7 @@ Partial Public Class mFrmプリント範囲
     'Windows フォーム デザイナを使用して変更できます。  
     'コード エディタを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeComponent仕入先メーカー年月()
         '
         'chk1_3
         '

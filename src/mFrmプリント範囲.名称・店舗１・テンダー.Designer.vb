@@ -5,7 +5,7 @@ Partial Class mFrmプリント範囲
     'Windows フォーム デザイナーを使用して変更できます。  
     'コード エディターを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart6()
+    Private Sub InitializeComponent名称店舗１テンダー()
         '
         'lbl年月日５Note
         '

@@ -5,7 +5,7 @@ Imports System.Data.OracleClient
 Partial Public Class mFrmプリント範囲
     Inherits System.Windows.Forms.Form
 #Region " Windows フォーム デザイナで生成されたコード "
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart3()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent商品得意先担当者()
         '
         'chk2_4
         '

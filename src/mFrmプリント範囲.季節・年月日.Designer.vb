@@ -2,7 +2,7 @@ Partial Public Class mFrmプリント範囲
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeComponent季節年月日()
         Me.lbl季節から.Visible = False
         Me.lbl季節.BackColor = System.Drawing.Color.Transparent
         Me.lbl季節.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
