@@ -356,7 +356,7 @@ Partial Class mFrmプリント範囲
         Me.CntFP.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.CntFP.Location = New System.Drawing.Point(0, 612)
         Me.CntFP.Name = "CntFP"
-        Me.CntFP.Size = New System.Drawing.Size(1012, C_メーカーFree)
+        Me.CntFP.Size = New System.Drawing.Size(1012, 104)
         Me.CntFP.TabIndex = 0
         Me.CntFP.TabStop = False
         '
@@ -627,7 +627,7 @@ Partial Class mFrmプリント範囲
         '
         Me.txt店舗To.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt店舗To.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.txt店舗To.Location = New System.Drawing.Point(208, C_メーカーFree)
+        Me.txt店舗To.Location = New System.Drawing.Point(208, 104)
         Me.txt店舗To.MaxLength = 5
         Me.txt店舗To.Name = "txt店舗To"
         Me.txt店舗To.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.All
@@ -659,7 +659,7 @@ Partial Class mFrmプリント範囲
         Me.lbl部門から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl部門から.Location = New System.Drawing.Point(32, 280)
         Me.lbl部門から.Name = "lbl部門から"
-        Me.lbl部門から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl部門から.Size = New System.Drawing.Size(30, 28)
         Me.lbl部門から.TabIndex = 88
         Me.lbl部門から.Text = "～"
         Me.lbl部門から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -673,7 +673,7 @@ Partial Class mFrmプリント範囲
         Me.lbl分類から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl分類から.Location = New System.Drawing.Point(20, 232)
         Me.lbl分類から.Name = "lbl分類から"
-        Me.lbl分類から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl分類から.Size = New System.Drawing.Size(30, 28)
         Me.lbl分類から.TabIndex = 85
         Me.lbl分類から.Text = "～"
         Me.lbl分類から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -687,7 +687,7 @@ Partial Class mFrmプリント範囲
         Me.lbl大分類から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl大分類から.Location = New System.Drawing.Point(24, 188)
         Me.lbl大分類から.Name = "lbl大分類から"
-        Me.lbl大分類から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl大分類から.Size = New System.Drawing.Size(30, 28)
         Me.lbl大分類から.TabIndex = 84
         Me.lbl大分類から.Text = "～"
         Me.lbl大分類から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -701,7 +701,7 @@ Partial Class mFrmプリント範囲
         Me.lbl店舗から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl店舗から.Location = New System.Drawing.Point(388, 96)
         Me.lbl店舗から.Name = "lbl店舗から"
-        Me.lbl店舗から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl店舗から.Size = New System.Drawing.Size(30, 28)
         Me.lbl店舗から.TabIndex = 87
         Me.lbl店舗から.Text = "～～"
         Me.lbl店舗から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -716,7 +716,7 @@ Partial Class mFrmプリント範囲
         Me.lbl日付NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl日付NmFrom.Location = New System.Drawing.Point(184, 144)
         Me.lbl日付NmFrom.Name = "lbl日付NmFrom"
-        Me.lbl日付NmFrom.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl日付NmFrom.Size = New System.Drawing.Size(202, 20)
         Me.lbl日付NmFrom.TabIndex = 148
         Me.lbl日付NmFrom.Text = "　"
         Me.lbl日付NmFrom.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -731,7 +731,7 @@ Partial Class mFrmプリント範囲
         Me.lbl店舗NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl店舗NmFrom.Location = New System.Drawing.Point(192, 116)
         Me.lbl店舗NmFrom.Name = "lbl店舗NmFrom"
-        Me.lbl店舗NmFrom.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl店舗NmFrom.Size = New System.Drawing.Size(202, 20)
         Me.lbl店舗NmFrom.TabIndex = 150
         Me.lbl店舗NmFrom.Text = "　"
         Me.lbl店舗NmFrom.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -746,7 +746,7 @@ Partial Class mFrmプリント範囲
         Me.lbl大分類NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl大分類NmFrom.Location = New System.Drawing.Point(184, 208)
         Me.lbl大分類NmFrom.Name = "lbl大分類NmFrom"
-        Me.lbl大分類NmFrom.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl大分類NmFrom.Size = New System.Drawing.Size(202, 20)
         Me.lbl大分類NmFrom.TabIndex = 151
         Me.lbl大分類NmFrom.Text = "　"
         Me.lbl大分類NmFrom.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -761,8 +761,8 @@ Partial Class mFrmプリント範囲
         Me.lbl分類NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl分類NmFrom.Location = New System.Drawing.Point(184, 256)
         Me.lbl分類NmFrom.Name = "lbl分類NmFrom"
-        Me.lbl分類NmFrom.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
-        Me.lbl分類NmFrom.TabIndex = C_Left_A
+        Me.lbl分類NmFrom.Size = New System.Drawing.Size(202, 20)
+        Me.lbl分類NmFrom.TabIndex = 152
         Me.lbl分類NmFrom.Text = "　"
         Me.lbl分類NmFrom.TextAlign = System.Drawing.ContentAlignment.BottomLeft
         Me.lbl分類NmFrom.Visible = False
@@ -776,7 +776,7 @@ Partial Class mFrmプリント範囲
         Me.lbl部門NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl部門NmFrom.Location = New System.Drawing.Point(180, 308)
         Me.lbl部門NmFrom.Name = "lbl部門NmFrom"
-        Me.lbl部門NmFrom.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl部門NmFrom.Size = New System.Drawing.Size(202, 20)
         Me.lbl部門NmFrom.TabIndex = 153
         Me.lbl部門NmFrom.Text = "　"
         Me.lbl部門NmFrom.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -791,7 +791,7 @@ Partial Class mFrmプリント範囲
         Me.lbl部門NmTo.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl部門NmTo.Location = New System.Drawing.Point(208, 300)
         Me.lbl部門NmTo.Name = "lbl部門NmTo"
-        Me.lbl部門NmTo.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl部門NmTo.Size = New System.Drawing.Size(202, 20)
         Me.lbl部門NmTo.TabIndex = 163
         Me.lbl部門NmTo.Text = "　"
         Me.lbl部門NmTo.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -806,7 +806,7 @@ Partial Class mFrmプリント範囲
         Me.lbl分類NmTo.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl分類NmTo.Location = New System.Drawing.Point(208, 252)
         Me.lbl分類NmTo.Name = "lbl分類NmTo"
-        Me.lbl分類NmTo.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl分類NmTo.Size = New System.Drawing.Size(202, 20)
         Me.lbl分類NmTo.TabIndex = 162
         Me.lbl分類NmTo.Text = "　"
         Me.lbl分類NmTo.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -821,7 +821,7 @@ Partial Class mFrmプリント範囲
         Me.lbl大分類NmTo.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl大分類NmTo.Location = New System.Drawing.Point(204, 204)
         Me.lbl大分類NmTo.Name = "lbl大分類NmTo"
-        Me.lbl大分類NmTo.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl大分類NmTo.Size = New System.Drawing.Size(202, 20)
         Me.lbl大分類NmTo.TabIndex = 161
         Me.lbl大分類NmTo.Text = "　"
         Me.lbl大分類NmTo.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -836,7 +836,7 @@ Partial Class mFrmプリント範囲
         Me.lbl店舗NmTo.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl店舗NmTo.Location = New System.Drawing.Point(224, 108)
         Me.lbl店舗NmTo.Name = "lbl店舗NmTo"
-        Me.lbl店舗NmTo.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl店舗NmTo.Size = New System.Drawing.Size(202, 20)
         Me.lbl店舗NmTo.TabIndex = 160
         Me.lbl店舗NmTo.Text = "　"
         Me.lbl店舗NmTo.TextAlign = System.Drawing.ContentAlignment.BottomLeft

@@ -76,7 +76,7 @@ Partial Public Class mFrmプリント範囲
                 End If
             End If
 
-            If lngZ = C_店舗Free Then
+            If lngZ = 101 Then
                 If FncSyohn_Home_Chk() = False Then
                     lngZ = 999
                 Else
@@ -133,7 +133,7 @@ Partial Public Class mFrmプリント範囲
                 End If
             End If
 
-            If lngZ = C_レジT Then
+            If lngZ = 30 Then
                 If gudt項目Data(8).mintFlag = 0 Then
                     ' With the maker item unset, the condition covers 0 to 999999999, so nothing
                     ' is excluded.
@@ -178,7 +178,7 @@ Partial Public Class mFrmプリント範囲
 
                 ' This path never sets mintHomeFlag. It writes back only for tags 17 and 18; any
                 ' other tag leaves the boxes as they were.
-                If gintIniMATE = 2 And lngZ = C_店舗Free Then
+                If gintIniMATE = 2 And lngZ = 101 Then
                     gFrmMT2_Syohn_Get.ShowDialog()
                     If gFrmMT2_Syohn_Get.mblnOutFlag = True Then
                         Select Case mintTag

@@ -22,7 +22,7 @@ Partial Public Class mFrmプリント範囲
         lblレポートから.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         lblレポートから.Location = New System.Drawing.Point(764, 388)
         lblレポートから.Name = "lblレポートから"
-        lblレポートから.Size = New System.Drawing.Size(C_レジT, 28)
+        lblレポートから.Size = New System.Drawing.Size(30, 28)
         lblレポートから.TabIndex = 386
         lblレポートから.Text = "～～"
         lblレポートから.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -120,9 +120,9 @@ Partial Public Class mFrmプリント範囲
         lblレジから.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         lblレジから.Enabled = False
         lblレジから.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        lblレジから.Location = New System.Drawing.Point(C_CalendarX_To, 432)
+        lblレジから.Location = New System.Drawing.Point(768, 432)
         lblレジから.Name = "lblレジから"
-        lblレジから.Size = New System.Drawing.Size(C_レジT, 28)
+        lblレジから.Size = New System.Drawing.Size(30, 28)
         lblレジから.TabIndex = 411
         lblレジから.Text = "～～"
         lblレジから.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -177,7 +177,7 @@ Partial Public Class mFrmプリント範囲
         lblレジNote.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
         lblレジNote.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         lblレジNote.ForeColor = System.Drawing.SystemColors.ControlText
-        lblレジNote.Location = New System.Drawing.Point(C_CalendarX_To, 448)
+        lblレジNote.Location = New System.Drawing.Point(768, 448)
         lblレジNote.Name = "lblレジNote"
         lblレジNote.Size = New System.Drawing.Size(436, 20)
         lblレジNote.TabIndex = 410
@@ -189,7 +189,7 @@ Partial Public Class mFrmプリント範囲
         '
         rbn3_3.Location = New System.Drawing.Point(92, 24)
         rbn3_3.Name = "rbn3_3"
-        rbn3_3.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        rbn3_3.Size = New System.Drawing.Size(136, 28)
         rbn3_3.TabIndex = 3
         rbn3_3.TabStop = True
         rbn3_3.Tag = "0"
@@ -201,7 +201,7 @@ Partial Public Class mFrmプリント範囲
         '
         rbn3_2.Location = New System.Drawing.Point(52, 24)
         rbn3_2.Name = "rbn3_2"
-        rbn3_2.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        rbn3_2.Size = New System.Drawing.Size(136, 28)
         rbn3_2.TabIndex = 2
         rbn3_2.TabStop = True
         rbn3_2.Tag = "0"
@@ -213,7 +213,7 @@ Partial Public Class mFrmプリント範囲
         '
         rbn3_1.Location = New System.Drawing.Point(12, 24)
         rbn3_1.Name = "rbn3_1"
-        rbn3_1.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        rbn3_1.Size = New System.Drawing.Size(136, 28)
         rbn3_1.TabIndex = 1
         rbn3_1.TabStop = True
         rbn3_1.Tag = "0"
@@ -225,7 +225,7 @@ Partial Public Class mFrmプリント範囲
         '
         rbn3_4.Location = New System.Drawing.Point(144, 24)
         rbn3_4.Name = "rbn3_4"
-        rbn3_4.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        rbn3_4.Size = New System.Drawing.Size(136, 28)
         rbn3_4.TabIndex = 4
         rbn3_4.TabStop = True
         rbn3_4.Tag = "0"
@@ -237,7 +237,7 @@ Partial Public Class mFrmプリント範囲
         '
         rbn3_6.Location = New System.Drawing.Point(216, 20)
         rbn3_6.Name = "rbn3_6"
-        rbn3_6.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        rbn3_6.Size = New System.Drawing.Size(136, 28)
         rbn3_6.TabIndex = 6
         rbn3_6.TabStop = True
         rbn3_6.Tag = "0"
@@ -270,7 +270,7 @@ Partial Public Class mFrmプリント範囲
         '
         rbn3_8.Location = New System.Drawing.Point(276, 20)
         rbn3_8.Name = "rbn3_8"
-        rbn3_8.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        rbn3_8.Size = New System.Drawing.Size(136, 28)
         rbn3_8.TabIndex = 8
         rbn3_8.TabStop = True
         rbn3_8.Tag = "0"
@@ -282,7 +282,7 @@ Partial Public Class mFrmプリント範囲
         '
         rbn3_7.Location = New System.Drawing.Point(248, 20)
         rbn3_7.Name = "rbn3_7"
-        rbn3_7.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        rbn3_7.Size = New System.Drawing.Size(136, 28)
         rbn3_7.TabIndex = 7
         rbn3_7.TabStop = True
         rbn3_7.Tag = "0"
@@ -294,7 +294,7 @@ Partial Public Class mFrmプリント範囲
         '
         rbn3_5.Location = New System.Drawing.Point(180, 20)
         rbn3_5.Name = "rbn3_5"
-        rbn3_5.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        rbn3_5.Size = New System.Drawing.Size(136, 28)
         rbn3_5.TabIndex = 5
         rbn3_5.TabStop = True
         rbn3_5.Tag = "0"
@@ -311,7 +311,7 @@ Partial Public Class mFrmプリント範囲
         lblレジNmTo.ForeColor = System.Drawing.SystemColors.ControlText
         lblレジNmTo.Location = New System.Drawing.Point(788, 440)
         lblレジNmTo.Name = "lblレジNmTo"
-        lblレジNmTo.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        lblレジNmTo.Size = New System.Drawing.Size(202, 20)
         lblレジNmTo.TabIndex = 415
         lblレジNmTo.Text = "　"
         lblレジNmTo.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -326,7 +326,7 @@ Partial Public Class mFrmプリント範囲
         lblレジNmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         lblレジNmFrom.Location = New System.Drawing.Point(808, 428)
         lblレジNmFrom.Name = "lblレジNmFrom"
-        lblレジNmFrom.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        lblレジNmFrom.Size = New System.Drawing.Size(202, 20)
         lblレジNmFrom.TabIndex = 414
         lblレジNmFrom.Text = "　"
         lblレジNmFrom.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -368,7 +368,7 @@ Partial Public Class mFrmプリント範囲
         lbl品番NmTo.ForeColor = System.Drawing.SystemColors.ControlText
         lbl品番NmTo.Location = New System.Drawing.Point(220, 428)
         lbl品番NmTo.Name = "lbl品番NmTo"
-        lbl品番NmTo.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        lbl品番NmTo.Size = New System.Drawing.Size(202, 20)
         lbl品番NmTo.TabIndex = 424
         lbl品番NmTo.Text = "　"
         lbl品番NmTo.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -383,7 +383,7 @@ Partial Public Class mFrmプリント範囲
         lbl品番NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         lbl品番NmFrom.Location = New System.Drawing.Point(212, 420)
         lbl品番NmFrom.Name = "lbl品番NmFrom"
-        lbl品番NmFrom.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        lbl品番NmFrom.Size = New System.Drawing.Size(202, 20)
         lbl品番NmFrom.TabIndex = 423
         lbl品番NmFrom.Text = "　"
         lbl品番NmFrom.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -452,7 +452,7 @@ Partial Public Class mFrmプリント範囲
         lbl品番から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         lbl品番から.Location = New System.Drawing.Point(44, 424)
         lbl品番から.Name = "lbl品番から"
-        lbl品番から.Size = New System.Drawing.Size(C_レジT, 28)
+        lbl品番から.Size = New System.Drawing.Size(30, 28)
         lbl品番から.TabIndex = 420
         lbl品番から.Text = "～～"
         lbl品番から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -523,7 +523,7 @@ Partial Public Class mFrmプリント範囲
         lblカラーNmTo.ForeColor = System.Drawing.SystemColors.ControlText
         lblカラーNmTo.Location = New System.Drawing.Point(208, 456)
         lblカラーNmTo.Name = "lblカラーNmTo"
-        lblカラーNmTo.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        lblカラーNmTo.Size = New System.Drawing.Size(202, 20)
         lblカラーNmTo.TabIndex = 433
         lblカラーNmTo.Text = "　"
         lblカラーNmTo.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -538,7 +538,7 @@ Partial Public Class mFrmプリント範囲
         lblカラーNmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         lblカラーNmFrom.Location = New System.Drawing.Point(208, 468)
         lblカラーNmFrom.Name = "lblカラーNmFrom"
-        lblカラーNmFrom.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        lblカラーNmFrom.Size = New System.Drawing.Size(202, 20)
         lblカラーNmFrom.TabIndex = 432
         lblカラーNmFrom.Text = "　"
         lblカラーNmFrom.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -608,7 +608,7 @@ Partial Public Class mFrmプリント範囲
         lblカラーから.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         lblカラーから.Location = New System.Drawing.Point(48, 464)
         lblカラーから.Name = "lblカラーから"
-        lblカラーから.Size = New System.Drawing.Size(C_レジT, 28)
+        lblカラーから.Size = New System.Drawing.Size(30, 28)
         lblカラーから.TabIndex = 429
         lblカラーから.Text = "～～"
         lblカラーから.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -619,7 +619,7 @@ Partial Public Class mFrmプリント範囲
         lblカラー.BackColor = System.Drawing.Color.Transparent
         lblカラー.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         lblカラー.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        lblカラー.Location = New System.Drawing.Point(C_年月日T, 456)
+        lblカラー.Location = New System.Drawing.Point(40, 456)
         lblカラー.Name = "lblカラー"
         lblカラー.Size = New System.Drawing.Size(150, 28)
         lblカラー.TabIndex = 427
@@ -680,7 +680,7 @@ Partial Public Class mFrmプリント範囲
         lblサイズNmTo.ForeColor = System.Drawing.SystemColors.ControlText
         lblサイズNmTo.Location = New System.Drawing.Point(204, 504)
         lblサイズNmTo.Name = "lblサイズNmTo"
-        lblサイズNmTo.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        lblサイズNmTo.Size = New System.Drawing.Size(202, 20)
         lblサイズNmTo.TabIndex = 441
         lblサイズNmTo.Text = "　"
         lblサイズNmTo.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -750,7 +750,7 @@ Partial Public Class mFrmプリント範囲
         lblサイズから.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         lblサイズから.Location = New System.Drawing.Point(52, 500)
         lblサイズから.Name = "lblサイズから"
-        lblサイズから.Size = New System.Drawing.Size(C_レジT, 28)
+        lblサイズから.Size = New System.Drawing.Size(30, 28)
         lblサイズから.TabIndex = 438
         lblサイズから.Text = "～～"
         lblサイズから.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -822,7 +822,7 @@ Partial Public Class mFrmプリント範囲
         lblサイズNmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         lblサイズNmFrom.Location = New System.Drawing.Point(208, 492)
         lblサイズNmFrom.Name = "lblサイズNmFrom"
-        lblサイズNmFrom.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        lblサイズNmFrom.Size = New System.Drawing.Size(202, 20)
         lblサイズNmFrom.TabIndex = 442
         lblサイズNmFrom.Text = "　"
         lblサイズNmFrom.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -837,7 +837,7 @@ Partial Public Class mFrmプリント範囲
         lbl季節NmTo.ForeColor = System.Drawing.SystemColors.ControlText
         lbl季節NmTo.Location = New System.Drawing.Point(808, 488)
         lbl季節NmTo.Name = "lbl季節NmTo"
-        lbl季節NmTo.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        lbl季節NmTo.Size = New System.Drawing.Size(202, 20)
         lbl季節NmTo.TabIndex = 451
         lbl季節NmTo.Text = "　"
         lbl季節NmTo.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -852,7 +852,7 @@ Partial Public Class mFrmプリント範囲
         lbl季節NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         lbl季節NmFrom.Location = New System.Drawing.Point(808, 468)
         lbl季節NmFrom.Name = "lbl季節NmFrom"
-        lbl季節NmFrom.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        lbl季節NmFrom.Size = New System.Drawing.Size(202, 20)
         lbl季節NmFrom.TabIndex = 450
         lbl季節NmFrom.Text = "　"
         lbl季節NmFrom.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -922,7 +922,7 @@ Partial Public Class mFrmプリント範囲
         lbl季節から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         lbl季節から.Location = New System.Drawing.Point(764, 464)
         lbl季節から.Name = "lbl季節から"
-        lbl季節から.Size = New System.Drawing.Size(C_レジT, 28)
+        lbl季節から.Size = New System.Drawing.Size(30, 28)
         lbl季節から.TabIndex = 447
         lbl季節から.Text = "～～"
         lbl季節から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft

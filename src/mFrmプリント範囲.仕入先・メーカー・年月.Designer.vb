@@ -296,7 +296,7 @@ Partial Public Class mFrmプリント範囲
         Me.lbl仕入先NmTo.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl仕入先NmTo.Location = New System.Drawing.Point(212, 352)
         Me.lbl仕入先NmTo.Name = "lbl仕入先NmTo"
-        Me.lbl仕入先NmTo.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl仕入先NmTo.Size = New System.Drawing.Size(202, 20)
         Me.lbl仕入先NmTo.TabIndex = 309
         Me.lbl仕入先NmTo.Text = "　"
         Me.lbl仕入先NmTo.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -311,7 +311,7 @@ Partial Public Class mFrmプリント範囲
         Me.lbl仕入先NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl仕入先NmFrom.Location = New System.Drawing.Point(184, 356)
         Me.lbl仕入先NmFrom.Name = "lbl仕入先NmFrom"
-        Me.lbl仕入先NmFrom.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl仕入先NmFrom.Size = New System.Drawing.Size(202, 20)
         Me.lbl仕入先NmFrom.TabIndex = 308
         Me.lbl仕入先NmFrom.Text = "　"
         Me.lbl仕入先NmFrom.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -325,7 +325,7 @@ Partial Public Class mFrmプリント範囲
         Me.lbl仕入先から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl仕入先から.Location = New System.Drawing.Point(44, 328)
         Me.lbl仕入先から.Name = "lbl仕入先から"
-        Me.lbl仕入先から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl仕入先から.Size = New System.Drawing.Size(30, 28)
         Me.lbl仕入先から.TabIndex = 307
         Me.lbl仕入先から.Text = "～"
         Me.lbl仕入先から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -448,7 +448,7 @@ Partial Public Class mFrmプリント範囲
         Me.lblメーカーNmTo.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblメーカーNmTo.Location = New System.Drawing.Point(224, 384)
         Me.lblメーカーNmTo.Name = "lblメーカーNmTo"
-        Me.lblメーカーNmTo.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lblメーカーNmTo.Size = New System.Drawing.Size(202, 20)
         Me.lblメーカーNmTo.TabIndex = 318
         Me.lblメーカーNmTo.Text = "　"
         Me.lblメーカーNmTo.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -463,7 +463,7 @@ Partial Public Class mFrmプリント範囲
         Me.lblメーカーNmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblメーカーNmFrom.Location = New System.Drawing.Point(196, 388)
         Me.lblメーカーNmFrom.Name = "lblメーカーNmFrom"
-        Me.lblメーカーNmFrom.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lblメーカーNmFrom.Size = New System.Drawing.Size(202, 20)
         Me.lblメーカーNmFrom.TabIndex = 317
         Me.lblメーカーNmFrom.Text = "　"
         Me.lblメーカーNmFrom.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -477,7 +477,7 @@ Partial Public Class mFrmプリント範囲
         Me.lblメーカーから.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblメーカーから.Location = New System.Drawing.Point(48, 376)
         Me.lblメーカーから.Name = "lblメーカーから"
-        Me.lblメーカーから.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lblメーカーから.Size = New System.Drawing.Size(30, 28)
         Me.lblメーカーから.TabIndex = 316
         Me.lblメーカーから.Text = "～"
         Me.lblメーカーから.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -710,7 +710,7 @@ Partial Public Class mFrmプリント範囲
         Me.lbl日付から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl日付から.Location = New System.Drawing.Point(20, 140)
         Me.lbl日付から.Name = "lbl日付から"
-        Me.lbl日付から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl日付から.Size = New System.Drawing.Size(30, 28)
         Me.lbl日付から.TabIndex = 324
         Me.lbl日付から.Text = "～～"
         Me.lbl日付から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -738,7 +738,7 @@ Partial Public Class mFrmプリント範囲
         Me.lbl日付NmTo.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl日付NmTo.Location = New System.Drawing.Point(204, 148)
         Me.lbl日付NmTo.Name = "lbl日付NmTo"
-        Me.lbl日付NmTo.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl日付NmTo.Size = New System.Drawing.Size(202, 20)
         Me.lbl日付NmTo.TabIndex = 326
         Me.lbl日付NmTo.Text = "　"
         Me.lbl日付NmTo.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -753,7 +753,7 @@ Partial Public Class mFrmプリント範囲
         Me.lbl年月NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl年月NmFrom.Location = New System.Drawing.Point(812, 100)
         Me.lbl年月NmFrom.Name = "lbl年月NmFrom"
-        Me.lbl年月NmFrom.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl年月NmFrom.Size = New System.Drawing.Size(202, 20)
         Me.lbl年月NmFrom.TabIndex = 329
         Me.lbl年月NmFrom.Text = "　"
         Me.lbl年月NmFrom.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -838,7 +838,7 @@ Partial Public Class mFrmプリント範囲
         Me.lbl年月から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl年月から.Location = New System.Drawing.Point(756, 108)
         Me.lbl年月から.Name = "lbl年月から"
-        Me.lbl年月から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl年月から.Size = New System.Drawing.Size(30, 28)
         Me.lbl年月から.TabIndex = 332
         Me.lbl年月から.Text = "～～"
         Me.lbl年月から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -895,8 +895,8 @@ Partial Public Class mFrmプリント範囲
         Me.lbl年月NmTo.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl年月NmTo.Location = New System.Drawing.Point(760, 124)
         Me.lbl年月NmTo.Name = "lbl年月NmTo"
-        Me.lbl年月NmTo.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
-        Me.lbl年月NmTo.TabIndex = C_Left_B
+        Me.lbl年月NmTo.Size = New System.Drawing.Size(202, 20)
+        Me.lbl年月NmTo.TabIndex = 335
         Me.lbl年月NmTo.Text = "　"
         Me.lbl年月NmTo.TextAlign = System.Drawing.ContentAlignment.BottomLeft
         Me.lbl年月NmTo.Visible = False

@@ -112,7 +112,7 @@ Partial Class mFrmプリント範囲
         Me.lbl年月日５NmTo.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl年月日５NmTo.Location = New System.Drawing.Point(824, 548)
         Me.lbl年月日５NmTo.Name = "lbl年月日５NmTo"
-        Me.lbl年月日５NmTo.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl年月日５NmTo.Size = New System.Drawing.Size(202, 20)
         Me.lbl年月日５NmTo.TabIndex = 498
         Me.lbl年月日５NmTo.Text = "　"
         Me.lbl年月日５NmTo.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -125,9 +125,9 @@ Partial Class mFrmプリント範囲
         Me.lbl年月日５NmFrom.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl年月日５NmFrom.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl年月日５NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.lbl年月日５NmFrom.Location = New System.Drawing.Point(844, C_ComboBoxX_To)
+        Me.lbl年月日５NmFrom.Location = New System.Drawing.Point(844, 568)
         Me.lbl年月日５NmFrom.Name = "lbl年月日５NmFrom"
-        Me.lbl年月日５NmFrom.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl年月日５NmFrom.Size = New System.Drawing.Size(202, 20)
         Me.lbl年月日５NmFrom.TabIndex = 499
         Me.lbl年月日５NmFrom.Text = "　"
         Me.lbl年月日５NmFrom.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -155,7 +155,7 @@ Partial Class mFrmプリント範囲
         Me.Label1.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label1.Location = New System.Drawing.Point(808, 580)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.Label1.Size = New System.Drawing.Size(30, 28)
         Me.Label1.TabIndex = 501
         Me.Label1.Text = "～～"
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -169,7 +169,7 @@ Partial Class mFrmプリント範囲
         Me.lbl年月日５から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl年月日５から.Location = New System.Drawing.Point(784, 580)
         Me.lbl年月日５から.Name = "lbl年月日５から"
-        Me.lbl年月日５から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl年月日５から.Size = New System.Drawing.Size(30, 28)
         Me.lbl年月日５から.TabIndex = 502
         Me.lbl年月日５から.Text = "～～"
         Me.lbl年月日５から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -223,7 +223,7 @@ Partial Class mFrmプリント範囲
         Me.lblカラー名称から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblカラー名称から.Location = New System.Drawing.Point(92, 588)
         Me.lblカラー名称から.Name = "lblカラー名称から"
-        Me.lblカラー名称から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lblカラー名称から.Size = New System.Drawing.Size(30, 28)
         Me.lblカラー名称から.TabIndex = 507
         Me.lblカラー名称から.Text = "～～"
         Me.lblカラー名称から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -307,7 +307,7 @@ Partial Class mFrmプリント範囲
         Me.lblサイズ名称から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblサイズ名称から.Location = New System.Drawing.Point(468, 624)
         Me.lblサイズ名称から.Name = "lblサイズ名称から"
-        Me.lblサイズ名称から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lblサイズ名称から.Size = New System.Drawing.Size(30, 28)
         Me.lblサイズ名称から.TabIndex = 511
         Me.lblサイズ名称から.Text = "～～"
         Me.lblサイズ名称から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -404,7 +404,7 @@ Partial Class mFrmプリント範囲
         Me.lbl店舗１NmTo.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl店舗１NmTo.Location = New System.Drawing.Point(12, 660)
         Me.lbl店舗１NmTo.Name = "lbl店舗１NmTo"
-        Me.lbl店舗１NmTo.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl店舗１NmTo.Size = New System.Drawing.Size(202, 20)
         Me.lbl店舗１NmTo.TabIndex = 519
         Me.lbl店舗１NmTo.Text = "　"
         Me.lbl店舗１NmTo.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -419,7 +419,7 @@ Partial Class mFrmプリント範囲
         Me.lbl店舗１NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl店舗１NmFrom.Location = New System.Drawing.Point(8, 652)
         Me.lbl店舗１NmFrom.Name = "lbl店舗１NmFrom"
-        Me.lbl店舗１NmFrom.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl店舗１NmFrom.Size = New System.Drawing.Size(202, 20)
         Me.lbl店舗１NmFrom.TabIndex = 518
         Me.lbl店舗１NmFrom.Text = "　"
         Me.lbl店舗１NmFrom.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -433,7 +433,7 @@ Partial Class mFrmプリント範囲
         Me.lbl店舗１から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl店舗１から.Location = New System.Drawing.Point(8, 640)
         Me.lbl店舗１から.Name = "lbl店舗１から"
-        Me.lbl店舗１から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl店舗１から.Size = New System.Drawing.Size(30, 28)
         Me.lbl店舗１から.TabIndex = 517
         Me.lbl店舗１から.Text = "～～"
         Me.lbl店舗１から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -585,7 +585,7 @@ Partial Class mFrmプリント範囲
         Me.lblテンダーNmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblテンダーNmFrom.Location = New System.Drawing.Point(552, 680)
         Me.lblテンダーNmFrom.Name = "lblテンダーNmFrom"
-        Me.lblテンダーNmFrom.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lblテンダーNmFrom.Size = New System.Drawing.Size(202, 20)
         Me.lblテンダーNmFrom.TabIndex = 529
         Me.lblテンダーNmFrom.Text = "　"
         Me.lblテンダーNmFrom.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -600,7 +600,7 @@ Partial Class mFrmプリント範囲
         Me.lblテンダーNmTo.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblテンダーNmTo.Location = New System.Drawing.Point(524, 688)
         Me.lblテンダーNmTo.Name = "lblテンダーNmTo"
-        Me.lblテンダーNmTo.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lblテンダーNmTo.Size = New System.Drawing.Size(202, 20)
         Me.lblテンダーNmTo.TabIndex = 528
         Me.lblテンダーNmTo.Text = "　"
         Me.lblテンダーNmTo.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -614,7 +614,7 @@ Partial Class mFrmプリント範囲
         Me.lblテンダーから.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblテンダーから.Location = New System.Drawing.Point(388, 664)
         Me.lblテンダーから.Name = "lblテンダーから"
-        Me.lblテンダーから.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lblテンダーから.Size = New System.Drawing.Size(30, 28)
         Me.lblテンダーから.TabIndex = 527
         Me.lblテンダーから.Text = "～"
         Me.lblテンダーから.TextAlign = System.Drawing.ContentAlignment.MiddleLeft

@@ -79,7 +79,7 @@ Partial Public Class mFrmプリント範囲
         '
         Me.rbn2_8.Location = New System.Drawing.Point(284, 20)
         Me.rbn2_8.Name = "rbn2_8"
-        Me.rbn2_8.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        Me.rbn2_8.Size = New System.Drawing.Size(136, 28)
         Me.rbn2_8.TabIndex = 8
         Me.rbn2_8.TabStop = True
         Me.rbn2_8.Tag = "0"
@@ -91,7 +91,7 @@ Partial Public Class mFrmプリント範囲
         '
         Me.rbn2_7.Location = New System.Drawing.Point(236, 44)
         Me.rbn2_7.Name = "rbn2_7"
-        Me.rbn2_7.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        Me.rbn2_7.Size = New System.Drawing.Size(136, 28)
         Me.rbn2_7.TabIndex = 7
         Me.rbn2_7.TabStop = True
         Me.rbn2_7.Tag = "0"
@@ -103,7 +103,7 @@ Partial Public Class mFrmプリント範囲
         '
         Me.rbn2_6.Location = New System.Drawing.Point(208, 44)
         Me.rbn2_6.Name = "rbn2_6"
-        Me.rbn2_6.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        Me.rbn2_6.Size = New System.Drawing.Size(136, 28)
         Me.rbn2_6.TabIndex = 6
         Me.rbn2_6.TabStop = True
         Me.rbn2_6.Tag = "0"
@@ -113,9 +113,9 @@ Partial Public Class mFrmプリント範囲
         '
         'rbn2_5
         '
-        Me.rbn2_5.Location = New System.Drawing.Point(C_Left_A, 36)
+        Me.rbn2_5.Location = New System.Drawing.Point(152, 36)
         Me.rbn2_5.Name = "rbn2_5"
-        Me.rbn2_5.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        Me.rbn2_5.Size = New System.Drawing.Size(136, 28)
         Me.rbn2_5.TabIndex = 5
         Me.rbn2_5.TabStop = True
         Me.rbn2_5.Tag = "0"
@@ -125,9 +125,9 @@ Partial Public Class mFrmプリント範囲
         '
         'rbn2_4
         '
-        Me.rbn2_4.Location = New System.Drawing.Point(C_CalendarWidth, 28)
+        Me.rbn2_4.Location = New System.Drawing.Point(136, 28)
         Me.rbn2_4.Name = "rbn2_4"
-        Me.rbn2_4.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        Me.rbn2_4.Size = New System.Drawing.Size(136, 28)
         Me.rbn2_4.TabIndex = 4
         Me.rbn2_4.TabStop = True
         Me.rbn2_4.Tag = "0"
@@ -139,7 +139,7 @@ Partial Public Class mFrmプリント範囲
         '
         Me.rbn2_3.Location = New System.Drawing.Point(92, 24)
         Me.rbn2_3.Name = "rbn2_3"
-        Me.rbn2_3.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        Me.rbn2_3.Size = New System.Drawing.Size(136, 28)
         Me.rbn2_3.TabIndex = 3
         Me.rbn2_3.TabStop = True
         Me.rbn2_3.Tag = "0"
@@ -151,7 +151,7 @@ Partial Public Class mFrmプリント範囲
         '
         Me.rbn2_2.Location = New System.Drawing.Point(44, 28)
         Me.rbn2_2.Name = "rbn2_2"
-        Me.rbn2_2.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        Me.rbn2_2.Size = New System.Drawing.Size(136, 28)
         Me.rbn2_2.TabIndex = 2
         Me.rbn2_2.TabStop = True
         Me.rbn2_2.Tag = "0"
@@ -163,7 +163,7 @@ Partial Public Class mFrmプリント範囲
         '
         Me.rbn2_1.Location = New System.Drawing.Point(8, 28)
         Me.rbn2_1.Name = "rbn2_1"
-        Me.rbn2_1.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        Me.rbn2_1.Size = New System.Drawing.Size(136, 28)
         Me.rbn2_1.TabIndex = 1
         Me.rbn2_1.TabStop = True
         Me.rbn2_1.Tag = "0"
@@ -209,7 +209,7 @@ Partial Public Class mFrmプリント範囲
         Me.lbl商品NmTo.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl商品NmTo.Location = New System.Drawing.Point(740, 172)
         Me.lbl商品NmTo.Name = "lbl商品NmTo"
-        Me.lbl商品NmTo.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl商品NmTo.Size = New System.Drawing.Size(202, 20)
         Me.lbl商品NmTo.TabIndex = 345
         Me.lbl商品NmTo.Text = "　"
         Me.lbl商品NmTo.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -223,7 +223,7 @@ Partial Public Class mFrmプリント範囲
         Me.lbl商品から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl商品から.Location = New System.Drawing.Point(760, 156)
         Me.lbl商品から.Name = "lbl商品から"
-        Me.lbl商品から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl商品から.Size = New System.Drawing.Size(30, 28)
         Me.lbl商品から.TabIndex = 344
         Me.lbl商品から.Text = "～～"
         Me.lbl商品から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -236,9 +236,9 @@ Partial Public Class mFrmプリント範囲
         Me.lbl商品NmFrom.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl商品NmFrom.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl商品NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.lbl商品NmFrom.Location = New System.Drawing.Point(800, C_CalendarWidth)
+        Me.lbl商品NmFrom.Location = New System.Drawing.Point(800, 136)
         Me.lbl商品NmFrom.Name = "lbl商品NmFrom"
-        Me.lbl商品NmFrom.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl商品NmFrom.Size = New System.Drawing.Size(202, 20)
         Me.lbl商品NmFrom.TabIndex = 342
         Me.lbl商品NmFrom.Text = "　"
         Me.lbl商品NmFrom.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -352,7 +352,7 @@ Partial Public Class mFrmプリント範囲
         Me.lbl得意先NmTo.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl得意先NmTo.Location = New System.Drawing.Point(816, 216)
         Me.lbl得意先NmTo.Name = "lbl得意先NmTo"
-        Me.lbl得意先NmTo.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl得意先NmTo.Size = New System.Drawing.Size(202, 20)
         Me.lbl得意先NmTo.TabIndex = 354
         Me.lbl得意先NmTo.Text = "　"
         Me.lbl得意先NmTo.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -366,7 +366,7 @@ Partial Public Class mFrmプリント範囲
         Me.lbl得意先から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl得意先から.Location = New System.Drawing.Point(760, 208)
         Me.lbl得意先から.Name = "lbl得意先から"
-        Me.lbl得意先から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl得意先から.Size = New System.Drawing.Size(30, 28)
         Me.lbl得意先から.TabIndex = 353
         Me.lbl得意先から.Text = "～～"
         Me.lbl得意先から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -381,7 +381,7 @@ Partial Public Class mFrmプリント範囲
         Me.lbl得意先NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl得意先NmFrom.Location = New System.Drawing.Point(800, 204)
         Me.lbl得意先NmFrom.Name = "lbl得意先NmFrom"
-        Me.lbl得意先NmFrom.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl得意先NmFrom.Size = New System.Drawing.Size(202, 20)
         Me.lbl得意先NmFrom.TabIndex = 351
         Me.lbl得意先NmFrom.Text = "　"
         Me.lbl得意先NmFrom.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -509,7 +509,7 @@ Partial Public Class mFrmプリント範囲
         Me.lbl担当者NmTo.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl担当者NmTo.Location = New System.Drawing.Point(776, 268)
         Me.lbl担当者NmTo.Name = "lbl担当者NmTo"
-        Me.lbl担当者NmTo.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl担当者NmTo.Size = New System.Drawing.Size(202, 20)
         Me.lbl担当者NmTo.TabIndex = 363
         Me.lbl担当者NmTo.Text = "　"
         Me.lbl担当者NmTo.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -523,7 +523,7 @@ Partial Public Class mFrmプリント範囲
         Me.lbl担当者から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl担当者から.Location = New System.Drawing.Point(764, 260)
         Me.lbl担当者から.Name = "lbl担当者から"
-        Me.lbl担当者から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl担当者から.Size = New System.Drawing.Size(30, 28)
         Me.lbl担当者から.TabIndex = 362
         Me.lbl担当者から.Text = "～～"
         Me.lbl担当者から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -538,7 +538,7 @@ Partial Public Class mFrmプリント範囲
         Me.lbl担当者NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl担当者NmFrom.Location = New System.Drawing.Point(808, 252)
         Me.lbl担当者NmFrom.Name = "lbl担当者NmFrom"
-        Me.lbl担当者NmFrom.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl担当者NmFrom.Size = New System.Drawing.Size(202, 20)
         Me.lbl担当者NmFrom.TabIndex = 360
         Me.lbl担当者NmFrom.Text = "　"
         Me.lbl担当者NmFrom.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -609,7 +609,7 @@ Partial Public Class mFrmプリント範囲
         Me.cbo担当者To.Location = New System.Drawing.Point(988, 260)
         Me.cbo担当者To.Name = "cbo担当者To"
         Me.cbo担当者To.Size = New System.Drawing.Size(20, 28)
-        Me.cbo担当者To.TabIndex = C_Left_C
+        Me.cbo担当者To.TabIndex = 355
         Me.cbo担当者To.TabStop = False
         Me.cbo担当者To.Tag = "22"
         Me.cbo担当者To.Visible = False
@@ -666,7 +666,7 @@ Partial Public Class mFrmプリント範囲
         Me.lblクラスNmTo.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblクラスNmTo.Location = New System.Drawing.Point(816, 312)
         Me.lblクラスNmTo.Name = "lblクラスNmTo"
-        Me.lblクラスNmTo.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lblクラスNmTo.Size = New System.Drawing.Size(202, 20)
         Me.lblクラスNmTo.TabIndex = 372
         Me.lblクラスNmTo.Text = "　"
         Me.lblクラスNmTo.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -680,7 +680,7 @@ Partial Public Class mFrmプリント範囲
         Me.lblクラスから.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblクラスから.Location = New System.Drawing.Point(772, 300)
         Me.lblクラスから.Name = "lblクラスから"
-        Me.lblクラスから.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lblクラスから.Size = New System.Drawing.Size(30, 28)
         Me.lblクラスから.TabIndex = 371
         Me.lblクラスから.Text = "～～"
         Me.lblクラスから.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -695,7 +695,7 @@ Partial Public Class mFrmプリント範囲
         Me.lblクラスNmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblクラスNmFrom.Location = New System.Drawing.Point(812, 304)
         Me.lblクラスNmFrom.Name = "lblクラスNmFrom"
-        Me.lblクラスNmFrom.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lblクラスNmFrom.Size = New System.Drawing.Size(202, 20)
         Me.lblクラスNmFrom.TabIndex = 369
         Me.lblクラスNmFrom.Text = "　"
         Me.lblクラスNmFrom.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -820,9 +820,9 @@ Partial Public Class mFrmプリント範囲
         Me.lbl委託から.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl委託から.Enabled = False
         Me.lbl委託から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl委託から.Location = New System.Drawing.Point(C_CalendarX_To, 348)
+        Me.lbl委託から.Location = New System.Drawing.Point(768, 348)
         Me.lbl委託から.Name = "lbl委託から"
-        Me.lbl委託から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl委託から.Size = New System.Drawing.Size(30, 28)
         Me.lbl委託から.TabIndex = 380
         Me.lbl委託から.Text = "～～"
         Me.lbl委託から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft

@@ -81,7 +81,7 @@ Partial Public Class mFrmプリント範囲
         Me.lbl年月日NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl年月日NmFrom.Location = New System.Drawing.Point(176, 540)
         Me.lbl年月日NmFrom.Name = "lbl年月日NmFrom"
-        Me.lbl年月日NmFrom.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl年月日NmFrom.Size = New System.Drawing.Size(202, 20)
         Me.lbl年月日NmFrom.TabIndex = 455
         Me.lbl年月日NmFrom.Text = "　"
         Me.lbl年月日NmFrom.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -152,7 +152,7 @@ Partial Public Class mFrmプリント範囲
         Me.lbl年月日から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl年月日から.Location = New System.Drawing.Point(44, 532)
         Me.lbl年月日から.Name = "lbl年月日から"
-        Me.lbl年月日から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl年月日から.Size = New System.Drawing.Size(30, 28)
         Me.lbl年月日から.TabIndex = 458
         Me.lbl年月日から.Text = "～～"
         Me.lbl年月日から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -210,7 +210,7 @@ Partial Public Class mFrmプリント範囲
         Me.lbl年月日NmTo.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl年月日NmTo.Location = New System.Drawing.Point(228, 552)
         Me.lbl年月日NmTo.Name = "lbl年月日NmTo"
-        Me.lbl年月日NmTo.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl年月日NmTo.Size = New System.Drawing.Size(202, 20)
         Me.lbl年月日NmTo.TabIndex = 460
         Me.lbl年月日NmTo.Text = "　"
         Me.lbl年月日NmTo.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -265,7 +265,7 @@ Partial Public Class mFrmプリント範囲
         Me.lbl年月日２から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl年月日２から.Location = New System.Drawing.Point(448, 500)
         Me.lbl年月日２から.Name = "lbl年月日２から"
-        Me.lbl年月日２から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl年月日２から.Size = New System.Drawing.Size(30, 28)
         Me.lbl年月日２から.TabIndex = 464
         Me.lbl年月日２から.Text = "～～"
         Me.lbl年月日２から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -309,7 +309,7 @@ Partial Public Class mFrmプリント範囲
         Me.lbl年月日２NmTo.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl年月日２NmTo.Location = New System.Drawing.Point(444, 496)
         Me.lbl年月日２NmTo.Name = "lbl年月日２NmTo"
-        Me.lbl年月日２NmTo.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl年月日２NmTo.Size = New System.Drawing.Size(202, 20)
         Me.lbl年月日２NmTo.TabIndex = 466
         Me.lbl年月日２NmTo.Text = "　"
         Me.lbl年月日２NmTo.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -324,7 +324,7 @@ Partial Public Class mFrmプリント範囲
         Me.lbl年月日２NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl年月日２NmFrom.Location = New System.Drawing.Point(468, 504)
         Me.lbl年月日２NmFrom.Name = "lbl年月日２NmFrom"
-        Me.lbl年月日２NmFrom.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl年月日２NmFrom.Size = New System.Drawing.Size(202, 20)
         Me.lbl年月日２NmFrom.TabIndex = 467
         Me.lbl年月日２NmFrom.Text = "　"
         Me.lbl年月日２NmFrom.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -437,7 +437,7 @@ Partial Public Class mFrmプリント範囲
         Me.lbl年月日３NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl年月日３NmFrom.Location = New System.Drawing.Point(468, 532)
         Me.lbl年月日３NmFrom.Name = "lbl年月日３NmFrom"
-        Me.lbl年月日３NmFrom.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl年月日３NmFrom.Size = New System.Drawing.Size(202, 20)
         Me.lbl年月日３NmFrom.TabIndex = 475
         Me.lbl年月日３NmFrom.Text = "　"
         Me.lbl年月日３NmFrom.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -478,7 +478,7 @@ Partial Public Class mFrmプリント範囲
         Me.lbl年月日３から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl年月日３から.Location = New System.Drawing.Point(448, 536)
         Me.lbl年月日３から.Name = "lbl年月日３から"
-        Me.lbl年月日３から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl年月日３から.Size = New System.Drawing.Size(30, 28)
         Me.lbl年月日３から.TabIndex = 472
         Me.lbl年月日３から.Text = "～～"
         Me.lbl年月日３から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -493,7 +493,7 @@ Partial Public Class mFrmプリント範囲
         Me.lbl年月日３NmTo.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl年月日３NmTo.Location = New System.Drawing.Point(436, 544)
         Me.lbl年月日３NmTo.Name = "lbl年月日３NmTo"
-        Me.lbl年月日３NmTo.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl年月日３NmTo.Size = New System.Drawing.Size(202, 20)
         Me.lbl年月日３NmTo.TabIndex = 474
         Me.lbl年月日３NmTo.Text = "　"
         Me.lbl年月日３NmTo.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -622,7 +622,7 @@ Partial Public Class mFrmプリント範囲
         Me.lbl年月日４NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl年月日４NmFrom.Location = New System.Drawing.Point(468, 572)
         Me.lbl年月日４NmFrom.Name = "lbl年月日４NmFrom"
-        Me.lbl年月日４NmFrom.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl年月日４NmFrom.Size = New System.Drawing.Size(202, 20)
         Me.lbl年月日４NmFrom.TabIndex = 484
         Me.lbl年月日４NmFrom.Text = "　"
         Me.lbl年月日４NmFrom.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -663,7 +663,7 @@ Partial Public Class mFrmプリント範囲
         Me.lbl年月日４から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl年月日４から.Location = New System.Drawing.Point(448, 576)
         Me.lbl年月日４から.Name = "lbl年月日４から"
-        Me.lbl年月日４から.Size = New System.Drawing.Size(C_レジT, 28)
+        Me.lbl年月日４から.Size = New System.Drawing.Size(30, 28)
         Me.lbl年月日４から.TabIndex = 481
         Me.lbl年月日４から.Text = "～～"
         Me.lbl年月日４から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -678,7 +678,7 @@ Partial Public Class mFrmプリント範囲
         Me.lbl年月日４NmTo.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl年月日４NmTo.Location = New System.Drawing.Point(428, 572)
         Me.lbl年月日４NmTo.Name = "lbl年月日４NmTo"
-        Me.lbl年月日４NmTo.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
+        Me.lbl年月日４NmTo.Size = New System.Drawing.Size(202, 20)
         Me.lbl年月日４NmTo.TabIndex = 483
         Me.lbl年月日４NmTo.Text = "　"
         Me.lbl年月日４NmTo.TextAlign = System.Drawing.ContentAlignment.BottomLeft
@@ -721,7 +721,7 @@ Partial Public Class mFrmプリント範囲
         Me.txt季節Free.NnsSelAll = True
         Me.txt季節Free.Nnsﾏｲﾅｽ = False
         Me.txt季節Free.Size = New System.Drawing.Size(25, 28)
-        Me.txt季節Free.TabIndex = C_季節Free
+        Me.txt季節Free.TabIndex = 105
         Me.txt季節Free.TabStop = False
         Me.txt季節Free.Tag = "36"
         Me.txt季節Free.Text = "1"

@@ -92,7 +92,7 @@ Partial Public Class mFrmプリント範囲
             lbl店舗NmFrom.Top = gudt項目Data(inti).mintPosY
             lbl店舗NmFrom.Left = gudt項目Data(inti).mintPosX + C_Left_A
             lbl店舗NmFrom.Width = 438
-            lbl店舗NmFrom.Height = C_カラー名称T
+            lbl店舗NmFrom.Height = 50
             lbl店舗NmFrom.TextAlign = ContentAlignment.TopLeft
             lbl店舗NmFrom.Visible = True
         End If
@@ -116,7 +116,7 @@ Partial Public Class mFrmプリント範囲
             lbl店舗１NmFrom.Top = gudt項目Data(inti).mintPosY
             lbl店舗１NmFrom.Left = gudt項目Data(inti).mintPosX + C_Left_A
             lbl店舗１NmFrom.Width = 438
-            lbl店舗１NmFrom.Height = C_カラー名称T
+            lbl店舗１NmFrom.Height = 50
             lbl店舗１NmFrom.TextAlign = ContentAlignment.TopLeft
             lbl店舗１NmFrom.Visible = True
         End If
@@ -139,7 +139,7 @@ Partial Public Class mFrmプリント範囲
         lbl部門NmFrom.Top = gudt項目Data(inti).mintPosY
         lbl部門NmFrom.Left = gudt項目Data(inti).mintPosX + C_Left_A
         lbl部門NmFrom.Width = 438
-        lbl部門NmFrom.Height = C_カラー名称T
+        lbl部門NmFrom.Height = 50
         lbl部門NmFrom.TextAlign = ContentAlignment.TopLeft
         lbl部門NmFrom.Visible = True
 
@@ -164,7 +164,7 @@ Partial Public Class mFrmプリント範囲
         lbl仕入先NmFrom.Top = gudt項目Data(inti).mintPosY
         lbl仕入先NmFrom.Left = gudt項目Data(inti).mintPosX + C_Left_A
         lbl仕入先NmFrom.Width = 438
-        lbl仕入先NmFrom.Height = C_カラー名称T
+        lbl仕入先NmFrom.Height = 50
         lbl仕入先NmFrom.TextAlign = ContentAlignment.TopLeft
         lbl仕入先NmFrom.Visible = True
 
@@ -189,7 +189,7 @@ Partial Public Class mFrmプリント範囲
         lblメーカーNmFrom.Top = gudt項目Data(inti).mintPosY
         lblメーカーNmFrom.Left = gudt項目Data(inti).mintPosX + C_Left_A
         lblメーカーNmFrom.Width = 438
-        lblメーカーNmFrom.Height = C_カラー名称T
+        lblメーカーNmFrom.Height = 50
         lblメーカーNmFrom.TextAlign = ContentAlignment.TopLeft
         lblメーカーNmFrom.Visible = True
 
@@ -214,7 +214,7 @@ Partial Public Class mFrmプリント範囲
         lbl季節NmFrom.Top = gudt項目Data(inti).mintPosY
         lbl季節NmFrom.Left = gudt項目Data(inti).mintPosX + C_Left_A
         lbl季節NmFrom.Width = 438
-        lbl季節NmFrom.Height = C_カラー名称T
+        lbl季節NmFrom.Height = 50
         lbl季節NmFrom.TextAlign = ContentAlignment.TopLeft
         lbl季節NmFrom.Visible = True
 
@@ -239,7 +239,7 @@ Partial Public Class mFrmプリント範囲
         lbl得意先NmFrom.Top = gudt項目Data(inti).mintPosY
         lbl得意先NmFrom.Left = gudt項目Data(inti).mintPosX + C_Left_A
         lbl得意先NmFrom.Width = 438
-        lbl得意先NmFrom.Height = C_カラー名称T
+        lbl得意先NmFrom.Height = 50
         lbl得意先NmFrom.TextAlign = ContentAlignment.TopLeft
         lbl得意先NmFrom.Visible = True
 
