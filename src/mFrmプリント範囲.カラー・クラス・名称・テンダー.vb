@@ -4,30 +4,6 @@ Option Explicit On
 Imports Microsoft.VisualBasic
 Imports System.Data
 Imports System.Data.OracleClient
-Imports clsCommDB.clsCommDB
-Imports clsTENPO.clsTENPO
-Imports clsDBNRI.clsDBNRI
-Imports clsBUNRI.clsBUNRI
-Imports clsBUMON.clsBUMON
-Imports clsREGMF.clsREGMF
-Imports clsSYSTM.clsSYSTM
-Imports clsTANTO.clsTANTO
-Imports clsSIIRE.clsSIIRE
-Imports clsMAKER.clsMAKER
-Imports clsSYOHN.clsSYOHN
-Imports clsKMF.clsKMF
-Imports clsCLASS.clsCLASS
-Imports clsSNAME.clsSNAME
-Imports clsHINBAN.clsHINBAN
-Imports cls共通処理.cls共通処理
-Imports Frmプリント範囲.frmMASTER_GET
-Imports Frmプリント範囲.Frm店舗選択
-Imports Frmプリント範囲.Frm部門選択
-Imports Frmプリント範囲.Frm季節選択
-Imports Frmプリント範囲.Frm仕入先選択
-Imports Frmプリント範囲.Frmメーカー選択
-Imports Frmプリント範囲.frmMT2_SYOHN_GET
-Imports Frmプリント範囲.Frm顧客選択
 
 Partial Public Class mFrmプリント範囲
     Inherits System.Windows.Forms.Form

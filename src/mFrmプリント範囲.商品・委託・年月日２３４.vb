@@ -1,7 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports cntFkeyPanel.cntFkeyPanelClass
 Imports clsBUMON
 Imports clsSIIRE
 Imports clsMAKER

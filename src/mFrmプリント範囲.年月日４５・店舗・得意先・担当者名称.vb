@@ -1,7 +1,5 @@
 Option Explicit On
 
-Imports clsCommDB.clsCommDB
-Imports cls共通処理.cls共通処理
 
 Partial Public Class mFrmプリント範囲
     Inherits System.Windows.Forms.Form

@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports cntHaedPanel.cntHeader
-Imports cntFkeyPanel.cntFkey
 Imports clsCommDB
 Imports clsTENPO
 Imports clsDBNRI
@@ -18,7 +16,6 @@ Imports clsKMF
 Imports clsCLASS
 Imports clsSNAME
 Imports clsHINBAN
-Imports cls共通処理
 Imports frmMASTER_GET
 Imports Frm店舗選択
 Imports Frm部門選択
@@ -27,7 +24,6 @@ Imports Frm仕入先選択
 Imports Frmメーカー選択
 Imports frmMT2_SYOHN_GET
 Imports Frm顧客選択
-Imports clsCommDB.clsCommDB
 
 Partial Public Class mFrmプリント範囲
     Inherits System.Windows.Forms.Form
