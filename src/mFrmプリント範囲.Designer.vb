@@ -377,7 +377,7 @@ Partial Class mFrmプリント範囲
         Me.txt分類From.Location = New System.Drawing.Point(184, 232)
         Me.txt分類From.MaxLength = 4
         Me.txt分類From.Name = "txt分類From"
-        Me.txt分類From.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.All
+        Me.txt分類From.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.なし
         Me.txt分類From.NnsDecimal = 0
         Me.txt分類From.NnsDefault = ""
         Me.txt分類From.NnsErrValue = False
@@ -386,7 +386,7 @@ Partial Class mFrmプリント範囲
         Me.txt分類From.NnsMaxByte = 4
         Me.txt分類From.NnsMaxValue = New Decimal(New Integer() {9999, 0, 0, 0})
         Me.txt分類From.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txt分類From.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値モード
+        Me.txt分類From.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
         Me.txt分類From.NnsMsg = "入力は 0-9999 です。"
         Me.txt分類From.NnsNextFocus = True
         Me.txt分類From.NnsOnlyChar = ""
@@ -405,7 +405,7 @@ Partial Class mFrmプリント範囲
         Me.txt大分類From.Location = New System.Drawing.Point(184, 188)
         Me.txt大分類From.MaxLength = 4
         Me.txt大分類From.Name = "txt大分類From"
-        Me.txt大分類From.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.All
+        Me.txt大分類From.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.なし
         Me.txt大分類From.NnsDecimal = 0
         Me.txt大分類From.NnsDefault = ""
         Me.txt大分類From.NnsErrValue = False
@@ -414,7 +414,7 @@ Partial Class mFrmプリント範囲
         Me.txt大分類From.NnsMaxByte = 4
         Me.txt大分類From.NnsMaxValue = New Decimal(New Integer() {9999, 0, 0, 0})
         Me.txt大分類From.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txt大分類From.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値モード
+        Me.txt大分類From.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
         Me.txt大分類From.NnsMsg = "入力は 0-9999 です。"
         Me.txt大分類From.NnsNextFocus = True
         Me.txt大分類From.NnsOnlyChar = ""
@@ -433,7 +433,7 @@ Partial Class mFrmプリント範囲
         Me.txt店舗From.Location = New System.Drawing.Point(184, 96)
         Me.txt店舗From.MaxLength = 5
         Me.txt店舗From.Name = "txt店舗From"
-        Me.txt店舗From.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.All
+        Me.txt店舗From.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.なし
         Me.txt店舗From.NnsDecimal = 0
         Me.txt店舗From.NnsDefault = ""
         Me.txt店舗From.NnsErrValue = False
@@ -442,7 +442,7 @@ Partial Class mFrmプリント範囲
         Me.txt店舗From.NnsMaxByte = 5
         Me.txt店舗From.NnsMaxValue = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.txt店舗From.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txt店舗From.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値モード
+        Me.txt店舗From.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
         Me.txt店舗From.NnsMsg = "入力は 0-99999 です。"
         Me.txt店舗From.NnsNextFocus = True
         Me.txt店舗From.NnsOnlyChar = ""
@@ -475,7 +475,7 @@ Partial Class mFrmプリント範囲
         Me.txt部門From.Location = New System.Drawing.Point(180, 280)
         Me.txt部門From.MaxLength = 4
         Me.txt部門From.Name = "txt部門From"
-        Me.txt部門From.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.All
+        Me.txt部門From.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.なし
         Me.txt部門From.NnsDecimal = 0
         Me.txt部門From.NnsDefault = ""
         Me.txt部門From.NnsErrValue = False
@@ -484,7 +484,7 @@ Partial Class mFrmプリント範囲
         Me.txt部門From.NnsMaxByte = 4
         Me.txt部門From.NnsMaxValue = New Decimal(New Integer() {9999, 0, 0, 0})
         Me.txt部門From.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txt部門From.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値モード
+        Me.txt部門From.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
         Me.txt部門From.NnsMsg = "入力は 0-9999 です。"
         Me.txt部門From.NnsNextFocus = True
         Me.txt部門From.NnsOnlyChar = ""
@@ -503,7 +503,7 @@ Partial Class mFrmプリント範囲
         Me.txt日付From.Location = New System.Drawing.Point(204, 130)
         Me.txt日付From.MaxLength = 8
         Me.txt日付From.Name = "txt日付From"
-        Me.txt日付From.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.All
+        Me.txt日付From.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.なし
         Me.txt日付From.NnsDecimal = 0
         Me.txt日付From.NnsDefault = ""
         Me.txt日付From.NnsErrValue = False
@@ -512,7 +512,7 @@ Partial Class mFrmプリント範囲
         Me.txt日付From.NnsMaxByte = 8
         Me.txt日付From.NnsMaxValue = New Decimal(New Integer() {99999999, 0, 0, 0})
         Me.txt日付From.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txt日付From.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.日付モード
+        Me.txt日付From.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.日付
         Me.txt日付From.NnsMsg = "入力は 日付 です。"
         Me.txt日付From.NnsNextFocus = True
         Me.txt日付From.NnsOnlyChar = ""
@@ -546,7 +546,7 @@ Partial Class mFrmプリント範囲
         Me.txt部門To.Location = New System.Drawing.Point(208, 292)
         Me.txt部門To.MaxLength = 5
         Me.txt部門To.Name = "txt部門To"
-        Me.txt部門To.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.All
+        Me.txt部門To.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.なし
         Me.txt部門To.NnsDecimal = 0
         Me.txt部門To.NnsDefault = ""
         Me.txt部門To.NnsErrValue = False
@@ -555,7 +555,7 @@ Partial Class mFrmプリント範囲
         Me.txt部門To.NnsMaxByte = 4
         Me.txt部門To.NnsMaxValue = New Decimal(New Integer() {9999, 0, 0, 0})
         Me.txt部門To.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txt部門To.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値モード
+        Me.txt部門To.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
         Me.txt部門To.NnsMsg = "入力は 0-9999 です。"
         Me.txt部門To.NnsNextFocus = True
         Me.txt部門To.NnsOnlyChar = ""
@@ -574,7 +574,7 @@ Partial Class mFrmプリント範囲
         Me.txt分類To.Location = New System.Drawing.Point(208, 244)
         Me.txt分類To.MaxLength = 4
         Me.txt分類To.Name = "txt分類To"
-        Me.txt分類To.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.All
+        Me.txt分類To.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.なし
         Me.txt分類To.NnsDecimal = 0
         Me.txt分類To.NnsDefault = ""
         Me.txt分類To.NnsErrValue = False
@@ -583,7 +583,7 @@ Partial Class mFrmプリント範囲
         Me.txt分類To.NnsMaxByte = 4
         Me.txt分類To.NnsMaxValue = New Decimal(New Integer() {9999, 0, 0, 0})
         Me.txt分類To.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txt分類To.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値モード
+        Me.txt分類To.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
         Me.txt分類To.NnsMsg = "入力は 0-9999 です。"
         Me.txt分類To.NnsNextFocus = True
         Me.txt分類To.NnsOnlyChar = ""
@@ -602,7 +602,7 @@ Partial Class mFrmプリント範囲
         Me.txt大分類To.Location = New System.Drawing.Point(204, 196)
         Me.txt大分類To.MaxLength = 5
         Me.txt大分類To.Name = "txt大分類To"
-        Me.txt大分類To.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.All
+        Me.txt大分類To.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.なし
         Me.txt大分類To.NnsDecimal = 0
         Me.txt大分類To.NnsDefault = ""
         Me.txt大分類To.NnsErrValue = False
@@ -611,7 +611,7 @@ Partial Class mFrmプリント範囲
         Me.txt大分類To.NnsMaxByte = 4
         Me.txt大分類To.NnsMaxValue = New Decimal(New Integer() {9999, 0, 0, 0})
         Me.txt大分類To.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txt大分類To.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値モード
+        Me.txt大分類To.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
         Me.txt大分類To.NnsMsg = "入力は 0-9999 です。"
         Me.txt大分類To.NnsNextFocus = True
         Me.txt大分類To.NnsOnlyChar = ""
@@ -630,7 +630,7 @@ Partial Class mFrmプリント範囲
         Me.txt店舗To.Location = New System.Drawing.Point(208, 104)
         Me.txt店舗To.MaxLength = 5
         Me.txt店舗To.Name = "txt店舗To"
-        Me.txt店舗To.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.All
+        Me.txt店舗To.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.なし
         Me.txt店舗To.NnsDecimal = 0
         Me.txt店舗To.NnsDefault = ""
         Me.txt店舗To.NnsErrValue = False
@@ -639,7 +639,7 @@ Partial Class mFrmプリント範囲
         Me.txt店舗To.NnsMaxByte = 5
         Me.txt店舗To.NnsMaxValue = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.txt店舗To.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txt店舗To.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値モード
+        Me.txt店舗To.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
         Me.txt店舗To.NnsMsg = "入力は 0-99999 です。"
         Me.txt店舗To.NnsNextFocus = True
         Me.txt店舗To.NnsOnlyChar = ""

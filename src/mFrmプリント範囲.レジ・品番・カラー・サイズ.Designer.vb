@@ -49,7 +49,7 @@ Partial Public Class mFrmプリント範囲
         txtレポートFrom.Location = New System.Drawing.Point(796, 380)
         txtレポートFrom.MaxLength = 9
         txtレポートFrom.Name = "txtレポートFrom"
-        txtレポートFrom.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.すべての文字を許す
+        txtレポートFrom.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.なし
         txtレポートFrom.NnsDecimal = 0
         txtレポートFrom.NnsDefault = ""
         txtレポートFrom.NnsErrValue = False
@@ -92,7 +92,7 @@ Partial Public Class mFrmプリント範囲
         txtレジTo.Location = New System.Drawing.Point(808, 436)
         txtレジTo.MaxLength = 9
         txtレジTo.Name = "txtレジTo"
-        txtレジTo.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.すべての文字を許す
+        txtレジTo.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.なし
         txtレジTo.NnsDecimal = 0
         txtレジTo.NnsDefault = ""
         txtレジTo.NnsErrValue = False
@@ -149,7 +149,7 @@ Partial Public Class mFrmプリント範囲
         txtレジFrom.Location = New System.Drawing.Point(800, 420)
         txtレジFrom.MaxLength = 9
         txtレジFrom.Name = "txtレジFrom"
-        txtレジFrom.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.すべての文字を許す
+        txtレジFrom.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.なし
         txtレジFrom.NnsDecimal = 0
         txtレジFrom.NnsDefault = ""
         txtレジFrom.NnsErrValue = False
@@ -423,7 +423,7 @@ Partial Public Class mFrmプリント範囲
         txt品番to.Location = New System.Drawing.Point(196, 428)
         txt品番to.MaxLength = 9
         txt品番to.Name = "txt品番to"
-        txt品番to.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.すべての文字を許す
+        txt品番to.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.なし
         txt品番to.NnsDecimal = 0
         txt品番to.NnsDefault = ""
         txt品番to.NnsErrValue = False
@@ -479,7 +479,7 @@ Partial Public Class mFrmプリント範囲
         txt品番From.Location = New System.Drawing.Point(188, 416)
         txt品番From.MaxLength = 9
         txt品番From.Name = "txt品番From"
-        txt品番From.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.すべての文字を許す
+        txt品番From.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.なし
         txt品番From.NnsDecimal = 0
         txt品番From.NnsDefault = ""
         txt品番From.NnsErrValue = False
@@ -578,7 +578,7 @@ Partial Public Class mFrmプリント範囲
         txtカラーTo.Location = New System.Drawing.Point(192, 460)
         txtカラーTo.MaxLength = 9
         txtカラーTo.Name = "txtカラーTo"
-        txtカラーTo.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.すべての文字を許す
+        txtカラーTo.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.なし
         txtカラーTo.NnsDecimal = 0
         txtカラーTo.NnsDefault = ""
         txtカラーTo.NnsErrValue = False
@@ -635,7 +635,7 @@ Partial Public Class mFrmプリント範囲
         txtカラーFrom.Location = New System.Drawing.Point(188, 452)
         txtカラーFrom.MaxLength = 9
         txtカラーFrom.Name = "txtカラーFrom"
-        txtカラーFrom.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.すべての文字を許す
+        txtカラーFrom.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.なし
         txtカラーFrom.NnsDecimal = 0
         txtカラーFrom.NnsDefault = ""
         txtカラーFrom.NnsErrValue = False
@@ -720,7 +720,7 @@ Partial Public Class mFrmプリント範囲
         txtサイズTo.Location = New System.Drawing.Point(200, 496)
         txtサイズTo.MaxLength = 9
         txtサイズTo.Name = "txtサイズTo"
-        txtサイズTo.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.すべての文字を許す
+        txtサイズTo.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.なし
         txtサイズTo.NnsDecimal = 0
         txtサイズTo.NnsDefault = ""
         txtサイズTo.NnsErrValue = False
@@ -777,7 +777,7 @@ Partial Public Class mFrmプリント範囲
         txtサイズFrom.Location = New System.Drawing.Point(196, 488)
         txtサイズFrom.MaxLength = 9
         txtサイズFrom.Name = "txtサイズFrom"
-        txtサイズFrom.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.すべての文字を許す
+        txtサイズFrom.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.なし
         txtサイズFrom.NnsDecimal = 0
         txtサイズFrom.NnsDefault = ""
         txtサイズFrom.NnsErrValue = False
@@ -892,7 +892,7 @@ Partial Public Class mFrmプリント範囲
         txt季節To.Location = New System.Drawing.Point(784, 476)
         txt季節To.MaxLength = 9
         txt季節To.Name = "txt季節To"
-        txt季節To.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.すべての文字を許す
+        txt季節To.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.なし
         txt季節To.NnsDecimal = 0
         txt季節To.NnsDefault = ""
         txt季節To.NnsErrValue = False

@@ -244,7 +244,7 @@ Partial Public Class mFrmプリント範囲
         Me.txt日付To.NnsMaxByte = 8
         Me.txt日付To.NnsMaxValue = New Decimal(New Integer() {99999999, 0, 0, 0})
         Me.txt日付To.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txt日付To.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.日付yyyyMMdd
+        Me.txt日付To.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.日付
         Me.txt日付To.NnsMsg = "入力は 日付 です。"
         Me.txt日付To.NnsNextFocus = True
         Me.txt日付To.NnsOnlyChar = ""
@@ -347,7 +347,7 @@ Partial Public Class mFrmプリント範囲
         Me.txt仕入先To.NnsMaxByte = 6
         Me.txt仕入先To.NnsMaxValue = New Decimal(New Integer() {999999, 0, 0, 0})
         Me.txt仕入先To.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txt仕入先To.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値のみ
+        Me.txt仕入先To.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
         Me.txt仕入先To.NnsMsg = "入力は 0-999999 です。"
         Me.txt仕入先To.NnsNextFocus = True
         Me.txt仕入先To.NnsOnlyChar = ""
@@ -389,7 +389,7 @@ Partial Public Class mFrmプリント範囲
         Me.txt仕入先From.NnsMaxByte = 6
         Me.txt仕入先From.NnsMaxValue = New Decimal(New Integer() {999999, 0, 0, 0})
         Me.txt仕入先From.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txt仕入先From.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値のみ
+        Me.txt仕入先From.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
         Me.txt仕入先From.NnsMsg = "入力は 0-999999 です。"
         Me.txt仕入先From.NnsNextFocus = True
         Me.txt仕入先From.NnsOnlyChar = ""
@@ -499,7 +499,7 @@ Partial Public Class mFrmプリント範囲
         Me.txtメーカーTo.NnsMaxByte = 9
         Me.txtメーカーTo.NnsMaxValue = New Decimal(New Integer() {999999999, 0, 0, 0})
         Me.txtメーカーTo.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtメーカーTo.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値のみ
+        Me.txtメーカーTo.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
         Me.txtメーカーTo.NnsMsg = "入力は 0-999999999 です。"
         Me.txtメーカーTo.NnsNextFocus = True
         Me.txtメーカーTo.NnsOnlyChar = ""
@@ -541,7 +541,7 @@ Partial Public Class mFrmプリント範囲
         Me.txtメーカーFrom.NnsMaxByte = 9
         Me.txtメーカーFrom.NnsMaxValue = New Decimal(New Integer() {999999999, 0, 0, 0})
         Me.txtメーカーFrom.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtメーカーFrom.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値のみ
+        Me.txtメーカーFrom.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
         Me.txtメーカーFrom.NnsMsg = "入力は 0-999999999 です。"
         Me.txtメーカーFrom.NnsNextFocus = True
         Me.txtメーカーFrom.NnsOnlyChar = ""

@@ -10,21 +10,15 @@ Namespace NnsTextBox
         Public Enum USE_MODE As Short
             なし = 0
             数値 = 1
-            数値モード = 1
-            数値のみ = 1
             半角数字 = 2
             半角英数 = 3
             入力 = 4
             年月 = 5
             日付 = 6
-            日付モード = 6
-            日付yyyyMMdd = 6
         End Enum
 
         Public Enum CHAR_MODE As Short
             なし = 0
-            All = 0
-            すべての文字を許す = 0
             半角 = 1
             数字のみ = 2
         End Enum
