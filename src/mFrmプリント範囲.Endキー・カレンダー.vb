@@ -59,12 +59,12 @@ Partial Public Class mFrmプリント範囲
 
         FncRejmf_Home_Chk = False
 
-        If gudt項目Data(1).mintFlag <> 0 Then
+        If gudt項目Data(C_店舗).mintFlag <> 0 Then
 
             ' When the processing store is 99999 and the To store field is in use, the From and To
             ' stores must be equal. Otherwise False comes back and the picker's store is left as
             ' it was.
-            If gintIni処理店舗 <> 99999 Or gudt項目Data(1).mintToTxtFlag = 0 Then
+            If gintIni処理店舗 <> 99999 Or gudt項目Data(C_店舗).mintToTxtFlag = 0 Then
 
                 FncRejmf_Home_Chk = True
                 gFrmMs_Get.mintIn処理店舗 = CType(txt店舗From.Text, Integer)
@@ -242,8 +242,8 @@ Partial Public Class mFrmプリント範囲
                 Case 3
 
                     ' The popup opens 28 pixels below the item row, plus a small offset.
-                    .Top = gudt項目Data(2).mintPosY + 28 + 2
-                    .Left = gudt項目Data(2).mintPosX + C_Left_B + 2
+                    .Top = gudt項目Data(C_年月).mintPosY + 28 + 2
+                    .Left = gudt項目Data(C_年月).mintPosX + C_Left_B + 2
 
                     ' Year-month text has its slashes removed and is then shifted to the first day
                     ' of the month: yyyyMM × 100 + 1 = yyyyMM01, laid out as yyyy/MM/dd. The text
@@ -260,8 +260,8 @@ Partial Public Class mFrmプリント範囲
 
                 Case 4
 
-                    .Top = gudt項目Data(2).mintPosY + 28 + 5
-                    .Left = gudt項目Data(2).mintPosX + C_Left_E + 10
+                    .Top = gudt項目Data(C_年月).mintPosY + 28 + 5
+                    .Left = gudt項目Data(C_年月).mintPosX + C_Left_E + 10
 
                     If IsDate(Format(CType(Replace(txt年月To.Text, "/", ""), Integer) * 100 + 1, "0000/00/00")) Then
                         .mclMCalender1.SelectionEnd = Format(CType(Replace(txt年月To.Text, "/", ""), Integer) * 100 + 1, "0000/00/00")
@@ -274,8 +274,8 @@ Partial Public Class mFrmプリント範囲
 
                 Case 5
 
-                    .Top = gudt項目Data(3).mintPosY + 28 + 2
-                    .Left = gudt項目Data(3).mintPosX + C_Left_B + 2
+                    .Top = gudt項目Data(C_日付).mintPosY + 28 + 2
+                    .Left = gudt項目Data(C_日付).mintPosX + C_Left_B + 2
 
                     ' Full-date fields are already yyyyMMdd once the slashes are removed, so no
                     ' day is added.
@@ -290,8 +290,8 @@ Partial Public Class mFrmプリント範囲
 
                 Case 6
 
-                    .Top = gudt項目Data(3).mintPosY + 28 + 5
-                    .Left = gudt項目Data(3).mintPosX + C_Left_E + 10
+                    .Top = gudt項目Data(C_日付).mintPosY + 28 + 5
+                    .Left = gudt項目Data(C_日付).mintPosX + C_Left_E + 10
 
                     If IsDate(Format(CType(Replace(txt日付To.Text, "/", ""), Integer), "0000/00/00")) Then
                         .mclMCalender1.SelectionEnd = Format(Format(CType(Replace(txt日付To.Text, "/", ""), Integer), "0000/00/00"), "")
@@ -303,8 +303,8 @@ Partial Public Class mFrmプリント範囲
 
                 Case 39
 
-                    .Top = gudt項目Data(20).mintPosY + 28 + 2
-                    .Left = gudt項目Data(20).mintPosX + C_Left_B + 2
+                    .Top = gudt項目Data(C_年月日).mintPosY + 28 + 2
+                    .Left = gudt項目Data(C_年月日).mintPosX + C_Left_B + 2
 
                     If IsDate(Format(CType(Replace(txt年月日From.Text, "/", ""), Integer), "0000/00/00")) Then
                         .mclMCalender1.SelectionEnd = Format(Format(CType(Replace(txt年月日From.Text, "/", ""), Integer), "0000/00/00"), "")
@@ -317,8 +317,8 @@ Partial Public Class mFrmプリント範囲
 
                 Case 40
 
-                    .Top = gudt項目Data(20).mintPosY + 28 + 5
-                    .Left = gudt項目Data(20).mintPosX + C_Left_E + 10
+                    .Top = gudt項目Data(C_年月日).mintPosY + 28 + 5
+                    .Left = gudt項目Data(C_年月日).mintPosX + C_Left_E + 10
 
                     If IsDate(Format(CType(Replace(txt年月日To.Text, "/", ""), Integer), "0000/00/00")) Then
                         .mclMCalender1.SelectionEnd = Format(Format(CType(Replace(txt年月日To.Text, "/", ""), Integer), "0000/00/00"), "")
@@ -330,8 +330,8 @@ Partial Public Class mFrmプリント範囲
                     .Text = "年月日の選択"
                 Case 41
 
-                    .Top = gudt項目Data(21).mintPosY + 28 + 2
-                    .Left = gudt項目Data(21).mintPosX + C_Left_B + 2
+                    .Top = gudt項目Data(C_年月日２).mintPosY + 28 + 2
+                    .Left = gudt項目Data(C_年月日２).mintPosX + C_Left_B + 2
 
                     If IsDate(Format(CType(Replace(txt年月日２From.Text, "/", ""), Integer), "0000/00/00")) Then
                         .mclMCalender1.SelectionEnd = Format(Format(CType(Replace(txt年月日２From.Text, "/", ""), Integer), "0000/00/00"), "")
@@ -344,8 +344,8 @@ Partial Public Class mFrmプリント範囲
 
                 Case 42
 
-                    .Top = gudt項目Data(21).mintPosY + 28 + 5
-                    .Left = gudt項目Data(21).mintPosX + C_Left_E + 10
+                    .Top = gudt項目Data(C_年月日２).mintPosY + 28 + 5
+                    .Left = gudt項目Data(C_年月日２).mintPosX + C_Left_E + 10
 
                     If IsDate(Format(CType(Replace(txt年月日２To.Text, "/", ""), Integer), "0000/00/00")) Then
                         .mclMCalender1.SelectionEnd = Format(Format(CType(Replace(txt年月日２To.Text, "/", ""), Integer), "0000/00/00"), "")
@@ -357,8 +357,8 @@ Partial Public Class mFrmプリント範囲
                     .Text = "年月日の選択"
                 Case 43
 
-                    .Top = gudt項目Data(22).mintPosY + 28 + 2
-                    .Left = gudt項目Data(22).mintPosX + C_Left_B + 2
+                    .Top = gudt項目Data(C_年月日３).mintPosY + 28 + 2
+                    .Left = gudt項目Data(C_年月日３).mintPosX + C_Left_B + 2
 
                     If IsDate(Format(CType(Replace(txt年月日３From.Text, "/", ""), Integer), "0000/00/00")) Then
                         .mclMCalender1.SelectionEnd = Format(Format(CType(Replace(txt年月日３From.Text, "/", ""), Integer), "0000/00/00"), "")
@@ -371,8 +371,8 @@ Partial Public Class mFrmプリント範囲
 
                 Case 44
 
-                    .Top = gudt項目Data(22).mintPosY + 28 + 5
-                    .Left = gudt項目Data(22).mintPosX + C_Left_E + 10
+                    .Top = gudt項目Data(C_年月日３).mintPosY + 28 + 5
+                    .Left = gudt項目Data(C_年月日３).mintPosX + C_Left_E + 10
 
                     If IsDate(Format(CType(Replace(txt年月日３To.Text, "/", ""), Integer), "0000/00/00")) Then
                         .mclMCalender1.SelectionEnd = Format(Format(CType(Replace(txt年月日３To.Text, "/", ""), Integer), "0000/00/00"), "")
@@ -384,8 +384,8 @@ Partial Public Class mFrmプリント範囲
 
                 Case 45
 
-                    .Top = gudt項目Data(23).mintPosY + 28 + 2
-                    .Left = gudt項目Data(23).mintPosX + C_Left_B + 2
+                    .Top = gudt項目Data(C_年月日４).mintPosY + 28 + 2
+                    .Left = gudt項目Data(C_年月日４).mintPosX + C_Left_B + 2
 
                     If IsDate(Format(CType(Replace(txt年月日４From.Text, "/", ""), Integer), "0000/00/00")) Then
                         .mclMCalender1.SelectionEnd = Format(Format(CType(Replace(txt年月日４From.Text, "/", ""), Integer), "0000/00/00"), "")
@@ -397,8 +397,8 @@ Partial Public Class mFrmプリント範囲
 
                 Case 46
 
-                    .Top = gudt項目Data(23).mintPosY + 28 + 5
-                    .Left = gudt項目Data(23).mintPosX + C_Left_E + 10
+                    .Top = gudt項目Data(C_年月日４).mintPosY + 28 + 5
+                    .Left = gudt項目Data(C_年月日４).mintPosX + C_Left_E + 10
 
                     If IsDate(Format(CType(Replace(txt年月日４To.Text, "/", ""), Integer), "0000/00/00")) Then
                         .mclMCalender1.SelectionEnd = Format(Format(CType(Replace(txt年月日４To.Text, "/", ""), Integer), "0000/00/00"), "")
@@ -410,8 +410,8 @@ Partial Public Class mFrmプリント範囲
 
                 Case 47
 
-                    .Top = gudt項目Data(24).mintPosY + 28 + 2
-                    .Left = gudt項目Data(24).mintPosX + C_Left_B + 2
+                    .Top = gudt項目Data(C_年月日５).mintPosY + 28 + 2
+                    .Left = gudt項目Data(C_年月日５).mintPosX + C_Left_B + 2
 
                     If IsDate(Format(CType(Replace(txt年月日５From.Text, "/", ""), Integer), "0000/00/00")) Then
                         .mclMCalender1.SelectionEnd = Format(Format(CType(Replace(txt年月日５From.Text, "/", ""), Integer), "0000/00/00"), "")
@@ -424,8 +424,8 @@ Partial Public Class mFrmプリント範囲
 
                 Case 48
 
-                    .Top = gudt項目Data(24).mintPosY + 28 + 5
-                    .Left = gudt項目Data(24).mintPosX + C_Left_E + 10
+                    .Top = gudt項目Data(C_年月日５).mintPosY + 28 + 5
+                    .Left = gudt項目Data(C_年月日５).mintPosX + C_Left_E + 10
 
                     If IsDate(Format(CType(Replace(txt年月日５To.Text, "/", ""), Integer), "0000/00/00")) Then
                         .mclMCalender1.SelectionEnd = Format(Format(CType(Replace(txt年月日５To.Text, "/", ""), Integer), "0000/00/00"), "")

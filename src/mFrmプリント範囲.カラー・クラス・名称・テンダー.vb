@@ -28,7 +28,7 @@ Partial Public Class mFrmプリント範囲
 
         fncColor_Nm_Get = ""
         'FLAGまたはNULLの場合は処理をスルー
-        If gudt項目Data(17).mintFlag <> 1 Then
+        If gudt項目Data(C_カラー).mintFlag <> 1 Then
             Exit Function
         End If
         ' Rows.Find needs a primary key on gdtbColor. The one-element key array matches a
@@ -69,7 +69,7 @@ Partial Public Class mFrmプリント範囲
                 If txtカラーFrom.Text = vbNullString Then
                     ' An empty start field gets the item's default start code, and mblnERR_On
                     ' records that the value was supplied rather than typed.
-                    txtカラーFrom.Text = gudt項目Data(17).mlngInitFrom
+                    txtカラーFrom.Text = gudt項目Data(C_カラー).mlngInitFrom
                     ' CInt limits the code to the Int32 range even though the lookup takes a Long.
                     ' Text that is not numeric throws here.
                     lblカラーNmFrom.Text = fncColor_Nm_Get(CInt(txtカラーFrom.Text))
@@ -122,7 +122,7 @@ Partial Public Class mFrmプリント範囲
 
                 '未入力時
                 If txtカラーTo.Text = vbNullString Then
-                    txtカラーTo.Text = gudt項目Data(17).mlngInitTo
+                    txtカラーTo.Text = gudt項目Data(C_カラー).mlngInitTo
                     lblカラーNmTo.Text = fncColor_Nm_Get(CInt(txtカラーTo.Text))
                     mblnERR_On = True
                 Else
@@ -162,7 +162,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub txtカラーFrom_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtカラーFrom.KeyDown
         ' Enter with the copy flag on arms the copy that LostFocus performs. An empty start or "0"
         ' never arms it.
-        If gudt項目Data(17).mintCopyFlag = 1 AndAlso e.KeyCode = Keys.Enter Then
+        If gudt項目Data(C_カラー).mintCopyFlag = 1 AndAlso e.KeyCode = Keys.Enter Then
             If txtカラーFrom.Text = vbNullString Then Exit Sub
             If txtカラーFrom.Text = "0" Then Exit Sub
             mblnFromTo = True
@@ -172,7 +172,7 @@ Partial Public Class mFrmプリント範囲
     'カラーのラベルをクリックしたとき項目番号をセット
     Private Sub lblカラー_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblカラー.MouseClick
         ' When item 17's mintToTxtFlag is 1, a click on the label does nothing.
-        If gudt項目Data(17).mintToTxtFlag = 1 Then Exit Sub
+        If gudt項目Data(C_カラー).mintToTxtFlag = 1 Then Exit Sub
         ' The tag is set on the control that currently has focus, not on the clicked label.
         Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
         Me.ActiveControl.Tag = 33
@@ -186,7 +186,7 @@ Partial Public Class mFrmプリント範囲
         ' it shrinks it back.
         With Me.cboカラーFrom
             '幅の設定
-            .SetBounds(gudt項目Data(17).mintPosX + C_Left_A, gudt項目Data(17).mintPosY, C_ComboBoxWidth, 20)
+            .SetBounds(gudt項目Data(C_カラー).mintPosX + C_Left_A, gudt項目Data(C_カラー).mintPosY, C_ComboBoxWidth, 20)
             '表示行数
             .MaxDropDownItems = 10
         End With
@@ -197,7 +197,7 @@ Partial Public Class mFrmプリント範囲
         ' rather than staying on the hidden combo.
         With Me.cboカラーFrom
             '幅の設定
-            .SetBounds(gudt項目Data(17).mintPosX + C_Left_B, gudt項目Data(17).mintPosY, 20, 20)
+            .SetBounds(gudt項目Data(C_カラー).mintPosX + C_Left_B, gudt項目Data(C_カラー).mintPosY, 20, 20)
             .Refresh()
             '隠しコンボボックスからテキストボックスへフォーカス遷移
             txtカラーTo.Focus()
@@ -207,7 +207,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub cboカラーTo_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboカラーto.DropDown
         With Me.cboカラーTo
             '幅の設定
-            .SetBounds(gudt項目Data(17).mintPosX + C_Left_D, gudt項目Data(17).mintPosY, C_ComboBoxWidth, 20)
+            .SetBounds(gudt項目Data(C_カラー).mintPosX + C_Left_D, gudt項目Data(C_カラー).mintPosY, C_ComboBoxWidth, 20)
             '表示行数
             .MaxDropDownItems = 10
         End With
@@ -218,7 +218,7 @@ Partial Public Class mFrmプリント範囲
         ' the end list leaves the colour range.
         With Me.cboカラーTo
             '幅の設定
-            .SetBounds(gudt項目Data(17).mintPosX + C_Left_E, gudt項目Data(17).mintPosY, 20, 20)
+            .SetBounds(gudt項目Data(C_カラー).mintPosX + C_Left_E, gudt項目Data(C_カラー).mintPosY, 20, 20)
             .Refresh()
             '隠しコンボボックスからテキストボックスへフォーカス遷移
             txtカラーTo.Focus()
@@ -241,7 +241,7 @@ Partial Public Class mFrmプリント範囲
         lblカラーNmFrom.Text = CStr(dr.Item("NM"))
 
         'コピーフラグONの場合は、終了値に自動セット
-        If gudt項目Data(17).mintCopyFlag = 1 Then
+        If gudt項目Data(C_カラー).mintCopyFlag = 1 Then
             txtカラーTo.Text = txtカラーFrom.Text
             lblカラーNmTo.Text = lblカラーNmFrom.Text
         End If
@@ -275,7 +275,7 @@ Partial Public Class mFrmプリント範囲
 
                 'データの初期化
                 If txtカラー名称From.Text = vbNullString Then
-                    txtカラー名称From.Text = gudt項目Data(25).mstrInitFrom
+                    txtカラー名称From.Text = gudt項目Data(C_カラー名称).mstrInitFrom
                     mblnERR_On = True                               'エラーへ
                 End If
 
@@ -283,7 +283,7 @@ Partial Public Class mFrmプリント範囲
                 ' copies the start on every LostFocus, with no Enter needed.
                 If txtカラー名称From.Text = "" Then
                 'コピーフラグがＯＮの場合に終了値に開始値を自動的にコピー
-                ElseIf gudt項目Data(25).mintCopyFlag = 1 Then
+                ElseIf gudt項目Data(C_カラー名称).mintCopyFlag = 1 Then
                     txtカラー名称To.Text = txtカラー名称From.Text
                 End If
 
@@ -314,7 +314,7 @@ Partial Public Class mFrmプリント範囲
 
                 '未入力時
                 If txtカラー名称To.Text = vbNullString Then
-                    txtカラー名称To.Text = gudt項目Data(25).mstrInitTo
+                    txtカラー名称To.Text = gudt項目Data(C_カラー名称).mstrInitTo
                     mblnERR_On = True
                 End If
 
@@ -355,7 +355,7 @@ Partial Public Class mFrmプリント範囲
 
         fncclass_Nm_Get = ""
         'FLAGまたはNULLの場合は処理をスルー
-        If gudt項目Data(12).mintFlag <> 1 Then
+        If gudt項目Data(C_クラス).mintFlag <> 1 Then
             Exit Function
         End If
         udt_key(0) = intCd
@@ -391,7 +391,7 @@ Partial Public Class mFrmプリント範囲
                 'データの初期化
                 If txtクラスFrom.Text = vbNullString Then
                     ' Same default and flag rules as the colour start field.
-                    txtクラスFrom.Text = gudt項目Data(12).mlngInitFrom
+                    txtクラスFrom.Text = gudt項目Data(C_クラス).mlngInitFrom
                     lblクラスNmFrom.Text = fncclass_Nm_Get(CInt(txtクラスFrom.Text))
                     mblnERR_On = True                               'エラーへ
                 Else
@@ -438,7 +438,7 @@ Partial Public Class mFrmプリント範囲
 
                 '未入力時
                 If txtクラスTo.Text = vbNullString Then
-                    txtクラスTo.Text = gudt項目Data(12).mlngInitTo
+                    txtクラスTo.Text = gudt項目Data(C_クラス).mlngInitTo
                     lblクラスNmTo.Text = fncclass_Nm_Get(CInt(txtクラスTo.Text))
                     mblnERR_On = True
                 Else
@@ -474,7 +474,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub txtクラスFrom_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtクラスFrom.KeyDown
         ' Same arming rule as the colour start field: Enter, copy flag on, start not empty and not
         ' "0".
-        If gudt項目Data(12).mintCopyFlag = 1 AndAlso e.KeyCode = Keys.Enter Then
+        If gudt項目Data(C_クラス).mintCopyFlag = 1 AndAlso e.KeyCode = Keys.Enter Then
             If txtクラスFrom.Text = vbNullString Then Exit Sub
             If txtクラスFrom.Text = "0" Then Exit Sub
             mblnFromTo = True
@@ -483,7 +483,7 @@ Partial Public Class mFrmプリント範囲
 
     'クラスのラベルをクリックしたとき項目番号をセット
     Private Sub lblクラス_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblクラス.MouseClick
-        If gudt項目Data(12).mintToTxtFlag = 1 Then Exit Sub
+        If gudt項目Data(C_クラス).mintToTxtFlag = 1 Then Exit Sub
         ' The tag is set on the focused control, not on the label.
         Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
         Me.ActiveControl.Tag = 23
@@ -495,7 +495,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub cboクラスFrom_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboクラスFrom.DropDown
         With Me.cboクラスFrom
             '幅の設定
-            .SetBounds(gudt項目Data(12).mintPosX + C_Left_A, gudt項目Data(12).mintPosY, C_ComboBoxWidth, 20)
+            .SetBounds(gudt項目Data(C_クラス).mintPosX + C_Left_A, gudt項目Data(C_クラス).mintPosY, C_ComboBoxWidth, 20)
             '表示行数
             .MaxDropDownItems = 10
         End With
@@ -504,7 +504,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub cboクラスFrom_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboクラスFrom.DropDownClosed
         With Me.cboクラスFrom
             '幅の設定
-            .SetBounds(gudt項目Data(12).mintPosX + C_Left_B, gudt項目Data(12).mintPosY, 20, 20)
+            .SetBounds(gudt項目Data(C_クラス).mintPosX + C_Left_B, gudt項目Data(C_クラス).mintPosY, 20, 20)
             .Refresh()
             '隠しコンボボックスからテキストボックスへフォーカス遷移
             txtクラスTo.Focus()
@@ -514,7 +514,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub cboクラスTo_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboクラスTo.DropDown
         With Me.cboクラスTo
             '幅の設定
-            .SetBounds(gudt項目Data(12).mintPosX + C_Left_D, gudt項目Data(12).mintPosY, C_ComboBoxWidth, 20)
+            .SetBounds(gudt項目Data(C_クラス).mintPosX + C_Left_D, gudt項目Data(C_クラス).mintPosY, C_ComboBoxWidth, 20)
             '表示行数
             .MaxDropDownItems = 10
         End With
@@ -523,7 +523,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub cboクラスTo_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboクラスTo.DropDownClosed
         With Me.cboクラスTo
             '幅の設定
-            .SetBounds(gudt項目Data(12).mintPosX + C_Left_E, gudt項目Data(12).mintPosY, 20, 20)
+            .SetBounds(gudt項目Data(C_クラス).mintPosX + C_Left_E, gudt項目Data(C_クラス).mintPosY, 20, 20)
             .Refresh()
             '隠しコンボボックスからテキストボックスへフォーカス遷移
             txtクラスTo.Focus()
@@ -541,7 +541,7 @@ Partial Public Class mFrmプリント範囲
         lblクラスNmFrom.Text = CStr(dr.Item("NM"))
 
         'コピーフラグONの場合は、終了値に自動セット
-        If gudt項目Data(12).mintCopyFlag = 1 Then
+        If gudt項目Data(C_クラス).mintCopyFlag = 1 Then
             txtクラスTo.Text = txtクラスFrom.Text
             lblクラスNmTo.Text = lblクラスNmFrom.Text
         End If
@@ -574,7 +574,7 @@ Partial Public Class mFrmプリント範囲
 
                 'データの初期化
                 If txtサイズ名称From.Text = vbNullString Then
-                    txtサイズ名称From.Text = gudt項目Data(26).mstrInitFrom
+                    txtサイズ名称From.Text = gudt項目Data(C_サイズ名称).mstrInitFrom
                     mblnERR_On = True                               'エラーへ
                 End If
 
@@ -582,7 +582,7 @@ Partial Public Class mFrmプリント範囲
                 ' LostFocus.
                 If txtサイズ名称From.Text = "" Then
                 'コピーフラグがＯＮの場合に終了値に開始値を自動的にコピー
-                ElseIf gudt項目Data(26).mintCopyFlag = 1 Then
+                ElseIf gudt項目Data(C_サイズ名称).mintCopyFlag = 1 Then
                     txtサイズ名称To.Text = txtサイズ名称From.Text
                 End If
 
@@ -612,7 +612,7 @@ Partial Public Class mFrmプリント範囲
 
                 '未入力時
                 If txtサイズ名称To.Text = vbNullString Then
-                    txtサイズ名称To.Text = gudt項目Data(26).mstrInitTo
+                    txtサイズ名称To.Text = gudt項目Data(C_サイズ名称).mstrInitTo
                     mblnERR_On = True
                 End If
 
@@ -653,7 +653,7 @@ Partial Public Class mFrmプリント範囲
 
         fncTender_Nm_Get = ""
         'FLAGまたはNULLの場合は処理をスルー
-        If gudt項目Data(28).mintFlag <> 1 Then
+        If gudt項目Data(C_テンダー).mintFlag <> 1 Then
             Exit Function
         End If
         udt_key(0) = intCd
@@ -687,7 +687,7 @@ Partial Public Class mFrmプリント範囲
 
                 'データの初期化
                 If txtテンダーFrom.Text = vbNullString Then
-                    txtテンダーFrom.Text = gudt項目Data(28).mlngInitFrom
+                    txtテンダーFrom.Text = gudt項目Data(C_テンダー).mlngInitFrom
                     lblテンダーNmFrom.Text = fncTender_Nm_Get(CInt(txtテンダーFrom.Text))
                     mblnERR_On = True                               'エラーへ
                 Else
@@ -734,7 +734,7 @@ Partial Public Class mFrmプリント範囲
 
                 '未入力時
                 If txtテンダーTo.Text = vbNullString Then
-                    txtテンダーTo.Text = gudt項目Data(28).mlngInitTo
+                    txtテンダーTo.Text = gudt項目Data(C_テンダー).mlngInitTo
                     lblテンダーNmTo.Text = fncTender_Nm_Get(CInt(txtテンダーTo.Text))
                     mblnERR_On = True
                 Else
@@ -769,7 +769,7 @@ Partial Public Class mFrmプリント範囲
     '****************************************************
     Private Sub txtテンダーFrom_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtテンダーFrom.KeyDown
         ' Same arming rule as the colour start field.
-        If gudt項目Data(28).mintCopyFlag = 1 AndAlso e.KeyCode = Keys.Enter Then
+        If gudt項目Data(C_テンダー).mintCopyFlag = 1 AndAlso e.KeyCode = Keys.Enter Then
             If txtテンダーFrom.Text = vbNullString Then Exit Sub
             If txtテンダーFrom.Text = "0" Then Exit Sub
             mblnFromTo = True
@@ -778,7 +778,7 @@ Partial Public Class mFrmプリント範囲
 
     'テンダーのラベルをクリックしたとき項目番号をセット
     Private Sub lblテンダー_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblテンダー.MouseClick
-        If gudt項目Data(28).mintToTxtFlag = 1 Then Exit Sub
+        If gudt項目Data(C_テンダー).mintToTxtFlag = 1 Then Exit Sub
         ' The tag is set on the focused control, not on the label.
         Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
         Me.ActiveControl.Tag = 55
@@ -790,7 +790,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub cboテンダーFrom_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboテンダーFrom.DropDown
         With Me.cboテンダーFrom
             '幅の設定
-            .SetBounds(gudt項目Data(28).mintPosX + C_Left_A, gudt項目Data(28).mintPosY, C_ComboBoxWidth, 20)
+            .SetBounds(gudt項目Data(C_テンダー).mintPosX + C_Left_A, gudt項目Data(C_テンダー).mintPosY, C_ComboBoxWidth, 20)
             .MaxDropDownItems = 10
         End With
     End Sub
@@ -798,7 +798,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub cboテンダーFrom_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboテンダーFrom.DropDownClosed
         With Me.cboテンダーFrom
             '幅の設定
-            .SetBounds(gudt項目Data(28).mintPosX + C_Left_B, gudt項目Data(28).mintPosY, 20, 20)
+            .SetBounds(gudt項目Data(C_テンダー).mintPosX + C_Left_B, gudt項目Data(C_テンダー).mintPosY, 20, 20)
             .Refresh()
             txtテンダーTo.Focus()
         End With
@@ -807,7 +807,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub cboテンダーTo_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboテンダーTo.DropDown
         With Me.cboテンダーTo
             '幅の設定
-            .SetBounds(gudt項目Data(28).mintPosX + C_Left_D, gudt項目Data(28).mintPosY, C_ComboBoxWidth, 20)
+            .SetBounds(gudt項目Data(C_テンダー).mintPosX + C_Left_D, gudt項目Data(C_テンダー).mintPosY, C_ComboBoxWidth, 20)
             .MaxDropDownItems = 10
         End With
     End Sub
@@ -815,7 +815,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub cboテンダーTo_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboテンダーTo.DropDownClosed
         With Me.cboテンダーTo
             '幅の設定
-            .SetBounds(gudt項目Data(28).mintPosX + C_Left_E, gudt項目Data(28).mintPosY, 20, 20)
+            .SetBounds(gudt項目Data(C_テンダー).mintPosX + C_Left_E, gudt項目Data(C_テンダー).mintPosY, 20, 20)
             .Refresh()
             txtテンダーTo.Focus()
             ''★★★次コントロールへフォーカス移動
@@ -833,7 +833,7 @@ Partial Public Class mFrmプリント範囲
         lblテンダーNmFrom.Text = CStr(dr.Item("NM"))
 
         'コピーフラグONの場合は、終了値に自動セット
-        If gudt項目Data(28).mintCopyFlag = 1 Then
+        If gudt項目Data(C_テンダー).mintCopyFlag = 1 Then
             txtテンダーTo.Text = txtテンダーFrom.Text
             lblテンダーNmTo.Text = lblテンダーNmFrom.Text
         End If
@@ -859,27 +859,27 @@ Partial Public Class mFrmプリント範囲
         Dim frmCommDBX As Frmメーカー選択.mFrmメーカー選択
 
         'メーカーがオプション項目の場合
-        If gudt項目Data(8).mintFlag = 10 Or gudt項目Data(8).mintFlag = 11 Then
+        If gudt項目Data(C_メーカー).mintFlag = 10 Or gudt項目Data(C_メーカー).mintFlag = 11 Then
             frmCommDBX = gFrmメーカー選択
             With frmCommDBX
                 .gobjcommDB = gobjCommDB 'サブシステムのインスタンス取得
-                .mintメーカー選択 = gudt項目Data(8).mintFlag
+                .mintメーカー選択 = gudt項目Data(C_メーカー).mintFlag
                 ' The picker receives the label caption with "*" and ":" removed.
                 .mstr名称 = Replace(Replace(lblメーカー.Text, "*", ""), ":", "")
 
                 '分類指定を行っている場合は、その値をセットする。
-                If gudt項目Data(5).mintFlag = 1 Then
+                If gudt項目Data(C_分類).mintFlag = 1 Then
                     ' The group range is passed only when item 5 is enabled. With no end box
                     ' (mintToTxtFlag 0) the end equals the start. Text that is not numeric throws.
                     .mintGroup_S = CInt(txt分類From.Text)
-                    If gudt項目Data(5).mintToTxtFlag = 0 Then
+                    If gudt項目Data(C_分類).mintToTxtFlag = 0 Then
                         .mintGroup_E = CInt(txt分類From.Text)
                     Else
                         .mintGroup_E = CInt(txt分類To.Text)
                     End If
                 End If
-                .mintmaker_S = gudt項目Data(8).mlngInitFrom
-                .mintmaker_E = gudt項目Data(8).mlngInitTo
+                .mintmaker_S = gudt項目Data(C_メーカー).mlngInitFrom
+                .mintmaker_E = gudt項目Data(C_メーカー).mlngInitTo
                 .gobjcommDB.mbln起動終了No_Log = True
                 ' ShowDialog throws on a form that is already visible. The picker instance comes
                 ' from gFrmメーカー選択 and is reused on each call.

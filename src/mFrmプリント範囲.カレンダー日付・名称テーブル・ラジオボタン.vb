@@ -31,7 +31,7 @@ Partial Public Class mFrmプリント範囲
                 Call subSYyyyMm_To_SDate() '開始ＹＹＹＹＭＭから開始年月日に
                 ' When mintToTxtFlag is 0, the To month follows the From month, and the end date
                 ' is derived again to match.
-                If gudt項目Data(2).mintToTxtFlag = 0 Then
+                If gudt項目Data(C_年月).mintToTxtFlag = 0 Then
                     txt年月To.Text = txt年月From.Text
                     Call subEYyyyMm_To_EDate() '終了ＹＹＹＹＭＭから終了年月日に
                 End If
@@ -55,7 +55,7 @@ Partial Public Class mFrmプリント範囲
                 txt日付From.Text = Format(dtmOutdate, "yyyy/MM/dd")
                 ' When mintCopyFlag is 1, a From pick also fills To, so a single day is ready as
                 ' the range.
-                If gudt項目Data(3).mintCopyFlag = 1 Then
+                If gudt項目Data(C_日付).mintCopyFlag = 1 Then
                     txt日付To.Text = txt日付From.Text
                 End If
 
@@ -71,7 +71,7 @@ Partial Public Class mFrmプリント範囲
             Case 39
                 '１　日付
                 txt年月日From.Text = Format(dtmOutdate, "yyyy/MM/dd")
-                If gudt項目Data(20).mintCopyFlag = 1 Then
+                If gudt項目Data(C_年月日).mintCopyFlag = 1 Then
                     txt年月日To.Text = txt年月日From.Text
                 End If
                 txt年月日From.Focus()
@@ -85,7 +85,7 @@ Partial Public Class mFrmプリント範囲
             Case 41
                 '１　日付
                 txt年月日２From.Text = Format(dtmOutdate, "yyyy/MM/dd")
-                If gudt項目Data(21).mintCopyFlag = 1 Then
+                If gudt項目Data(C_年月日２).mintCopyFlag = 1 Then
                     txt年月日２To.Text = txt年月日２From.Text
                 End If
                 txt年月日２From.Focus()
@@ -99,7 +99,7 @@ Partial Public Class mFrmプリント範囲
             Case 43
                 '１　日付
                 txt年月日３From.Text = Format(dtmOutdate, "yyyy/MM/dd")
-                If gudt項目Data(22).mintCopyFlag = 1 Then
+                If gudt項目Data(C_年月日３).mintCopyFlag = 1 Then
                     txt年月日３To.Text = txt年月日３From.Text
                 End If
                 txt年月日３From.Focus()
@@ -113,7 +113,7 @@ Partial Public Class mFrmプリント範囲
             Case 45
                 '１　日付
                 txt年月日４From.Text = Format(dtmOutdate, "yyyy/MM/dd")
-                If gudt項目Data(23).mintCopyFlag = 1 Then
+                If gudt項目Data(C_年月日４).mintCopyFlag = 1 Then
                     txt年月日４To.Text = txt年月日４From.Text
                 End If
                 txt年月日４From.Focus()
@@ -127,7 +127,7 @@ Partial Public Class mFrmプリント範囲
             Case 47
                 '１　日付
                 txt年月日５From.Text = Format(dtmOutdate, "yyyy/MM/dd")
-                If gudt項目Data(24).mintCopyFlag = 1 Then
+                If gudt項目Data(C_年月日５).mintCopyFlag = 1 Then
                     txt年月日５To.Text = txt年月日５From.Text
                 End If
                 txt年月日５From.Focus()
@@ -221,7 +221,7 @@ Partial Public Class mFrmプリント範囲
             .mintKAISYA = gintIni会社
             ' When mintHome is 81, the table is filled by the 帳合 variant; any other value uses the
             ' normal fill.
-            If gudt項目Data(7).mintHome = 81 Then
+            If gudt項目Data(C_仕入先).mintHome = 81 Then
                 .fncSQL_DataTable_DataGridIndex_Get帳合(gdtbSiire) 'DB使用版
             Else
                 .fncSQL_DataTable_Index_Get(gdtbSiire) 'DB使用版
@@ -303,7 +303,7 @@ Partial Public Class mFrmプリント範囲
             intw店舗 = gFrmMs_Get.mintIn処理店舗
             ' When flag 0 is set, or the To box is hidden, the classification range falls back to
             ' the full 0 to 9999.
-            If gudt項目Data(5).mintFlag = 0 Then
+            If gudt項目Data(C_分類).mintFlag = 0 Then
                 '分類指定無の場合は、０～９９９９
                 intw分類from = 0
                 intW分類to = 9999
@@ -323,7 +323,7 @@ Partial Public Class mFrmプリント範囲
                     End If
                 End If
             End If
-            If gudt項目Data(6).mintFlag = 0 Then
+            If gudt項目Data(C_部門).mintFlag = 0 Then
                 '部門指定無の場合は、0～９９９９
                 intw部門from = 0
                 intw部門to = 9999
@@ -454,7 +454,7 @@ Partial Public Class mFrmプリント範囲
             If gblnSNAME_Home_get = False Then
                 .mintMain = 8
             Else
-                .mintMain = gudt項目Data(17).mintHome Mod 100
+                .mintMain = gudt項目Data(C_カラー).mintHome Mod 100
             End If
 
             .fncSNAME_DataTable_Get_NM(gdtbColor) 'DB使用版
@@ -475,7 +475,7 @@ Partial Public Class mFrmプリント範囲
             If gblnSNAME_Home_get = False Then
                 .mintMain = 6
             Else
-                .mintMain = gudt項目Data(18).mintHome Mod 100
+                .mintMain = gudt項目Data(C_サイズ).mintHome Mod 100
             End If
 
             .fncSNAME_DataTable_Get_NM(gdtbSize)  'DB使用版
@@ -496,7 +496,7 @@ Partial Public Class mFrmプリント範囲
             If gblnSNAME_Home_get = False Then
                 .mintMain = 3
             Else
-                .mintMain = gudt項目Data(19).mintHome Mod 100
+                .mintMain = gudt項目Data(C_季節).mintHome Mod 100
             End If
 
             .fncSNAME_DataTable_Get_NM(gdtbKisetu)  'DB使用版
@@ -521,7 +521,7 @@ Partial Public Class mFrmプリント範囲
                 If gblnSNAME_Home_get = False Then
                     .mintMain = 7
                 Else
-                    .mintMain = gudt項目Data(28).mintHome Mod 100
+                    .mintMain = gudt項目Data(C_テンダー).mintHome Mod 100
                 End If
 
                 .fncSNAME_DataTable_Get_NM(gdtbTender)  'DB使用版

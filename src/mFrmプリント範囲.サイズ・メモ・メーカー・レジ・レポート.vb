@@ -34,7 +34,7 @@ Partial Public Class mFrmプリント範囲
         If Not (mblnChk_Cancel Or txtサイズTo.NnsErrValue) Then
 
             If txtサイズTo.Text = Nothing Then
-                txtサイズTo.Text = gudt項目Data(18).mlngInitTo
+                txtサイズTo.Text = gudt項目Data(C_サイズ).mlngInitTo
                 lblサイズNmTo.Text = fncSize_Nm_Get(CInt(txtサイズTo.Text))
                 mblnERR_On = True
             Else
@@ -74,7 +74,7 @@ Partial Public Class mFrmプリント範囲
         ' This only arms the From-to-To copy. The flag must be set on Enter, before LostFocus,
         ' because the From box's LostFocus is what reads mblnFromTo. An empty From or a From of
         ' "0" never arms it.
-        If gudt項目Data(18).mintCopyFlag = 1 Then
+        If gudt項目Data(C_サイズ).mintCopyFlag = 1 Then
             If e.KeyCode = System.Windows.Forms.Keys.Enter Then
                 If txtサイズFrom.Text <> Nothing Then
                     If txtサイズFrom.Text <> "0" Then
@@ -85,7 +85,7 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
     Private Sub lblサイズ_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblサイズ.MouseClick
-        If (gudt項目Data(18).mintToTxtFlag <> 1) Then
+        If (gudt項目Data(C_サイズ).mintToTxtFlag <> 1) Then
             ' Tags come in pairs, one pair per item: tags 2n-1 and 2n belong to gudt項目Data(n). Tag
             ' 35 is the pair that subメモ設定 maps to item 18.
             Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
@@ -97,21 +97,21 @@ Partial Public Class mFrmプリント範囲
     Private Sub cboサイズFrom_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboサイズFrom.DropDown
         ' The combo is widened only while its list is open. For a mintPosX of 10, the From list
         ' opens at x = 162 and closes back to x = 345.
-        cboサイズFrom.SetBounds(gudt項目Data(18).mintPosX + C_Left_A, gudt項目Data(18).mintPosY, C_ComboBoxWidth, 20)
+        cboサイズFrom.SetBounds(gudt項目Data(C_サイズ).mintPosX + C_Left_A, gudt項目Data(C_サイズ).mintPosY, C_ComboBoxWidth, 20)
         cboサイズFrom.MaxDropDownItems = 10
     End Sub
     Private Sub cboサイズFrom_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboサイズFrom.DropDownClosed
-        cboサイズFrom.SetBounds(gudt項目Data(18).mintPosX + C_Left_B, gudt項目Data(18).mintPosY, 20, 20)
+        cboサイズFrom.SetBounds(gudt項目Data(C_サイズ).mintPosX + C_Left_B, gudt項目Data(C_サイズ).mintPosY, 20, 20)
         cboサイズFrom.Refresh()
         '開始コードセット
         txtサイズTo.Focus()
     End Sub
     Private Sub cboサイズTo_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboサイズTo.DropDown
-        cboサイズTo.SetBounds(gudt項目Data(18).mintPosX + C_Left_D, gudt項目Data(18).mintPosY, C_ComboBoxWidth, 20)
+        cboサイズTo.SetBounds(gudt項目Data(C_サイズ).mintPosX + C_Left_D, gudt項目Data(C_サイズ).mintPosY, C_ComboBoxWidth, 20)
         cboサイズTo.MaxDropDownItems = 10
     End Sub
     Private Sub cboサイズTo_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboサイズTo.DropDownClosed
-        cboサイズTo.SetBounds(gudt項目Data(18).mintPosX + C_Left_E, gudt項目Data(18).mintPosY, 20, 20)
+        cboサイズTo.SetBounds(gudt項目Data(C_サイズ).mintPosX + C_Left_E, gudt項目Data(C_サイズ).mintPosY, 20, 20)
         cboサイズTo.Refresh()
         '終了コードセット
         txtサイズTo.Focus()
@@ -133,7 +133,7 @@ Partial Public Class mFrmプリント範囲
 
         ' With the copy flag set, a code picked for From is also placed in To right away, without
         ' waiting for Enter.
-        If gudt項目Data(18).mintCopyFlag = 1 Then
+        If gudt項目Data(C_サイズ).mintCopyFlag = 1 Then
             txtサイズTo.Text = txtサイズFrom.Text
             lblサイズNmTo.Text = lblサイズNmFrom.Text
         End If
@@ -160,88 +160,88 @@ Partial Public Class mFrmプリント範囲
 
         Select Case intno
             Case 1, 2
-                lblMemo1.Text = gudt項目Data(1).mstrMemo1
+                lblMemo1.Text = gudt項目Data(C_店舗).mstrMemo1
 
             Case 3, 4
-                lblMemo1.Text = gudt項目Data(2).mstrMemo1
+                lblMemo1.Text = gudt項目Data(C_年月).mstrMemo1
 
             Case 5, 6
-                lblMemo1.Text = gudt項目Data(3).mstrMemo1
+                lblMemo1.Text = gudt項目Data(C_日付).mstrMemo1
 
             Case 7, 8
-                lblMemo1.Text = gudt項目Data(4).mstrMemo1
+                lblMemo1.Text = gudt項目Data(C_大分).mstrMemo1
 
             Case 9, 10
-                lblMemo1.Text = gudt項目Data(5).mstrMemo1
+                lblMemo1.Text = gudt項目Data(C_分類).mstrMemo1
 
             Case 11, 12
-                lblMemo1.Text = gudt項目Data(6).mstrMemo1
+                lblMemo1.Text = gudt項目Data(C_部門).mstrMemo1
 
             Case 13, 14
-                lblMemo1.Text = gudt項目Data(7).mstrMemo1
+                lblMemo1.Text = gudt項目Data(C_仕入先).mstrMemo1
 
             Case 15, 16
-                lblMemo1.Text = gudt項目Data(8).mstrMemo1
+                lblMemo1.Text = gudt項目Data(C_メーカー).mstrMemo1
 
             Case 17, 18
-                lblMemo1.Text = gudt項目Data(9).mstrMemo1
+                lblMemo1.Text = gudt項目Data(C_商品).mstrMemo1
 
             Case 19, 20
-                lblMemo1.Text = gudt項目Data(10).mstrMemo1
+                lblMemo1.Text = gudt項目Data(C_得意先).mstrMemo1
 
             Case 21, 22
-                lblMemo1.Text = gudt項目Data(11).mstrMemo1
+                lblMemo1.Text = gudt項目Data(C_担当者).mstrMemo1
 
             Case 23, 24
-                lblMemo1.Text = gudt項目Data(12).mstrMemo1
+                lblMemo1.Text = gudt項目Data(C_クラス).mstrMemo1
 
             Case 25, 26
-                lblMemo1.Text = gudt項目Data(13).mstrMemo1
+                lblMemo1.Text = gudt項目Data(C_委託).mstrMemo1
 
             Case 27, 28
-                lblMemo1.Text = gudt項目Data(14).mstrMemo1
+                lblMemo1.Text = gudt項目Data(C_レポート).mstrMemo1
 
             Case 29, 30
-                lblMemo1.Text = gudt項目Data(15).mstrMemo1
+                lblMemo1.Text = gudt項目Data(C_レジ).mstrMemo1
 
             Case 31, 32
-                lblMemo1.Text = gudt項目Data(16).mstrMemo1
+                lblMemo1.Text = gudt項目Data(C_品番).mstrMemo1
 
             Case 33, 34
-                lblMemo1.Text = gudt項目Data(17).mstrMemo1
+                lblMemo1.Text = gudt項目Data(C_カラー).mstrMemo1
 
             Case 35, 36
-                lblMemo1.Text = gudt項目Data(18).mstrMemo1
+                lblMemo1.Text = gudt項目Data(C_サイズ).mstrMemo1
 
             Case 37, 38
-                lblMemo1.Text = gudt項目Data(19).mstrMemo1
+                lblMemo1.Text = gudt項目Data(C_季節).mstrMemo1
 
             Case 39, 40
-                lblMemo1.Text = gudt項目Data(20).mstrMemo1
+                lblMemo1.Text = gudt項目Data(C_年月日).mstrMemo1
 
             Case 41, 42
-                lblMemo1.Text = gudt項目Data(21).mstrMemo1
+                lblMemo1.Text = gudt項目Data(C_年月日２).mstrMemo1
 
             Case 43, 44
-                lblMemo1.Text = gudt項目Data(22).mstrMemo1
+                lblMemo1.Text = gudt項目Data(C_年月日３).mstrMemo1
 
             Case 45, 46
-                lblMemo1.Text = gudt項目Data(23).mstrMemo1
+                lblMemo1.Text = gudt項目Data(C_年月日４).mstrMemo1
 
             Case 47, 48
-                lblMemo1.Text = gudt項目Data(24).mstrMemo1
+                lblMemo1.Text = gudt項目Data(C_年月日５).mstrMemo1
 
             Case 49, 50
-                lblMemo1.Text = gudt項目Data(25).mstrMemo1
+                lblMemo1.Text = gudt項目Data(C_カラー名称).mstrMemo1
 
             Case 51, 52
-                lblMemo1.Text = gudt項目Data(26).mstrMemo1
+                lblMemo1.Text = gudt項目Data(C_サイズ名称).mstrMemo1
 
             Case 53, 54
-                lblMemo1.Text = gudt項目Data(27).mstrMemo1
+                lblMemo1.Text = gudt項目Data(C_店舗１).mstrMemo1
 
             Case 55, 56
-                lblMemo1.Text = gudt項目Data(28).mstrMemo1
+                lblMemo1.Text = gudt項目Data(C_テンダー).mstrMemo1
 
         End Select
     End Sub
@@ -255,7 +255,7 @@ Partial Public Class mFrmプリント範囲
         Dim strName As String
 
         strName = ""
-        If gudt項目Data(8).mintFlag = 1 Then
+        If gudt項目Data(C_メーカー).mintFlag = 1 Then
             Key(0) = intCd
             rowMAKER = gdtbMaker.Rows.Find(Key)
             If rowMAKER Is Nothing Then
@@ -276,7 +276,7 @@ Partial Public Class mFrmプリント範囲
         If Not (mblnChk_Cancel Or txtメーカーFrom.NnsErrValue) Then
 
             If txtメーカーFrom.Text = Nothing Then
-                txtメーカーFrom.Text = gudt項目Data(8).mlngInitFrom
+                txtメーカーFrom.Text = gudt項目Data(C_メーカー).mlngInitFrom
                 ' The text is passed to an Integer parameter, so the default must hold a numeric
                 ' string.
                 lblメーカーNmFrom.Text = fncmaker_Nm_Get(txtメーカーFrom.Text)
@@ -312,7 +312,7 @@ Partial Public Class mFrmプリント範囲
         If Not (mblnChk_Cancel Or txtメーカーTo.NnsErrValue) Then
 
             If txtメーカーTo.Text = Nothing Then
-                txtメーカーTo.Text = gudt項目Data(8).mlngInitTo
+                txtメーカーTo.Text = gudt項目Data(C_メーカー).mlngInitTo
                 lblメーカーNmTo.Text = fncmaker_Nm_Get((txtメーカーTo.Text))
 
                 mblnERR_On = True '移動制御(1997/05/22)
@@ -342,7 +342,7 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
     Private Sub txtメーカーFrom_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtメーカーFrom.KeyDown
-        If gudt項目Data(8).mintCopyFlag = 1 Then
+        If gudt項目Data(C_メーカー).mintCopyFlag = 1 Then
             ' Unlike the other rows, the maker row also arms the copy on Home.
             If (e.KeyCode = System.Windows.Forms.Keys.Enter) Or (e.KeyCode = System.Windows.Forms.Keys.Home) Then
                 If txtメーカーFrom.Text <> Nothing Then
@@ -356,10 +356,10 @@ Partial Public Class mFrmプリント範囲
     Private Sub lblメーカー_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblメーカー.MouseClick
         ' A flag of 10 or 11 opens free selection. Otherwise the memo tag is set only when
         ' mintToTxtFlag is 0.
-        If (gudt項目Data(8).mintFlag = 10) Or (gudt項目Data(8).mintFlag = 11) Then
+        If (gudt項目Data(C_メーカー).mintFlag = 10) Or (gudt項目Data(C_メーカー).mintFlag = 11) Then
             Subメーカー自由選択()
         Else
-            If gudt項目Data(8).mintToTxtFlag = 0 Then
+            If gudt項目Data(C_メーカー).mintToTxtFlag = 0 Then
                 Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
                 Me.ActiveControl.Tag = 15
                 subタグ処理()
@@ -368,21 +368,21 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
     Private Sub cboメーカーFrom_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboメーカーFrom.DropDown
-        cboメーカーFrom.SetBounds(gudt項目Data(8).mintPosX + C_Left_A, gudt項目Data(8).mintPosY, C_ComboBoxWidth, 20)
+        cboメーカーFrom.SetBounds(gudt項目Data(C_メーカー).mintPosX + C_Left_A, gudt項目Data(C_メーカー).mintPosY, C_ComboBoxWidth, 20)
         cboメーカーFrom.MaxDropDownItems = 10
     End Sub
     Private Sub cboメーカーFrom_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboメーカーFrom.DropDownClosed
-        cboメーカーFrom.SetBounds(gudt項目Data(8).mintPosX + C_Left_B, gudt項目Data(8).mintPosY, 20, 20)
+        cboメーカーFrom.SetBounds(gudt項目Data(C_メーカー).mintPosX + C_Left_B, gudt項目Data(C_メーカー).mintPosY, 20, 20)
         cboメーカーFrom.Refresh()
         '終了コードセット
         txtメーカーTo.Focus()
     End Sub
     Private Sub cboメーカーTo_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboメーカーTo.DropDown
-        cboメーカーTo.SetBounds(gudt項目Data(8).mintPosX + C_Left_D, gudt項目Data(8).mintPosY, C_ComboBoxWidth, 20)
+        cboメーカーTo.SetBounds(gudt項目Data(C_メーカー).mintPosX + C_Left_D, gudt項目Data(C_メーカー).mintPosY, C_ComboBoxWidth, 20)
         cboメーカーTo.MaxDropDownItems = 10
     End Sub
     Private Sub cboメーカーTo_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboメーカーTo.DropDownClosed
-        cboメーカーTo.SetBounds(gudt項目Data(8).mintPosX + C_Left_E, gudt項目Data(8).mintPosY, 20, 20)
+        cboメーカーTo.SetBounds(gudt項目Data(C_メーカー).mintPosX + C_Left_E, gudt項目Data(C_メーカー).mintPosY, 20, 20)
         cboメーカーTo.Refresh()
         '終了コードセット
         txtメーカーTo.Focus()
@@ -395,7 +395,7 @@ Partial Public Class mFrmプリント範囲
         lblメーカーNmFrom.Text = CStr(rowMAKER("NM"))
 
         'リピートコピー項目かチェック
-        If gudt項目Data(8).mintCopyFlag = 1 Then
+        If gudt項目Data(C_メーカー).mintCopyFlag = 1 Then
             txtメーカーTo.Text = txtメーカーFrom.Text
             lblメーカーNmTo.Text = lblメーカーNmFrom.Text
         End If
@@ -419,7 +419,7 @@ Partial Public Class mFrmプリント範囲
         Dim strName As String
 
         strName = ""
-        If gudt項目Data(15).mintFlag = 1 Then
+        If gudt項目Data(C_レジ).mintFlag = 1 Then
             Key(0) = intCd
 
             rowREGMF = gdtbRegmf.Rows.Find(Key)
@@ -445,7 +445,7 @@ Partial Public Class mFrmプリント範囲
             subgdtbRegmf_Nm_Get条件()
 
             If txtレジFrom.Text = Nothing Then
-                txtレジFrom.Text = gudt項目Data(15).mlngInitFrom
+                txtレジFrom.Text = gudt項目Data(C_レジ).mlngInitFrom
                 lblレジNmFrom.Text = fncRegmf_Nm_Get(txtレジFrom.Text)
 
                 mblnERR_On = True '移動制御(1997/05/22)
@@ -479,7 +479,7 @@ Partial Public Class mFrmプリント範囲
 
             subgdtbRegmf_Nm_Get条件()
             If txtレジTo.Text = Nothing Then
-                txtレジTo.Text = gudt項目Data(15).mlngInitTo
+                txtレジTo.Text = gudt項目Data(C_レジ).mlngInitTo
                 lblレジNmTo.Text = fncRegmf_Nm_Get(CLng(txtレジTo.Text))
                 mblnERR_On = True '移動制御(1997/05/22)
             Else
@@ -510,7 +510,7 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
     Private Sub txtレジFrom_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtレジFrom.KeyDown
-        If gudt項目Data(15).mintCopyFlag = 1 Then
+        If gudt項目Data(C_レジ).mintCopyFlag = 1 Then
             If e.KeyCode = System.Windows.Forms.Keys.Enter Then
                 If txtレジFrom.Text <> Nothing Then
                     If txtレジFrom.Text <> "0" Then
@@ -521,7 +521,7 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
     Private Sub lblレジ_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblレジ.MouseClick
-        If (gudt項目Data(15).mintToTxtFlag <> 1) Then
+        If (gudt項目Data(C_レジ).mintToTxtFlag <> 1) Then
             Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
             Me.ActiveControl.Tag = C_レジF
             subタグ処理()
@@ -533,11 +533,11 @@ Partial Public Class mFrmプリント範囲
         ' the list in step with gdtbRegmf, whose rows are indexed by position when a pick is made.
         subgdtbRegmf_Nm_Get条件()
         subGdtbRegmf_To_cboレジ()
-        cboレジFrom.SetBounds(gudt項目Data(15).mintPosX + C_Left_A, gudt項目Data(15).mintPosY, C_ComboBoxWidth, 20)
+        cboレジFrom.SetBounds(gudt項目Data(C_レジ).mintPosX + C_Left_A, gudt項目Data(C_レジ).mintPosY, C_ComboBoxWidth, 20)
         cboレジFrom.MaxDropDownItems = 10
     End Sub
     Private Sub cboレジFrom_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboレジFrom.DropDownClosed
-        cboレジFrom.SetBounds(gudt項目Data(15).mintPosX + C_Left_B, gudt項目Data(15).mintPosY, 20, 20)
+        cboレジFrom.SetBounds(gudt項目Data(C_レジ).mintPosX + C_Left_B, gudt項目Data(C_レジ).mintPosY, 20, 20)
         cboレジFrom.Refresh()
         '開始コードセット
         txtレジTo.Focus()
@@ -546,11 +546,11 @@ Partial Public Class mFrmプリント範囲
     Private Sub cboレジTo_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboレジTo.DropDown
         subgdtbRegmf_Nm_Get条件()
         subGdtbRegmf_To_cboレジ()
-        cboレジTo.SetBounds(gudt項目Data(15).mintPosX + C_Left_D, gudt項目Data(15).mintPosY, C_ComboBoxWidth, 20)
+        cboレジTo.SetBounds(gudt項目Data(C_レジ).mintPosX + C_Left_D, gudt項目Data(C_レジ).mintPosY, C_ComboBoxWidth, 20)
         cboレジTo.MaxDropDownItems = 10
     End Sub
     Private Sub cboレジTo_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboレジTo.DropDownClosed
-        cboレジTo.SetBounds(gudt項目Data(15).mintPosX + C_Left_E, gudt項目Data(15).mintPosY, 20, 20)
+        cboレジTo.SetBounds(gudt項目Data(C_レジ).mintPosX + C_Left_E, gudt項目Data(C_レジ).mintPosY, 20, 20)
         cboレジTo.Refresh()
         '終了コードセット
         txtレジTo.Focus()
@@ -563,7 +563,7 @@ Partial Public Class mFrmプリント範囲
         lblレジNmFrom.Text = CStr(rowREGMF("NM"))
 
         'リピートコピー項目かチェック
-        If gudt項目Data(15).mintCopyFlag = 1 Then
+        If gudt項目Data(C_レジ).mintCopyFlag = 1 Then
             txtレジTo.Text = txtレジFrom.Text
             lblレジNmTo.Text = lblレジNmFrom.Text
         End If
@@ -582,7 +582,7 @@ Partial Public Class mFrmプリント範囲
         If Not (mblnChk_Cancel Or txtレポートFrom.NnsErrValue) Then
 
             If txtレポートFrom.Text = Nothing Then
-                txtレポートFrom.Text = gudt項目Data(14).mlngInitFrom
+                txtレポートFrom.Text = gudt項目Data(C_レポート).mlngInitFrom
                 mblnERR_On = True ' 移動制御に対応(1998/8/8)
             End If
 
@@ -593,7 +593,7 @@ Partial Public Class mFrmプリント範囲
 
             ' The report row has no name label. Its copy depends on the copy flag alone, not on
             ' mblnFromTo.
-            If gudt項目Data(14).mintCopyFlag = 1 Then
+            If gudt項目Data(C_レポート).mintCopyFlag = 1 Then
                 txtレポートTo.Text = txtレポートFrom.Text
             End If
 Jump:
@@ -614,7 +614,7 @@ Jump:
         If Not (mblnChk_Cancel Or txtレポートTo.NnsErrValue) Then
 
             If txtレポートTo.Text = Nothing Then
-                txtレポートTo.Text = gudt項目Data(14).mlngInitTo
+                txtレポートTo.Text = gudt項目Data(C_レポート).mlngInitTo
                 mblnERR_On = True '移動制御(1997/05/22)
             End If
 
@@ -647,7 +647,7 @@ Jump:
         strName = ""
         ' As with the other lookups, a name is looked up only when mintFlag is 1. Returning
         ' through the function name gives the same result as Return.
-        If gudt項目Data(7).mintFlag = 1 Then
+        If gudt項目Data(C_仕入先).mintFlag = 1 Then
             Key(0) = intCd
             rowSIIRE = gdtbSiire.Rows.Find(Key)
             If rowSIIRE Is Nothing Then
@@ -668,7 +668,7 @@ Jump:
         If Not (mblnChk_Cancel Or txt仕入先From.NnsErrValue) Then
 
             If txt仕入先From.Text = Nothing Then
-                txt仕入先From.Text = gudt項目Data(7).mlngInitFrom
+                txt仕入先From.Text = gudt項目Data(C_仕入先).mlngInitFrom
                 lbl仕入先NmFrom.Text = fncSiire_Nm_Get(CInt(txt仕入先From.Text))
 
                 mblnERR_On = True '移動制御(1997/05/22)

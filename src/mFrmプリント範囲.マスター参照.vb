@@ -63,7 +63,7 @@ Partial Public Class mFrmプリント範囲
             If lngZ = 10 Then
                 ' Narrows by the department item's range only when that item is in use. With the
                 ' To box hidden, From is used as both ends.
-                If gudt項目Data(6).mintFlag = 1 Then
+                If gudt項目Data(C_部門).mintFlag = 1 Then
                     .mblnInCond1_Flag = True
                     .mstrInCond1_Name = Replace(lbl部門.Text, "*", "")
                     If txt部門To.Visible = False Then
@@ -90,7 +90,7 @@ Partial Public Class mFrmプリント範囲
                     Else
                         ' An unset category or department item passes 0 to 9999 with the flag
                         ' False.
-                        If gudt項目Data(5).mintFlag = 0 Then
+                        If gudt項目Data(C_分類).mintFlag = 0 Then
                             .mblnInCond1_Flag = False
                             .mlngInCond1_From = 0
                             .mlngInCond1_To = 9999
@@ -106,7 +106,7 @@ Partial Public Class mFrmプリント範囲
                             End If
                         End If
 
-                        If gudt項目Data(6).mintFlag = 0 Then
+                        If gudt項目Data(C_部門).mintFlag = 0 Then
                             .mblnInCond2_Flag = False
                             .mlngInCond2_From = 0
                             .mlngInCond2_To = 9999
@@ -134,26 +134,26 @@ Partial Public Class mFrmプリント範囲
             End If
 
             If lngZ = 30 Then
-                If gudt項目Data(8).mintFlag = 0 Then
+                If gudt項目Data(C_メーカー).mintFlag = 0 Then
                     ' With the maker item unset, the condition covers 0 to 999999999, so nothing
                     ' is excluded.
                     .mblnInCond1_Flag = True
-                    .mstrInCond1_Name = Replace(gudt項目Data(8).mstrName, "*", "")
+                    .mstrInCond1_Name = Replace(gudt項目Data(C_メーカー).mstrName, "*", "")
                     .mlngInCond1_From = 0
                     .mlngInCond1_To = 999999999
                 Else
                     ' A single maker code goes with the flag False. That happens when the item has
                     ' no To box or when From equals To. An unset maker item and a real span both
                     ' go with the flag True.
-                    If gudt項目Data(8).mintToTxtFlag = 0 OrElse _
+                    If gudt項目Data(C_メーカー).mintToTxtFlag = 0 OrElse _
                        CInt(txtメーカーFrom.Text) = CInt(txtメーカーTo.Text) Then
                         .mblnInCond1_Flag = False
-                        .mstrInCond1_Name = Replace(gudt項目Data(8).mstrName, "*", "")
+                        .mstrInCond1_Name = Replace(gudt項目Data(C_メーカー).mstrName, "*", "")
                         .mlngInCond1_From = CInt(txtメーカーFrom.Text)
                         .mlngInCond1_To = CInt(txtメーカーFrom.Text)
                     Else
                         .mblnInCond1_Flag = True
-                        .mstrInCond1_Name = Replace(gudt項目Data(8).mstrName, "*", "")
+                        .mstrInCond1_Name = Replace(gudt項目Data(C_メーカー).mstrName, "*", "")
                         .mlngInCond1_From = CInt(txtメーカーFrom.Text)
                         .mlngInCond1_To = CInt(txtメーカーTo.Text)
                     End If
@@ -185,7 +185,7 @@ Partial Public Class mFrmプリント範囲
                             Case 17 ' From  
                                 txt商品From.Text = Format(gFrmMT2_Syohn_Get.mlngOutCD, "#############0")
                                 lbl商品NmFrom.Text = gFrmMT2_Syohn_Get.mstrOutNM
-                                If gudt項目Data(9).mintCopyFlag = 1 Then
+                                If gudt項目Data(C_商品).mintCopyFlag = 1 Then
                                     txt商品To.Text = txt商品From.Text
                                     lbl商品NmTo.Text = lbl商品NmFrom.Text
                                 End If
@@ -206,7 +206,7 @@ Partial Public Class mFrmプリント範囲
                     If lngZ = 5 Then
                         ' Master 5 narrows by the category item's range when that item is in use.
                         ' This is set just before the dialog opens, after the store-scoped branch.
-                        If gudt項目Data(5).mintFlag = 1 Then
+                        If gudt項目Data(C_分類).mintFlag = 1 Then
                             .mblnInCond1_Flag = True
                             .mstrInCond1_Name = Replace(lbl分類.Text, "*", "")
                             If txt分類To.Visible = False Then
@@ -223,7 +223,7 @@ Partial Public Class mFrmプリント範囲
                     '無理に追加(2009/11/18)：売場中分類
                     If lngZ = 6 Then
                         ' Master 6 narrows by the large category range when item 4 is in use.
-                        If gudt項目Data(4).mintFlag = 1 Then
+                        If gudt項目Data(C_大分).mintFlag = 1 Then
                             .mblnInCond1_Flag = True
                             .mstrInCond1_Name = Replace(lbl大分類.Text, "*", "")
                             If txt大分類To.Visible = False Then
@@ -256,7 +256,7 @@ Partial Public Class mFrmプリント範囲
                                 ' With the copy flag set, picking a From code fills the To side
                                 ' too, so one choice covers a one-value range. The To cases never
                                 ' copy back to From.
-                                If gudt項目Data(1).mintCopyFlag = 1 Then
+                                If gudt項目Data(C_店舗).mintCopyFlag = 1 Then
                                     txt店舗To.Text = txt店舗From.Text
                                     lbl店舗NmTo.Text = lbl店舗NmFrom.Text
                                 End If
@@ -271,7 +271,7 @@ Partial Public Class mFrmプリント範囲
                             Case 7
                                 txt大分類From.Text = Format(.mlngOutCD, "####0")
                                 lbl大分類NmFrom.Text = .mstrOutNM
-                                If gudt項目Data(4).mintCopyFlag = 1 Then
+                                If gudt項目Data(C_大分).mintCopyFlag = 1 Then
                                     txt大分類To.Text = txt大分類From.Text
                                     lbl大分類NmTo.Text = lbl大分類NmFrom.Text
                                 End If
@@ -284,7 +284,7 @@ Partial Public Class mFrmプリント範囲
                             Case 9
                                 txt分類From.Text = Format(.mlngOutCD, "####0")
                                 lbl分類NmFrom.Text = .mstrOutNM
-                                If gudt項目Data(5).mintCopyFlag = 1 Then
+                                If gudt項目Data(C_分類).mintCopyFlag = 1 Then
                                     txt分類To.Text = txt分類From.Text
                                     lbl分類NmTo.Text = lbl分類NmFrom.Text
                                 End If
@@ -297,7 +297,7 @@ Partial Public Class mFrmプリント範囲
                             Case 11
                                 txt部門From.Text = Format(.mlngOutCD, "####0")
                                 lbl部門NmFrom.Text = .mstrOutNM
-                                If gudt項目Data(6).mintCopyFlag = 1 Then
+                                If gudt項目Data(C_部門).mintCopyFlag = 1 Then
                                     txt部門To.Text = txt部門From.Text
                                     lbl部門NmTo.Text = lbl部門NmFrom.Text
                                 End If
@@ -310,7 +310,7 @@ Partial Public Class mFrmプリント範囲
                             Case 13
                                 txt仕入先From.Text = Format(.mlngOutCD, "######0")
                                 lbl仕入先NmFrom.Text = .mstrOutNM
-                                If gudt項目Data(7).mintCopyFlag = 1 Then
+                                If gudt項目Data(C_仕入先).mintCopyFlag = 1 Then
                                     txt仕入先To.Text = txt仕入先From.Text
                                     lbl仕入先NmTo.Text = lbl仕入先NmFrom.Text
                                 End If
@@ -323,7 +323,7 @@ Partial Public Class mFrmプリント範囲
                             Case 15
                                 txtメーカーFrom.Text = Format(.mlngOutCD, "#########0")
                                 lblメーカーNmFrom.Text = .mstrOutNM
-                                If gudt項目Data(8).mintCopyFlag = 1 Then
+                                If gudt項目Data(C_メーカー).mintCopyFlag = 1 Then
                                     txtメーカーTo.Text = txtメーカーFrom.Text
                                     lblメーカーNmTo.Text = lblメーカーNmFrom.Text
                                 End If
@@ -335,7 +335,7 @@ Partial Public Class mFrmプリント範囲
                             Case 17 ' From  
                                 txt商品From.Text = Format(.mlngOutCD, "#############0")
                                 lbl商品NmFrom.Text = .mstrOutNM
-                                If gudt項目Data(9).mintCopyFlag = 1 Then
+                                If gudt項目Data(C_商品).mintCopyFlag = 1 Then
                                     txt商品To.Text = txt商品From.Text
                                     lbl商品NmTo.Text = lbl商品NmFrom.Text
                                 End If
@@ -348,7 +348,7 @@ Partial Public Class mFrmプリント範囲
                             Case 19
                                 txt得意先From.Text = Format(.mlngOutCD, "#############0")
                                 lbl得意先NmFrom.Text = .mstrOutNM
-                                If gudt項目Data(10).mintCopyFlag = 1 Then
+                                If gudt項目Data(C_得意先).mintCopyFlag = 1 Then
                                     txt得意先To.Text = txt得意先From.Text
                                     lbl得意先NmTo.Text = lbl得意先NmFrom.Text
                                 End If
@@ -361,7 +361,7 @@ Partial Public Class mFrmプリント範囲
                             Case 21
                                 txt担当者From.Text = Format(.mlngOutCD, "#############0")
                                 lbl担当者NmFrom.Text = .mstrOutNM
-                                If gudt項目Data(11).mintCopyFlag = 1 Then
+                                If gudt項目Data(C_担当者).mintCopyFlag = 1 Then
                                     txt担当者To.Text = txt担当者From.Text
                                     lbl担当者NmTo.Text = lbl担当者NmFrom.Text
                                 End If
@@ -374,7 +374,7 @@ Partial Public Class mFrmプリント範囲
                             Case 23
                                 txtクラスFrom.Text = Format(.mlngOutCD, "####0")
                                 lblクラスNmFrom.Text = .mstrOutNM
-                                If gudt項目Data(12).mintCopyFlag = 1 Then
+                                If gudt項目Data(C_クラス).mintCopyFlag = 1 Then
                                     txtクラスTo.Text = txtクラスFrom.Text
                                     lblクラスNmTo.Text = lblクラスNmFrom.Text
                                 End If
@@ -387,7 +387,7 @@ Partial Public Class mFrmプリント範囲
                             Case 29                         'レジＦ発番
                                 txtレジFrom.Text = Format(.mlngOutCD, "####0")
                                 lblレジNmFrom.Text = .mstrOutNM
-                                If gudt項目Data(15).mintCopyFlag = 1 _
+                                If gudt項目Data(C_レジ).mintCopyFlag = 1 _
                                 Then
                                     txtレジTo.Text = txtレジFrom.Text
                                     lblレジNmTo.Text = lblレジNmFrom.Text
@@ -405,7 +405,7 @@ Partial Public Class mFrmプリント範囲
                                 txtメーカーFrom.Text = Format(.mlngOutCD, "########0")
                                 txt品番From.Text = .mstrOutCD
                                 lbl品番NmFrom.Text = .mstrOutNM
-                                If gudt項目Data(16).mintCopyFlag = 1 Then
+                                If gudt項目Data(C_品番).mintCopyFlag = 1 Then
                                     txt品番to.Text = txt品番From.Text
                                     lbl品番NmTo.Text = lbl品番NmFrom.Text
                                 End If
@@ -419,7 +419,7 @@ Partial Public Class mFrmプリント範囲
                             Case 33     'カラー
                                 txtカラーFrom.Text = Format(.mlngOutCD, "####0")
                                 lblカラーNmFrom.Text = .mstrOutNM
-                                If gudt項目Data(17).mintCopyFlag = 1 Then
+                                If gudt項目Data(C_カラー).mintCopyFlag = 1 Then
                                     txtカラーTo.Text = txtカラーFrom.Text
                                     lblカラーNmTo.Text = lblカラーNmFrom.Text
                                 End If
@@ -432,7 +432,7 @@ Partial Public Class mFrmプリント範囲
                             Case 35     'サイズ
                                 txtサイズFrom.Text = Format(.mlngOutCD, "####0")
                                 lblサイズNmFrom.Text = .mstrOutNM
-                                If gudt項目Data(18).mintCopyFlag = 1 Then
+                                If gudt項目Data(C_サイズ).mintCopyFlag = 1 Then
                                     txtサイズTo.Text = txtサイズFrom.Text
                                     lblサイズNmTo.Text = lblサイズNmFrom.Text
                                 End If
@@ -445,7 +445,7 @@ Partial Public Class mFrmプリント範囲
                             Case 37
                                 txt季節From.Text = Format(.mlngOutCD, "####0")
                                 lbl季節NmFrom.Text = .mstrOutNM
-                                If gudt項目Data(19).mintCopyFlag = 1 Then
+                                If gudt項目Data(C_季節).mintCopyFlag = 1 Then
                                     txt季節To.Text = txt季節From.Text
                                     lbl季節NmTo.Text = lbl季節NmFrom.Text
                                 End If
@@ -457,7 +457,7 @@ Partial Public Class mFrmプリント範囲
                             Case 53
                                 txt店舗１From.Text = Format(.mlngOutCD, "####0")
                                 lbl店舗１NmFrom.Text = .mstrOutNM
-                                If gudt項目Data(27).mintCopyFlag = 1 Then
+                                If gudt項目Data(C_店舗１).mintCopyFlag = 1 Then
                                     txt店舗１To.Text = txt店舗１From.Text
                                     lbl店舗１NmTo.Text = lbl店舗１NmFrom.Text
                                 End If
@@ -469,7 +469,7 @@ Partial Public Class mFrmプリント範囲
                             Case 55
                                 txtテンダーFrom.Text = Format(.mlngOutCD, "####0")
                                 lblテンダーNmFrom.Text = .mstrOutNM
-                                If gudt項目Data(28).mintCopyFlag = 1 Then
+                                If gudt項目Data(C_テンダー).mintCopyFlag = 1 Then
                                     txtテンダーTo.Text = txtテンダーFrom.Text
                                     lblテンダーNmTo.Text = lblテンダーNmFrom.Text
                                 End If
@@ -520,10 +520,10 @@ Partial Public Class mFrmプリント範囲
 
         ' This check passes when the store item flag is 1 or negative. It fails for 0 and for any
         ' value above 1.
-        If gudt項目Data(1).mintFlag <> 0 AndAlso gudt項目Data(1).mintFlag <= 1 Then
+        If gudt項目Data(C_店舗).mintFlag <> 0 AndAlso gudt項目Data(C_店舗).mintFlag <= 1 Then
             ' The From store alone is taken when the processing store is not 99999, or when the
             ' store item has no To box.
-            If gintIni処理店舗 <> 99999 Or gudt項目Data(1).mintToTxtFlag = 0 Then
+            If gintIni処理店舗 <> 99999 Or gudt項目Data(C_店舗).mintToTxtFlag = 0 Then
                 FncSyohn_Home_Chk = True
                 ' The store is written to gFrmMs_Get before returning True. On False, the value
                 ' from an earlier call is left in place.

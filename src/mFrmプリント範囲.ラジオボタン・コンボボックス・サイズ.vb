@@ -412,7 +412,7 @@ Partial Public Class mFrmプリント範囲
         cbo年月To.Visible = False
 
         ' Name labels change only when mintNoteFlag is 0; otherwise they keep their state.
-        If gudt項目Data(2).mintNoteFlag = 0 Then
+        If gudt項目Data(C_年月).mintNoteFlag = 0 Then
             lbl年月NmFrom.Visible = False
             lbl年月NmTo.Visible = False
         End If
@@ -426,7 +426,7 @@ Partial Public Class mFrmプリント範囲
         txt日付To.Visible = False
         cbo日付To.Visible = False
         ' Single-date mode shows only the From date name label.
-        If gudt項目Data(3).mintNoteFlag = 0 Then
+        If gudt項目Data(C_日付).mintNoteFlag = 0 Then
             lbl日付NmFrom.Visible = True
             lbl日付NmTo.Visible = False
         End If
@@ -460,7 +460,7 @@ Partial Public Class mFrmプリント範囲
         txt年月To.Visible = True
         cbo年月To.Visible = True
 
-        If gudt項目Data(2).mintNoteFlag = 0 Then
+        If gudt項目Data(C_年月).mintNoteFlag = 0 Then
             lbl年月NmFrom.Visible = True
             lbl年月NmTo.Visible = True
         End If
@@ -473,7 +473,7 @@ Partial Public Class mFrmプリント範囲
 
         txt日付To.Visible = True
         cbo日付To.Visible = True
-        If gudt項目Data(3).mintNoteFlag = 0 Then
+        If gudt項目Data(C_日付).mintNoteFlag = 0 Then
             lbl日付NmFrom.Visible = True
             lbl日付NmTo.Visible = True
         End If
@@ -490,7 +490,7 @@ Partial Public Class mFrmプリント範囲
         ' when mintToTxtFlag is 0.
         Call subSYyyyMm_To_SDate()
         ' When mintToTxtFlag is not 0, To keeps what it held.
-        If gudt項目Data(2).mintToTxtFlag = 0 Then
+        If gudt項目Data(C_年月).mintToTxtFlag = 0 Then
             txt年月To.Text = txt年月From.Text
         End If
         Call subEYyyyMm_To_EDate()
@@ -504,7 +504,7 @@ Partial Public Class mFrmプリント範囲
     Public Sub subコンボボックスデータ設定()
 
         '店舗
-        If gudt項目Data(1).mintFlag = 1 Then
+        If gudt項目Data(C_店舗).mintFlag = 1 Then
             If gintDispSort_03 = 1 Then
                 Call SubCboBox_Sort(gdtbTenpo)
             End If
@@ -518,7 +518,7 @@ Partial Public Class mFrmプリント範囲
         End If
 
         '大分類
-        If gudt項目Data(4).mintFlag = 1 Then
+        If gudt項目Data(C_大分).mintFlag = 1 Then
             If gintDispSort_07 = 1 Then
                 Call SubCboBox_Sort(gdtbDbnri)
             End If
@@ -530,7 +530,7 @@ Partial Public Class mFrmプリント範囲
         End If
 
         '分類
-        If gudt項目Data(5).mintFlag = 1 Then
+        If gudt項目Data(C_分類).mintFlag = 1 Then
             If gintDispSort_06 = 1 Then
                 Call SubCboBox_Sort(gdtbBunri)
             End If
@@ -542,7 +542,7 @@ Partial Public Class mFrmプリント範囲
         End If
 
         '部門
-        If gudt項目Data(6).mintFlag = 1 Then
+        If gudt項目Data(C_部門).mintFlag = 1 Then
             If gintDispSort_05 = 1 Then
                 Call SubCboBox_Sort(gdtbBumon)
             End If
@@ -554,7 +554,7 @@ Partial Public Class mFrmプリント範囲
         End If
 
         '仕入先
-        If gudt項目Data(7).mintFlag = 1 Then
+        If gudt項目Data(C_仕入先).mintFlag = 1 Then
             If gintDispSort_08 = 1 Then
                 Call SubCboBox_Sort(gdtbSiire)
             End If
@@ -566,7 +566,7 @@ Partial Public Class mFrmプリント範囲
         End If
 
         'メーカー
-        If gudt項目Data(8).mintFlag = 1 Then
+        If gudt項目Data(C_メーカー).mintFlag = 1 Then
             If gintDispSort_09 = 1 Then
                 Call SubCboBox_Sort(gdtbMaker)
             End If
@@ -578,7 +578,7 @@ Partial Public Class mFrmプリント範囲
         End If
 
         '担当者
-        If gudt項目Data(11).mintFlag = 1 Then
+        If gudt項目Data(C_担当者).mintFlag = 1 Then
             If gintDispSort_14 = 1 Then
                 Call SubCboBox_Sort(gdtbTanto)
             End If
@@ -590,7 +590,7 @@ Partial Public Class mFrmプリント範囲
         End If
 
         '得意先
-        If gudt項目Data(10).mintFlag = 1 Then
+        If gudt項目Data(C_得意先).mintFlag = 1 Then
             If gintDispSort_22 = 1 Then
                 Call SubCboBox_Sort(gdtbKmf)
             End If
@@ -602,7 +602,7 @@ Partial Public Class mFrmプリント範囲
         End If
 
         'クラス
-        If gudt項目Data(12).mintFlag = 1 Then
+        If gudt項目Data(C_クラス).mintFlag = 1 Then
             If gintDispSort_23 = 1 Then
                 Call SubCboBox_Sort(gdtbClass)
             End If
@@ -614,7 +614,7 @@ Partial Public Class mFrmプリント範囲
         End If
 
         'カラー
-        If gudt項目Data(17).mintFlag = 1 Then
+        If gudt項目Data(C_カラー).mintFlag = 1 Then
             If gintDispSort_1308 = 1 Then
                 Call SubCboBox_Sort(gdtbColor)
             End If
@@ -626,7 +626,7 @@ Partial Public Class mFrmプリント範囲
         End If
 
         'サイズ
-        If gudt項目Data(18).mintFlag = 1 Then
+        If gudt項目Data(C_サイズ).mintFlag = 1 Then
             If gintDispSort_1306 = 1 Then
                 Call SubCboBox_Sort(gdtbSize)
             End If
@@ -638,7 +638,7 @@ Partial Public Class mFrmプリント範囲
         End If
 
         '季節
-        If gudt項目Data(19).mintFlag = 1 Then
+        If gudt項目Data(C_季節).mintFlag = 1 Then
             ' Season is the only list that is always reordered: by name when the flag is 1,
             ' otherwise by code descending.
             If gintDispSort_1303 = 1 Then
@@ -660,10 +660,10 @@ Partial Public Class mFrmプリント範囲
         ' Item 27 exists only when the array has at least 28 entries; shorter arrays skip this
         ' block instead of throwing.
         If gudt項目Data.Length > 27 Then
-            If gudt項目Data(27).mintFlag = 1 Then
+            If gudt項目Data(C_店舗１).mintFlag = 1 Then
                 ' If item 1 already sorted gdtbTenpo above, the table is bound as it is: sorting
                 ' again would clear the table that the item 1 boxes are still bound to.
-                If gintDispSort_03 = 1 And gudt項目Data(1).mintFlag <> 1 Then
+                If gintDispSort_03 = 1 And gudt項目Data(C_店舗).mintFlag <> 1 Then
                     Call SubCboBox_Sort(gdtbTenpo)
                 End If
                 cbo店舗１from.DataSource = gdtbTenpo
@@ -675,7 +675,7 @@ Partial Public Class mFrmプリント範囲
         End If
 
         If gudt項目Data.Length > 28 Then
-            If gudt項目Data(28).mintFlag = 1 Then
+            If gudt項目Data(C_テンダー).mintFlag = 1 Then
                 ' The tender list is bound in its loaded order and is never sorted.
                 cboテンダーFrom.DataSource = gdtbTender
                 cboテンダーFrom.DisplayMember = "NM"
@@ -688,7 +688,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     Private Sub subGdtbSyohn_To_cbo商品()
-        If gudt項目Data(9).mintFlag = 1 Then
+        If gudt項目Data(C_商品).mintFlag = 1 Then
             If gintDispSort_10 = 1 Then
                 Call SubCboBox_Sort(gdtbSyohn)
             End If
@@ -700,7 +700,7 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
     Private Sub subGdtbRegmf_To_cboレジ()
-        If gudt項目Data(15).mintFlag = 1 Then
+        If gudt項目Data(C_レジ).mintFlag = 1 Then
             If gintDispSort_04 = 1 Then
                 Call SubCboBox_Sort(gdtbRegmf)
             End If
@@ -779,7 +779,7 @@ Partial Public Class mFrmプリント範囲
 
         fncSize_Nm_Get = ""
 
-        If gudt項目Data(18).mintFlag <> 1 Then
+        If gudt項目Data(C_サイズ).mintFlag <> 1 Then
             Exit Function
         End If
 
@@ -812,7 +812,7 @@ Partial Public Class mFrmプリント範囲
             ' An empty box takes the From default and raises mblnERR_On, so callers can tell a
             ' default from a typed code.
             If txtサイズFrom.Text = Nothing Then
-                txtサイズFrom.Text = CStr(gudt項目Data(18).mlngInitFrom)
+                txtサイズFrom.Text = CStr(gudt項目Data(C_サイズ).mlngInitFrom)
                 ' CInt is applied to the text, and the result widens to Long for the lookup.
                 lblサイズNmFrom.Text = fncSize_Nm_Get(CInt(txtサイズFrom.Text))
                 mblnERR_On = True

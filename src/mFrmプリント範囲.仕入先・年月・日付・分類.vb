@@ -18,7 +18,7 @@ Partial Public Class mFrmプリント範囲
                 ' An empty To is replaced by the configured initial value before the name lookup
                 ' and the range check. This means the To side of the comparison below is never
                 ' empty.
-                txt仕入先To.Text = gudt項目Data(7).mlngInitTo   'NULLの場合は初期値に置き換え
+                txt仕入先To.Text = gudt項目Data(C_仕入先).mlngInitTo   'NULLの場合は初期値に置き換え
 
                 lbl仕入先NmTo.Text = fncSiire_Nm_Get(txt仕入先To.Text)                        '名称取得
 
@@ -57,7 +57,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub txt仕入先From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt仕入先From.KeyDown
         ' Enter or Home on a From box only raises a request. The From LostFocus handler copies
         ' From to To and then clears the flag.
-        If gudt項目Data(7).mintCopyFlag <> 1 Then Exit Sub
+        If gudt項目Data(C_仕入先).mintCopyFlag <> 1 Then Exit Sub
         If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Home Then
             If txt仕入先From.Text = vbNullString Then Exit Sub
             ' An entry of "0" never asks for From to be copied to To.
@@ -68,11 +68,11 @@ Partial Public Class mFrmプリント範囲
     End Sub
     Private Sub lbl仕入先_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl仕入先.MouseClick
         '自由選択
-        If gudt項目Data(7).mintFlag = 10 Or gudt項目Data(7).mintFlag = 11 Then
+        If gudt項目Data(C_仕入先).mintFlag = 10 Or gudt項目Data(C_仕入先).mintFlag = 11 Then
             Sub仕入先自由選択()
         Else
             ' When To is not shown as a text box, the tag is set to 13 and Subタグ処理 is run.
-            If gudt項目Data(7).mintToTxtFlag = 0 Then
+            If gudt項目Data(C_仕入先).mintToTxtFlag = 0 Then
                 Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
                 Me.ActiveControl.Tag = 13
                 Subタグ処理()
@@ -83,21 +83,21 @@ Partial Public Class mFrmプリント範囲
     Private Sub cbo仕入先From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo仕入先from.DropDown
         ' The combo is widened only while its list is open. It is shrunk back to a 20 by 20 button
         ' when the list closes.
-        cbo仕入先from.SetBounds(gudt項目Data(7).mintPosX + C_Left_A, gudt項目Data(7).mintPosY, C_ComboBoxWidth, 20)
+        cbo仕入先from.SetBounds(gudt項目Data(C_仕入先).mintPosX + C_Left_A, gudt項目Data(C_仕入先).mintPosY, C_ComboBoxWidth, 20)
         cbo仕入先from.MaxDropDownItems = 10                 ' 版内のアイテリスト数を設定
     End Sub
     Private Sub cbo仕入先From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo仕入先from.DropDownClosed
         ' C_Left_B places the collapsed button at a different offset from the open list.
-        cbo仕入先from.SetBounds(gudt項目Data(7).mintPosX + C_Left_B, gudt項目Data(7).mintPosY, 20, 20)
+        cbo仕入先from.SetBounds(gudt項目Data(C_仕入先).mintPosX + C_Left_B, gudt項目Data(C_仕入先).mintPosY, 20, 20)
         cbo仕入先from.Refresh()
         txt仕入先To.Focus()
     End Sub
     Private Sub cbo仕入先To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo仕入先To.DropDown
-        cbo仕入先To.SetBounds(gudt項目Data(7).mintPosX + C_Left_D, gudt項目Data(7).mintPosY, C_ComboBoxWidth, 20)
+        cbo仕入先To.SetBounds(gudt項目Data(C_仕入先).mintPosX + C_Left_D, gudt項目Data(C_仕入先).mintPosY, C_ComboBoxWidth, 20)
         cbo仕入先To.MaxDropDownItems = 10                   '版内のアイテリスト数を設定
     End Sub
     Private Sub cbo仕入先To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo仕入先To.DropDownClosed
-        cbo仕入先To.SetBounds(gudt項目Data(7).mintPosX + C_Left_E, gudt項目Data(7).mintPosY, 20, 20)
+        cbo仕入先To.SetBounds(gudt項目Data(C_仕入先).mintPosX + C_Left_E, gudt項目Data(C_仕入先).mintPosY, 20, 20)
         cbo仕入先To.Refresh()
         txt仕入先To.Focus()
         ' SelectNextControl moves focus past the To box after the list closes.
@@ -117,7 +117,7 @@ Partial Public Class mFrmプリント範囲
         ' 13 is the same number that the label click puts into Tag before Subタグ処理.
         RaiseEvent Frmプリント範囲_TxtIn(13)
 
-        If gudt項目Data(7).mintCopyFlag = 1 Then
+        If gudt項目Data(C_仕入先).mintCopyFlag = 1 Then
             ' With copying enabled, picking a From supplier also fills To, so a single code
             ' becomes a range of one.
             txt仕入先To.Text = txt仕入先From.Text                       '仕入先コード
@@ -164,7 +164,7 @@ Partial Public Class mFrmプリント範囲
 
                 mblnERR_On = True               '推移メッセージ制御
             Else
-                If gudt項目Data(2).mintToTxtFlag = 0 Then
+                If gudt項目Data(C_年月).mintToTxtFlag = 0 Then
                     txt年月To.Text = txt年月From.Text
                 End If
 
@@ -174,7 +174,7 @@ Partial Public Class mFrmプリント範囲
             ' This runs after the default is filled in, so txt日付From is always computed from a
             ' non-empty month.
             Call subSYyyyMm_To_SDate()
-            If gudt項目Data(2).mintToTxtFlag = 0 Then
+            If gudt項目Data(C_年月).mintToTxtFlag = 0 Then
                 txt年月To.Text = txt年月From.Text
                 Call subEYyyyMm_To_EDate()
             End If
@@ -192,7 +192,7 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
     Private Sub txt年月From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt年月From.KeyDown
-        If gudt項目Data(2).mintCopyFlag <> 1 Then Exit Sub
+        If gudt項目Data(C_年月).mintCopyFlag <> 1 Then Exit Sub
         If e.KeyCode = Keys.Enter Then
             If txt年月From.Text <> vbNullString Then
                 If IsDate(Format(CInt(Replace(txt年月From.Text, "/", "")) * 100 + 1, "0000/00/00")) Then
@@ -251,7 +251,7 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
     Private Sub lbl年月_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl年月.MouseClick
-        If gudt項目Data(2).mintToTxtFlag <> 1 Then
+        If gudt項目Data(C_年月).mintToTxtFlag <> 1 Then
             If IsDate(Format(CInt(Replace(txt年月From.Text, "/", "")) * 100 + 1, "0000/00/00")) Then
                 mcl_NotUse.SelectionEnd = Format(CInt(Replace(txt年月From.Text, "/", "")) * 100 + 1, "0000/00/00")
             Else
@@ -332,7 +332,7 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
     Private Sub txt日付From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt日付From.KeyDown
-        If gudt項目Data(3).mintCopyFlag <> 1 Then Exit Sub
+        If gudt項目Data(C_日付).mintCopyFlag <> 1 Then Exit Sub
         If e.KeyCode = Keys.Enter Then
             If txt日付From.Text <> vbNullString Then
                 ' A date that strips down to 0 does not ask for the copy.
@@ -390,7 +390,7 @@ Partial Public Class mFrmプリント範囲
         Subタグ処理()
     End Sub
     Private Sub lbl日付_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl日付.MouseClick
-        If gudt項目Data(3).mintToTxtFlag <> 1 Then
+        If gudt項目Data(C_日付).mintToTxtFlag <> 1 Then
             If IsDate(txt日付From.Text) Then
                 mcl_NotUse.SelectionEnd = txt日付From.Text
             Else
@@ -419,7 +419,7 @@ Partial Public Class mFrmプリント範囲
         '@ 変数初期化
         fncBunri_Nm_Get = ""
 
-        If gudt項目Data(5).mintFlag <> 1 Then Exit Function
+        If gudt項目Data(C_分類).mintFlag <> 1 Then Exit Function
 
         objKey(0) = intCd
         objData = gdtbBunri.Rows.Find(objKey)
@@ -439,7 +439,7 @@ Partial Public Class mFrmプリント範囲
             'Cancelボタンが押されている時は実行しない
         Else
             If (txt分類From.Text = vbNullString) Then
-                txt分類From.Text = gudt項目Data(5).mlngInitFrom   'NULLの場合は初期値に置き換え
+                txt分類From.Text = gudt項目Data(C_分類).mlngInitFrom   'NULLの場合は初期値に置き換え
 
                 ' CInt needs the initial value to be numeric text.
                 lbl分類NmFrom.Text = fncBunri_Nm_Get(CInt(txt分類From.Text))                        '名称取得
@@ -476,7 +476,7 @@ Partial Public Class mFrmプリント範囲
             'Cancelボタンが押されている時は実行しない
         Else
             If (txt分類To.Text = vbNullString) Then
-                txt分類To.Text = gudt項目Data(5).mlngInitTo   'NULLの場合は初期値に置き換え
+                txt分類To.Text = gudt項目Data(C_分類).mlngInitTo   'NULLの場合は初期値に置き換え
 
                 lbl分類NmTo.Text = fncBunri_Nm_Get(CInt(txt分類To.Text))                        '名称取得
 
@@ -510,7 +510,7 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
     Private Sub txt分類From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt分類From.KeyDown
-        If gudt項目Data(5).mintCopyFlag <> 1 Then Exit Sub
+        If gudt項目Data(C_分類).mintCopyFlag <> 1 Then Exit Sub
         If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Home Then
             If txt分類From.Text = vbNullString Then Exit Sub
             If (txt分類From.Text <> "0") Then
@@ -519,7 +519,7 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
     Private Sub lbl分類_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl分類.MouseClick
-        If gudt項目Data(5).mintToTxtFlag <> 1 Then
+        If gudt項目Data(C_分類).mintToTxtFlag <> 1 Then
             Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
             Me.ActiveControl.Tag = 9
             Subタグ処理()
@@ -527,20 +527,20 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
     Private Sub cbo分類From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo分類From.DropDown
-        cbo分類from.SetBounds(gudt項目Data(5).mintPosX + C_Left_A, gudt項目Data(5).mintPosY, C_ComboBoxWidth, 20)
+        cbo分類from.SetBounds(gudt項目Data(C_分類).mintPosX + C_Left_A, gudt項目Data(C_分類).mintPosY, C_ComboBoxWidth, 20)
         cbo分類from.MaxDropDownItems = 10                 ' 版内のアイテリスト数を設定
     End Sub
     Private Sub cbo分類From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo分類From.DropDownClosed
-        cbo分類from.SetBounds(gudt項目Data(5).mintPosX + C_Left_B, gudt項目Data(5).mintPosY, 20, 20)
+        cbo分類from.SetBounds(gudt項目Data(C_分類).mintPosX + C_Left_B, gudt項目Data(C_分類).mintPosY, 20, 20)
         cbo分類from.Refresh()
         txt分類To.Focus()
     End Sub
     Private Sub cbo分類To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo分類To.DropDown
-        cbo分類To.SetBounds(gudt項目Data(5).mintPosX + C_Left_D, gudt項目Data(5).mintPosY, C_ComboBoxWidth, 20)
+        cbo分類To.SetBounds(gudt項目Data(C_分類).mintPosX + C_Left_D, gudt項目Data(C_分類).mintPosY, C_ComboBoxWidth, 20)
         cbo分類To.MaxDropDownItems = 10                   '版内のアイテリスト数を設定
     End Sub
     Private Sub cbo分類To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo分類To.DropDownClosed
-        cbo分類To.SetBounds(gudt項目Data(5).mintPosX + C_Left_E, gudt項目Data(5).mintPosY, 20, 20)
+        cbo分類To.SetBounds(gudt項目Data(C_分類).mintPosX + C_Left_E, gudt項目Data(C_分類).mintPosY, 20, 20)
         cbo分類To.Refresh()
         cbo分類To.Focus()
         ' Focus is set on the combo first so that SelectNextControl starts from it.
@@ -559,7 +559,7 @@ Partial Public Class mFrmプリント範囲
         SubBUNRI_To_BUMON_From()
         ' With copying enabled, picking a From category also fills To, so a single code becomes a
         ' range of one.
-        If gudt項目Data(5).mintCopyFlag = 1 Then
+        If gudt項目Data(C_分類).mintCopyFlag = 1 Then
             txt分類To.Text = txt分類From.Text
             lbl分類NmTo.Text = lbl分類NmFrom.Text
         End If

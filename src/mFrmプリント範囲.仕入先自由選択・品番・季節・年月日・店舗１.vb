@@ -12,26 +12,26 @@ Partial Public Class mFrmプリント範囲
     Dim i As Integer
 
     ' Free selection runs only for flags 10 and 11; any other value leaves the label unchanged.
-    If (gudt項目Data(7).mintFlag = 10 Or gudt項目Data(7).mintFlag = 11) Then
+    If (gudt項目Data(C_仕入先).mintFlag = 10 Or gudt項目Data(C_仕入先).mintFlag = 11) Then
 
       Frm = gFrm仕入選択
       Frm.gobjcommDB = gobjCommDB
-      Frm.mint仕入先選択 = gudt項目Data(7).mintFlag
+      Frm.mint仕入先選択 = gudt項目Data(C_仕入先).mintFlag
       Frm.mstr名称 = Replace(Replace(lbl仕入先.Text, "*", ""), ":", "")
 
       ' The group range is passed only when item 5 is active. With no To box (mintToTxtFlag 0) the
       ' From value bounds both ends. CType throws on empty or non-numeric text.
-      If (gudt項目Data(5).mintFlag = 1) Then
+      If (gudt項目Data(C_分類).mintFlag = 1) Then
         Frm.mintGroup_S = CType(txt分類From.Text, Integer)
-        If (gudt項目Data(5).mintToTxtFlag = 0) Then
+        If (gudt項目Data(C_分類).mintToTxtFlag = 0) Then
           Frm.mintGroup_E = CType(txt分類From.Text, Integer)
         Else
           Frm.mintGroup_E = CType(txt分類To.Text, Integer)
         End If
       End If
 
-      Frm.mintSiire_S = CInt(gudt項目Data(7).mlngInitFrom)
-      Frm.mintSiire_E = CInt(gudt項目Data(7).mlngInitTo)
+      Frm.mintSiire_S = CInt(gudt項目Data(C_仕入先).mlngInitFrom)
+      Frm.mintSiire_E = CInt(gudt項目Data(C_仕入先).mlngInitTo)
       Frm.gobjcommDB.mbln起動終了No_Log = True
       Frm.ShowDialog()
 
@@ -115,7 +115,7 @@ Partial Public Class mFrmプリント範囲
     End If
 
     If txt品番From.Text = Nothing Then
-      txt品番From.Text = gudt項目Data(16).mstrInitFrom
+      txt品番From.Text = gudt項目Data(C_品番).mstrInitFrom
       ' The maker text is converted to Integer implicitly under Option Strict Off, so it must hold
       ' a number.
       lbl品番NmFrom.Text = fncHINBAN_Nm_Get(txtメーカーFrom.Text, txt品番From.Text)
@@ -154,7 +154,7 @@ LostFoucs_Exit:
     End If
 
     If txt品番to.Text = Nothing Then
-      txt品番to.Text = gudt項目Data(16).mstrInitTo
+      txt品番to.Text = gudt項目Data(C_品番).mstrInitTo
       lbl品番NmTo.Text = fncHINBAN_Nm_Get(txtメーカーTo.Text, txt品番to.Text)
       mblnERR_On = True 'これを入れないと底が抜ける
     Else
@@ -172,7 +172,7 @@ LostFoucs_Exit:
   ''' LostFocus. An empty or "0" value never arms it.
   ''' </summary>
   Private Sub txt品番From_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txt品番From.KeyDown
-    If gudt項目Data(16).mintCopyFlag = 1 Then
+    If gudt項目Data(C_品番).mintCopyFlag = 1 Then
       If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Home Then
 
         If txt品番From.Text() = Nothing Then
@@ -189,7 +189,7 @@ LostFoucs_Exit:
   End Sub
 
   Private Sub lbl品番_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles lbl品番.MouseClick
-    If gudt項目Data(16).mintToTxtFlag = 1 Then
+    If gudt項目Data(C_品番).mintToTxtFlag = 1 Then
     Else
       Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
       Me.ActiveControl.Tag = 31
@@ -226,7 +226,7 @@ LostFoucs_Exit:
     ' Rows.Find searches by primary key, so gdtbKisetu must have one on the code column. No match,
     ' or a flag other than 1, returns "".
     fncKisetu_Nm_Get = ""
-    If gudt項目Data(19).mintFlag = 1 Then
+    If gudt項目Data(C_季節).mintFlag = 1 Then
       drwSerch(0) = intCd
       drwFind = gdtbKisetu.Rows.Find(drwSerch)
       If drwFind Is Nothing Then Exit Function
@@ -251,7 +251,7 @@ LostFoucs_Exit:
     End If
 
     If txt季節From.Text = Nothing Then
-      txt季節From.Text = gudt項目Data(19).mlngInitFrom
+      txt季節From.Text = gudt項目Data(C_季節).mlngInitFrom
       lbl季節NmFrom.Text = fncKisetu_Nm_Get(CInt(txt季節From.Text))
       mblnERR_On = True '底が抜ける
     Else
@@ -289,7 +289,7 @@ LostFoucs_Exit:
     End If
 
     If txt季節To.Text = Nothing Then
-      txt季節To.Text = gudt項目Data(19).mlngInitTo
+      txt季節To.Text = gudt項目Data(C_季節).mlngInitTo
       lbl季節NmTo.Text = fncKisetu_Nm_Get(CInt(txt季節To.Text))
       mblnERR_On = True 'これを入れないと底が抜ける
     Else
@@ -322,7 +322,7 @@ LostFoucs_Exit:
   End Sub
 
   Private Sub txt季節From_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txt季節From.KeyDown
-    If gudt項目Data(19).mintCopyFlag = 1 Then
+    If gudt項目Data(C_季節).mintCopyFlag = 1 Then
       If e.KeyCode = Keys.Enter Then
         If txt季節From.Text() = Nothing Then
           Exit Sub
@@ -338,10 +338,10 @@ LostFoucs_Exit:
   Private Sub lbl季節_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles lbl季節.MouseClick
     ' Flags 10 and 11 open the multi-select dialog; otherwise the picker opens only when there is
     ' no separate To box.
-    If gudt項目Data(19).mintFlag = 10 Or gudt項目Data(19).mintFlag = 11 Then
+    If gudt項目Data(C_季節).mintFlag = 10 Or gudt項目Data(C_季節).mintFlag = 11 Then
       Call Sub季節自由選択()
     Else
-      If gudt項目Data(19).mintToTxtFlag = 0 Then
+      If gudt項目Data(C_季節).mintToTxtFlag = 0 Then
         Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
         Me.ActiveControl.Tag = 37
         subタグ処理()
@@ -353,23 +353,23 @@ LostFoucs_Exit:
   Private Sub cbo季節From_DropDown(ByVal sender As Object, ByVal e As EventArgs) Handles cbo季節From.DropDown
     ' While open, the combo is widened to C_ComboBoxWidth; on close it shrinks back to a 20x20
     ' button beside the text box.
-    Me.cbo季節From.SetBounds(gudt項目Data(19).mintPosX + C_Left_A, gudt項目Data(19).mintPosY, C_ComboBoxWidth, 20)
+    Me.cbo季節From.SetBounds(gudt項目Data(C_季節).mintPosX + C_Left_A, gudt項目Data(C_季節).mintPosY, C_ComboBoxWidth, 20)
     Me.cbo季節From.MaxDropDownItems = 10
   End Sub
 
   Private Sub cbo季節From_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs) Handles cbo季節From.DropDownClosed
-    Me.cbo季節From.SetBounds(gudt項目Data(19).mintPosX + C_Left_B, gudt項目Data(19).mintPosY, 20, 20)
+    Me.cbo季節From.SetBounds(gudt項目Data(C_季節).mintPosX + C_Left_B, gudt項目Data(C_季節).mintPosY, 20, 20)
     Me.cbo季節From.Refresh()
     txt季節To.Focus()
   End Sub
 
   Private Sub cbo季節To_DropDown(ByVal sender As Object, ByVal e As EventArgs) Handles cbo季節To.DropDown
-    Me.cbo季節To.SetBounds(gudt項目Data(19).mintPosX + C_Left_D, gudt項目Data(19).mintPosY, C_ComboBoxWidth, 20)
+    Me.cbo季節To.SetBounds(gudt項目Data(C_季節).mintPosX + C_Left_D, gudt項目Data(C_季節).mintPosY, C_ComboBoxWidth, 20)
     Me.cbo季節To.MaxDropDownItems = 10
   End Sub
 
   Private Sub cbo季節To_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs) Handles cbo季節To.DropDownClosed
-    Me.cbo季節To.SetBounds(gudt項目Data(19).mintPosX + C_Left_E, gudt項目Data(19).mintPosY, 20, 20)
+    Me.cbo季節To.SetBounds(gudt項目Data(C_季節).mintPosX + C_Left_E, gudt項目Data(C_季節).mintPosY, 20, 20)
     Me.cbo季節To.Refresh()
     txt季節To.Focus()
     ' After a To pick, focus goes to the To box and then on to the next control.
@@ -386,7 +386,7 @@ LostFoucs_Exit:
     lbl季節NmFrom.Text = CStr(drwKisetu("NM"))
     ' A committed pick copies to To at once when copying is on, without the Enter step the text
     ' box needs.
-    If gudt項目Data(19).mintCopyFlag = 1 Then
+    If gudt項目Data(C_季節).mintCopyFlag = 1 Then
       txt季節To.Text = txt季節From.Text
       lbl季節NmTo.Text = lbl季節NmFrom.Text
     End If
@@ -408,10 +408,10 @@ LostFoucs_Exit:
 
     Frm = gFrm季節選択
     Frm.gobjcommDB = gobjCommDB
-    Frm.mint季節選択 = gudt項目Data(19).mintFlag
+    Frm.mint季節選択 = gudt項目Data(C_季節).mintFlag
     Frm.mstr名称 = Replace(Replace(lbl季節.Text, "*", ""), ":", "")
-    Frm.mintKisetu_S = CInt(gudt項目Data(19).mlngInitFrom)
-    Frm.mintKisetu_E = CInt(gudt項目Data(19).mlngInitTo)
+    Frm.mintKisetu_S = CInt(gudt項目Data(C_季節).mlngInitFrom)
+    Frm.mintKisetu_E = CInt(gudt項目Data(C_季節).mlngInitTo)
     Frm.gobjcommDB.mbln起動終了No_Log = True
     Frm.ShowDialog()
 
@@ -476,7 +476,7 @@ LostFoucs_Exit:
   End Sub
 
   Private Sub txt年月日From_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txt年月日From.KeyDown
-    If gudt項目Data(20).mintCopyFlag = 1 Then
+    If gudt項目Data(C_年月日).mintCopyFlag = 1 Then
       If e.KeyCode = Keys.Enter Then
         If (txt年月日From.Text() = Nothing) Then
           Exit Sub
@@ -544,7 +544,7 @@ LostFoucs_Exit:
 
   Private Sub lbl年月日_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles lbl年月日.MouseClick
 
-    If gudt項目Data(20).mintToTxtFlag = 1 Then
+    If gudt項目Data(C_年月日).mintToTxtFlag = 1 Then
     Else
       If IsDate(txt年月日From.Text) Then
         mcl_NotUse.SelectionEnd = CDate(txt年月日From.Text)
@@ -576,7 +576,7 @@ LostFoucs_Exit:
 
     fncTenpo1_Nm_Get = ""
     ' Store names are looked up for any positive flag, while seasons need exactly 1.
-    If gudt項目Data(27).mintFlag > 0 Then
+    If gudt項目Data(C_店舗１).mintFlag > 0 Then
       drwSerch(0) = intCd
       drwFind = gdtbTenpo.Rows.Find(drwSerch)
       If drwFind Is Nothing Then Exit Function
@@ -597,7 +597,7 @@ LostFoucs_Exit:
     End If
 
     If txt店舗１From.Text = Nothing Then
-      txt店舗１From.Text = gudt項目Data(27).mlngInitFrom
+      txt店舗１From.Text = gudt項目Data(C_店舗１).mlngInitFrom
       lbl店舗１NmFrom.Text = fncTenpo1_Nm_Get(txt店舗１From.Text)
       mblnERR_On = True 'これを入れないと底が抜ける
     Else
@@ -631,7 +631,7 @@ LostFoucs_Exit:
     End If
 
     If txt店舗１To.Text = Nothing Then
-      txt店舗１To.Text = gudt項目Data(27).mlngInitTo
+      txt店舗１To.Text = gudt項目Data(C_店舗１).mlngInitTo
       lbl店舗１NmTo.Text = fncTenpo1_Nm_Get(txt店舗１To.Text)
       txt店舗１To.Focus()
       mblnERR_On = True 'これを入れないと底が抜ける
@@ -660,7 +660,7 @@ LostFoucs_Exit:
   End Sub
 
   Private Sub txt店舗１From_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txt店舗１From.KeyDown
-    If gudt項目Data(27).mintCopyFlag = 1 Then
+    If gudt項目Data(C_店舗１).mintCopyFlag = 1 Then
       If e.KeyCode = Keys.Enter Then
         If txt店舗１From.Text() = Nothing Then
           Exit Sub
@@ -674,10 +674,10 @@ LostFoucs_Exit:
   End Sub
 
   Private Sub lbl店舗１_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles lbl店舗１.MouseClick
-    If gudt項目Data(27).mintFlag = 10 Or gudt項目Data(27).mintFlag = 11 Then
+    If gudt項目Data(C_店舗１).mintFlag = 10 Or gudt項目Data(C_店舗１).mintFlag = 11 Then
       Call Sub店舗１自由選択()
     Else
-      If gudt項目Data(27).mintToTxtFlag = 0 Then
+      If gudt項目Data(C_店舗１).mintToTxtFlag = 0 Then
         Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
         Me.ActiveControl.Tag = 53
         subタグ処理()
@@ -687,23 +687,23 @@ LostFoucs_Exit:
   End Sub
 
   Private Sub cbo店舗１From_DropDown(ByVal sender As Object, ByVal e As EventArgs) Handles cbo店舗１from.DropDown
-    Me.cbo店舗１from.SetBounds(gudt項目Data(27).mintPosX + C_Left_A, gudt項目Data(27).mintPosY, C_ComboBoxWidth, 20)
+    Me.cbo店舗１from.SetBounds(gudt項目Data(C_店舗１).mintPosX + C_Left_A, gudt項目Data(C_店舗１).mintPosY, C_ComboBoxWidth, 20)
     Me.cbo店舗１from.MaxDropDownItems = 10
   End Sub
 
   Private Sub cbo店舗１From_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs) Handles cbo店舗１from.DropDownClosed
-    Me.cbo店舗１from.SetBounds(gudt項目Data(27).mintPosX + C_Left_B, gudt項目Data(27).mintPosY, 20, 20)
+    Me.cbo店舗１from.SetBounds(gudt項目Data(C_店舗１).mintPosX + C_Left_B, gudt項目Data(C_店舗１).mintPosY, 20, 20)
     Me.cbo店舗１from.Refresh()
     txt店舗１To.Focus()
   End Sub
 
   Private Sub cbo店舗１To_DropDown(ByVal sender As Object, ByVal e As EventArgs) Handles cbo店舗１To.DropDown
-    Me.cbo店舗１To.SetBounds(gudt項目Data(27).mintPosX + C_Left_D, gudt項目Data(27).mintPosY, C_ComboBoxWidth, 20)
+    Me.cbo店舗１To.SetBounds(gudt項目Data(C_店舗１).mintPosX + C_Left_D, gudt項目Data(C_店舗１).mintPosY, C_ComboBoxWidth, 20)
     Me.cbo店舗１To.MaxDropDownItems = 10
   End Sub
 
   Private Sub cbo店舗１To_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs) Handles cbo店舗１To.DropDownClosed
-    Me.cbo店舗１To.SetBounds(gudt項目Data(27).mintPosX + C_Left_E, gudt項目Data(27).mintPosY, 20, 20)
+    Me.cbo店舗１To.SetBounds(gudt項目Data(C_店舗１).mintPosX + C_Left_E, gudt項目Data(C_店舗１).mintPosY, 20, 20)
     Me.cbo店舗１To.Refresh()
     txt店舗１To.Focus()
     Call Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
@@ -717,7 +717,7 @@ LostFoucs_Exit:
     txt店舗１From.Text = Format(CInt(drwTENPO("CD")), "####0")
     lbl店舗１NmFrom.Text = CStr(drwTENPO("NM"))
 
-    If gudt項目Data(27).mintCopyFlag = 1 Then
+    If gudt項目Data(C_店舗１).mintCopyFlag = 1 Then
       txt店舗１To.Text = txt店舗１From.Text
       lbl店舗１NmTo.Text = lbl店舗１NmFrom.Text
     End If

@@ -72,7 +72,7 @@ Partial Public Class mFrmプリント範囲
         ' product, with store 0.
         If gintIni処理店舗 = 99999 Then
 
-            If CInt(txt店舗From.Text) = CInt(txt店舗To.Text) And gudt項目Data(1).mintFlag = 1 Then
+            If CInt(txt店舗From.Text) = CInt(txt店舗To.Text) And gudt項目Data(C_店舗).mintFlag = 1 Then
                 '単一店舗の場合
                 objSyohn.mintTenpo = txt店舗From.Text
                 objSyohn.mlngCd = lngCd
@@ -124,7 +124,7 @@ Partial Public Class mFrmプリント範囲
         ' reset below.
         If Not (mblnChk_Cancel = True Or txt商品From.NnsErrValue) Then
             If txt商品From.Text = Nothing Then
-                txt商品From.Text = gudt項目Data(9).mlngInitFrom
+                txt商品From.Text = gudt項目Data(C_商品).mlngInitFrom
                 lbl商品NmFrom.Text = fncSyohn_Nm_Get(txt商品From.Text)
                 ' Filling in a default for an empty field also sets mblnERR_On, the same as a
                 ' range error does.
@@ -169,7 +169,7 @@ Partial Public Class mFrmプリント範囲
         mconCONTROL = Me.ActiveControl
         If Not (mblnChk_Cancel = True Or txt商品To.NnsErrValue) Then
             If txt商品To.Text = Nothing Then
-                txt商品To.Text = gudt項目Data(9).mlngInitTo     'UPD 2010/03/04
+                txt商品To.Text = gudt項目Data(C_商品).mlngInitTo     'UPD 2010/03/04
                 lbl商品NmTo.Text = fncSyohn_Nm_Get((txt商品To.Text))
                 mblnERR_On = True   'ADD 2005/03/16
             Else
@@ -207,7 +207,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub txt商品From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt商品From.KeyDown
         ' Pressing Enter only arms the From-to-To copy. The copy itself happens in LostFocus, and
         ' only when item 9's copy flag is 1 and From is neither empty nor "0".
-        If gudt項目Data(9).mintCopyFlag = 1 AndAlso e.KeyCode = Keys.Enter AndAlso txt商品From.Text <> Nothing AndAlso txt商品From.Text <> "0" Then
+        If gudt項目Data(C_商品).mintCopyFlag = 1 AndAlso e.KeyCode = Keys.Enter AndAlso txt商品From.Text <> Nothing AndAlso txt商品From.Text <> "0" Then
             mblnFromTo = True
         End If
     End Sub
@@ -215,7 +215,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub lbl商品_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl商品.MouseClick
         ' The label click only acts when item 9's mintToTxtFlag is not 1. The control's Tag is set
         ' before subタグ処理 runs.
-        If gudt項目Data(9).mintToTxtFlag <> 1 Then
+        If gudt項目Data(C_商品).mintToTxtFlag <> 1 Then
             Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
             Me.ActiveControl.Tag = 17   'UPD 2010/03/04
             subタグ処理()
@@ -228,12 +228,12 @@ Partial Public Class mFrmプリント範囲
         subGdtbSyohn_To_cbo商品()
         ' While open, the combo is widened to C_ComboBoxWidth. On close it is shrunk back to 20 by
         ' 20 at a different offset.
-        Cbo商品From.SetBounds(gudt項目Data(9).mintPosX + C_Left_A, gudt項目Data(9).mintPosY, C_ComboBoxWidth, 20)
+        Cbo商品From.SetBounds(gudt項目Data(C_商品).mintPosX + C_Left_A, gudt項目Data(C_商品).mintPosY, C_ComboBoxWidth, 20)
         Cbo商品From.MaxDropDownItems = 10
     End Sub
 
     Private Sub cbo商品From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cbo商品From.DropDownClosed
-        Cbo商品From.SetBounds(gudt項目Data(9).mintPosX + C_Left_B, gudt項目Data(9).mintPosY, 20, 20)
+        Cbo商品From.SetBounds(gudt項目Data(C_商品).mintPosX + C_Left_B, gudt項目Data(C_商品).mintPosY, 20, 20)
         Cbo商品From.Refresh()
         ' After a From selection, entry continues in the To text box.
         txt商品To.Focus()
@@ -242,12 +242,12 @@ Partial Public Class mFrmプリント範囲
     Private Sub cbo商品To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo商品To.DropDown
         subgdtbSyohn_Nm_Get条件()
         subGdtbSyohn_To_cbo商品()
-        cbo商品To.SetBounds(gudt項目Data(9).mintPosX + C_Left_D, gudt項目Data(9).mintPosY, C_ComboBoxWidth, 20)
+        cbo商品To.SetBounds(gudt項目Data(C_商品).mintPosX + C_Left_D, gudt項目Data(C_商品).mintPosY, C_ComboBoxWidth, 20)
         cbo商品To.MaxDropDownItems = 10
     End Sub
 
     Private Sub cbo商品To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo商品To.DropDownClosed
-        cbo商品To.SetBounds(gudt項目Data(9).mintPosX + C_Left_E, gudt項目Data(9).mintPosY, 20, 20)
+        cbo商品To.SetBounds(gudt項目Data(C_商品).mintPosX + C_Left_E, gudt項目Data(C_商品).mintPosY, 20, 20)
         ' Focus is placed on To and then moved to the next tab stop, wrapping if needed, so
         ' closing the To combo leaves the cursor past txt商品To.
         cbo商品To.Refresh()
@@ -273,7 +273,7 @@ Partial Public Class mFrmプリント範囲
 
         ' Choosing from the combo copies to the To side at once when item 9's copy flag is 1, with
         ' no Enter needed.
-        If gudt項目Data(9).mintCopyFlag = 1 Then
+        If gudt項目Data(C_商品).mintCopyFlag = 1 Then
             txt商品To.Text = txt商品From.Text
             lbl商品NmTo.Text = lbl商品NmFrom.Text
         End If
@@ -295,7 +295,7 @@ Partial Public Class mFrmプリント範囲
         If Not (mblnChk_Cancel = True Or txt委託From.NnsErrValue) Then
             If txt委託From.Text = Nothing Then
                 'ADD 2017/09/05 START --------------------------------------------------------------------------
-                txt委託From.Text = gudt項目Data(13).mlngInitFrom
+                txt委託From.Text = gudt項目Data(C_委託).mlngInitFrom
                 mblnERR_On = True   'ADD 2005/03/16
                 'ADD 2017/09/05 E N D --------------------------------------------------------------------------
 
@@ -304,7 +304,7 @@ Partial Public Class mFrmプリント範囲
 
             'ADD 2017/09/05 START --------------------------------------------------------------------------
             If CInt(txt委託From.Text) <> 0 Then
-                If gudt項目Data(13).mintCopyFlag = 1 Then
+                If gudt項目Data(C_委託).mintCopyFlag = 1 Then
                     txt委託To.Text = txt委託From.Text
                 End If
             End If
@@ -326,7 +326,7 @@ Partial Public Class mFrmプリント範囲
         If Not (mblnChk_Cancel = True Or txt委託To.NnsErrValue) Then
             If txt委託To.Text = Nothing Then
                 'ADD 2017/09/05 START --------------------------------------------------------------------------
-                txt委託To.Text = gudt項目Data(13).mlngInitTo     'UPD 2010/03/04
+                txt委託To.Text = gudt項目Data(C_委託).mlngInitTo     'UPD 2010/03/04
                 mblnERR_On = True   'ADD 2005/03/16
             End If
 
@@ -403,7 +403,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub txt年月日２From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt年月日２From.KeyDown
         ' An all-zero date such as "0000/00/00" becomes 0 once the slashes are removed, so it
         ' never arms the copy.
-        If gudt項目Data(21).mintCopyFlag = 1 AndAlso e.KeyCode = Keys.Enter AndAlso txt年月日２From.Text <> Nothing AndAlso CInt(Replace(txt年月日２From.Text, "/", "")) <> 0 Then
+        If gudt項目Data(C_年月日２).mintCopyFlag = 1 AndAlso e.KeyCode = Keys.Enter AndAlso txt年月日２From.Text <> Nothing AndAlso CInt(Replace(txt年月日２From.Text, "/", "")) <> 0 Then
             mblnFromTo = True
         End If
     End Sub
@@ -463,7 +463,7 @@ Partial Public Class mFrmプリント範囲
     ''' </summary>
     Private Sub lbl年月日２_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl年月日２.MouseClick
 
-        If gudt項目Data(21).mintToTxtFlag <> 1 Then
+        If gudt項目Data(C_年月日２).mintToTxtFlag <> 1 Then
             If IsDate(txt年月日２From.Text) = True Then
                 mcl_NotUse.SelectionEnd = txt年月日２From.Text
             Else
@@ -525,7 +525,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     Private Sub txt年月日３From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt年月日３From.KeyDown
-        If gudt項目Data(22).mintCopyFlag = 1 AndAlso e.KeyCode = Keys.Enter AndAlso txt年月日３From.Text <> Nothing AndAlso CInt(Replace(txt年月日３From.Text, "/", "")) <> 0 Then
+        If gudt項目Data(C_年月日３).mintCopyFlag = 1 AndAlso e.KeyCode = Keys.Enter AndAlso txt年月日３From.Text <> Nothing AndAlso CInt(Replace(txt年月日３From.Text, "/", "")) <> 0 Then
             mblnFromTo = True
         End If
     End Sub
@@ -580,7 +580,7 @@ Partial Public Class mFrmプリント範囲
 
     Private Sub lbl年月日３_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl年月日３.MouseClick
 
-        If gudt項目Data(22).mintToTxtFlag <> 1 Then
+        If gudt項目Data(C_年月日３).mintToTxtFlag <> 1 Then
             If IsDate(txt年月日３From.Text) = True Then
                 mcl_NotUse.SelectionEnd = txt年月日３From.Text
             Else
@@ -638,7 +638,7 @@ Partial Public Class mFrmプリント範囲
 
     End Sub
     Private Sub txt年月日４From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt年月日４From.KeyDown
-        If gudt項目Data(23).mintCopyFlag = 1 AndAlso e.KeyCode = Keys.Enter AndAlso txt年月日４From.Text <> Nothing AndAlso CInt(Replace(txt年月日４From.Text, "/", "")) <> 0 Then
+        If gudt項目Data(C_年月日４).mintCopyFlag = 1 AndAlso e.KeyCode = Keys.Enter AndAlso txt年月日４From.Text <> Nothing AndAlso CInt(Replace(txt年月日４From.Text, "/", "")) <> 0 Then
             mblnFromTo = True
         End If
     End Sub

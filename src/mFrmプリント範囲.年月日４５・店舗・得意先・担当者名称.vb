@@ -23,7 +23,7 @@ Partial Public Class mFrmプリント範囲
     '２００７／０１／２３　売単価入力要求⑱
     Private Sub lbl年月日４_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl年月日４.MouseClick
         ' When mintToTxtFlag is 1, the click leaves the calendar and tag unchanged.
-        If (gudt項目Data(23).mintToTxtFlag <> 1) Then
+        If (gudt項目Data(C_年月日４).mintToTxtFlag <> 1) Then
             If IsDate(txt年月日４From.Text) Then
                 mcl_NotUse.SelectionEnd = CDate(txt年月日４From.Text)
             Else
@@ -104,7 +104,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     Private Sub txt年月日５From_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt年月日５From.KeyDown
-        If gudt項目Data(24).mintCopyFlag = 1 Then
+        If gudt項目Data(C_年月日５).mintCopyFlag = 1 Then
             If e.KeyCode = Keys.Enter Then
                 If txt年月日５From.Text = vbNullString Then
                     Exit Sub
@@ -187,7 +187,7 @@ Partial Public Class mFrmプリント範囲
 
     '２００７／０１／２３　売単価入力要求⑱
     Private Sub lbl年月日５_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl年月日５.MouseClick
-        If (gudt項目Data(24).mintToTxtFlag <> 1) Then
+        If (gudt項目Data(C_年月日５).mintToTxtFlag <> 1) Then
             If IsDate(txt年月日５From.Text) Then
                 mcl_NotUse.SelectionEnd = CDate(txt年月日５From.Text)
             Else
@@ -221,7 +221,7 @@ Partial Public Class mFrmプリント範囲
         Dim drwkSNAME As DataRow
 
         fncTenpo_Nm_Get = ""
-        If gudt項目Data(1).mintFlag > 0 Then
+        If gudt項目Data(C_店舗).mintFlag > 0 Then
             row(0) = intCd
             drwkSNAME = gdtbTenpo.Rows.Find(row)
             If Not drwkSNAME Is Nothing Then
@@ -249,7 +249,7 @@ Partial Public Class mFrmプリント範囲
             If txt店舗From.Text = vbNullString Then
                 ' An empty code is refilled with the configured initial value, and its name is
                 ' looked up again from that value.
-                txt店舗From.Text = gudt項目Data(1).mlngInitFrom
+                txt店舗From.Text = gudt項目Data(C_店舗).mlngInitFrom
                 lbl店舗NmFrom.Text = fncTenpo_Nm_Get(txt店舗From.Text)
 
                 mblnERR_On = True
@@ -291,7 +291,7 @@ Partial Public Class mFrmプリント範囲
         Else
 
             If txt店舗To.Text = vbNullString Then
-                txt店舗To.Text = gudt項目Data(1).mlngInitTo
+                txt店舗To.Text = gudt項目Data(C_店舗).mlngInitTo
                 lbl店舗NmTo.Text = fncTenpo_Nm_Get(txt店舗To.Text)
                 txt店舗To.Focus()
                 mblnERR_On = True
@@ -331,7 +331,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub txt店舗From_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt店舗From.KeyDown
         ' Enter sets up the copy only when copying is on for this item and the code is neither
         ' empty nor "0".
-        If gudt項目Data(1).mintCopyFlag = 1 Then
+        If gudt項目Data(C_店舗).mintCopyFlag = 1 Then
             If e.KeyCode = Keys.Enter Then
                 If txt店舗From.Text = vbNullString Then
                     Exit Sub
@@ -353,10 +353,10 @@ Partial Public Class mFrmプリント範囲
         ' does nothing.
         If gintIni処理店舗 = 99999 Then
             ' Flags 10 and 11 open the multi-store picker instead of the tagged lookup.
-            If gudt項目Data(1).mintFlag = 10 Or gudt項目Data(1).mintFlag = 11 Then      '自由選択ボタン使用時
+            If gudt項目Data(C_店舗).mintFlag = 10 Or gudt項目Data(C_店舗).mintFlag = 11 Then      '自由選択ボタン使用時
                 Call Sub店舗自由選択()
             Else
-                If gudt項目Data(1).mintToTxtFlag = 0 Then      'テキスト有り時
+                If gudt項目Data(C_店舗).mintToTxtFlag = 0 Then      'テキスト有り時
                     Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
                     Me.ActiveControl.Tag = 1      '選択コード=店舗
                     Call subタグ処理()
@@ -371,13 +371,13 @@ Partial Public Class mFrmプリント範囲
     Private Sub cbo店舗From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗From.DropDown
         ' While the list is open the combo is widened to C_ComboBoxWidth at offset C_Left_A.
         ' When closed it shrinks back to a 20x20 button at C_Left_B.
-        cbo店舗From.SetBounds(gudt項目Data(1).mintPosX + C_Left_A, gudt項目Data(1).mintPosY, C_ComboBoxWidth, 20)       '20071122変更
+        cbo店舗From.SetBounds(gudt項目Data(C_店舗).mintPosX + C_Left_A, gudt項目Data(C_店舗).mintPosY, C_ComboBoxWidth, 20)       '20071122変更
         cbo店舗From.MaxDropDownItems = 10       '09.02.16
     End Sub
 
     '２００７／０２／０７
     Private Sub cbo店舗From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗From.DropDownClosed
-        cbo店舗From.SetBounds(gudt項目Data(1).mintPosX + C_Left_B, gudt項目Data(1).mintPosY, 20, 20)     '20071122変更
+        cbo店舗From.SetBounds(gudt項目Data(C_店舗).mintPosX + C_Left_B, gudt項目Data(C_店舗).mintPosY, 20, 20)     '20071122変更
         cbo店舗From.Refresh()
         ' Closing the From list moves focus to the To text box.
         txt店舗To.Focus()
@@ -385,13 +385,13 @@ Partial Public Class mFrmプリント範囲
 
     '２００７／０２／０７
     Private Sub cbo店舗To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗To.DropDown
-        cbo店舗To.SetBounds(gudt項目Data(1).mintPosX + C_Left_D, gudt項目Data(1).mintPosY, C_ComboBoxWidth, 20)       '20071122変更
+        cbo店舗To.SetBounds(gudt項目Data(C_店舗).mintPosX + C_Left_D, gudt項目Data(C_店舗).mintPosY, C_ComboBoxWidth, 20)       '20071122変更
         cbo店舗To.MaxDropDownItems = 10       '09.02.16
     End Sub
 
     '２００７／０２／０７
     Private Sub cbo店舗To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗To.DropDownClosed
-        cbo店舗To.SetBounds(gudt項目Data(1).mintPosX + C_Left_E, gudt項目Data(1).mintPosY, 20, 20)     '20071122変更
+        cbo店舗To.SetBounds(gudt項目Data(C_店舗).mintPosX + C_Left_E, gudt項目Data(C_店舗).mintPosY, 20, 20)     '20071122変更
         cbo店舗To.Refresh()
         txt店舗To.Focus()
         ' Focus goes to the To text box first, so SelectNextControl moves on to the control
@@ -412,7 +412,7 @@ Partial Public Class mFrmプリント範囲
         lbl店舗NmFrom.Text = dataRow.Item("NM")
 
         '２００７／０２／０７　自動複写処理
-        If gudt項目Data(1).mintCopyFlag = 1 Then
+        If gudt項目Data(C_店舗).mintCopyFlag = 1 Then
             txt店舗To.Text = txt店舗From.Text
             lbl店舗NmTo.Text = lbl店舗NmFrom.Text
         End If
@@ -447,13 +447,13 @@ Partial Public Class mFrmプリント範囲
         W_FRM = gFrm店舗選択
         With W_FRM
             .gobjcommDB = gobjCommDB                                        'クラスの受け渡し
-            .mint店舗選択 = gudt項目Data(1).mintFlag          '各帳票設計内容配列
+            .mint店舗選択 = gudt項目Data(C_店舗).mintFlag          '各帳票設計内容配列
             ' Asterisks and colons are removed from the label caption for the picker title, so
             ' "*店舗:" becomes "店舗".
             .mstr名称 = Replace(Replace(lbl店舗.Text, "*", ""), ":", "")
             'アクティブセル値を設定する
-            .mintTenpo_S = gudt項目Data(1).mlngInitFrom
-            .mintTenpo_E = gudt項目Data(1).mlngInitTo
+            .mintTenpo_S = gudt項目Data(C_店舗).mlngInitFrom
+            .mintTenpo_E = gudt項目Data(C_店舗).mlngInitTo
 
             .gobjcommDB.mbln起動終了No_Log = True
 
@@ -494,11 +494,11 @@ Partial Public Class mFrmプリント範囲
         W_FRM = gFrm店舗１選択
         With W_FRM
             .gobjcommDB = gobjCommDB                                        'クラスの受け渡し
-            .mint店舗選択 = gudt項目Data(27).mintFlag          '各帳票設計内容配列
+            .mint店舗選択 = gudt項目Data(C_店舗１).mintFlag          '各帳票設計内容配列
             .mstr名称 = Replace(Replace(lbl店舗１.Text, "*", ""), ":", "")
             'アクティブセル値を設定する
-            .mintTenpo_S = gudt項目Data(27).mlngInitFrom
-            .mintTenpo_E = gudt項目Data(27).mlngInitTo
+            .mintTenpo_S = gudt項目Data(C_店舗１).mlngInitFrom
+            .mintTenpo_E = gudt項目Data(C_店舗１).mlngInitTo
 
             .gobjcommDB.mbln起動終了No_Log = True
 
@@ -533,7 +533,7 @@ Partial Public Class mFrmプリント範囲
         ' Only mintFlag = 1 enables the lookup here, unlike the store lookup, which accepts
         ' any positive flag. Rows.Find needs a primary key on gdtbKmf.
         fnckmf_Nm_Get = ""
-        If gudt項目Data(10).mintFlag = 1 Then
+        If gudt項目Data(C_得意先).mintFlag = 1 Then
             row(0) = intCd
             drwkSNAME = gdtbKmf.Rows.Find(row)
             If Not drwkSNAME Is Nothing Then
@@ -559,7 +559,7 @@ Partial Public Class mFrmプリント範囲
         Else
 
             If txt得意先From.Text = vbNullString Then
-                txt得意先From.Text = gudt項目Data(10).mlngInitFrom
+                txt得意先From.Text = gudt項目Data(C_得意先).mlngInitFrom
                 lbl得意先NmFrom.Text = fnckmf_Nm_Get(txt得意先From.Text)
 
                 mblnERR_On = True
@@ -602,7 +602,7 @@ Partial Public Class mFrmプリント範囲
         Else
 
             If txt得意先To.Text = vbNullString Then
-                txt得意先To.Text = gudt項目Data(10).mlngInitTo
+                txt得意先To.Text = gudt項目Data(C_得意先).mlngInitTo
                 lbl得意先NmTo.Text = fnckmf_Nm_Get(txt得意先To.Text)
                 mblnERR_On = True
             Else
@@ -638,7 +638,7 @@ Partial Public Class mFrmプリント範囲
 
     '２００６／１１／２７
     Private Sub txt得意先From_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt得意先From.KeyDown
-        If gudt項目Data(10).mintCopyFlag = 1 Then
+        If gudt項目Data(C_得意先).mintCopyFlag = 1 Then
             If e.KeyCode = Keys.Enter Then
                 If txt得意先From.Text = vbNullString Then
                     Exit Sub
@@ -657,10 +657,10 @@ Partial Public Class mFrmプリント範囲
     Private Sub lbl得意先_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl得意先.MouseClick
 
         ' Unlike the store label, the customer label has no 99999 condition.
-        If gudt項目Data(10).mintFlag = 10 Or gudt項目Data(10).mintFlag = 11 Then      '自由選択ボタン使用時
+        If gudt項目Data(C_得意先).mintFlag = 10 Or gudt項目Data(C_得意先).mintFlag = 11 Then      '自由選択ボタン使用時
             Call Sub得意先自由選択()
         Else
-            If gudt項目Data(10).mintToTxtFlag = 0 Then      'テキスト有り時
+            If gudt項目Data(C_得意先).mintToTxtFlag = 0 Then      'テキスト有り時
                 Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
                 Me.ActiveControl.Tag = 19      '選択コード＝得意先
                 Call subタグ処理()
@@ -672,12 +672,12 @@ Partial Public Class mFrmプリント範囲
 
     '２００６／１１／２８
     Private Sub cbo得意先From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo得意先From.DropDown
-        cbo得意先From.SetBounds(gudt項目Data(10).mintPosX + C_Left_A, gudt項目Data(10).mintPosY, C_ComboBoxWidth, 20)       '幅開く
+        cbo得意先From.SetBounds(gudt項目Data(C_得意先).mintPosX + C_Left_A, gudt項目Data(C_得意先).mintPosY, C_ComboBoxWidth, 20)       '幅開く
         cbo得意先From.MaxDropDownItems = 10       '09.02.16
     End Sub
     '２００６／１１／２８
     Private Sub cbo得意先From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo得意先From.DropDownClosed
-        cbo得意先From.SetBounds(gudt項目Data(10).mintPosX + C_Left_B, gudt項目Data(10).mintPosY, 20, 20)     '幅狭く
+        cbo得意先From.SetBounds(gudt項目Data(C_得意先).mintPosX + C_Left_B, gudt項目Data(C_得意先).mintPosY, 20, 20)     '幅狭く
         cbo得意先From.Refresh()
         txt得意先To.Focus()
     End Sub
@@ -685,12 +685,12 @@ Partial Public Class mFrmプリント範囲
 
     '２００６／１１／２８
     Private Sub cbo得意先To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo得意先to.DropDown
-        cbo得意先to.SetBounds(gudt項目Data(10).mintPosX + C_Left_D, gudt項目Data(10).mintPosY, C_ComboBoxWidth, 20)       '幅開く
+        cbo得意先to.SetBounds(gudt項目Data(C_得意先).mintPosX + C_Left_D, gudt項目Data(C_得意先).mintPosY, C_ComboBoxWidth, 20)       '幅開く
         cbo得意先to.MaxDropDownItems = 10       '09.02.16
     End Sub
     '２００６／１１／２８
     Private Sub cbo得意先To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo得意先to.DropDownClosed
-        cbo得意先to.SetBounds(gudt項目Data(10).mintPosX + C_Left_E, gudt項目Data(10).mintPosY, 20, 20)     '幅狭く
+        cbo得意先to.SetBounds(gudt項目Data(C_得意先).mintPosX + C_Left_E, gudt項目Data(C_得意先).mintPosY, 20, 20)     '幅狭く
         cbo得意先to.Refresh()
         txt得意先To.Focus()
         Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
@@ -712,7 +712,7 @@ Partial Public Class mFrmプリント範囲
         RaiseEvent Frmプリント範囲_TxtIn(19)       '条件データコピーイベント
 
         '２００６／１１／２８　自動複写処理
-        If gudt項目Data(10).mintCopyFlag = 1 Then
+        If gudt項目Data(C_得意先).mintCopyFlag = 1 Then
             txt得意先To.Text = txt得意先From.Text
             lbl得意先NmTo.Text = lbl得意先NmFrom.Text
         End If
@@ -736,7 +736,7 @@ Partial Public Class mFrmプリント範囲
 
         ' Only mintFlag = 1 enables the lookup. Rows.Find needs a primary key on gdtbTanto.
         fncTanto_Nm_Get = ""
-        If gudt項目Data(11).mintFlag = 1 Then
+        If gudt項目Data(C_担当者).mintFlag = 1 Then
             row(0) = intCd
             drwkSNAME = gdtbTanto.Rows.Find(row)
             If Not drwkSNAME Is Nothing Then
@@ -760,7 +760,7 @@ Partial Public Class mFrmプリント範囲
         Else
 
             If txt担当者From.Text = vbNullString Then
-                txt担当者From.Text = gudt項目Data(11).mlngInitFrom
+                txt担当者From.Text = gudt項目Data(C_担当者).mlngInitFrom
                 lbl担当者NmFrom.Text = fncTanto_Nm_Get(txt担当者From.Text)
 
                 mblnERR_On = True
@@ -797,7 +797,7 @@ Partial Public Class mFrmプリント範囲
         Else
 
             If txt担当者To.Text = vbNullString Then
-                txt担当者To.Text = gudt項目Data(11).mlngInitTo
+                txt担当者To.Text = gudt項目Data(C_担当者).mlngInitTo
                 lbl担当者NmTo.Text = fncTanto_Nm_Get(txt担当者To.Text)
                 mblnERR_On = True
             Else

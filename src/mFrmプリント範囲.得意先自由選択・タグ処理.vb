@@ -22,19 +22,19 @@ Partial Public Class mFrmプリント範囲
         Dim Sstr As String
 
         '*  2000/12/20 Add Start ***********************************************
-        If ((gudt項目Data(10).mintFlag = 10) Or (gudt項目Data(10).mintFlag = 11)) Then
+        If ((gudt項目Data(C_得意先).mintFlag = 10) Or (gudt項目Data(C_得意先).mintFlag = 11)) Then
             '*  2000/12/20 Add End ***********************************************
 
             'コマンド実行
             With gFrm顧客選択
 
                 .gobjcommDB = gobjCommDB
-                .mint顧客選択 = gudt項目Data(10).mintFlag
+                .mint顧客選択 = gudt項目Data(C_得意先).mintFlag
                 ' The asterisk and colon markers are removed from the label before its text is
                 ' passed as the name.
                 .mstr名称 = Replace(Replace(lbl得意先.Text, "*", ""), ":", "")
-                .mlngKMF_S = gudt項目Data(10).mlngInitFrom
-                .mlngKMF_E = gudt項目Data(10).mlngInitTo
+                .mlngKMF_S = gudt項目Data(C_得意先).mlngInitFrom
+                .mlngKMF_E = gudt項目Data(C_得意先).mlngInitTo
                 .gobjcommDB.mbln起動終了No_Log = True
 
                 .ShowDialog()

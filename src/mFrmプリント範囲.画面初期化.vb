@@ -42,13 +42,13 @@ Partial Public Class mFrmプリント範囲
             cntTextBox(X).Text = ""
         Next
         'ユーザー初期値セット
-        If gudt項目Data(1).mintFlag > 0 Then
+        If gudt項目Data(C_店舗).mintFlag > 0 Then
             ' When the processing store is 99999, the store range comes from the saved defaults,
             ' and only for flag 1, 10 or 11. Any other store locks both ends to that store.
             If gintIni処理店舗 = 99999 Then
-                If gudt項目Data(1).mintFlag = 1 Or gudt項目Data(1).mintFlag = 10 Or gudt項目Data(1).mintFlag = 11 Then
-                    txt店舗From.Text = gudt項目Data(1).mlngInitFrom
-                    txt店舗To.Text = gudt項目Data(1).mlngInitTo
+                If gudt項目Data(C_店舗).mintFlag = 1 Or gudt項目Data(C_店舗).mintFlag = 10 Or gudt項目Data(C_店舗).mintFlag = 11 Then
+                    txt店舗From.Text = gudt項目Data(C_店舗).mlngInitFrom
+                    txt店舗To.Text = gudt項目Data(C_店舗).mlngInitTo
                     lbl店舗NmFrom.Text = fncTenpo_Nm_Get(txt店舗From.Text)
                     lbl店舗NmTo.Text = fncTenpo_Nm_Get(txt店舗To.Text)
                 End If
@@ -74,131 +74,131 @@ Partial Public Class mFrmプリント範囲
             .Fnc日付範囲取得()
             ' A saved From of 0 or a To of 999999 means "use the computed period". "0000/00" turns
             ' 202404 into "2024/04". CInt cannot overflow on six or eight digit values.
-            If CInt(gudt項目Data(2).mlngInitFrom) = 0 Then
+            If CInt(gudt項目Data(C_年月).mlngInitFrom) = 0 Then
                 txt年月From.Text = Format(.mintStart年月度, "0000/00")
             Else
-                txt年月From.Text = Format(CInt(gudt項目Data(2).mlngInitFrom), "0000/00")
+                txt年月From.Text = Format(CInt(gudt項目Data(C_年月).mlngInitFrom), "0000/00")
             End If
-            If CInt(gudt項目Data(2).mlngInitTo) = 999999 Then
+            If CInt(gudt項目Data(C_年月).mlngInitTo) = 999999 Then
                 txt年月To.Text = Format(.mintEnd年月度, "0000/00")
             Else
-                txt年月To.Text = Format(CInt(gudt項目Data(2).mlngInitTo), "0000/00")
+                txt年月To.Text = Format(CInt(gudt項目Data(C_年月).mlngInitTo), "0000/00")
             End If
         End With
         ' The To month is copied from the From month before subEYyyyMm_To_EDate runs, so that call
         ' sees the copied value.
-        If gudt項目Data(2).mintFlag = 1 Then
+        If gudt項目Data(C_年月).mintFlag = 1 Then
             Call subSYyyyMm_To_SDate()
-            If gudt項目Data(2).mintToTxtFlag = 0 Then
+            If gudt項目Data(C_年月).mintToTxtFlag = 0 Then
                 txt年月To.Text = txt年月From.Text
             End If
             Call subEYyyyMm_To_EDate()
         Else
             ' A saved From of 0 or a To of 99999999 falls back to gintSTART_Date. For example,
             ' 20240415 shows as "2024/04/15".
-            If CInt(gudt項目Data(3).mlngInitFrom) = 0 Then
+            If CInt(gudt項目Data(C_日付).mlngInitFrom) = 0 Then
                 txt日付From.Text = Format(gintSTART_Date, "0000/00/00")
             Else
-                txt日付From.Text = Format(CInt(gudt項目Data(3).mlngInitFrom), "0000/00/00")
+                txt日付From.Text = Format(CInt(gudt項目Data(C_日付).mlngInitFrom), "0000/00/00")
             End If
-            If CInt(gudt項目Data(3).mlngInitTo) = 99999999 Then
+            If CInt(gudt項目Data(C_日付).mlngInitTo) = 99999999 Then
                 txt日付To.Text = Format(gintSTART_Date, "0000/00/00")
             Else
-                txt日付To.Text = Format(CInt(gudt項目Data(3).mlngInitTo), "0000/00/00")
+                txt日付To.Text = Format(CInt(gudt項目Data(C_日付).mlngInitTo), "0000/00/00")
             End If
         End If
         ' With Option Strict Off, each Long default is turned into text here, so a saved 0 shows
         ' as "0", not as an empty box.
-        txt大分類From.Text = gudt項目Data(4).mlngInitFrom
-        txt大分類To.Text = gudt項目Data(4).mlngInitTo
-        txt分類From.Text = gudt項目Data(5).mlngInitFrom
-        txt分類To.Text = gudt項目Data(5).mlngInitTo
-        txt部門From.Text = gudt項目Data(6).mlngInitFrom
-        txt部門To.Text = gudt項目Data(6).mlngInitTo
-        txt仕入先From.Text = gudt項目Data(7).mlngInitFrom
-        txt仕入先To.Text = gudt項目Data(7).mlngInitTo
-        txtメーカーFrom.Text = gudt項目Data(8).mlngInitFrom
-        txtメーカーTo.Text = gudt項目Data(8).mlngInitTo
-        txt商品From.Text = gudt項目Data(9).mlngInitFrom
-        txt商品To.Text = gudt項目Data(9).mlngInitTo
-        txt得意先From.Text = gudt項目Data(10).mlngInitFrom
-        txt得意先To.Text = gudt項目Data(10).mlngInitTo
-        txt担当者From.Text = gudt項目Data(11).mlngInitFrom
-        txt担当者To.Text = gudt項目Data(11).mlngInitTo
-        txtクラスFrom.Text = gudt項目Data(12).mlngInitFrom
-        txtクラスTo.Text = gudt項目Data(12).mlngInitTo
-        txt委託From.Text = gudt項目Data(13).mlngInitFrom
-        txt委託To.Text = gudt項目Data(13).mlngInitTo
-        txtレポートFrom.Text = gudt項目Data(14).mlngInitFrom
-        txtレポートTo.Text = gudt項目Data(14).mlngInitTo
-        txtレジFrom.Text = gudt項目Data(15).mlngInitFrom
-        txtレジTo.Text = gudt項目Data(15).mlngInitTo
-        txt品番From.Text = gudt項目Data(16).mstrInitFrom
-        txt品番to.Text = gudt項目Data(16).mstrInitTo
-        txtカラーFrom.Text = gudt項目Data(17).mlngInitFrom
-        txtカラーTo.Text = gudt項目Data(17).mlngInitTo
-        txtサイズFrom.Text = gudt項目Data(18).mlngInitFrom
-        txtサイズTo.Text = gudt項目Data(18).mlngInitTo
-        txt季節From.Text = gudt項目Data(19).mlngInitFrom
-        txt季節To.Text = gudt項目Data(19).mlngInitTo
+        txt大分類From.Text = gudt項目Data(C_大分).mlngInitFrom
+        txt大分類To.Text = gudt項目Data(C_大分).mlngInitTo
+        txt分類From.Text = gudt項目Data(C_分類).mlngInitFrom
+        txt分類To.Text = gudt項目Data(C_分類).mlngInitTo
+        txt部門From.Text = gudt項目Data(C_部門).mlngInitFrom
+        txt部門To.Text = gudt項目Data(C_部門).mlngInitTo
+        txt仕入先From.Text = gudt項目Data(C_仕入先).mlngInitFrom
+        txt仕入先To.Text = gudt項目Data(C_仕入先).mlngInitTo
+        txtメーカーFrom.Text = gudt項目Data(C_メーカー).mlngInitFrom
+        txtメーカーTo.Text = gudt項目Data(C_メーカー).mlngInitTo
+        txt商品From.Text = gudt項目Data(C_商品).mlngInitFrom
+        txt商品To.Text = gudt項目Data(C_商品).mlngInitTo
+        txt得意先From.Text = gudt項目Data(C_得意先).mlngInitFrom
+        txt得意先To.Text = gudt項目Data(C_得意先).mlngInitTo
+        txt担当者From.Text = gudt項目Data(C_担当者).mlngInitFrom
+        txt担当者To.Text = gudt項目Data(C_担当者).mlngInitTo
+        txtクラスFrom.Text = gudt項目Data(C_クラス).mlngInitFrom
+        txtクラスTo.Text = gudt項目Data(C_クラス).mlngInitTo
+        txt委託From.Text = gudt項目Data(C_委託).mlngInitFrom
+        txt委託To.Text = gudt項目Data(C_委託).mlngInitTo
+        txtレポートFrom.Text = gudt項目Data(C_レポート).mlngInitFrom
+        txtレポートTo.Text = gudt項目Data(C_レポート).mlngInitTo
+        txtレジFrom.Text = gudt項目Data(C_レジ).mlngInitFrom
+        txtレジTo.Text = gudt項目Data(C_レジ).mlngInitTo
+        txt品番From.Text = gudt項目Data(C_品番).mstrInitFrom
+        txt品番to.Text = gudt項目Data(C_品番).mstrInitTo
+        txtカラーFrom.Text = gudt項目Data(C_カラー).mlngInitFrom
+        txtカラーTo.Text = gudt項目Data(C_カラー).mlngInitTo
+        txtサイズFrom.Text = gudt項目Data(C_サイズ).mlngInitFrom
+        txtサイズTo.Text = gudt項目Data(C_サイズ).mlngInitTo
+        txt季節From.Text = gudt項目Data(C_季節).mlngInitFrom
+        txt季節To.Text = gudt項目Data(C_季節).mlngInitTo
         ' Item 20 has no fallback value, so a saved 0 shows as "0000/00/00".
-        txt年月日From.Text = Format(CInt(gudt項目Data(20).mlngInitFrom), "0000/00/00")
-        txt年月日To.Text = Format(CInt(gudt項目Data(20).mlngInitTo), "0000/00/00")
+        txt年月日From.Text = Format(CInt(gudt項目Data(C_年月日).mlngInitFrom), "0000/00/00")
+        txt年月日To.Text = Format(CInt(gudt項目Data(C_年月日).mlngInitTo), "0000/00/00")
         ' The arrays start at 0, so Length > 24 is what allows index 24 to be read. Shorter
         ' default arrays leave these boxes empty.
         If gudt項目Data.Length > 24 Then
-            txt年月日５From.Text = Format(CInt(gudt項目Data(24).mlngInitFrom), "0000/00/00")
-            txt年月日５To.Text = Format(CInt(gudt項目Data(24).mlngInitTo), "0000/00/00")
+            txt年月日５From.Text = Format(CInt(gudt項目Data(C_年月日５).mlngInitFrom), "0000/00/00")
+            txt年月日５To.Text = Format(CInt(gudt項目Data(C_年月日５).mlngInitTo), "0000/00/00")
         End If
         If gudt項目Data.Length > 21 Then
-            txt年月日２From.Text = Format(CInt(gudt項目Data(21).mlngInitFrom), "0000/00/00")
-            txt年月日２To.Text = Format(CInt(gudt項目Data(21).mlngInitTo), "0000/00/00")
-            txt年月日３From.Text = Format(CInt(gudt項目Data(22).mlngInitFrom), "0000/00/00")
-            txt年月日３To.Text = Format(CInt(gudt項目Data(22).mlngInitTo), "0000/00/00")
-            txt年月日４From.Text = Format(CInt(gudt項目Data(23).mlngInitFrom), "0000/00/00")
-            txt年月日４To.Text = Format(CInt(gudt項目Data(23).mlngInitTo), "0000/00/00")
+            txt年月日２From.Text = Format(CInt(gudt項目Data(C_年月日２).mlngInitFrom), "0000/00/00")
+            txt年月日２To.Text = Format(CInt(gudt項目Data(C_年月日２).mlngInitTo), "0000/00/00")
+            txt年月日３From.Text = Format(CInt(gudt項目Data(C_年月日３).mlngInitFrom), "0000/00/00")
+            txt年月日３To.Text = Format(CInt(gudt項目Data(C_年月日３).mlngInitTo), "0000/00/00")
+            txt年月日４From.Text = Format(CInt(gudt項目Data(C_年月日４).mlngInitFrom), "0000/00/00")
+            txt年月日４To.Text = Format(CInt(gudt項目Data(C_年月日４).mlngInitTo), "0000/00/00")
         End If
 
 
         ' A name is looked up only when the item's flag is exactly 1. Otherwise the name label
         ' keeps whatever it held before.
-        If gudt項目Data(4).mintFlag = 1 Then
+        If gudt項目Data(C_大分).mintFlag = 1 Then
             lbl大分類NmFrom.Text = fncDbnri_Nm_Get(txt大分類From.Text)
             lbl大分類NmTo.Text = fncDbnri_Nm_Get(txt大分類To.Text)
         End If
-        If gudt項目Data(5).mintFlag = 1 Then
+        If gudt項目Data(C_分類).mintFlag = 1 Then
             lbl分類NmFrom.Text = fncBunri_Nm_Get(txt分類From.Text)
             lbl分類NmTo.Text = fncBunri_Nm_Get(txt分類To.Text)
         End If
-        If gudt項目Data(6).mintFlag = 1 Then
+        If gudt項目Data(C_部門).mintFlag = 1 Then
             lbl部門NmFrom.Text = fncBumon_Nm_Get(txt部門From.Text)
             lbl部門NmTo.Text = fncBumon_Nm_Get(txt部門To.Text)
         End If
-        If gudt項目Data(7).mintFlag = 1 Then
+        If gudt項目Data(C_仕入先).mintFlag = 1 Then
             lbl仕入先NmFrom.Text = fncSiire_Nm_Get(txt仕入先From.Text)
             lbl仕入先NmTo.Text = fncSiire_Nm_Get(txt仕入先To.Text)
         End If
-        If gudt項目Data(8).mintFlag = 1 Then
+        If gudt項目Data(C_メーカー).mintFlag = 1 Then
             lblメーカーNmFrom.Text = fncmaker_Nm_Get(txtメーカーFrom.Text)
             lblメーカーNmTo.Text = fncmaker_Nm_Get(txtメーカーTo.Text)
         End If
-        If gudt項目Data(9).mintFlag = 1 Then
+        If gudt項目Data(C_商品).mintFlag = 1 Then
             lbl商品NmFrom.Text = fncSyohn_Nm_Get(txt商品From.Text)
             lbl商品NmTo.Text = fncSyohn_Nm_Get(txt商品To.Text)
         End If
-        If gudt項目Data(10).mintFlag = 1 Then
+        If gudt項目Data(C_得意先).mintFlag = 1 Then
             lbl得意先NmFrom.Text = fnckmf_Nm_Get(txt得意先From.Text)
             lbl得意先NmTo.Text = fnckmf_Nm_Get(txt得意先To.Text)
         End If
-        If gudt項目Data(11).mintFlag = 1 Then
+        If gudt項目Data(C_担当者).mintFlag = 1 Then
             lbl担当者NmFrom.Text = fncTanto_Nm_Get(txt担当者From.Text)
             lbl担当者NmTo.Text = fncTanto_Nm_Get(txt担当者To.Text)
         End If
-        If gudt項目Data(12).mintFlag = 1 Then
+        If gudt項目Data(C_クラス).mintFlag = 1 Then
             lblクラスNmFrom.Text = fncclass_Nm_Get(txtクラスFrom.Text)
             lblクラスNmTo.Text = fncclass_Nm_Get(txtクラスTo.Text)
         End If
-        If gudt項目Data(15).mintFlag = 1 Then
+        If gudt項目Data(C_レジ).mintFlag = 1 Then
             lblレジNmFrom.Text = fncRegmf_Nm_Get(txtレジFrom.Text)
             lblレジNmTo.Text = fncRegmf_Nm_Get(txtレジTo.Text)
         End If
@@ -212,34 +212,34 @@ Partial Public Class mFrmプリント範囲
         lbl季節NmFrom.Text = ""
         lbl季節NmTo.Text = ""
         If gudt項目Data.Length > 25 Then
-            If gudt項目Data(25).mintFlag = 1 Then
-                txtカラー名称From.Text = gudt項目Data(25).mstrInitFrom
-                txtカラー名称To.Text = gudt項目Data(25).mstrInitTo
+            If gudt項目Data(C_カラー名称).mintFlag = 1 Then
+                txtカラー名称From.Text = gudt項目Data(C_カラー名称).mstrInitFrom
+                txtカラー名称To.Text = gudt項目Data(C_カラー名称).mstrInitTo
             End If
         End If
         If gudt項目Data.Length > 26 Then
-            If gudt項目Data(26).mintFlag = 1 Then
-                txtサイズ名称From.Text = gudt項目Data(26).mstrInitFrom
-                txtサイズ名称To.Text = gudt項目Data(26).mstrInitTo
+            If gudt項目Data(C_サイズ名称).mintFlag = 1 Then
+                txtサイズ名称From.Text = gudt項目Data(C_サイズ名称).mstrInitFrom
+                txtサイズ名称To.Text = gudt項目Data(C_サイズ名称).mstrInitTo
             End If
         End If
         If gudt項目Data.Length > 27 Then
-            If gudt項目Data(27).mintFlag > 0 Then
+            If gudt項目Data(C_店舗１).mintFlag > 0 Then
                 ' The second store range takes the same flags 1, 10 and 11 as the main store
                 ' range, but it has no branch for the processing store.
-                If gudt項目Data(27).mintFlag = 1 Or gudt項目Data(27).mintFlag = 10 Or gudt項目Data(27).mintFlag = 11 Then
-                    txt店舗１From.Text = gudt項目Data(27).mlngInitFrom
-                    txt店舗１To.Text = gudt項目Data(27).mlngInitTo
+                If gudt項目Data(C_店舗１).mintFlag = 1 Or gudt項目Data(C_店舗１).mintFlag = 10 Or gudt項目Data(C_店舗１).mintFlag = 11 Then
+                    txt店舗１From.Text = gudt項目Data(C_店舗１).mlngInitFrom
+                    txt店舗１To.Text = gudt項目Data(C_店舗１).mlngInitTo
                     lbl店舗１NmFrom.Text = fncTenpo1_Nm_Get(txt店舗１From.Text)
                     lbl店舗１NmTo.Text = fncTenpo1_Nm_Get(txt店舗１To.Text)
                 End If
             End If
         End If
         If gudt項目Data.Length > 28 Then
-            If gudt項目Data(28).mintFlag = 1 Then
+            If gudt項目Data(C_テンダー).mintFlag = 1 Then
                 ' The "#0" format shows a saved 0 as "0", not as an empty box.
-                txtテンダーFrom.Text = Format(gudt項目Data(28).mlngInitFrom, "#0")
-                txtテンダーTo.Text = Format(gudt項目Data(28).mlngInitTo, "#0")
+                txtテンダーFrom.Text = Format(gudt項目Data(C_テンダー).mlngInitFrom, "#0")
+                txtテンダーTo.Text = Format(gudt項目Data(C_テンダー).mlngInitTo, "#0")
                 lblテンダーNmFrom.Text = fncTender_Nm_Get(txtテンダーFrom.Text)
                 lblテンダーNmTo.Text = fncTender_Nm_Get(txtテンダーTo.Text)
             End If

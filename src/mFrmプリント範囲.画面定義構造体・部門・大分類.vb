@@ -264,7 +264,7 @@ Partial Public Class mFrmプリント範囲
 
         ' Any positive flag enables the lookup. The major-category lookup below needs the flag
         ' to be exactly 1.
-        If gudt項目Data(6).mintFlag > 0 Then
+        If gudt項目Data(C_部門).mintFlag > 0 Then
             strFind(0) = intCd
             dtrow = gdtbBumon.Rows.Find(strFind)
             If dtrow Is Nothing Then
@@ -301,7 +301,7 @@ Partial Public Class mFrmプリント範囲
             ' An empty field is refilled with the configured initial From value. mblnERR_On is
             ' raised so the fill is treated like a failed read.
             If txt部門From.Text = Nothing Then
-                txt部門From.Text = CStr(gudt項目Data(6).mlngInitFrom)
+                txt部門From.Text = CStr(gudt項目Data(C_部門).mlngInitFrom)
                 lbl部門NmFrom.Text = fncBumon_Nm_Get(CInt(txt部門From.Text))
                 mblnERR_On = True
             Else
@@ -342,7 +342,7 @@ Partial Public Class mFrmプリント範囲
         If mblnChk_Cancel = True Or txt部門To.NnsErrValue = True Then
         Else
             If txt部門To.Text = Nothing Then
-                txt部門To.Text = CStr(gudt項目Data(6).mlngInitTo)
+                txt部門To.Text = CStr(gudt項目Data(C_部門).mlngInitTo)
                 lbl部門NmTo.Text = fncBumon_Nm_Get(CInt(txt部門To.Text))
                 mblnERR_On = True
             Else
@@ -381,7 +381,7 @@ Partial Public Class mFrmプリント範囲
         ' The copy is armed only when item 6 allows copying and the code is neither empty nor
         ' "0". Both Enter and Home count here; the major-category handler only reacts to
         ' Enter.
-        If gudt項目Data(6).mintCopyFlag = 1 Then
+        If gudt項目Data(C_部門).mintCopyFlag = 1 Then
             If e.KeyCode = System.Windows.Forms.Keys.Enter Or e.KeyCode = System.Windows.Forms.Keys.Home Then
                 If Me.txt部門From.Text = Nothing Then
                     Exit Sub
@@ -397,11 +397,11 @@ Partial Public Class mFrmプリント範囲
 #Region "○「lbl部門_MouseClick」マウスイベント処理"
     Private Sub lbl部門_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl部門.MouseClick
 
-        If gudt項目Data(6).mintFlag = 10 Or gudt項目Data(6).mintFlag = 11 Then
+        If gudt項目Data(C_部門).mintFlag = 10 Or gudt項目Data(C_部門).mintFlag = 11 Then
             Call Sub部門自由選択()
         Else
             ' Tag 11 is passed to subタグ処理 only when the row has no To text field.
-            If gudt項目Data(6).mintToTxtFlag = 0 Then
+            If gudt項目Data(C_部門).mintToTxtFlag = 0 Then
                 Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
                 Me.ActiveControl.Tag = 11
                 Call subタグ処理()
@@ -420,7 +420,7 @@ Partial Public Class mFrmプリント範囲
     ''' </summary>
     Private Sub cbo部門From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo部門From.DropDown
 
-        Me.cbo部門From.SetBounds(gudt項目Data(6).mintPosX + C_Left_A, gudt項目Data(6).mintPosY, C_ComboBoxWidth, 20)
+        Me.cbo部門From.SetBounds(gudt項目Data(C_部門).mintPosX + C_Left_A, gudt項目Data(C_部門).mintPosY, C_ComboBoxWidth, 20)
         Me.cbo部門From.MaxDropDownItems = 10
 
     End Sub
@@ -428,7 +428,7 @@ Partial Public Class mFrmプリント範囲
 
         ' This shrinks the combo back to the button size at offset C_Left_B, then sends focus
         ' on to the To field.
-        Me.cbo部門From.SetBounds(gudt項目Data(6).mintPosX + C_Left_B, gudt項目Data(6).mintPosY, 20, 20)
+        Me.cbo部門From.SetBounds(gudt項目Data(C_部門).mintPosX + C_Left_B, gudt項目Data(C_部門).mintPosY, 20, 20)
         Me.cbo部門From.Refresh()
         Me.txt部門To.Focus()
 
@@ -446,7 +446,7 @@ Partial Public Class mFrmプリント範囲
         Me.lbl部門NmFrom.Text = CStr(wk_row("NM"))
 
         ' The copy flag copies a list pick straight into To, with no key press needed.
-        If gudt項目Data(6).mintCopyFlag = 1 Then
+        If gudt項目Data(C_部門).mintCopyFlag = 1 Then
             Me.txt部門To.Text = Me.txt部門From.Text
             Me.lbl部門NmTo.Text = Me.lbl部門NmFrom.Text
         End If
@@ -462,13 +462,13 @@ Partial Public Class mFrmプリント範囲
 
     End Sub
     Private Sub cbo部門To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo部門To.DropDown
-        Me.cbo部門To.SetBounds(gudt項目Data(6).mintPosX + C_Left_D, gudt項目Data(6).mintPosY, C_ComboBoxWidth, 20)
+        Me.cbo部門To.SetBounds(gudt項目Data(C_部門).mintPosX + C_Left_D, gudt項目Data(C_部門).mintPosY, C_ComboBoxWidth, 20)
         Me.cbo部門To.MaxDropDownItems = 10
 
     End Sub
     Private Sub cbo部門To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo部門To.DropDownClosed
 
-        Me.cbo部門To.SetBounds(gudt項目Data(6).mintPosX + C_Left_E, gudt項目Data(6).mintPosY, 20, 20)
+        Me.cbo部門To.SetBounds(gudt項目Data(C_部門).mintPosX + C_Left_E, gudt項目Data(C_部門).mintPosY, 20, 20)
         Me.cbo部門To.Refresh()
         Me.txt部門To.Focus()
         ' After the list closes, focus passes through the To field and on to the next control
@@ -486,17 +486,17 @@ Partial Public Class mFrmプリント範囲
         Dim cd_buff As String
         Dim nm_buff As String
 
-        If gudt項目Data(6).mintFlag = 10 Or gudt項目Data(6).mintFlag = 11 Then
+        If gudt項目Data(C_部門).mintFlag = 10 Or gudt項目Data(C_部門).mintFlag = 11 Then
             With gFrm部門選択
                 .gobjcommDB = gobjCommDB
-                .mint部門選択 = gudt項目Data(6).mintFlag
+                .mint部門選択 = gudt項目Data(C_部門).mintFlag
                 ' The dialog title is the row label with "*" and ":" removed.
                 .mstr名称 = Replace(Replace(Me.lbl部門.Text, "*", ""), ":", "")
                 ' The major-category range is passed only when item 5 is active. When item 5
                 ' has no To field, the range is From..From.
-                If gudt項目Data(5).mintFlag = 1 Then
+                If gudt項目Data(C_分類).mintFlag = 1 Then
                     .mintGroup_S = CInt(txt分類From.Text)
-                    If gudt項目Data(5).mintToTxtFlag = 0 Then
+                    If gudt項目Data(C_分類).mintToTxtFlag = 0 Then
                         .mintGroup_E = CInt(txt分類From.Text)
                     Else
                         .mintGroup_E = CInt(txt分類To.Text)
@@ -504,8 +504,8 @@ Partial Public Class mFrmプリント範囲
                 End If
                 ' The dialog's department range is the configured initial range, not what is
                 ' typed in the From/To fields.
-                .mintBumon_S = CInt(gudt項目Data(6).mlngInitFrom)
-                .mintBumon_E = CInt(gudt項目Data(6).mlngInitTo)
+                .mintBumon_S = CInt(gudt項目Data(C_部門).mlngInitFrom)
+                .mintBumon_E = CInt(gudt項目Data(C_部門).mlngInitTo)
                 .gobjcommDB.mbln起動終了No_Log = True
                 .ShowDialog()
                 ' Only a confirmed dialog changes the label. Each chosen name is followed by a
@@ -539,7 +539,7 @@ Partial Public Class mFrmプリント範囲
 
         wk_NM = ""
 
-        If gudt項目Data(4).mintFlag = 1 Then
+        If gudt項目Data(C_大分).mintFlag = 1 Then
             strFind(0) = intCd
             dtrow = gdtbDbnri.Rows.Find(strFind)
             If dtrow Is Nothing Then
@@ -564,7 +564,7 @@ Partial Public Class mFrmプリント範囲
         If mblnChk_Cancel = True Or txt大分類From.NnsErrValue = True Then
         Else
             If txt大分類From.Text = Nothing Then
-                txt大分類From.Text = CStr(gudt項目Data(4).mlngInitFrom)
+                txt大分類From.Text = CStr(gudt項目Data(C_大分).mlngInitFrom)
                 lbl大分類NmFrom.Text = fncDbnri_Nm_Get(CInt(txt大分類From.Text))
                 mblnERR_On = True
             Else
@@ -603,7 +603,7 @@ Partial Public Class mFrmプリント範囲
         If mblnChk_Cancel = True Or txt大分類To.NnsErrValue = True Then
         Else
             If txt大分類To.Text = Nothing Then
-                txt大分類To.Text = CStr(gudt項目Data(4).mlngInitTo)
+                txt大分類To.Text = CStr(gudt項目Data(C_大分).mlngInitTo)
                 lbl大分類NmTo.Text = fncDbnri_Nm_Get(CInt(txt大分類To.Text))
                 mblnERR_On = True
             Else
@@ -641,7 +641,7 @@ Partial Public Class mFrmプリント範囲
     ''' Only Enter arms the copy here. Empty or "0" leaves it unarmed.
     ''' </summary>
     Private Sub txt大分類From_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt大分類From.KeyDown
-        If gudt項目Data(4).mintCopyFlag = 1 Then
+        If gudt項目Data(C_大分).mintCopyFlag = 1 Then
             If e.KeyCode = System.Windows.Forms.Keys.Enter Then
                 If Me.txt大分類From.Text = Nothing Then
                     Exit Sub
@@ -657,7 +657,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub lbl大分類_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl大分類.MouseClick
 
         ' Clicking the label does nothing when the row has a To text field.
-        If gudt項目Data(4).mintToTxtFlag = 1 Then
+        If gudt項目Data(C_大分).mintToTxtFlag = 1 Then
         Else
             ' Otherwise the click passes tag 7 to subタグ処理.
             Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
@@ -671,25 +671,25 @@ Partial Public Class mFrmプリント範囲
 #Region "○「cbo大分類From」マウスイベント処理"
     Private Sub cbo大分類From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo大分類From.DropDown
 
-        Me.cbo大分類From.SetBounds(gudt項目Data(4).mintPosX + C_Left_A, gudt項目Data(4).mintPosY, C_ComboBoxWidth, 20)
+        Me.cbo大分類From.SetBounds(gudt項目Data(C_大分).mintPosX + C_Left_A, gudt項目Data(C_大分).mintPosY, C_ComboBoxWidth, 20)
         Me.cbo大分類From.MaxDropDownItems = 10
 
     End Sub
     Private Sub cbo大分類From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo大分類From.DropDownClosed
 
-        Me.cbo大分類From.SetBounds(gudt項目Data(4).mintPosX + C_Left_B, gudt項目Data(4).mintPosY, 20, 20)
+        Me.cbo大分類From.SetBounds(gudt項目Data(C_大分).mintPosX + C_Left_B, gudt項目Data(C_大分).mintPosY, 20, 20)
         Me.cbo大分類From.Refresh()
         Me.txt大分類To.Focus()
 
     End Sub
     Private Sub cbo大分類To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo大分類To.DropDown
-        Me.cbo大分類To.SetBounds(gudt項目Data(4).mintPosX + C_Left_D, gudt項目Data(4).mintPosY, C_ComboBoxWidth, 20)
+        Me.cbo大分類To.SetBounds(gudt項目Data(C_大分).mintPosX + C_Left_D, gudt項目Data(C_大分).mintPosY, C_ComboBoxWidth, 20)
         Me.cbo大分類To.MaxDropDownItems = 10
 
     End Sub
     Private Sub cbo大分類To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo大分類To.DropDownClosed
 
-        Me.cbo大分類To.SetBounds(gudt項目Data(4).mintPosX + C_Left_E, gudt項目Data(4).mintPosY, 20, 20)
+        Me.cbo大分類To.SetBounds(gudt項目Data(C_大分).mintPosX + C_Left_E, gudt項目Data(C_大分).mintPosY, 20, 20)
         Me.cbo大分類To.Refresh()
         Me.txt大分類To.Focus()
 
@@ -706,7 +706,7 @@ Partial Public Class mFrmプリント範囲
 
         Call SubDBNRI_To_BUNRI_From()
 
-        If gudt項目Data(4).mintCopyFlag = 1 Then
+        If gudt項目Data(C_大分).mintCopyFlag = 1 Then
             Me.txt大分類To.Text = Me.txt大分類From.Text
             Me.lbl大分類NmTo.Text = Me.lbl大分類NmFrom.Text
         End If
