@@ -96,9 +96,9 @@ Partial Public Class mFrmプリント範囲
 
         Select Case mintTag
 
-            Case 11, 12
+            Case C_部門F, C_部門T
 
-                intTbl = 6
+                intTbl = C_部門
 
 
         End Select
@@ -109,7 +109,7 @@ Partial Public Class mFrmプリント範囲
             Case 5
                 Select Case mintTag
 
-                    Case 11
+                    Case C_部門F
                         ' Empty text becomes "0" so that CType succeeds. A 0 code then means no
                         ' class filter and takes the unfiltered branch.
                         If txt部門From.Text = Nothing Then
@@ -117,7 +117,7 @@ Partial Public Class mFrmプリント範囲
                         End If
                         intCode = CType(txt部門From.Text, Integer)
 
-                    Case 12
+                    Case C_部門T
                         If txt部門To.Text = Nothing Then
                             txt部門To.Text = "0"
                         End If
@@ -150,7 +150,7 @@ Partial Public Class mFrmプリント範囲
                         If .mblnOutFlag Then
                             Select Case mintTag
 
-                                Case 11
+                                Case C_部門F
                                     ' "###0" gives plain digits with no grouping or leading zeros.
                                     ' For example, 42 gives "42".
                                     txt部門From.Text = Format(.mlngOutCD, "###0")
@@ -158,7 +158,7 @@ Partial Public Class mFrmプリント範囲
                                     ' next control.
                                     SelectNextControl(ActiveControl, True, True, True, True)
 
-                                Case 12
+                                Case C_部門T
                                     txt部門To.Text = Format(.mlngOutCD, "###0")
                                     SelectNextControl(ActiveControl, True, True, True, True)
 
@@ -182,14 +182,14 @@ Partial Public Class mFrmプリント範囲
 
                             Select Case mintTag
 
-                                Case 11
+                                Case C_部門F
                                     txt部門From.Text = Format(.mlngOutCD, "###0")
                                     ' The recursive call sees the code just picked, which is now
                                     ' above 0. It then opens the filtered picker, so the user
                                     ' picks a class first and then a department within it. If the
                                     ' first dialog is cancelled, no second one opens.
                                     SubEnd_Key_Down()
-                                Case 12
+                                Case C_部門T
                                     txt部門To.Text = Format(.mlngOutCD, "###0")
                                     SubEnd_Key_Down()
                             End Select
@@ -239,7 +239,7 @@ Partial Public Class mFrmプリント範囲
             ' fields, placed at C_Left_B. Even tags are To fields, placed at C_Left_E.
             Select Case mintTag
 
-                Case 3
+                Case C_年月F
 
                     ' The popup opens 28 pixels below the item row, plus a small offset.
                     .Top = gudt項目Data(C_年月).mintPosY + 28 + 2
@@ -258,7 +258,7 @@ Partial Public Class mFrmプリント範囲
 
                     .Text = "年月の選択"
 
-                Case 4
+                Case C_年月T
 
                     .Top = gudt項目Data(C_年月).mintPosY + 28 + 5
                     .Left = gudt項目Data(C_年月).mintPosX + C_Left_E + 10
@@ -272,7 +272,7 @@ Partial Public Class mFrmプリント範囲
                     .Text = "年月の選択"
 
 
-                Case 5
+                Case C_日付F
 
                     .Top = gudt項目Data(C_日付).mintPosY + 28 + 2
                     .Left = gudt項目Data(C_日付).mintPosX + C_Left_B + 2
@@ -288,7 +288,7 @@ Partial Public Class mFrmプリント範囲
 
                     .Text = "年月日の選択"
 
-                Case 6
+                Case C_日付T
 
                     .Top = gudt項目Data(C_日付).mintPosY + 28 + 5
                     .Left = gudt項目Data(C_日付).mintPosX + C_Left_E + 10
@@ -301,7 +301,7 @@ Partial Public Class mFrmプリント範囲
 
                     .Text = "年月日の選択"
 
-                Case 39
+                Case C_年月日F
 
                     .Top = gudt項目Data(C_年月日).mintPosY + 28 + 2
                     .Left = gudt項目Data(C_年月日).mintPosX + C_Left_B + 2
@@ -315,7 +315,7 @@ Partial Public Class mFrmプリント範囲
 
                     .Text = "年月日の選択"
 
-                Case 40
+                Case C_年月日T
 
                     .Top = gudt項目Data(C_年月日).mintPosY + 28 + 5
                     .Left = gudt項目Data(C_年月日).mintPosX + C_Left_E + 10
@@ -328,7 +328,7 @@ Partial Public Class mFrmプリント範囲
 
 
                     .Text = "年月日の選択"
-                Case 41
+                Case C_年月日２F
 
                     .Top = gudt項目Data(C_年月日２).mintPosY + 28 + 2
                     .Left = gudt項目Data(C_年月日２).mintPosX + C_Left_B + 2
@@ -342,7 +342,7 @@ Partial Public Class mFrmプリント範囲
 
                     .Text = "年月日の選択"
 
-                Case 42
+                Case C_年月日２T
 
                     .Top = gudt項目Data(C_年月日２).mintPosY + 28 + 5
                     .Left = gudt項目Data(C_年月日２).mintPosX + C_Left_E + 10
@@ -355,7 +355,7 @@ Partial Public Class mFrmプリント範囲
 
 
                     .Text = "年月日の選択"
-                Case 43
+                Case C_年月日３F
 
                     .Top = gudt項目Data(C_年月日３).mintPosY + 28 + 2
                     .Left = gudt項目Data(C_年月日３).mintPosX + C_Left_B + 2
@@ -369,7 +369,7 @@ Partial Public Class mFrmプリント範囲
 
                     .Text = "年月日の選択"
 
-                Case 44
+                Case C_年月日３T
 
                     .Top = gudt項目Data(C_年月日３).mintPosY + 28 + 5
                     .Left = gudt項目Data(C_年月日３).mintPosX + C_Left_E + 10
@@ -382,7 +382,7 @@ Partial Public Class mFrmプリント範囲
 
                     .Text = "年月日の選択"
 
-                Case 45
+                Case C_年月日４F
 
                     .Top = gudt項目Data(C_年月日４).mintPosY + 28 + 2
                     .Left = gudt項目Data(C_年月日４).mintPosX + C_Left_B + 2
@@ -395,7 +395,7 @@ Partial Public Class mFrmプリント範囲
 
                     .Text = "年月日の選択"
 
-                Case 46
+                Case C_年月日４T
 
                     .Top = gudt項目Data(C_年月日４).mintPosY + 28 + 5
                     .Left = gudt項目Data(C_年月日４).mintPosX + C_Left_E + 10
@@ -408,7 +408,7 @@ Partial Public Class mFrmプリント範囲
 
                     .Text = "年月日の選択"
 
-                Case 47
+                Case C_年月日５F
 
                     .Top = gudt項目Data(C_年月日５).mintPosY + 28 + 2
                     .Left = gudt項目Data(C_年月日５).mintPosX + C_Left_B + 2
@@ -422,7 +422,7 @@ Partial Public Class mFrmプリント範囲
 
                     .Text = "年月日の選択"
 
-                Case 48
+                Case C_年月日５T
 
                     .Top = gudt項目Data(C_年月日５).mintPosY + 28 + 5
                     .Left = gudt項目Data(C_年月日５).mintPosX + C_Left_E + 10
@@ -450,66 +450,66 @@ Partial Public Class mFrmプリント範囲
                 ' it on the field when the field is a tab stop.
                 Select Case mintTag
 
-                    Case 3
+                    Case C_年月F
                         SelectNextControl(txt年月From, True, True, True, True)
                         SelectNextControl(ActiveControl, False, True, True, True)
 
-                    Case 4
+                    Case C_年月T
                         SelectNextControl(txt年月To, True, True, True, True)
                         SelectNextControl(ActiveControl, False, True, True, True)
 
-                    Case 5
+                    Case C_日付F
                         SelectNextControl(txt日付From, True, True, True, True)
                         SelectNextControl(ActiveControl, False, True, True, True)
 
 
-                    Case 6
+                    Case C_日付T
                         txt日付To.Focus()
                         SelectNextControl(txt日付To, True, True, True, True)
                         SelectNextControl(ActiveControl, False, True, True, True)
 
-                    Case 39
+                    Case C_年月日F
                         SelectNextControl(txt年月日From, True, True, True, True)
                         SelectNextControl(ActiveControl, False, True, True, True)
 
 
-                    Case 40
+                    Case C_年月日T
                         txt年月日To.Focus()
                         SelectNextControl(txt年月日To, True, True, True, True)
                         SelectNextControl(ActiveControl, False, True, True, True)
 
-                    Case 41
+                    Case C_年月日２F
                         SelectNextControl(txt年月日２From, True, True, True, True)
                         SelectNextControl(ActiveControl, False, True, True, True)
 
-                    Case 42
+                    Case C_年月日２T
                         txt年月日２To.Focus()
                         SelectNextControl(txt年月日２To, True, True, True, True)
                         SelectNextControl(ActiveControl, False, True, True, True)
 
-                    Case 43
+                    Case C_年月日３F
                         SelectNextControl(txt年月日３From, True, True, True, True)
                         SelectNextControl(ActiveControl, False, True, True, True)
 
-                    Case 44
+                    Case C_年月日３T
                         txt年月日３To.Focus()
                         SelectNextControl(txt年月日３To, True, True, True, True)
                         SelectNextControl(ActiveControl, False, True, True, True)
 
-                    Case 45
+                    Case C_年月日４F
                         SelectNextControl(txt年月日４From, True, True, True, True)
                         SelectNextControl(ActiveControl, False, True, True, True)
 
-                    Case 46
+                    Case C_年月日４T
                         txt年月日４To.Focus()
                         SelectNextControl(txt年月日４To, True, True, True, True)
                         SelectNextControl(ActiveControl, False, True, True, True)
 
-                    Case 47
+                    Case C_年月日５F
                         SelectNextControl(txt年月日５From, True, True, True, True)
                         SelectNextControl(ActiveControl, False, True, True, True)
 
-                    Case 48
+                    Case C_年月日５T
                         txt年月日５To.Focus()
                         SelectNextControl(txt年月日５To, True, True, True, True)
                         SelectNextControl(ActiveControl, False, True, True, True)

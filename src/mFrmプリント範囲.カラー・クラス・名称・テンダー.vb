@@ -175,7 +175,7 @@ Partial Public Class mFrmプリント範囲
         If gudt項目Data(C_カラー).mintToTxtFlag = 1 Then Exit Sub
         ' The tag is set on the control that currently has focus, not on the clicked label.
         Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
-        Me.ActiveControl.Tag = 33
+        Me.ActiveControl.Tag = C_カラーF
         Call subタグ処理()
         conFocus.Tag = objTag
 
@@ -186,7 +186,7 @@ Partial Public Class mFrmプリント範囲
         ' it shrinks it back.
         With Me.cboカラーFrom
             '幅の設定
-            .SetBounds(gudt項目Data(C_カラー).mintPosX + C_Left_A, gudt項目Data(C_カラー).mintPosY, C_ComboBoxWidth, 20)
+            .SetBounds(gudt項目Data(C_カラー).mintPosX + C_Left_A, gudt項目Data(C_カラー).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
             '表示行数
             .MaxDropDownItems = 10
         End With
@@ -197,7 +197,7 @@ Partial Public Class mFrmプリント範囲
         ' rather than staying on the hidden combo.
         With Me.cboカラーFrom
             '幅の設定
-            .SetBounds(gudt項目Data(C_カラー).mintPosX + C_Left_B, gudt項目Data(C_カラー).mintPosY, 20, 20)
+            .SetBounds(gudt項目Data(C_カラー).mintPosX + C_Left_B, gudt項目Data(C_カラー).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
             .Refresh()
             '隠しコンボボックスからテキストボックスへフォーカス遷移
             txtカラーTo.Focus()
@@ -207,7 +207,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub cboカラーTo_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboカラーto.DropDown
         With Me.cboカラーTo
             '幅の設定
-            .SetBounds(gudt項目Data(C_カラー).mintPosX + C_Left_D, gudt項目Data(C_カラー).mintPosY, C_ComboBoxWidth, 20)
+            .SetBounds(gudt項目Data(C_カラー).mintPosX + C_Left_D, gudt項目Data(C_カラー).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
             '表示行数
             .MaxDropDownItems = 10
         End With
@@ -218,7 +218,7 @@ Partial Public Class mFrmプリント範囲
         ' the end list leaves the colour range.
         With Me.cboカラーTo
             '幅の設定
-            .SetBounds(gudt項目Data(C_カラー).mintPosX + C_Left_E, gudt項目Data(C_カラー).mintPosY, 20, 20)
+            .SetBounds(gudt項目Data(C_カラー).mintPosX + C_Left_E, gudt項目Data(C_カラー).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
             .Refresh()
             '隠しコンボボックスからテキストボックスへフォーカス遷移
             txtカラーTo.Focus()
@@ -486,7 +486,7 @@ Partial Public Class mFrmプリント範囲
         If gudt項目Data(C_クラス).mintToTxtFlag = 1 Then Exit Sub
         ' The tag is set on the focused control, not on the label.
         Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
-        Me.ActiveControl.Tag = 23
+        Me.ActiveControl.Tag = C_クラスF
         Call subタグ処理()
         conFocus.Tag = objTag
 
@@ -495,7 +495,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub cboクラスFrom_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboクラスFrom.DropDown
         With Me.cboクラスFrom
             '幅の設定
-            .SetBounds(gudt項目Data(C_クラス).mintPosX + C_Left_A, gudt項目Data(C_クラス).mintPosY, C_ComboBoxWidth, 20)
+            .SetBounds(gudt項目Data(C_クラス).mintPosX + C_Left_A, gudt項目Data(C_クラス).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
             '表示行数
             .MaxDropDownItems = 10
         End With
@@ -504,7 +504,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub cboクラスFrom_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboクラスFrom.DropDownClosed
         With Me.cboクラスFrom
             '幅の設定
-            .SetBounds(gudt項目Data(C_クラス).mintPosX + C_Left_B, gudt項目Data(C_クラス).mintPosY, 20, 20)
+            .SetBounds(gudt項目Data(C_クラス).mintPosX + C_Left_B, gudt項目Data(C_クラス).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
             .Refresh()
             '隠しコンボボックスからテキストボックスへフォーカス遷移
             txtクラスTo.Focus()
@@ -514,7 +514,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub cboクラスTo_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboクラスTo.DropDown
         With Me.cboクラスTo
             '幅の設定
-            .SetBounds(gudt項目Data(C_クラス).mintPosX + C_Left_D, gudt項目Data(C_クラス).mintPosY, C_ComboBoxWidth, 20)
+            .SetBounds(gudt項目Data(C_クラス).mintPosX + C_Left_D, gudt項目Data(C_クラス).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
             '表示行数
             .MaxDropDownItems = 10
         End With
@@ -523,7 +523,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub cboクラスTo_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboクラスTo.DropDownClosed
         With Me.cboクラスTo
             '幅の設定
-            .SetBounds(gudt項目Data(C_クラス).mintPosX + C_Left_E, gudt項目Data(C_クラス).mintPosY, 20, 20)
+            .SetBounds(gudt項目Data(C_クラス).mintPosX + C_Left_E, gudt項目Data(C_クラス).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
             .Refresh()
             '隠しコンボボックスからテキストボックスへフォーカス遷移
             txtクラスTo.Focus()
@@ -781,7 +781,7 @@ Partial Public Class mFrmプリント範囲
         If gudt項目Data(C_テンダー).mintToTxtFlag = 1 Then Exit Sub
         ' The tag is set on the focused control, not on the label.
         Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
-        Me.ActiveControl.Tag = 55
+        Me.ActiveControl.Tag = C_テンダーF
         Call subタグ処理()
         conFocus.Tag = objTag
 
@@ -790,7 +790,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub cboテンダーFrom_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboテンダーFrom.DropDown
         With Me.cboテンダーFrom
             '幅の設定
-            .SetBounds(gudt項目Data(C_テンダー).mintPosX + C_Left_A, gudt項目Data(C_テンダー).mintPosY, C_ComboBoxWidth, 20)
+            .SetBounds(gudt項目Data(C_テンダー).mintPosX + C_Left_A, gudt項目Data(C_テンダー).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
             .MaxDropDownItems = 10
         End With
     End Sub
@@ -798,7 +798,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub cboテンダーFrom_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboテンダーFrom.DropDownClosed
         With Me.cboテンダーFrom
             '幅の設定
-            .SetBounds(gudt項目Data(C_テンダー).mintPosX + C_Left_B, gudt項目Data(C_テンダー).mintPosY, 20, 20)
+            .SetBounds(gudt項目Data(C_テンダー).mintPosX + C_Left_B, gudt項目Data(C_テンダー).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
             .Refresh()
             txtテンダーTo.Focus()
         End With
@@ -807,7 +807,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub cboテンダーTo_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboテンダーTo.DropDown
         With Me.cboテンダーTo
             '幅の設定
-            .SetBounds(gudt項目Data(C_テンダー).mintPosX + C_Left_D, gudt項目Data(C_テンダー).mintPosY, C_ComboBoxWidth, 20)
+            .SetBounds(gudt項目Data(C_テンダー).mintPosX + C_Left_D, gudt項目Data(C_テンダー).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
             .MaxDropDownItems = 10
         End With
     End Sub
@@ -815,7 +815,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub cboテンダーTo_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboテンダーTo.DropDownClosed
         With Me.cboテンダーTo
             '幅の設定
-            .SetBounds(gudt項目Data(C_テンダー).mintPosX + C_Left_E, gudt項目Data(C_テンダー).mintPosY, 20, 20)
+            .SetBounds(gudt項目Data(C_テンダー).mintPosX + C_Left_E, gudt項目Data(C_テンダー).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
             .Refresh()
             txtテンダーTo.Focus()
             ''★★★次コントロールへフォーカス移動

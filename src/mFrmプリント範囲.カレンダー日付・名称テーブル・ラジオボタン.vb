@@ -16,7 +16,7 @@ Partial Public Class mFrmプリント範囲
     ''' </summary>
     Private Sub mclMCalender_Get(ByVal dtmOutdate As Date)
         Select Case mintTag
-            Case 3 '１　年月
+            Case C_年月F '１　年月
                 Dim uswYYMM As Integer
                 ' Format gives text such as "202403", which Option Strict Off turns into the
                 ' Integer 202403.
@@ -40,7 +40,7 @@ Partial Public Class mFrmプリント範囲
                 ' Focus goes to the field first so that ActiveControl is that field and the next
                 ' tab stop after it is chosen.
                 SelectNextControl(ActiveControl, True, True, True, True)
-            Case 4
+            Case C_年月T
                 '１　年月
                 Dim uswYYMM As Integer
                 uswYYMM = Format(dtmOutdate, "yyyyMM")
@@ -50,7 +50,7 @@ Partial Public Class mFrmプリント範囲
 
                 txt年月To.Focus()
                 SelectNextControl(ActiveControl, True, True, True, True)
-            Case 5
+            Case C_日付F
                 '１　日付
                 txt日付From.Text = Format(dtmOutdate, "yyyy/MM/dd")
                 ' When mintCopyFlag is 1, a From pick also fills To, so a single day is ready as
@@ -62,13 +62,13 @@ Partial Public Class mFrmプリント範囲
                 txt日付From.Focus()
                 SelectNextControl(ActiveControl, True, True, True, True)
 
-            Case 6
+            Case C_日付T
                 '１　日付
                 txt日付To.Text = Format(dtmOutdate, "yyyy/MM/dd")
 
                 txt日付To.Focus()
                 SelectNextControl(ActiveControl, True, True, True, True)
-            Case 39
+            Case C_年月日F
                 '１　日付
                 txt年月日From.Text = Format(dtmOutdate, "yyyy/MM/dd")
                 If gudt項目Data(C_年月日).mintCopyFlag = 1 Then
@@ -76,13 +76,13 @@ Partial Public Class mFrmプリント範囲
                 End If
                 txt年月日From.Focus()
                 SelectNextControl(ActiveControl, True, True, True, True)
-            Case 40
+            Case C_年月日T
                 '１　日付
                 txt年月日To.Text = Format(dtmOutdate, "yyyy/MM/dd")
 
                 txt年月日To.Focus()
                 SelectNextControl(ActiveControl, True, True, True, True)
-            Case 41
+            Case C_年月日２F
                 '１　日付
                 txt年月日２From.Text = Format(dtmOutdate, "yyyy/MM/dd")
                 If gudt項目Data(C_年月日２).mintCopyFlag = 1 Then
@@ -90,13 +90,13 @@ Partial Public Class mFrmプリント範囲
                 End If
                 txt年月日２From.Focus()
                 SelectNextControl(ActiveControl, True, True, True, True)
-            Case 42
+            Case C_年月日２T
                 '１　日付
                 txt年月日２To.Text = Format(dtmOutdate, "yyyy/MM/dd")
 
                 txt年月日２To.Focus()
                 SelectNextControl(ActiveControl, True, True, True, True)
-            Case 43
+            Case C_年月日３F
                 '１　日付
                 txt年月日３From.Text = Format(dtmOutdate, "yyyy/MM/dd")
                 If gudt項目Data(C_年月日３).mintCopyFlag = 1 Then
@@ -104,13 +104,13 @@ Partial Public Class mFrmプリント範囲
                 End If
                 txt年月日３From.Focus()
                 SelectNextControl(ActiveControl, True, True, True, True)
-            Case 44
+            Case C_年月日３T
                 '１　日付
                 txt年月日３To.Text = Format(dtmOutdate, "yyyy/MM/dd")
 
                 txt年月日３To.Focus()
                 SelectNextControl(ActiveControl, True, True, True, True)
-            Case 45
+            Case C_年月日４F
                 '１　日付
                 txt年月日４From.Text = Format(dtmOutdate, "yyyy/MM/dd")
                 If gudt項目Data(C_年月日４).mintCopyFlag = 1 Then
@@ -118,13 +118,13 @@ Partial Public Class mFrmプリント範囲
                 End If
                 txt年月日４From.Focus()
                 SelectNextControl(ActiveControl, True, True, True, True)
-            Case 46
+            Case C_年月日４T
                 '１　日付
                 txt年月日４To.Text = Format(dtmOutdate, "yyyy/MM/dd")
 
                 txt年月日４To.Focus()
                 SelectNextControl(ActiveControl, True, True, True, True)
-            Case 47
+            Case C_年月日５F
                 '１　日付
                 txt年月日５From.Text = Format(dtmOutdate, "yyyy/MM/dd")
                 If gudt項目Data(C_年月日５).mintCopyFlag = 1 Then
@@ -132,7 +132,7 @@ Partial Public Class mFrmプリント範囲
                 End If
                 txt年月日５From.Focus()
                 SelectNextControl(ActiveControl, True, True, True, True)
-            Case 48
+            Case C_年月日５T
                 '１　日付
                 txt年月日５To.Text = Format(dtmOutdate, "yyyy/MM/dd")
 
@@ -511,7 +511,7 @@ Partial Public Class mFrmプリント範囲
         Dim udtKey(0) As DataColumn
         ' Index 28 is read below, so this guard prevents an out-of-range error. On shorter item
         ' arrays the table gets no columns or rows.
-        If gudt項目Data.Length > 28 Then
+        If gudt項目Data.Length > C_テンダー Then
             udtKey(0) = gdtbTender.Columns.Add("CD", GetType(Integer))
             gdtbTender.PrimaryKey = udtKey
 
@@ -546,7 +546,7 @@ Partial Public Class mFrmプリント範囲
         ' CheckedChanged also fires for the button being unchecked, so this test sends the
         ' function key only for the newly checked one.
         If rbn1_1.Checked = True Then
-            Call CntFP_cntFkey_Down(31)
+            Call CntFP_cntFkey_Down(C_RBN1_1)
         End If
         'フォーカス設定
         If txt店舗From.Enabled = False Then
@@ -571,7 +571,7 @@ Partial Public Class mFrmプリント範囲
         rbn1_8.ForeColor = Color.Black
         rbn1_2.ForeColor = Color.Red
         If rbn1_2.Checked = True Then
-            Call CntFP_cntFkey_Down(32)
+            Call CntFP_cntFkey_Down(C_RBN1_2)
         End If
         'フォーカス設定
         If txt店舗From.Enabled = False Then
@@ -594,7 +594,7 @@ Partial Public Class mFrmプリント範囲
         rbn1_8.ForeColor = Color.Black
         rbn1_3.ForeColor = Color.Red
         If rbn1_3.Checked = True Then
-            Call CntFP_cntFkey_Down(33)
+            Call CntFP_cntFkey_Down(C_RBN1_3)
         End If
         'フォーカス設定
         If txt店舗From.Enabled = False Then
@@ -617,7 +617,7 @@ Partial Public Class mFrmプリント範囲
         rbn1_8.ForeColor = Color.Black
         rbn1_4.ForeColor = Color.Red
         If rbn1_4.Checked = True Then
-            Call CntFP_cntFkey_Down(34)
+            Call CntFP_cntFkey_Down(C_RBN1_4)
         End If
         'フォーカス設定
         If txt店舗From.Enabled = False Then
@@ -640,7 +640,7 @@ Partial Public Class mFrmプリント範囲
         rbn1_8.ForeColor = Color.Black
         rbn1_5.ForeColor = Color.Red
         If rbn1_5.Checked = True Then
-            Call CntFP_cntFkey_Down(35)
+            Call CntFP_cntFkey_Down(C_RBN1_5)
         End If
         'フォーカス設定
         If txt店舗From.Enabled = False Then
@@ -663,7 +663,7 @@ Partial Public Class mFrmプリント範囲
         rbn1_8.ForeColor = Color.Black
         rbn1_6.ForeColor = Color.Red
         If rbn1_6.Checked = True Then
-            Call CntFP_cntFkey_Down(36)
+            Call CntFP_cntFkey_Down(C_RBN1_6)
         End If
         'フォーカス設定
         If txt店舗From.Enabled = False Then
@@ -686,7 +686,7 @@ Partial Public Class mFrmプリント範囲
         rbn1_8.ForeColor = Color.Black
         rbn1_7.ForeColor = Color.Red
         If rbn1_7.Checked = True Then
-            Call CntFP_cntFkey_Down(37)
+            Call CntFP_cntFkey_Down(C_RBN1_7)
         End If
         'フォーカス設定
         If txt店舗From.Enabled = False Then
@@ -709,7 +709,7 @@ Partial Public Class mFrmプリント範囲
         rbn1_8.ForeColor = Color.Black
         rbn1_8.ForeColor = Color.Red
         If rbn1_8.Checked = True Then
-            Call CntFP_cntFkey_Down(38)
+            Call CntFP_cntFkey_Down(C_RBN1_8)
         End If
         'フォーカス設定
         If txt店舗From.Enabled = False Then
@@ -733,7 +733,7 @@ Partial Public Class mFrmプリント範囲
         rbn2_8.ForeColor = Color.Black
         rbn2_1.ForeColor = Color.Red
         If rbn2_1.Checked = True Then
-            Call CntFP_cntFkey_Down(41)
+            Call CntFP_cntFkey_Down(C_RBN2_1)
         End If
         'フォーカス設定
         If txt店舗From.Enabled = False Then
@@ -757,7 +757,7 @@ Partial Public Class mFrmプリント範囲
         rbn2_8.ForeColor = Color.Black
         rbn2_2.ForeColor = Color.Red
         If rbn2_2.Checked = True Then
-            Call CntFP_cntFkey_Down(42)
+            Call CntFP_cntFkey_Down(C_RBN2_2)
         End If
         'フォーカス設定
         If txt店舗From.Enabled = False Then

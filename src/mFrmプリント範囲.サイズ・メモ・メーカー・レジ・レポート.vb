@@ -89,7 +89,7 @@ Partial Public Class mFrmプリント範囲
             ' Tags come in pairs, one pair per item: tags 2n-1 and 2n belong to gudt項目Data(n). Tag
             ' 35 is the pair that subメモ設定 maps to item 18.
             Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
-            Me.ActiveControl.Tag = 35
+            Me.ActiveControl.Tag = C_サイズF
             subタグ処理()
             conFocus.Tag = objTag
         End If
@@ -97,21 +97,21 @@ Partial Public Class mFrmプリント範囲
     Private Sub cboサイズFrom_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboサイズFrom.DropDown
         ' The combo is widened only while its list is open. For a mintPosX of 10, the From list
         ' opens at x = 162 and closes back to x = 345.
-        cboサイズFrom.SetBounds(gudt項目Data(C_サイズ).mintPosX + C_Left_A, gudt項目Data(C_サイズ).mintPosY, C_ComboBoxWidth, 20)
+        cboサイズFrom.SetBounds(gudt項目Data(C_サイズ).mintPosX + C_Left_A, gudt項目Data(C_サイズ).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cboサイズFrom.MaxDropDownItems = 10
     End Sub
     Private Sub cboサイズFrom_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboサイズFrom.DropDownClosed
-        cboサイズFrom.SetBounds(gudt項目Data(C_サイズ).mintPosX + C_Left_B, gudt項目Data(C_サイズ).mintPosY, 20, 20)
+        cboサイズFrom.SetBounds(gudt項目Data(C_サイズ).mintPosX + C_Left_B, gudt項目Data(C_サイズ).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cboサイズFrom.Refresh()
         '開始コードセット
         txtサイズTo.Focus()
     End Sub
     Private Sub cboサイズTo_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboサイズTo.DropDown
-        cboサイズTo.SetBounds(gudt項目Data(C_サイズ).mintPosX + C_Left_D, gudt項目Data(C_サイズ).mintPosY, C_ComboBoxWidth, 20)
+        cboサイズTo.SetBounds(gudt項目Data(C_サイズ).mintPosX + C_Left_D, gudt項目Data(C_サイズ).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cboサイズTo.MaxDropDownItems = 10
     End Sub
     Private Sub cboサイズTo_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboサイズTo.DropDownClosed
-        cboサイズTo.SetBounds(gudt項目Data(C_サイズ).mintPosX + C_Left_E, gudt項目Data(C_サイズ).mintPosY, 20, 20)
+        cboサイズTo.SetBounds(gudt項目Data(C_サイズ).mintPosX + C_Left_E, gudt項目Data(C_サイズ).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cboサイズTo.Refresh()
         '終了コードセット
         txtサイズTo.Focus()
@@ -153,94 +153,89 @@ Partial Public Class mFrmプリント範囲
     ''' (29 + 1) \ 2 = 15. A tag outside 1..56 leaves lblMemo1 unchanged.
     ''' </summary>
     Private Sub subメモ設定(ByVal intTag As Integer)
-        Dim intno As Integer
-
-        intno = 0
-        intno = intTag
-
-        Select Case intno
-            Case 1, 2
+        Select Case intTag
+            Case C_店舗F, C_店舗T
                 lblMemo1.Text = gudt項目Data(C_店舗).mstrMemo1
 
-            Case 3, 4
+            Case C_年月F, C_年月T
                 lblMemo1.Text = gudt項目Data(C_年月).mstrMemo1
 
-            Case 5, 6
+            Case C_日付F, C_日付T
                 lblMemo1.Text = gudt項目Data(C_日付).mstrMemo1
 
-            Case 7, 8
+            Case C_大分F, C_大分T
                 lblMemo1.Text = gudt項目Data(C_大分).mstrMemo1
 
-            Case 9, 10
+            Case C_分類F, C_分類T
                 lblMemo1.Text = gudt項目Data(C_分類).mstrMemo1
 
-            Case 11, 12
+            Case C_部門F, C_部門T
                 lblMemo1.Text = gudt項目Data(C_部門).mstrMemo1
 
-            Case 13, 14
+            Case C_仕入先F, C_仕入先T
                 lblMemo1.Text = gudt項目Data(C_仕入先).mstrMemo1
 
-            Case 15, 16
+            Case C_メーカーF, C_メーカーT
                 lblMemo1.Text = gudt項目Data(C_メーカー).mstrMemo1
 
-            Case 17, 18
+            Case C_商品F, C_商品T
                 lblMemo1.Text = gudt項目Data(C_商品).mstrMemo1
 
-            Case 19, 20
+            Case C_得意先F, C_得意先T
                 lblMemo1.Text = gudt項目Data(C_得意先).mstrMemo1
 
-            Case 21, 22
+            Case C_担当者F, C_担当者T
                 lblMemo1.Text = gudt項目Data(C_担当者).mstrMemo1
 
-            Case 23, 24
+            Case C_クラスF, C_クラスT
                 lblMemo1.Text = gudt項目Data(C_クラス).mstrMemo1
 
-            Case 25, 26
+            Case C_委託F, C_委託T
                 lblMemo1.Text = gudt項目Data(C_委託).mstrMemo1
 
-            Case 27, 28
+            Case C_レポートF, C_レポートT
                 lblMemo1.Text = gudt項目Data(C_レポート).mstrMemo1
 
-            Case 29, 30
+            Case C_レジF, C_レジT
                 lblMemo1.Text = gudt項目Data(C_レジ).mstrMemo1
 
-            Case 31, 32
+            Case C_品番F, C_品番T
                 lblMemo1.Text = gudt項目Data(C_品番).mstrMemo1
 
-            Case 33, 34
+            Case C_カラーF, C_カラーT
                 lblMemo1.Text = gudt項目Data(C_カラー).mstrMemo1
 
-            Case 35, 36
+            Case C_サイズF, C_サイズT
                 lblMemo1.Text = gudt項目Data(C_サイズ).mstrMemo1
 
-            Case 37, 38
+            Case C_季節F, C_季節T
                 lblMemo1.Text = gudt項目Data(C_季節).mstrMemo1
 
-            Case 39, 40
+            Case C_年月日F, C_年月日T
                 lblMemo1.Text = gudt項目Data(C_年月日).mstrMemo1
 
-            Case 41, 42
+            Case C_年月日２F, C_年月日２T
                 lblMemo1.Text = gudt項目Data(C_年月日２).mstrMemo1
 
-            Case 43, 44
+            Case C_年月日３F, C_年月日３T
                 lblMemo1.Text = gudt項目Data(C_年月日３).mstrMemo1
 
-            Case 45, 46
+            Case C_年月日４F, C_年月日４T
                 lblMemo1.Text = gudt項目Data(C_年月日４).mstrMemo1
 
-            Case 47, 48
+            Case C_年月日５F, C_年月日５T
                 lblMemo1.Text = gudt項目Data(C_年月日５).mstrMemo1
 
-            Case 49, 50
+            Case C_カラー名称F, C_カラー名称T
                 lblMemo1.Text = gudt項目Data(C_カラー名称).mstrMemo1
 
-            Case 51, 52
+            Case C_サイズ名称F, C_サイズ名称T
                 lblMemo1.Text = gudt項目Data(C_サイズ名称).mstrMemo1
 
-            Case 53, 54
+            Case C_店舗１F, C_店舗１T
                 lblMemo1.Text = gudt項目Data(C_店舗１).mstrMemo1
 
-            Case 55, 56
+            Case C_テンダーF, C_テンダーT
                 lblMemo1.Text = gudt項目Data(C_テンダー).mstrMemo1
 
         End Select
@@ -361,28 +356,28 @@ Partial Public Class mFrmプリント範囲
         Else
             If gudt項目Data(C_メーカー).mintToTxtFlag = 0 Then
                 Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
-                Me.ActiveControl.Tag = 15
+                Me.ActiveControl.Tag = C_メーカーF
                 subタグ処理()
                 conFocus.Tag = objTag
             End If
         End If
     End Sub
     Private Sub cboメーカーFrom_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboメーカーFrom.DropDown
-        cboメーカーFrom.SetBounds(gudt項目Data(C_メーカー).mintPosX + C_Left_A, gudt項目Data(C_メーカー).mintPosY, C_ComboBoxWidth, 20)
+        cboメーカーFrom.SetBounds(gudt項目Data(C_メーカー).mintPosX + C_Left_A, gudt項目Data(C_メーカー).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cboメーカーFrom.MaxDropDownItems = 10
     End Sub
     Private Sub cboメーカーFrom_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboメーカーFrom.DropDownClosed
-        cboメーカーFrom.SetBounds(gudt項目Data(C_メーカー).mintPosX + C_Left_B, gudt項目Data(C_メーカー).mintPosY, 20, 20)
+        cboメーカーFrom.SetBounds(gudt項目Data(C_メーカー).mintPosX + C_Left_B, gudt項目Data(C_メーカー).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cboメーカーFrom.Refresh()
         '終了コードセット
         txtメーカーTo.Focus()
     End Sub
     Private Sub cboメーカーTo_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboメーカーTo.DropDown
-        cboメーカーTo.SetBounds(gudt項目Data(C_メーカー).mintPosX + C_Left_D, gudt項目Data(C_メーカー).mintPosY, C_ComboBoxWidth, 20)
+        cboメーカーTo.SetBounds(gudt項目Data(C_メーカー).mintPosX + C_Left_D, gudt項目Data(C_メーカー).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cboメーカーTo.MaxDropDownItems = 10
     End Sub
     Private Sub cboメーカーTo_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboメーカーTo.DropDownClosed
-        cboメーカーTo.SetBounds(gudt項目Data(C_メーカー).mintPosX + C_Left_E, gudt項目Data(C_メーカー).mintPosY, 20, 20)
+        cboメーカーTo.SetBounds(gudt項目Data(C_メーカー).mintPosX + C_Left_E, gudt項目Data(C_メーカー).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cboメーカーTo.Refresh()
         '終了コードセット
         txtメーカーTo.Focus()
@@ -533,11 +528,11 @@ Partial Public Class mFrmプリント範囲
         ' the list in step with gdtbRegmf, whose rows are indexed by position when a pick is made.
         subgdtbRegmf_Nm_Get条件()
         subGdtbRegmf_To_cboレジ()
-        cboレジFrom.SetBounds(gudt項目Data(C_レジ).mintPosX + C_Left_A, gudt項目Data(C_レジ).mintPosY, C_ComboBoxWidth, 20)
+        cboレジFrom.SetBounds(gudt項目Data(C_レジ).mintPosX + C_Left_A, gudt項目Data(C_レジ).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cboレジFrom.MaxDropDownItems = 10
     End Sub
     Private Sub cboレジFrom_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboレジFrom.DropDownClosed
-        cboレジFrom.SetBounds(gudt項目Data(C_レジ).mintPosX + C_Left_B, gudt項目Data(C_レジ).mintPosY, 20, 20)
+        cboレジFrom.SetBounds(gudt項目Data(C_レジ).mintPosX + C_Left_B, gudt項目Data(C_レジ).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cboレジFrom.Refresh()
         '開始コードセット
         txtレジTo.Focus()
@@ -546,11 +541,11 @@ Partial Public Class mFrmプリント範囲
     Private Sub cboレジTo_DropDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboレジTo.DropDown
         subgdtbRegmf_Nm_Get条件()
         subGdtbRegmf_To_cboレジ()
-        cboレジTo.SetBounds(gudt項目Data(C_レジ).mintPosX + C_Left_D, gudt項目Data(C_レジ).mintPosY, C_ComboBoxWidth, 20)
+        cboレジTo.SetBounds(gudt項目Data(C_レジ).mintPosX + C_Left_D, gudt項目Data(C_レジ).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cboレジTo.MaxDropDownItems = 10
     End Sub
     Private Sub cboレジTo_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboレジTo.DropDownClosed
-        cboレジTo.SetBounds(gudt項目Data(C_レジ).mintPosX + C_Left_E, gudt項目Data(C_レジ).mintPosY, 20, 20)
+        cboレジTo.SetBounds(gudt項目Data(C_レジ).mintPosX + C_Left_E, gudt項目Data(C_レジ).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cboレジTo.Refresh()
         '終了コードセット
         txtレジTo.Focus()
@@ -676,7 +671,7 @@ Jump:
                 lbl仕入先NmFrom.Text = fncSiire_Nm_Get(CInt(txt仕入先From.Text))
                 ' The event is raised only when the user typed a supplier code. A default filled
                 ' in here does not raise it.
-                RaiseEvent Frmプリント範囲_TxtIn(13)
+                RaiseEvent Frmプリント範囲_TxtIn(C_仕入先F)
             End If
 
             If mblnFromTo = True Then

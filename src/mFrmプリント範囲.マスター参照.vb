@@ -182,7 +182,7 @@ Partial Public Class mFrmプリント範囲
                     gFrmMT2_Syohn_Get.ShowDialog()
                     If gFrmMT2_Syohn_Get.mblnOutFlag = True Then
                         Select Case mintTag
-                            Case 17 ' From  
+                            Case C_商品F ' From  
                                 txt商品From.Text = Format(gFrmMT2_Syohn_Get.mlngOutCD, "#############0")
                                 lbl商品NmFrom.Text = gFrmMT2_Syohn_Get.mstrOutNM
                                 If gudt項目Data(C_商品).mintCopyFlag = 1 Then
@@ -190,7 +190,7 @@ Partial Public Class mFrmプリント範囲
                                     lbl商品NmTo.Text = lbl商品NmFrom.Text
                                 End If
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                            Case 18 ' To  
+                            Case C_商品T ' To  
                                 txt商品To.Text = Format(gFrmMT2_Syohn_Get.mlngOutCD, "#############0")
                                 lbl商品NmTo.Text = gFrmMT2_Syohn_Get.mstrOutNM
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
@@ -248,7 +248,7 @@ Partial Public Class mFrmプリント範囲
 
                         Select Case mintTag
 
-                            Case 1
+                            Case C_店舗F
                                 ' "####0" drops leading zeros but keeps a lone zero. For example,
                                 ' 7 gives "7" and 0 gives "0".
                                 txt店舗From.Text = Format(.mlngOutCD, "####0")
@@ -263,12 +263,12 @@ Partial Public Class mFrmプリント範囲
                                 ' Moves focus to the next tab stop, wrapping at the end, as after
                                 ' normal entry.
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                            Case 2
+                            Case C_店舗T
                                 txt店舗To.Text = Format(.mlngOutCD, "####0")
                                 lbl店舗NmTo.Text = .mstrOutNM
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
 
-                            Case 7
+                            Case C_大分F
                                 txt大分類From.Text = Format(.mlngOutCD, "####0")
                                 lbl大分類NmFrom.Text = .mstrOutNM
                                 If gudt項目Data(C_大分).mintCopyFlag = 1 Then
@@ -276,12 +276,12 @@ Partial Public Class mFrmプリント範囲
                                     lbl大分類NmTo.Text = lbl大分類NmFrom.Text
                                 End If
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                            Case 8
+                            Case C_大分T
                                 txt大分類To.Text = Format(.mlngOutCD, "####0")
                                 lbl大分類NmTo.Text = .mstrOutNM
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
 
-                            Case 9
+                            Case C_分類F
                                 txt分類From.Text = Format(.mlngOutCD, "####0")
                                 lbl分類NmFrom.Text = .mstrOutNM
                                 If gudt項目Data(C_分類).mintCopyFlag = 1 Then
@@ -289,12 +289,12 @@ Partial Public Class mFrmプリント範囲
                                     lbl分類NmTo.Text = lbl分類NmFrom.Text
                                 End If
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                            Case 10
+                            Case C_分類T
                                 txt分類To.Text = Format(.mlngOutCD, "####0")
                                 lbl分類NmTo.Text = .mstrOutNM
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
 
-                            Case 11
+                            Case C_部門F
                                 txt部門From.Text = Format(.mlngOutCD, "####0")
                                 lbl部門NmFrom.Text = .mstrOutNM
                                 If gudt項目Data(C_部門).mintCopyFlag = 1 Then
@@ -302,12 +302,12 @@ Partial Public Class mFrmプリント範囲
                                     lbl部門NmTo.Text = lbl部門NmFrom.Text
                                 End If
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                            Case 12
+                            Case C_部門T
                                 txt部門To.Text = Format(.mlngOutCD, "####0")
                                 lbl部門NmTo.Text = .mstrOutNM
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
 
-                            Case 13
+                            Case C_仕入先F
                                 txt仕入先From.Text = Format(.mlngOutCD, "######0")
                                 lbl仕入先NmFrom.Text = .mstrOutNM
                                 If gudt項目Data(C_仕入先).mintCopyFlag = 1 Then
@@ -315,12 +315,12 @@ Partial Public Class mFrmプリント範囲
                                     lbl仕入先NmTo.Text = lbl仕入先NmFrom.Text
                                 End If
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                            Case 14
+                            Case C_仕入先T
                                 txt仕入先To.Text = Format(.mlngOutCD, "######0")
                                 lbl仕入先NmTo.Text = .mstrOutNM
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
 
-                            Case 15
+                            Case C_メーカーF
                                 txtメーカーFrom.Text = Format(.mlngOutCD, "#########0")
                                 lblメーカーNmFrom.Text = .mstrOutNM
                                 If gudt項目Data(C_メーカー).mintCopyFlag = 1 Then
@@ -328,11 +328,11 @@ Partial Public Class mFrmプリント範囲
                                     lblメーカーNmTo.Text = lblメーカーNmFrom.Text
                                 End If
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                            Case 16
+                            Case C_メーカーT
                                 txtメーカーTo.Text = Format(.mlngOutCD, "#########0")
                                 lblメーカーNmTo.Text = .mstrOutNM
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                            Case 17 ' From  
+                            Case C_商品F ' From  
                                 txt商品From.Text = Format(.mlngOutCD, "#############0")
                                 lbl商品NmFrom.Text = .mstrOutNM
                                 If gudt項目Data(C_商品).mintCopyFlag = 1 Then
@@ -340,12 +340,12 @@ Partial Public Class mFrmプリント範囲
                                     lbl商品NmTo.Text = lbl商品NmFrom.Text
                                 End If
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                            Case 18 ' To  
+                            Case C_商品T ' To  
                                 txt商品To.Text = Format(.mlngOutCD, "#############0")
                                 lbl商品NmTo.Text = .mstrOutNM
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
 
-                            Case 19
+                            Case C_得意先F
                                 txt得意先From.Text = Format(.mlngOutCD, "#############0")
                                 lbl得意先NmFrom.Text = .mstrOutNM
                                 If gudt項目Data(C_得意先).mintCopyFlag = 1 Then
@@ -353,12 +353,12 @@ Partial Public Class mFrmプリント範囲
                                     lbl得意先NmTo.Text = lbl得意先NmFrom.Text
                                 End If
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                            Case 20
+                            Case C_得意先T
                                 txt得意先To.Text = Format(.mlngOutCD, "#############0")
                                 lbl得意先NmTo.Text = .mstrOutNM
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
 
-                            Case 21
+                            Case C_担当者F
                                 txt担当者From.Text = Format(.mlngOutCD, "#############0")
                                 lbl担当者NmFrom.Text = .mstrOutNM
                                 If gudt項目Data(C_担当者).mintCopyFlag = 1 Then
@@ -366,12 +366,12 @@ Partial Public Class mFrmプリント範囲
                                     lbl担当者NmTo.Text = lbl担当者NmFrom.Text
                                 End If
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                            Case 22
+                            Case C_担当者T
                                 txt担当者To.Text = Format(.mlngOutCD, "#############0")
                                 lbl担当者NmTo.Text = .mstrOutNM
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
 
-                            Case 23
+                            Case C_クラスF
                                 txtクラスFrom.Text = Format(.mlngOutCD, "####0")
                                 lblクラスNmFrom.Text = .mstrOutNM
                                 If gudt項目Data(C_クラス).mintCopyFlag = 1 Then
@@ -379,12 +379,12 @@ Partial Public Class mFrmプリント範囲
                                     lblクラスNmTo.Text = lblクラスNmFrom.Text
                                 End If
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                            Case 24
+                            Case C_クラスT
                                 txtクラスTo.Text = Format(.mlngOutCD, "####0")
                                 lblクラスNmTo.Text = .mstrOutNM
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
 
-                            Case 29                         'レジＦ発番
+                            Case C_レジF                         'レジＦ発番
                                 txtレジFrom.Text = Format(.mlngOutCD, "####0")
                                 lblレジNmFrom.Text = .mstrOutNM
                                 If gudt項目Data(C_レジ).mintCopyFlag = 1 _
@@ -393,12 +393,12 @@ Partial Public Class mFrmプリント範囲
                                     lblレジNmTo.Text = lblレジNmFrom.Text
                                 End If
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                            Case 30
+                            Case C_レジT
                                 txtレジTo.Text = Format(.mlngOutCD, "####0")
                                 lblレジNmTo.Text = .mstrOutNM
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
 
-                            Case 31     'レジマスター　品番発番
+                            Case C_品番F     'レジマスター　品番発番
                                 ' The register lookup returns both a numeric code and a string
                                 ' code. The numeric one goes into the maker box and the string one
                                 ' into the item number box.
@@ -410,13 +410,13 @@ Partial Public Class mFrmプリント範囲
                                     lbl品番NmTo.Text = lbl品番NmFrom.Text
                                 End If
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                            Case 32
+                            Case C_品番T
                                 txtメーカーTo.Text = Format(.mlngOutCD, "########0")
                                 txt品番to.Text = .mstrOutCD
                                 lbl品番NmTo.Text = .mstrOutNM
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
 
-                            Case 33     'カラー
+                            Case C_カラーF     'カラー
                                 txtカラーFrom.Text = Format(.mlngOutCD, "####0")
                                 lblカラーNmFrom.Text = .mstrOutNM
                                 If gudt項目Data(C_カラー).mintCopyFlag = 1 Then
@@ -424,12 +424,12 @@ Partial Public Class mFrmプリント範囲
                                     lblカラーNmTo.Text = lblカラーNmFrom.Text
                                 End If
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                            Case 34
+                            Case C_カラーT
                                 txtカラーTo.Text = Format(.mlngOutCD, "####0")
                                 lblカラーNmTo.Text = .mstrOutNM
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
 
-                            Case 35     'サイズ
+                            Case C_サイズF     'サイズ
                                 txtサイズFrom.Text = Format(.mlngOutCD, "####0")
                                 lblサイズNmFrom.Text = .mstrOutNM
                                 If gudt項目Data(C_サイズ).mintCopyFlag = 1 Then
@@ -437,12 +437,12 @@ Partial Public Class mFrmプリント範囲
                                     lblサイズNmTo.Text = lblサイズNmFrom.Text
                                 End If
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                            Case 36
+                            Case C_サイズT
                                 txtサイズTo.Text = Format(.mlngOutCD, "####0")
                                 lblサイズNmTo.Text = .mstrOutNM
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
 
-                            Case 37
+                            Case C_季節F
                                 txt季節From.Text = Format(.mlngOutCD, "####0")
                                 lbl季節NmFrom.Text = .mstrOutNM
                                 If gudt項目Data(C_季節).mintCopyFlag = 1 Then
@@ -450,11 +450,11 @@ Partial Public Class mFrmプリント範囲
                                     lbl季節NmTo.Text = lbl季節NmFrom.Text
                                 End If
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                            Case 38
+                            Case C_季節T
                                 txt季節To.Text = Format(.mlngOutCD, "####0")
                                 lbl季節NmTo.Text = .mstrOutNM
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                            Case 53
+                            Case C_店舗１F
                                 txt店舗１From.Text = Format(.mlngOutCD, "####0")
                                 lbl店舗１NmFrom.Text = .mstrOutNM
                                 If gudt項目Data(C_店舗１).mintCopyFlag = 1 Then
@@ -462,11 +462,11 @@ Partial Public Class mFrmプリント範囲
                                     lbl店舗１NmTo.Text = lbl店舗１NmFrom.Text
                                 End If
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                            Case 54
+                            Case C_店舗１T
                                 txt店舗１To.Text = Format(.mlngOutCD, "####0")
                                 lbl店舗１NmTo.Text = .mstrOutNM
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                            Case 55
+                            Case C_テンダーF
                                 txtテンダーFrom.Text = Format(.mlngOutCD, "####0")
                                 lblテンダーNmFrom.Text = .mstrOutNM
                                 If gudt項目Data(C_テンダー).mintCopyFlag = 1 Then
@@ -474,25 +474,25 @@ Partial Public Class mFrmプリント範囲
                                     lblテンダーNmTo.Text = lblテンダーNmFrom.Text
                                 End If
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                            Case 56
+                            Case C_テンダーT
                                 txtテンダーTo.Text = Format(.mlngOutCD, "####0")
                                 lblテンダーNmTo.Text = .mstrOutNM
                                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
                                 '2009.11.11 add start
-                            Case 91
+                            Case C_担当者変更
                                 ' The staff change tag hands the code to sub担当者変更 and then calls
                                 ' CntFP.cntsubFP_Disp(1). That call is not made after the other
                                 ' picks.
                                 Call sub担当者変更(.mlngOutCD, True)
                                 CntFP.cntsubFP_Disp(1)
                                 '2010/01/05 Add Start
-                            Case 3, 4, 5, 6
+                            Case C_年月F, C_年月T, C_日付F, C_日付T
                                 ' These tags accept the pick but write nothing back, and
                                 ' mintHomeFlag is still set to 1. Tags not listed in any case
                                 ' behave the same way.
                                 Exit Select
                                 '2010/01/05 Add End
-                            Case 25, 26, 27, 28
+                            Case C_委託F, C_委託T, C_レポートF, C_レポートT
                                 Exit Select
                             Case 39, 40, 41, 42, 43, 44, 45, 46, 47, 48, 49, 50, 51, 52, 57, 58, 59, 60, 61, 62, 63, 64, 65, 66, 67, 68, 69, 70, 71, 72, 73, 74, 75, 76, 77, 78, 79, 80, 81, 82, 83, 84, 85, 86, 87, 88, 89, 90
                                 Exit Select

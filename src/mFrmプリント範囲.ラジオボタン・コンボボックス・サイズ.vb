@@ -24,7 +24,7 @@ Partial Public Class mFrmプリント範囲
 
         ' Each button passes its own fixed code; changing a code changes which key action runs.
         If rbn2_3.Checked = True Then
-            Call CntFP_cntFkey_Down(43)
+            Call CntFP_cntFkey_Down(C_RBN2_3)
         End If
 
         ' With store From disabled, focus moves to the next selectable control after it in tab
@@ -55,7 +55,7 @@ Partial Public Class mFrmプリント範囲
         rbn2_4.ForeColor = Color.Red
 
         If rbn2_4.Checked = True Then
-            Call CntFP_cntFkey_Down(44)
+            Call CntFP_cntFkey_Down(C_RBN2_4)
         End If
 
         If txt店舗From.Enabled = False Then
@@ -84,7 +84,7 @@ Partial Public Class mFrmプリント範囲
         rbn2_5.ForeColor = Color.Red
 
         If rbn2_5.Checked = True Then
-            Call CntFP_cntFkey_Down(45)
+            Call CntFP_cntFkey_Down(C_RBN2_5)
         End If
 
         If txt店舗From.Enabled = False Then
@@ -114,7 +114,7 @@ Partial Public Class mFrmプリント範囲
         rbn2_6.ForeColor = Color.Red
 
         If rbn2_6.Checked = True Then
-            Call CntFP_cntFkey_Down(46)
+            Call CntFP_cntFkey_Down(C_RBN2_6)
         End If
 
         If txt店舗From.Enabled = False Then
@@ -126,9 +126,6 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
 
-    ''' <summary>
-    ''' No Handles clause here, so this runs only if it is attached elsewhere.
-    ''' </summary>
     Private Sub rbn2_7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbn2_7.CheckedChanged
         rbn2_1.ForeColor = Color.Black
         rbn2_2.ForeColor = Color.Black
@@ -142,7 +139,7 @@ Partial Public Class mFrmプリント範囲
         rbn2_7.ForeColor = Color.Red
 
         If rbn2_7.Checked = True Then
-            Call CntFP_cntFkey_Down(47)
+            Call CntFP_cntFkey_Down(C_RBN2_7)
         End If
 
         If txt店舗From.Enabled = False Then
@@ -168,7 +165,7 @@ Partial Public Class mFrmプリント範囲
         rbn2_8.ForeColor = Color.Red
 
         If rbn2_8.Checked = True Then
-            Call CntFP_cntFkey_Down(48)
+            Call CntFP_cntFkey_Down(C_RBN2_8)
         End If
 
         If txt店舗From.Enabled = False Then
@@ -198,7 +195,7 @@ Partial Public Class mFrmプリント範囲
         rbn3_1.ForeColor = Color.Red
 
         If rbn3_1.Checked = True Then
-            Call CntFP_cntFkey_Down(51)
+            Call CntFP_cntFkey_Down(C_RBN3_1)
         End If
 
         If txt店舗From.Enabled = False Then
@@ -225,7 +222,7 @@ Partial Public Class mFrmプリント範囲
         rbn3_2.ForeColor = Color.Red
 
         If rbn3_2.Checked = True Then
-            Call CntFP_cntFkey_Down(52)
+            Call CntFP_cntFkey_Down(C_RBN3_2)
         End If
 
         If txt店舗From.Enabled = False Then
@@ -251,7 +248,7 @@ Partial Public Class mFrmプリント範囲
         rbn3_3.ForeColor = Color.Red
 
         If rbn3_3.Checked = True Then
-            Call CntFP_cntFkey_Down(53)
+            Call CntFP_cntFkey_Down(C_RBN3_3)
         End If
 
         If txt店舗From.Enabled = False Then
@@ -277,7 +274,7 @@ Partial Public Class mFrmプリント範囲
         rbn3_4.ForeColor = Color.Red
 
         If rbn3_4.Checked = True Then
-            Call CntFP_cntFkey_Down(54)
+            Call CntFP_cntFkey_Down(C_RBN3_4)
         End If
 
         If txt店舗From.Enabled = False Then
@@ -303,7 +300,7 @@ Partial Public Class mFrmプリント範囲
         rbn3_5.ForeColor = Color.Red
 
         If rbn3_5.Checked = True Then
-            Call CntFP_cntFkey_Down(55)
+            Call CntFP_cntFkey_Down(C_RBN3_5)
         End If
 
         If txt店舗From.Enabled = False Then
@@ -329,7 +326,7 @@ Partial Public Class mFrmプリント範囲
         rbn3_6.ForeColor = Color.Red
 
         If rbn3_6.Checked = True Then
-            Call CntFP_cntFkey_Down(56)
+            Call CntFP_cntFkey_Down(C_RBN3_6)
         End If
 
         If txt店舗From.Enabled = False Then
@@ -341,9 +338,6 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
 
-    ''' <summary>
-    ''' Uses named constants for the key code where the other buttons in this group use literals.
-    ''' </summary>
     Private Sub rbn3_7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbn3_7.CheckedChanged
 
         rbn3_1.ForeColor = Color.Black
@@ -659,7 +653,7 @@ Partial Public Class mFrmプリント範囲
 
         ' Item 27 exists only when the array has at least 28 entries; shorter arrays skip this
         ' block instead of throwing.
-        If gudt項目Data.Length > 27 Then
+        If gudt項目Data.Length > C_店舗１ Then
             If gudt項目Data(C_店舗１).mintFlag = 1 Then
                 ' If item 1 already sorted gdtbTenpo above, the table is bound as it is: sorting
                 ' again would clear the table that the item 1 boxes are still bound to.
@@ -674,7 +668,7 @@ Partial Public Class mFrmプリント範囲
             End If
         End If
 
-        If gudt項目Data.Length > 28 Then
+        If gudt項目Data.Length > C_テンダー Then
             If gudt項目Data(C_テンダー).mintFlag = 1 Then
                 ' The tender list is bound in its loaded order and is never sorted.
                 cboテンダーFrom.DataSource = gdtbTender

@@ -74,7 +74,7 @@ Partial Public Class mFrmプリント範囲
             ' When To is not shown as a text box, the tag is set to 13 and Subタグ処理 is run.
             If gudt項目Data(C_仕入先).mintToTxtFlag = 0 Then
                 Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
-                Me.ActiveControl.Tag = 13
+                Me.ActiveControl.Tag = C_仕入先F
                 Subタグ処理()
                 conFocus.Tag = objTag
             End If
@@ -83,21 +83,21 @@ Partial Public Class mFrmプリント範囲
     Private Sub cbo仕入先From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo仕入先from.DropDown
         ' The combo is widened only while its list is open. It is shrunk back to a 20 by 20 button
         ' when the list closes.
-        cbo仕入先from.SetBounds(gudt項目Data(C_仕入先).mintPosX + C_Left_A, gudt項目Data(C_仕入先).mintPosY, C_ComboBoxWidth, 20)
+        cbo仕入先from.SetBounds(gudt項目Data(C_仕入先).mintPosX + C_Left_A, gudt項目Data(C_仕入先).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo仕入先from.MaxDropDownItems = 10                 ' 版内のアイテリスト数を設定
     End Sub
     Private Sub cbo仕入先From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo仕入先from.DropDownClosed
         ' C_Left_B places the collapsed button at a different offset from the open list.
-        cbo仕入先from.SetBounds(gudt項目Data(C_仕入先).mintPosX + C_Left_B, gudt項目Data(C_仕入先).mintPosY, 20, 20)
+        cbo仕入先from.SetBounds(gudt項目Data(C_仕入先).mintPosX + C_Left_B, gudt項目Data(C_仕入先).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo仕入先from.Refresh()
         txt仕入先To.Focus()
     End Sub
     Private Sub cbo仕入先To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo仕入先To.DropDown
-        cbo仕入先To.SetBounds(gudt項目Data(C_仕入先).mintPosX + C_Left_D, gudt項目Data(C_仕入先).mintPosY, C_ComboBoxWidth, 20)
+        cbo仕入先To.SetBounds(gudt項目Data(C_仕入先).mintPosX + C_Left_D, gudt項目Data(C_仕入先).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo仕入先To.MaxDropDownItems = 10                   '版内のアイテリスト数を設定
     End Sub
     Private Sub cbo仕入先To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo仕入先To.DropDownClosed
-        cbo仕入先To.SetBounds(gudt項目Data(C_仕入先).mintPosX + C_Left_E, gudt項目Data(C_仕入先).mintPosY, 20, 20)
+        cbo仕入先To.SetBounds(gudt項目Data(C_仕入先).mintPosX + C_Left_E, gudt項目Data(C_仕入先).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo仕入先To.Refresh()
         txt仕入先To.Focus()
         ' SelectNextControl moves focus past the To box after the list closes.
@@ -115,7 +115,7 @@ Partial Public Class mFrmプリント範囲
         lbl仕入先NmFrom.Text = objData("NM")
 
         ' 13 is the same number that the label click puts into Tag before Subタグ処理.
-        RaiseEvent Frmプリント範囲_TxtIn(13)
+        RaiseEvent Frmプリント範囲_TxtIn(C_仕入先F)
 
         If gudt項目Data(C_仕入先).mintCopyFlag = 1 Then
             ' With copying enabled, picking a From supplier also fills To, so a single code
@@ -259,7 +259,7 @@ Partial Public Class mFrmプリント範囲
             End If
             ' The tag is set before Subタグ処理 runs. The calendar gets focus afterwards.
             Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
-            Me.ActiveControl.Tag = 3
+            Me.ActiveControl.Tag = C_年月F
             Subタグ処理()
             conFocus.Tag = objTag
             mcl_NotUse.Focus()
@@ -397,7 +397,7 @@ Partial Public Class mFrmプリント範囲
                 mcl_NotUse.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
             End If
             Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
-            Me.ActiveControl.Tag = 5
+            Me.ActiveControl.Tag = C_日付F
             Subタグ処理()
             conFocus.Tag = objTag
         End If
@@ -521,26 +521,26 @@ Partial Public Class mFrmプリント範囲
     Private Sub lbl分類_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl分類.MouseClick
         If gudt項目Data(C_分類).mintToTxtFlag <> 1 Then
             Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
-            Me.ActiveControl.Tag = 9
+            Me.ActiveControl.Tag = C_分類F
             Subタグ処理()
             conFocus.Tag = objTag
         End If
     End Sub
     Private Sub cbo分類From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo分類From.DropDown
-        cbo分類from.SetBounds(gudt項目Data(C_分類).mintPosX + C_Left_A, gudt項目Data(C_分類).mintPosY, C_ComboBoxWidth, 20)
+        cbo分類from.SetBounds(gudt項目Data(C_分類).mintPosX + C_Left_A, gudt項目Data(C_分類).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo分類from.MaxDropDownItems = 10                 ' 版内のアイテリスト数を設定
     End Sub
     Private Sub cbo分類From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo分類From.DropDownClosed
-        cbo分類from.SetBounds(gudt項目Data(C_分類).mintPosX + C_Left_B, gudt項目Data(C_分類).mintPosY, 20, 20)
+        cbo分類from.SetBounds(gudt項目Data(C_分類).mintPosX + C_Left_B, gudt項目Data(C_分類).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo分類from.Refresh()
         txt分類To.Focus()
     End Sub
     Private Sub cbo分類To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo分類To.DropDown
-        cbo分類To.SetBounds(gudt項目Data(C_分類).mintPosX + C_Left_D, gudt項目Data(C_分類).mintPosY, C_ComboBoxWidth, 20)
+        cbo分類To.SetBounds(gudt項目Data(C_分類).mintPosX + C_Left_D, gudt項目Data(C_分類).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo分類To.MaxDropDownItems = 10                   '版内のアイテリスト数を設定
     End Sub
     Private Sub cbo分類To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo分類To.DropDownClosed
-        cbo分類To.SetBounds(gudt項目Data(C_分類).mintPosX + C_Left_E, gudt項目Data(C_分類).mintPosY, 20, 20)
+        cbo分類To.SetBounds(gudt項目Data(C_分類).mintPosX + C_Left_E, gudt項目Data(C_分類).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo分類To.Refresh()
         cbo分類To.Focus()
         ' Focus is set on the combo first so that SelectNextControl starts from it.

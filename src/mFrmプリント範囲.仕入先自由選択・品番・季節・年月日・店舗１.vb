@@ -192,7 +192,7 @@ LostFoucs_Exit:
     If gudt項目Data(C_品番).mintToTxtFlag = 1 Then
     Else
       Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
-      Me.ActiveControl.Tag = 31
+      Me.ActiveControl.Tag = C_品番F
       subタグ処理()
       conFocus.Tag = objTag
     End If
@@ -343,7 +343,7 @@ LostFoucs_Exit:
     Else
       If gudt項目Data(C_季節).mintToTxtFlag = 0 Then
         Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
-        Me.ActiveControl.Tag = 37
+        Me.ActiveControl.Tag = C_季節F
         subタグ処理()
         conFocus.Tag = objTag
       End If
@@ -353,23 +353,23 @@ LostFoucs_Exit:
   Private Sub cbo季節From_DropDown(ByVal sender As Object, ByVal e As EventArgs) Handles cbo季節From.DropDown
     ' While open, the combo is widened to C_ComboBoxWidth; on close it shrinks back to a 20x20
     ' button beside the text box.
-    Me.cbo季節From.SetBounds(gudt項目Data(C_季節).mintPosX + C_Left_A, gudt項目Data(C_季節).mintPosY, C_ComboBoxWidth, 20)
+    Me.cbo季節From.SetBounds(gudt項目Data(C_季節).mintPosX + C_Left_A, gudt項目Data(C_季節).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
     Me.cbo季節From.MaxDropDownItems = 10
   End Sub
 
   Private Sub cbo季節From_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs) Handles cbo季節From.DropDownClosed
-    Me.cbo季節From.SetBounds(gudt項目Data(C_季節).mintPosX + C_Left_B, gudt項目Data(C_季節).mintPosY, 20, 20)
+    Me.cbo季節From.SetBounds(gudt項目Data(C_季節).mintPosX + C_Left_B, gudt項目Data(C_季節).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
     Me.cbo季節From.Refresh()
     txt季節To.Focus()
   End Sub
 
   Private Sub cbo季節To_DropDown(ByVal sender As Object, ByVal e As EventArgs) Handles cbo季節To.DropDown
-    Me.cbo季節To.SetBounds(gudt項目Data(C_季節).mintPosX + C_Left_D, gudt項目Data(C_季節).mintPosY, C_ComboBoxWidth, 20)
+    Me.cbo季節To.SetBounds(gudt項目Data(C_季節).mintPosX + C_Left_D, gudt項目Data(C_季節).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
     Me.cbo季節To.MaxDropDownItems = 10
   End Sub
 
   Private Sub cbo季節To_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs) Handles cbo季節To.DropDownClosed
-    Me.cbo季節To.SetBounds(gudt項目Data(C_季節).mintPosX + C_Left_E, gudt項目Data(C_季節).mintPosY, 20, 20)
+    Me.cbo季節To.SetBounds(gudt項目Data(C_季節).mintPosX + C_Left_E, gudt項目Data(C_季節).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
     Me.cbo季節To.Refresh()
     txt季節To.Focus()
     ' After a To pick, focus goes to the To box and then on to the next control.
@@ -552,7 +552,7 @@ LostFoucs_Exit:
         mcl_NotUse.SelectionEnd = CDate(Format(gintSTART_Date, "0000/00/00"))
       End If
       Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
-      Me.ActiveControl.Tag = 39
+      Me.ActiveControl.Tag = C_年月日F
       subタグ処理()
       conFocus.Tag = objTag
     End If
@@ -679,7 +679,7 @@ LostFoucs_Exit:
     Else
       If gudt項目Data(C_店舗１).mintToTxtFlag = 0 Then
         Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
-        Me.ActiveControl.Tag = 53
+        Me.ActiveControl.Tag = C_店舗１F
         subタグ処理()
         conFocus.Tag = objTag
       End If
@@ -687,23 +687,23 @@ LostFoucs_Exit:
   End Sub
 
   Private Sub cbo店舗１From_DropDown(ByVal sender As Object, ByVal e As EventArgs) Handles cbo店舗１from.DropDown
-    Me.cbo店舗１from.SetBounds(gudt項目Data(C_店舗１).mintPosX + C_Left_A, gudt項目Data(C_店舗１).mintPosY, C_ComboBoxWidth, 20)
+    Me.cbo店舗１from.SetBounds(gudt項目Data(C_店舗１).mintPosX + C_Left_A, gudt項目Data(C_店舗１).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
     Me.cbo店舗１from.MaxDropDownItems = 10
   End Sub
 
   Private Sub cbo店舗１From_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs) Handles cbo店舗１from.DropDownClosed
-    Me.cbo店舗１from.SetBounds(gudt項目Data(C_店舗１).mintPosX + C_Left_B, gudt項目Data(C_店舗１).mintPosY, 20, 20)
+    Me.cbo店舗１from.SetBounds(gudt項目Data(C_店舗１).mintPosX + C_Left_B, gudt項目Data(C_店舗１).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
     Me.cbo店舗１from.Refresh()
     txt店舗１To.Focus()
   End Sub
 
   Private Sub cbo店舗１To_DropDown(ByVal sender As Object, ByVal e As EventArgs) Handles cbo店舗１To.DropDown
-    Me.cbo店舗１To.SetBounds(gudt項目Data(C_店舗１).mintPosX + C_Left_D, gudt項目Data(C_店舗１).mintPosY, C_ComboBoxWidth, 20)
+    Me.cbo店舗１To.SetBounds(gudt項目Data(C_店舗１).mintPosX + C_Left_D, gudt項目Data(C_店舗１).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
     Me.cbo店舗１To.MaxDropDownItems = 10
   End Sub
 
   Private Sub cbo店舗１To_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs) Handles cbo店舗１To.DropDownClosed
-    Me.cbo店舗１To.SetBounds(gudt項目Data(C_店舗１).mintPosX + C_Left_E, gudt項目Data(C_店舗１).mintPosY, 20, 20)
+    Me.cbo店舗１To.SetBounds(gudt項目Data(C_店舗１).mintPosX + C_Left_E, gudt項目Data(C_店舗１).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
     Me.cbo店舗１To.Refresh()
     txt店舗１To.Focus()
     Call Me.SelectNextControl(Me.ActiveControl, True, True, True, True)

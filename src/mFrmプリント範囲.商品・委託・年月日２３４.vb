@@ -217,7 +217,7 @@ Partial Public Class mFrmプリント範囲
         ' before subタグ処理 runs.
         If gudt項目Data(C_商品).mintToTxtFlag <> 1 Then
             Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
-            Me.ActiveControl.Tag = 17   'UPD 2010/03/04
+            Me.ActiveControl.Tag = C_商品F   'UPD 2010/03/04
             subタグ処理()
             conFocus.Tag = objTag
         End If
@@ -228,12 +228,12 @@ Partial Public Class mFrmプリント範囲
         subGdtbSyohn_To_cbo商品()
         ' While open, the combo is widened to C_ComboBoxWidth. On close it is shrunk back to 20 by
         ' 20 at a different offset.
-        Cbo商品From.SetBounds(gudt項目Data(C_商品).mintPosX + C_Left_A, gudt項目Data(C_商品).mintPosY, C_ComboBoxWidth, 20)
+        Cbo商品From.SetBounds(gudt項目Data(C_商品).mintPosX + C_Left_A, gudt項目Data(C_商品).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         Cbo商品From.MaxDropDownItems = 10
     End Sub
 
     Private Sub cbo商品From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cbo商品From.DropDownClosed
-        Cbo商品From.SetBounds(gudt項目Data(C_商品).mintPosX + C_Left_B, gudt項目Data(C_商品).mintPosY, 20, 20)
+        Cbo商品From.SetBounds(gudt項目Data(C_商品).mintPosX + C_Left_B, gudt項目Data(C_商品).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         Cbo商品From.Refresh()
         ' After a From selection, entry continues in the To text box.
         txt商品To.Focus()
@@ -242,12 +242,12 @@ Partial Public Class mFrmプリント範囲
     Private Sub cbo商品To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo商品To.DropDown
         subgdtbSyohn_Nm_Get条件()
         subGdtbSyohn_To_cbo商品()
-        cbo商品To.SetBounds(gudt項目Data(C_商品).mintPosX + C_Left_D, gudt項目Data(C_商品).mintPosY, C_ComboBoxWidth, 20)
+        cbo商品To.SetBounds(gudt項目Data(C_商品).mintPosX + C_Left_D, gudt項目Data(C_商品).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo商品To.MaxDropDownItems = 10
     End Sub
 
     Private Sub cbo商品To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo商品To.DropDownClosed
-        cbo商品To.SetBounds(gudt項目Data(C_商品).mintPosX + C_Left_E, gudt項目Data(C_商品).mintPosY, 20, 20)
+        cbo商品To.SetBounds(gudt項目Data(C_商品).mintPosX + C_Left_E, gudt項目Data(C_商品).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         ' Focus is placed on To and then moved to the next tab stop, wrapping if needed, so
         ' closing the To combo leaves the cursor past txt商品To.
         cbo商品To.Refresh()
@@ -470,7 +470,7 @@ Partial Public Class mFrmプリント範囲
                 mcl_NotUse.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
             End If
             Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
-            Me.ActiveControl.Tag = 41   'UPD 2010/03/04
+            Me.ActiveControl.Tag = C_年月日２F   'UPD 2010/03/04
             subタグ処理()
             conFocus.Tag = objTag
         End If
@@ -587,7 +587,7 @@ Partial Public Class mFrmプリント範囲
                 mcl_NotUse.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
             End If
             Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
-            Me.ActiveControl.Tag = 43   'UPD 2010/03/04
+            Me.ActiveControl.Tag = C_年月日３F   'UPD 2010/03/04
             subタグ処理()
             conFocus.Tag = objTag
         End If

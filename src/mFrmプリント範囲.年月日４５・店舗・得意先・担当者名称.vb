@@ -32,7 +32,7 @@ Partial Public Class mFrmプリント範囲
             ' The tag is written to the control that has focus, not to the clicked label. Code
             ' 45 selects the date 4 lookup in subタグ処理.
             Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
-            Me.ActiveControl.Tag = 45      '選択コード＝日付４
+            Me.ActiveControl.Tag = C_年月日４F      '選択コード＝日付４
             subタグ処理()
             conFocus.Tag = objTag
         End If
@@ -194,7 +194,7 @@ Partial Public Class mFrmプリント範囲
                 mcl_NotUse.SelectionEnd = CDate(Format(gintSTART_Date, "0000/00/00"))
             End If
             Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
-            Me.ActiveControl.Tag = 47
+            Me.ActiveControl.Tag = C_年月日５F
             subタグ処理()
             conFocus.Tag = objTag
         End If
@@ -358,7 +358,7 @@ Partial Public Class mFrmプリント範囲
             Else
                 If gudt項目Data(C_店舗).mintToTxtFlag = 0 Then      'テキスト有り時
                     Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
-                    Me.ActiveControl.Tag = 1      '選択コード=店舗
+                    Me.ActiveControl.Tag = C_店舗F      '選択コード=店舗
                     Call subタグ処理()
                     conFocus.Tag = objTag
                 End If
@@ -371,13 +371,13 @@ Partial Public Class mFrmプリント範囲
     Private Sub cbo店舗From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗From.DropDown
         ' While the list is open the combo is widened to C_ComboBoxWidth at offset C_Left_A.
         ' When closed it shrinks back to a 20x20 button at C_Left_B.
-        cbo店舗From.SetBounds(gudt項目Data(C_店舗).mintPosX + C_Left_A, gudt項目Data(C_店舗).mintPosY, C_ComboBoxWidth, 20)       '20071122変更
+        cbo店舗From.SetBounds(gudt項目Data(C_店舗).mintPosX + C_Left_A, gudt項目Data(C_店舗).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)       '20071122変更
         cbo店舗From.MaxDropDownItems = 10       '09.02.16
     End Sub
 
     '２００７／０２／０７
     Private Sub cbo店舗From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗From.DropDownClosed
-        cbo店舗From.SetBounds(gudt項目Data(C_店舗).mintPosX + C_Left_B, gudt項目Data(C_店舗).mintPosY, 20, 20)     '20071122変更
+        cbo店舗From.SetBounds(gudt項目Data(C_店舗).mintPosX + C_Left_B, gudt項目Data(C_店舗).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)     '20071122変更
         cbo店舗From.Refresh()
         ' Closing the From list moves focus to the To text box.
         txt店舗To.Focus()
@@ -385,13 +385,13 @@ Partial Public Class mFrmプリント範囲
 
     '２００７／０２／０７
     Private Sub cbo店舗To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗To.DropDown
-        cbo店舗To.SetBounds(gudt項目Data(C_店舗).mintPosX + C_Left_D, gudt項目Data(C_店舗).mintPosY, C_ComboBoxWidth, 20)       '20071122変更
+        cbo店舗To.SetBounds(gudt項目Data(C_店舗).mintPosX + C_Left_D, gudt項目Data(C_店舗).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)       '20071122変更
         cbo店舗To.MaxDropDownItems = 10       '09.02.16
     End Sub
 
     '２００７／０２／０７
     Private Sub cbo店舗To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗To.DropDownClosed
-        cbo店舗To.SetBounds(gudt項目Data(C_店舗).mintPosX + C_Left_E, gudt項目Data(C_店舗).mintPosY, 20, 20)     '20071122変更
+        cbo店舗To.SetBounds(gudt項目Data(C_店舗).mintPosX + C_Left_E, gudt項目Data(C_店舗).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)     '20071122変更
         cbo店舗To.Refresh()
         txt店舗To.Focus()
         ' Focus goes to the To text box first, so SelectNextControl moves on to the control
@@ -567,7 +567,7 @@ Partial Public Class mFrmプリント範囲
                 lbl得意先NmFrom.Text = fnckmf_Nm_Get(txt得意先From.Text)
                 ' The copy event for item 19 is raised only for a typed, non-empty customer,
                 ' not when the field is refilled with the default.
-                RaiseEvent Frmプリント範囲_TxtIn(19)       '条件データコピーイベント
+                RaiseEvent Frmプリント範囲_TxtIn(C_得意先F)       '条件データコピーイベント
             End If
 
             If Me.mblnFromTo = True Then
@@ -662,7 +662,7 @@ Partial Public Class mFrmプリント範囲
         Else
             If gudt項目Data(C_得意先).mintToTxtFlag = 0 Then      'テキスト有り時
                 Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
-                Me.ActiveControl.Tag = 19      '選択コード＝得意先
+                Me.ActiveControl.Tag = C_得意先F      '選択コード＝得意先
                 Call subタグ処理()
                 conFocus.Tag = objTag
             End If
@@ -672,12 +672,12 @@ Partial Public Class mFrmプリント範囲
 
     '２００６／１１／２８
     Private Sub cbo得意先From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo得意先From.DropDown
-        cbo得意先From.SetBounds(gudt項目Data(C_得意先).mintPosX + C_Left_A, gudt項目Data(C_得意先).mintPosY, C_ComboBoxWidth, 20)       '幅開く
+        cbo得意先From.SetBounds(gudt項目Data(C_得意先).mintPosX + C_Left_A, gudt項目Data(C_得意先).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)       '幅開く
         cbo得意先From.MaxDropDownItems = 10       '09.02.16
     End Sub
     '２００６／１１／２８
     Private Sub cbo得意先From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo得意先From.DropDownClosed
-        cbo得意先From.SetBounds(gudt項目Data(C_得意先).mintPosX + C_Left_B, gudt項目Data(C_得意先).mintPosY, 20, 20)     '幅狭く
+        cbo得意先From.SetBounds(gudt項目Data(C_得意先).mintPosX + C_Left_B, gudt項目Data(C_得意先).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)     '幅狭く
         cbo得意先From.Refresh()
         txt得意先To.Focus()
     End Sub
@@ -685,12 +685,12 @@ Partial Public Class mFrmプリント範囲
 
     '２００６／１１／２８
     Private Sub cbo得意先To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo得意先to.DropDown
-        cbo得意先to.SetBounds(gudt項目Data(C_得意先).mintPosX + C_Left_D, gudt項目Data(C_得意先).mintPosY, C_ComboBoxWidth, 20)       '幅開く
+        cbo得意先to.SetBounds(gudt項目Data(C_得意先).mintPosX + C_Left_D, gudt項目Data(C_得意先).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)       '幅開く
         cbo得意先to.MaxDropDownItems = 10       '09.02.16
     End Sub
     '２００６／１１／２８
     Private Sub cbo得意先To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo得意先to.DropDownClosed
-        cbo得意先to.SetBounds(gudt項目Data(C_得意先).mintPosX + C_Left_E, gudt項目Data(C_得意先).mintPosY, 20, 20)     '幅狭く
+        cbo得意先to.SetBounds(gudt項目Data(C_得意先).mintPosX + C_Left_E, gudt項目Data(C_得意先).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)     '幅狭く
         cbo得意先to.Refresh()
         txt得意先To.Focus()
         Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
@@ -709,7 +709,7 @@ Partial Public Class mFrmプリント範囲
         lbl得意先NmFrom.Text = dataRow.Item("NM")
 
         ' A combo pick also raises the copy event for item 19, before the From-to-To copy.
-        RaiseEvent Frmプリント範囲_TxtIn(19)       '条件データコピーイベント
+        RaiseEvent Frmプリント範囲_TxtIn(C_得意先F)       '条件データコピーイベント
 
         '２００６／１１／２８　自動複写処理
         If gudt項目Data(C_得意先).mintCopyFlag = 1 Then

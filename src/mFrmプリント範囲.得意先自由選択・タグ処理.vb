@@ -78,7 +78,7 @@ Partial Public Class mFrmプリント範囲
     '*******************************************************************************
     Private Sub subタグ処理()
 
-        Dim intOrder As Integer
+        Dim int項目 As Integer
 
         '初期化
         mintTag = 0
@@ -86,63 +86,63 @@ Partial Public Class mFrmプリント範囲
         'アクティブコントロールよりメンバ取得
         mintTag = CInt(Me.ActiveControl.Tag)
 
-        ' Each pair of tags maps to one item, so intOrder is (tag + 1) \ 2. For example, tag 7 or
-        ' 8 gives item 4. Tags 25 to 28, 49 to 52 and any other unlisted tag leave intOrder at 0,
+        ' Each pair of tags maps to one item, so int項目 is (tag + 1) \ 2. For example, tag 7 or
+        ' 8 gives item 4. Tags 25 to 28, 49 to 52 and any other unlisted tag leave int項目 at 0,
         ' so item 0 is used.
         Select Case mintTag
-            Case 1, 2
-                intOrder = 1
-            Case 3, 4
-                intOrder = 2
-            Case 5, 6
-                intOrder = 3
-            Case 7, 8
-                intOrder = 4
-            Case 9, 10
-                intOrder = 5
-            Case 11, 12
-                intOrder = 6
-            Case 13, 14
-                intOrder = 7
-            Case 15, 16
-                intOrder = 8
-            Case 17, 18
-                intOrder = 9
-            Case 19, 20
-                intOrder = 10
-            Case 21, 22
-                intOrder = 11
-            Case 23, 24
-                intOrder = 12
-            Case 29, 30
-                intOrder = 15
-            Case 31, 32
-                intOrder = 16
-            Case 33, 34
-                intOrder = 17
-            Case 35, 36
-                intOrder = 18
-            Case 37, 38
-                intOrder = 19
-            Case 39, 40
-                intOrder = 20
-            Case 41, 42
-                intOrder = 21
-            Case 43, 44
-                intOrder = 22
-            Case 45, 46
-                intOrder = 23
-            Case 47, 48
-                intOrder = 24
-            Case 53, 54
-                intOrder = 27
-            Case 55, 56
-                intOrder = 28
+            Case C_店舗F, C_店舗T
+                int項目 = C_店舗
+            Case C_年月F, C_年月T
+                int項目 = C_年月
+            Case C_日付F, C_日付T
+                int項目 = C_日付
+            Case C_大分F, C_大分T
+                int項目 = C_大分
+            Case C_分類F, C_分類T
+                int項目 = C_分類
+            Case C_部門F, C_部門T
+                int項目 = C_部門
+            Case C_仕入先F, C_仕入先T
+                int項目 = C_仕入先
+            Case C_メーカーF, C_メーカーT
+                int項目 = C_メーカー
+            Case C_商品F, C_商品T
+                int項目 = C_商品
+            Case C_得意先F, C_得意先T
+                int項目 = C_得意先
+            Case C_担当者F, C_担当者T
+                int項目 = C_担当者
+            Case C_クラスF, C_クラスT
+                int項目 = C_クラス
+            Case C_レジF, C_レジT
+                int項目 = C_レジ
+            Case C_品番F, C_品番T
+                int項目 = C_品番
+            Case C_カラーF, C_カラーT
+                int項目 = C_カラー
+            Case C_サイズF, C_サイズT
+                int項目 = C_サイズ
+            Case C_季節F, C_季節T
+                int項目 = C_季節
+            Case C_年月日F, C_年月日T
+                int項目 = C_年月日
+            Case C_年月日２F, C_年月日２T
+                int項目 = C_年月日２
+            Case C_年月日３F, C_年月日３T
+                int項目 = C_年月日３
+            Case C_年月日４F, C_年月日４T
+                int項目 = C_年月日４
+            Case C_年月日５F, C_年月日５T
+                int項目 = C_年月日５
+            Case C_店舗１F, C_店舗１T
+                int項目 = C_店舗１
+            Case C_テンダーF, C_テンダーT
+                int項目 = C_テンダー
         End Select
 
         ' Home-key handling runs only for items whose mintHome is positive.
-        If gudt項目Data(intOrder).mintHome > 0 Then
-            subHome_Key_Down(intOrder)
+        If gudt項目Data(int項目).mintHome > 0 Then
+            subHome_Key_Down(int項目)
         End If
 
     End Sub

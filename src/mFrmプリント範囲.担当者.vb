@@ -47,7 +47,7 @@ Partial Public Class mFrmプリント範囲
         If gudt項目Data(C_担当者).mintToTxtFlag <> 1 Then
             ' subタグ処理 runs with the active control tagged 21.
             Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
-            Me.ActiveControl.Tag = 21 '担当者タグの呼び出し
+            Me.ActiveControl.Tag = C_担当者F '担当者タグの呼び出し
             subタグ処理()
             conFocus.Tag = objTag
         End If
@@ -56,24 +56,24 @@ Partial Public Class mFrmプリント範囲
     Private Sub cbo担当者From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo担当者From.DropDown
         ' While open, the From combo widens to 202 px at PosX+152. For example, PosX 10 gives X
         ' 162.
-        cbo担当者From.SetBounds(gudt項目Data(C_担当者).mintPosX + C_Left_A, gudt項目Data(C_担当者).mintPosY, C_ComboBoxWidth, 20)   'サイズ変更
+        cbo担当者From.SetBounds(gudt項目Data(C_担当者).mintPosX + C_Left_A, gudt項目Data(C_担当者).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)   'サイズ変更
         cbo担当者From.MaxDropDownItems = 10   '表示数変更
     End Sub
 
     Private Sub cbo担当者From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo担当者From.DropDownClosed
         ' When closed, it shrinks to a 20 px arrow at PosX+335, which is 345 for PosX 10.
-        cbo担当者From.SetBounds(gudt項目Data(C_担当者).mintPosX + C_Left_B, gudt項目Data(C_担当者).mintPosY, 20, 20)              'サイズを元に戻す
+        cbo担当者From.SetBounds(gudt項目Data(C_担当者).mintPosX + C_Left_B, gudt項目Data(C_担当者).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)              'サイズを元に戻す
         cbo担当者From.Refresh()
         txt担当者To.Focus()
     End Sub
 
     Private Sub cbo担当者To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo担当者To.DropDown
-        cbo担当者To.SetBounds(gudt項目Data(C_担当者).mintPosX + C_Left_D, gudt項目Data(C_担当者).mintPosY, C_ComboBoxWidth, 20)   'サイズ変更
+        cbo担当者To.SetBounds(gudt項目Data(C_担当者).mintPosX + C_Left_D, gudt項目Data(C_担当者).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)   'サイズ変更
         cbo担当者To.MaxDropDownItems = 10   '表示数変更
     End Sub
 
     Private Sub cbo担当者To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo担当者To.DropDownClosed
-        cbo担当者To.SetBounds(gudt項目Data(C_担当者).mintPosX + C_Left_E, gudt項目Data(C_担当者).mintPosY, 20, 20)              'サイズを元に戻す
+        cbo担当者To.SetBounds(gudt項目Data(C_担当者).mintPosX + C_Left_E, gudt項目Data(C_担当者).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)              'サイズを元に戻す
         cbo担当者To.Refresh()
         ' Focus is set on the To text box first so that SelectNextControl moves on past it.
         txt担当者To.Focus()

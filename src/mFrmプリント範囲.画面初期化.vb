@@ -146,11 +146,11 @@ Partial Public Class mFrmプリント範囲
         txt年月日To.Text = Format(CInt(gudt項目Data(C_年月日).mlngInitTo), "0000/00/00")
         ' The arrays start at 0, so Length > 24 is what allows index 24 to be read. Shorter
         ' default arrays leave these boxes empty.
-        If gudt項目Data.Length > 24 Then
+        If gudt項目Data.Length > C_年月日５ Then
             txt年月日５From.Text = Format(CInt(gudt項目Data(C_年月日５).mlngInitFrom), "0000/00/00")
             txt年月日５To.Text = Format(CInt(gudt項目Data(C_年月日５).mlngInitTo), "0000/00/00")
         End If
-        If gudt項目Data.Length > 21 Then
+        If gudt項目Data.Length > C_年月日２ Then
             txt年月日２From.Text = Format(CInt(gudt項目Data(C_年月日２).mlngInitFrom), "0000/00/00")
             txt年月日２To.Text = Format(CInt(gudt項目Data(C_年月日２).mlngInitTo), "0000/00/00")
             txt年月日３From.Text = Format(CInt(gudt項目Data(C_年月日３).mlngInitFrom), "0000/00/00")
@@ -211,19 +211,19 @@ Partial Public Class mFrmプリント範囲
         lblサイズNmTo.Text = ""
         lbl季節NmFrom.Text = ""
         lbl季節NmTo.Text = ""
-        If gudt項目Data.Length > 25 Then
+        If gudt項目Data.Length > C_カラー名称 Then
             If gudt項目Data(C_カラー名称).mintFlag = 1 Then
                 txtカラー名称From.Text = gudt項目Data(C_カラー名称).mstrInitFrom
                 txtカラー名称To.Text = gudt項目Data(C_カラー名称).mstrInitTo
             End If
         End If
-        If gudt項目Data.Length > 26 Then
+        If gudt項目Data.Length > C_サイズ名称 Then
             If gudt項目Data(C_サイズ名称).mintFlag = 1 Then
                 txtサイズ名称From.Text = gudt項目Data(C_サイズ名称).mstrInitFrom
                 txtサイズ名称To.Text = gudt項目Data(C_サイズ名称).mstrInitTo
             End If
         End If
-        If gudt項目Data.Length > 27 Then
+        If gudt項目Data.Length > C_店舗１ Then
             If gudt項目Data(C_店舗１).mintFlag > 0 Then
                 ' The second store range takes the same flags 1, 10 and 11 as the main store
                 ' range, but it has no branch for the processing store.
@@ -235,7 +235,7 @@ Partial Public Class mFrmプリント範囲
                 End If
             End If
         End If
-        If gudt項目Data.Length > 28 Then
+        If gudt項目Data.Length > C_テンダー Then
             If gudt項目Data(C_テンダー).mintFlag = 1 Then
                 ' The "#0" format shows a saved 0 as "0", not as an empty box.
                 txtテンダーFrom.Text = Format(gudt項目Data(C_テンダー).mlngInitFrom, "#0")
@@ -244,50 +244,50 @@ Partial Public Class mFrmプリント範囲
                 lblテンダーNmTo.Text = fncTender_Nm_Get(txtテンダーTo.Text)
             End If
         End If
-        chk1_1.Checked = gudtチェックボックス項目Data(1).mblnchkNm1_Chk
-        chk1_2.Checked = gudtチェックボックス項目Data(1).mblnchkNm2_Chk
-        chk1_3.Checked = gudtチェックボックス項目Data(1).mblnchkNm3_Chk
-        chk1_4.Checked = gudtチェックボックス項目Data(1).mblnchkNm4_Chk
-        chk1_5.Checked = gudtチェックボックス項目Data(1).mblnchkNm5_Chk
-        chk1_6.Checked = gudtチェックボックス項目Data(1).mblnchkNm6_Chk
-        chk1_7.Checked = gudtチェックボックス項目Data(1).mblnchkNm7_Chk
-        chk1_8.Checked = gudtチェックボックス項目Data(1).mblnchkNm8_Chk
+        chk1_1.Checked = gudtチェックボックス項目Data(C_チェック1).mblnchkNm1_Chk
+        chk1_2.Checked = gudtチェックボックス項目Data(C_チェック1).mblnchkNm2_Chk
+        chk1_3.Checked = gudtチェックボックス項目Data(C_チェック1).mblnchkNm3_Chk
+        chk1_4.Checked = gudtチェックボックス項目Data(C_チェック1).mblnchkNm4_Chk
+        chk1_5.Checked = gudtチェックボックス項目Data(C_チェック1).mblnchkNm5_Chk
+        chk1_6.Checked = gudtチェックボックス項目Data(C_チェック1).mblnchkNm6_Chk
+        chk1_7.Checked = gudtチェックボックス項目Data(C_チェック1).mblnchkNm7_Chk
+        chk1_8.Checked = gudtチェックボックス項目Data(C_チェック1).mblnchkNm8_Chk
 
-        rbn1_1.Checked = gudtラジオボックス項目Data(1).mblnchkNm1_Chk
-        rbn1_2.Checked = gudtラジオボックス項目Data(1).mblnchkNm2_Chk
-        rbn1_3.Checked = gudtラジオボックス項目Data(1).mblnchkNm3_Chk
-        rbn1_4.Checked = gudtラジオボックス項目Data(1).mblnchkNm4_Chk
-        rbn1_5.Checked = gudtラジオボックス項目Data(1).mblnchkNm5_Chk
-        rbn1_6.Checked = gudtラジオボックス項目Data(1).mblnchkNm6_Chk
-        rbn1_7.Checked = gudtラジオボックス項目Data(1).mblnchkNm7_Chk
-        rbn1_8.Checked = gudtラジオボックス項目Data(1).mblnchkNm8_Chk
+        rbn1_1.Checked = gudtラジオボックス項目Data(C_ラジオ1).mblnchkNm1_Chk
+        rbn1_2.Checked = gudtラジオボックス項目Data(C_ラジオ1).mblnchkNm2_Chk
+        rbn1_3.Checked = gudtラジオボックス項目Data(C_ラジオ1).mblnchkNm3_Chk
+        rbn1_4.Checked = gudtラジオボックス項目Data(C_ラジオ1).mblnchkNm4_Chk
+        rbn1_5.Checked = gudtラジオボックス項目Data(C_ラジオ1).mblnchkNm5_Chk
+        rbn1_6.Checked = gudtラジオボックス項目Data(C_ラジオ1).mblnchkNm6_Chk
+        rbn1_7.Checked = gudtラジオボックス項目Data(C_ラジオ1).mblnchkNm7_Chk
+        rbn1_8.Checked = gudtラジオボックス項目Data(C_ラジオ1).mblnchkNm8_Chk
 
-        chk2_1.Checked = gudtチェックボックス項目Data(2).mblnchkNm1_Chk
-        chk2_2.Checked = gudtチェックボックス項目Data(2).mblnchkNm2_Chk
-        chk2_3.Checked = gudtチェックボックス項目Data(2).mblnchkNm3_Chk
-        chk2_4.Checked = gudtチェックボックス項目Data(2).mblnchkNm4_Chk
-        chk2_5.Checked = gudtチェックボックス項目Data(2).mblnchkNm5_Chk
-        chk2_6.Checked = gudtチェックボックス項目Data(2).mblnchkNm6_Chk
-        chk2_7.Checked = gudtチェックボックス項目Data(2).mblnchkNm7_Chk
-        chk2_8.Checked = gudtチェックボックス項目Data(2).mblnchkNm8_Chk
-        rbn2_1.Checked = gudtラジオボックス項目Data(2).mblnchkNm1_Chk
-        rbn2_2.Checked = gudtラジオボックス項目Data(2).mblnchkNm2_Chk
-        rbn2_3.Checked = gudtラジオボックス項目Data(2).mblnchkNm3_Chk
-        rbn2_4.Checked = gudtラジオボックス項目Data(2).mblnchkNm4_Chk
-        rbn2_5.Checked = gudtラジオボックス項目Data(2).mblnchkNm5_Chk
-        rbn2_6.Checked = gudtラジオボックス項目Data(2).mblnchkNm6_Chk
-        rbn2_7.Checked = gudtラジオボックス項目Data(2).mblnchkNm7_Chk
-        rbn2_8.Checked = gudtラジオボックス項目Data(2).mblnchkNm8_Chk
+        chk2_1.Checked = gudtチェックボックス項目Data(C_チェック2).mblnchkNm1_Chk
+        chk2_2.Checked = gudtチェックボックス項目Data(C_チェック2).mblnchkNm2_Chk
+        chk2_3.Checked = gudtチェックボックス項目Data(C_チェック2).mblnchkNm3_Chk
+        chk2_4.Checked = gudtチェックボックス項目Data(C_チェック2).mblnchkNm4_Chk
+        chk2_5.Checked = gudtチェックボックス項目Data(C_チェック2).mblnchkNm5_Chk
+        chk2_6.Checked = gudtチェックボックス項目Data(C_チェック2).mblnchkNm6_Chk
+        chk2_7.Checked = gudtチェックボックス項目Data(C_チェック2).mblnchkNm7_Chk
+        chk2_8.Checked = gudtチェックボックス項目Data(C_チェック2).mblnchkNm8_Chk
+        rbn2_1.Checked = gudtラジオボックス項目Data(C_ラジオ2).mblnchkNm1_Chk
+        rbn2_2.Checked = gudtラジオボックス項目Data(C_ラジオ2).mblnchkNm2_Chk
+        rbn2_3.Checked = gudtラジオボックス項目Data(C_ラジオ2).mblnchkNm3_Chk
+        rbn2_4.Checked = gudtラジオボックス項目Data(C_ラジオ2).mblnchkNm4_Chk
+        rbn2_5.Checked = gudtラジオボックス項目Data(C_ラジオ2).mblnchkNm5_Chk
+        rbn2_6.Checked = gudtラジオボックス項目Data(C_ラジオ2).mblnchkNm6_Chk
+        rbn2_7.Checked = gudtラジオボックス項目Data(C_ラジオ2).mblnchkNm7_Chk
+        rbn2_8.Checked = gudtラジオボックス項目Data(C_ラジオ2).mblnchkNm8_Chk
         ' The third radio group is loaded only when the array holds exactly indices 0 to 3.
         If gudtラジオボックス項目Data.Length = 4 Then
-            rbn3_1.Checked = gudtラジオボックス項目Data(3).mblnchkNm1_Chk
-            rbn3_2.Checked = gudtラジオボックス項目Data(3).mblnchkNm2_Chk
-            rbn3_3.Checked = gudtラジオボックス項目Data(3).mblnchkNm3_Chk
-            rbn3_4.Checked = gudtラジオボックス項目Data(3).mblnchkNm4_Chk
-            rbn3_5.Checked = gudtラジオボックス項目Data(3).mblnchkNm5_Chk
-            rbn3_6.Checked = gudtラジオボックス項目Data(3).mblnchkNm6_Chk
-            rbn3_7.Checked = gudtラジオボックス項目Data(3).mblnchkNm7_Chk
-            rbn3_8.Checked = gudtラジオボックス項目Data(3).mblnchkNm8_Chk
+            rbn3_1.Checked = gudtラジオボックス項目Data(C_ラジオ3).mblnchkNm1_Chk
+            rbn3_2.Checked = gudtラジオボックス項目Data(C_ラジオ3).mblnchkNm2_Chk
+            rbn3_3.Checked = gudtラジオボックス項目Data(C_ラジオ3).mblnchkNm3_Chk
+            rbn3_4.Checked = gudtラジオボックス項目Data(C_ラジオ3).mblnchkNm4_Chk
+            rbn3_5.Checked = gudtラジオボックス項目Data(C_ラジオ3).mblnchkNm5_Chk
+            rbn3_6.Checked = gudtラジオボックス項目Data(C_ラジオ3).mblnchkNm6_Chk
+            rbn3_7.Checked = gudtラジオボックス項目Data(C_ラジオ3).mblnchkNm7_Chk
+            rbn3_8.Checked = gudtラジオボックス項目Data(C_ラジオ3).mblnchkNm8_Chk
         End If
         mcl_NotUse.Visible = False
 
@@ -306,7 +306,7 @@ Partial Public Class mFrmプリント範囲
         End If
 
         'ソートのパターンが設定ファイル値指定の場合、選択されていないソート項目を使用不可にする
-        If gudtラジオボックス項目Data(2).mintFlag = 1 Then
+        If gudtラジオボックス項目Data(C_ラジオ2).mintFlag = 1 Then
             ' Only rbn2_1 to rbn2_6 are disabled here, and only when a command string is set. The
             ' checked option stays selectable.
             If gudtCommandData(1).mstrConnand <> vbNullString Then

@@ -81,7 +81,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub Sub画面項目セット店舗_Sub()
         Dim inti As Integer
 
-        inti = 1
+        inti = C_店舗
 
         If gudt項目Data(inti).mintFlag = 10 Or gudt項目Data(inti).mintFlag = 11 Then
 
@@ -105,7 +105,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub Sub画面項目セット店舗１_Sub()
         Dim inti As Integer
 
-        inti = 27
+        inti = C_店舗１
 
         If gudt項目Data(inti).mintFlag = 10 Or gudt項目Data(inti).mintFlag = 11 Then
 
@@ -130,7 +130,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub Sub画面項目セット部門_Sub()
         Dim inti As Integer
 
-        inti = 6
+        inti = C_部門
 
         txt部門From.Visible = False
         cbo部門From.Visible = False
@@ -155,7 +155,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub Sub画面項目セット仕入先_Sub()
         Dim inti As Integer
 
-        inti = 7
+        inti = C_仕入先
 
         txt仕入先From.Visible = False
         cbo仕入先from.Visible = False
@@ -180,7 +180,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub Sub画面項目セットメーカー_Sub()
         Dim inti As Integer
 
-        inti = 8
+        inti = C_メーカー
 
         txtメーカーFrom.Visible = False
         cboメーカーFrom.Visible = False
@@ -205,7 +205,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub Sub画面項目セット季節_Sub()
         Dim inti As Integer
 
-        inti = 19
+        inti = C_季節
 
         txt季節From.Visible = False
         cbo季節From.Visible = False
@@ -230,7 +230,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub Sub画面項目セット得意先_Sub()
         Dim inti As Integer
 
-        inti = 10
+        inti = C_得意先
 
         txt得意先From.Visible = False
         cbo得意先From.Visible = False
@@ -403,7 +403,7 @@ Partial Public Class mFrmプリント範囲
             ' Tag 11 is passed to subタグ処理 only when the row has no To text field.
             If gudt項目Data(C_部門).mintToTxtFlag = 0 Then
                 Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
-                Me.ActiveControl.Tag = 11
+                Me.ActiveControl.Tag = C_部門F
                 Call subタグ処理()
                 conFocus.Tag = objTag
             End If
@@ -420,7 +420,7 @@ Partial Public Class mFrmプリント範囲
     ''' </summary>
     Private Sub cbo部門From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo部門From.DropDown
 
-        Me.cbo部門From.SetBounds(gudt項目Data(C_部門).mintPosX + C_Left_A, gudt項目Data(C_部門).mintPosY, C_ComboBoxWidth, 20)
+        Me.cbo部門From.SetBounds(gudt項目Data(C_部門).mintPosX + C_Left_A, gudt項目Data(C_部門).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         Me.cbo部門From.MaxDropDownItems = 10
 
     End Sub
@@ -428,7 +428,7 @@ Partial Public Class mFrmプリント範囲
 
         ' This shrinks the combo back to the button size at offset C_Left_B, then sends focus
         ' on to the To field.
-        Me.cbo部門From.SetBounds(gudt項目Data(C_部門).mintPosX + C_Left_B, gudt項目Data(C_部門).mintPosY, 20, 20)
+        Me.cbo部門From.SetBounds(gudt項目Data(C_部門).mintPosX + C_Left_B, gudt項目Data(C_部門).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         Me.cbo部門From.Refresh()
         Me.txt部門To.Focus()
 
@@ -462,13 +462,13 @@ Partial Public Class mFrmプリント範囲
 
     End Sub
     Private Sub cbo部門To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo部門To.DropDown
-        Me.cbo部門To.SetBounds(gudt項目Data(C_部門).mintPosX + C_Left_D, gudt項目Data(C_部門).mintPosY, C_ComboBoxWidth, 20)
+        Me.cbo部門To.SetBounds(gudt項目Data(C_部門).mintPosX + C_Left_D, gudt項目Data(C_部門).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         Me.cbo部門To.MaxDropDownItems = 10
 
     End Sub
     Private Sub cbo部門To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo部門To.DropDownClosed
 
-        Me.cbo部門To.SetBounds(gudt項目Data(C_部門).mintPosX + C_Left_E, gudt項目Data(C_部門).mintPosY, 20, 20)
+        Me.cbo部門To.SetBounds(gudt項目Data(C_部門).mintPosX + C_Left_E, gudt項目Data(C_部門).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         Me.cbo部門To.Refresh()
         Me.txt部門To.Focus()
         ' After the list closes, focus passes through the To field and on to the next control
@@ -661,7 +661,7 @@ Partial Public Class mFrmプリント範囲
         Else
             ' Otherwise the click passes tag 7 to subタグ処理.
             Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す
-            Me.ActiveControl.Tag = 7
+            Me.ActiveControl.Tag = C_大分F
             Call subタグ処理()
             conFocus.Tag = objTag
         End If
@@ -671,25 +671,25 @@ Partial Public Class mFrmプリント範囲
 #Region "○「cbo大分類From」マウスイベント処理"
     Private Sub cbo大分類From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo大分類From.DropDown
 
-        Me.cbo大分類From.SetBounds(gudt項目Data(C_大分).mintPosX + C_Left_A, gudt項目Data(C_大分).mintPosY, C_ComboBoxWidth, 20)
+        Me.cbo大分類From.SetBounds(gudt項目Data(C_大分).mintPosX + C_Left_A, gudt項目Data(C_大分).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         Me.cbo大分類From.MaxDropDownItems = 10
 
     End Sub
     Private Sub cbo大分類From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo大分類From.DropDownClosed
 
-        Me.cbo大分類From.SetBounds(gudt項目Data(C_大分).mintPosX + C_Left_B, gudt項目Data(C_大分).mintPosY, 20, 20)
+        Me.cbo大分類From.SetBounds(gudt項目Data(C_大分).mintPosX + C_Left_B, gudt項目Data(C_大分).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         Me.cbo大分類From.Refresh()
         Me.txt大分類To.Focus()
 
     End Sub
     Private Sub cbo大分類To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo大分類To.DropDown
-        Me.cbo大分類To.SetBounds(gudt項目Data(C_大分).mintPosX + C_Left_D, gudt項目Data(C_大分).mintPosY, C_ComboBoxWidth, 20)
+        Me.cbo大分類To.SetBounds(gudt項目Data(C_大分).mintPosX + C_Left_D, gudt項目Data(C_大分).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         Me.cbo大分類To.MaxDropDownItems = 10
 
     End Sub
     Private Sub cbo大分類To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo大分類To.DropDownClosed
 
-        Me.cbo大分類To.SetBounds(gudt項目Data(C_大分).mintPosX + C_Left_E, gudt項目Data(C_大分).mintPosY, 20, 20)
+        Me.cbo大分類To.SetBounds(gudt項目Data(C_大分).mintPosX + C_Left_E, gudt項目Data(C_大分).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         Me.cbo大分類To.Refresh()
         Me.txt大分類To.Focus()
 

@@ -30,7 +30,7 @@ Partial Public Class mFrmプリント範囲
                 ' reaching this point always have a nonzero mintFlag, so the inner tests for 0
                 ' never exit. Only the difference between 1 and other values matters below.
                 Select Case i項目NO
-                    Case 1
+                    Case C_店舗
                         If gudt項目Data(itest).mintFlag = 0 Then
                             Exit Select
                         End If
@@ -200,7 +200,7 @@ Partial Public Class mFrmプリント範囲
                             End If
                         End If
 
-                    Case 2
+                    Case C_年月
                         If gudt項目Data(itest).mintFlag = 0 Then
                             Exit Select
                         End If
@@ -322,7 +322,7 @@ Partial Public Class mFrmプリント範囲
                         End If
 
 
-                    Case 3
+                    Case C_日付
                         If gudt項目Data(itest).mintFlag = 0 Then
                             Exit Select
                         End If
@@ -438,7 +438,7 @@ Partial Public Class mFrmプリント範囲
                             End If
                         End If
 
-                    Case 4
+                    Case C_大分
                         If gudt項目Data(itest).mintFlag = 0 Then
                             Exit Select
                         End If
@@ -543,7 +543,7 @@ Partial Public Class mFrmプリント範囲
                             End If
                         End If
 
-                    Case 5
+                    Case C_分類
                         If gudt項目Data(itest).mintFlag = 0 Then
                             Exit Select
                         End If
@@ -644,7 +644,7 @@ Partial Public Class mFrmプリント範囲
                             End If
                         End If
 
-                    Case 6
+                    Case C_部門
                         If gudt項目Data(itest).mintFlag = 0 Then
                             Exit Select
                         End If
@@ -769,7 +769,7 @@ Partial Public Class mFrmプリント範囲
 
                         End If
 
-                    Case 7
+                    Case C_仕入先
                         If gudt項目Data(itest).mintFlag = 0 Then
                             Exit Select
                         End If
@@ -888,7 +888,7 @@ Partial Public Class mFrmプリント範囲
                             Call Sub画面項目セット仕入先_Sub()
                         End If
 
-                    Case 8
+                    Case C_メーカー
                         If gudt項目Data(itest).mintFlag = 0 Then
                             Exit Select
                         End If
@@ -1004,7 +1004,7 @@ Partial Public Class mFrmプリント範囲
                             Call Sub画面項目セットメーカー_Sub()
                         End If
 
-                    Case 9
+                    Case C_商品
                         ' This row has no Exit Select. The combo check after the End If runs for
                         ' every entry that reaches this Case.
                         If gudt項目Data(itest).mintFlag = 0 Then
@@ -1115,7 +1115,7 @@ Partial Public Class mFrmプリント範囲
                             Me.cbo商品To.Visible = False
                         End If
 
-                    Case 10
+                    Case C_得意先
                         If gudt項目Data(itest).mintFlag = 0 Then
                             Exit Select
                         End If
@@ -1233,7 +1233,7 @@ Partial Public Class mFrmプリント範囲
                             Call Sub画面項目セット得意先_Sub()
                         End If
 
-                    Case 11
+                    Case C_担当者
                         If gudt項目Data(itest).mintFlag = 0 Then
                             Exit Select
                         End If
@@ -1333,7 +1333,7 @@ Partial Public Class mFrmプリント範囲
                         End If
 
 
-                    Case 12
+                    Case C_クラス
                         If gudt項目Data(itest).mintFlag = 0 Then
                             Exit Select
                         End If
@@ -1430,7 +1430,7 @@ Partial Public Class mFrmプリント範囲
                             End If
                         End If
 
-                    Case 13
+                    Case C_委託
                         If gudt項目Data(itest).mintFlag = 0 Then
                             Exit Select
                         End If
@@ -1510,7 +1510,7 @@ Partial Public Class mFrmプリント範囲
                             End If
                         End If
 
-                    Case 14
+                    Case C_レポート
                         If gudt項目Data(itest).mintFlag = 0 Then
                             Exit Select
                         End If
@@ -1591,7 +1591,7 @@ Partial Public Class mFrmプリント範囲
                         End If
 
 
-                    Case 15
+                    Case C_レジ
                         If gudt項目Data(itest).mintFlag = 0 Then
                             Exit Select
                         End If
@@ -1689,7 +1689,7 @@ Partial Public Class mFrmプリント範囲
                             End If
                         End If
 
-                    Case 16
+                    Case C_品番
                         If gudt項目Data(itest).mintFlag = 0 Then
                             Exit Select
                         End If
@@ -1788,7 +1788,7 @@ Partial Public Class mFrmプリント範囲
                             End If
                         End If
 
-                    Case 17
+                    Case C_カラー
                         If gudt項目Data(itest).mintFlag = 0 Then
                             Exit Select
                         End If
@@ -1885,7 +1885,7 @@ Partial Public Class mFrmプリント範囲
                             End If
                         End If
 
-                    Case 18
+                    Case C_サイズ
                         If gudt項目Data(itest).mintFlag = 0 Then
                             Exit Select
                         End If
@@ -1981,7 +1981,7 @@ Partial Public Class mFrmプリント範囲
                             End If
                         End If
 
-                    Case 19
+                    Case C_季節
                         If gudt項目Data(itest).mintFlag = 0 Then
                             Exit Select
                         End If
@@ -2094,7 +2094,7 @@ Partial Public Class mFrmプリント範囲
 
                         End If
 
-                    Case 20
+                    Case C_年月日
                         If gudt項目Data(itest).mintFlag = 0 Then
                             Exit Select
                         End If
@@ -2193,7 +2193,7 @@ Partial Public Class mFrmプリント範囲
                             End If
                         End If
 
-                    Case 21
+                    Case C_年月日２
                         If gudt項目Data(itest).mintFlag = 0 Then
                             Exit Select
                         End If
@@ -2289,7 +2289,7 @@ Partial Public Class mFrmプリント範囲
                             End If
                         End If
 
-                    Case 22
+                    Case C_年月日３
                         If gudt項目Data(itest).mintFlag = 0 Then
                             Exit Select
                         End If
@@ -2386,7 +2386,7 @@ Partial Public Class mFrmプリント範囲
                             End If
                         End If
 
-                    Case 23
+                    Case C_年月日４
                         If gudt項目Data(itest).mintFlag = 0 Then
                             Exit Select
                         End If
@@ -2483,7 +2483,7 @@ Partial Public Class mFrmプリント範囲
                             End If
                         End If
 
-                    Case 24
+                    Case C_年月日５
                         If gudt項目Data(itest).mintFlag = 0 Then
                             Exit Select
                         End If
@@ -2580,7 +2580,7 @@ Partial Public Class mFrmプリント範囲
                             End If
                         End If
 
-                    Case 25
+                    Case C_カラー名称
                         If gudt項目Data(itest).mintFlag = 0 Then
                             Exit Select
                         End If
@@ -2651,7 +2651,7 @@ Partial Public Class mFrmプリント範囲
                             End If
                         End If
                         '要注意！
-                    Case 26
+                    Case C_サイズ名称
                         If gudt項目Data(itest).mintFlag = 0 Then
                             Exit Select
                         End If
@@ -2721,7 +2721,7 @@ Partial Public Class mFrmプリント範囲
                         End If
                         '要注意！
 
-                    Case 27
+                    Case C_店舗１
                         If gudt項目Data(itest).mintFlag = 0 Then
                             Exit Select
                         End If
@@ -2836,7 +2836,7 @@ Partial Public Class mFrmプリント範囲
                             Call Sub画面項目セット店舗１_Sub()
                         End If
 
-                    Case 28
+                    Case C_テンダー
                         If gudt項目Data(itest).mintFlag = 0 Then
                             Exit Select
                         End If
@@ -2946,7 +2946,7 @@ Partial Public Class mFrmプリント範囲
         '文字部
         '****************************
         '店舗GroupBox
-        i = 1
+        i = C_チェック1
         ' Check group 1 is shown and labelled only for mintFlag 1. Entry 1 must exist in the array
         ' whatever its flag, because SetBounds below reads it unconditionally.
         If gudtチェックボックス項目Data(i).mintFlag = 1 Then
@@ -3025,7 +3025,7 @@ Partial Public Class mFrmプリント範囲
         Me.gbox_chk_1.SetBounds(gudtチェックボックス項目Data(i).mintLocationX, gudtチェックボックス項目Data(i).mintLocationY, _
                     gudtチェックボックス項目Data(i).mintSizeWidth, gudtチェックボックス項目Data(i).mintSizeHeight)
         '****
-        i = 2
+        i = C_チェック2
         ' Check group 2 follows the same rules; entry 2 must exist because its bounds are read
         ' whatever its flag.
         If gudtチェックボックス項目Data(i).mintFlag = 1 Then
@@ -3107,7 +3107,7 @@ Partial Public Class mFrmプリント範囲
         '店舗・金額条件部
         '****************************
         '一般金額商品・全店主力商品GroupBox
-        i = 1
+        i = C_ラジオ1
         ' Radio group 1 reads entry 1. Index 0 of gudtラジオボックス項目Data is never read here.
         If gudtラジオボックス項目Data(i).mintFlag = 1 Then
             Me.gbox_rbn_1.Visible = True
@@ -3184,7 +3184,7 @@ Partial Public Class mFrmプリント範囲
         Me.gbox_rbn_1.SetBounds(gudtラジオボックス項目Data(i).mintLocationX, gudtラジオボックス項目Data(i).mintLocationY, _
             gudtラジオボックス項目Data(i).mintSizeWidth, gudtラジオボックス項目Data(i).mintSizeHeight)
 
-        i = 2
+        i = C_ラジオ2
         ' Radio group 2 follows the same per-button rules.
         If gudtラジオボックス項目Data(i).mintFlag = 1 Then
             Me.gbox_rbn_2.Visible = True
@@ -3266,7 +3266,7 @@ Partial Public Class mFrmプリント範囲
         ' array of any other length skips group 3 entirely, and its controls stay in their
         ' designer state.
         If gudtラジオボックス項目Data.Length = 4 Then
-            i = 3
+            i = C_ラジオ3
             ' Within the length test, group 3 follows the same flag rules as groups 1 and 2.
             If gudtラジオボックス項目Data(i).mintFlag = 1 Then
                 Me.gbox_rbn_3.Visible = True
