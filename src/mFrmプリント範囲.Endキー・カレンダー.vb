@@ -253,7 +253,7 @@ Partial Public Class mFrmプリント範囲
                         .mclMCalender1.SelectionEnd = Format(CType(Replace(txt年月From.Text, "/", ""), Integer) * 100 + 1, "0000/00/00")
                     Else
                         ' gintSTART_Date is held as a yyyyMMdd integer and laid out the same way.
-                        .mclMCalender1.SelectionEnd = Format(Int(gintSTART_Date), "0000/00/00")
+                        .mclMCalender1.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
                     End If
 
                     .Text = "年月の選択"
@@ -266,7 +266,7 @@ Partial Public Class mFrmプリント範囲
                     If IsDate(Format(CType(Replace(txt年月To.Text, "/", ""), Integer) * 100 + 1, "0000/00/00")) Then
                         .mclMCalender1.SelectionEnd = Format(CType(Replace(txt年月To.Text, "/", ""), Integer) * 100 + 1, "0000/00/00")
                     Else
-                        .mclMCalender1.SelectionEnd = Format(Int(gintSTART_Date), "0000/00/00")
+                        .mclMCalender1.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
                     End If
 
                     .Text = "年月の選択"
@@ -280,7 +280,7 @@ Partial Public Class mFrmプリント範囲
                     ' Full-date fields are already yyyyMMdd once the slashes are removed, so no
                     ' day is added.
                     If IsDate(Format(CType(Replace(txt日付From.Text, "/", ""), Integer), "0000/00/00")) Then
-                        .mclMCalender1.SelectionEnd = Format(Format(CType(Replace(txt日付From.Text, "/", ""), Integer), "0000/00/00"), "")
+                        .mclMCalender1.SelectionEnd = Format(CType(Replace(txt日付From.Text, "/", ""), Integer), "0000/00/00")
                     Else
                         .mclMCalender1.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
                     End If
@@ -294,7 +294,7 @@ Partial Public Class mFrmプリント範囲
                     .Left = gudt項目Data(C_日付).mintPosX + C_Left_E + 10
 
                     If IsDate(Format(CType(Replace(txt日付To.Text, "/", ""), Integer), "0000/00/00")) Then
-                        .mclMCalender1.SelectionEnd = Format(Format(CType(Replace(txt日付To.Text, "/", ""), Integer), "0000/00/00"), "")
+                        .mclMCalender1.SelectionEnd = Format(CType(Replace(txt日付To.Text, "/", ""), Integer), "0000/00/00")
                     Else
                         .mclMCalender1.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
                     End If
@@ -307,7 +307,7 @@ Partial Public Class mFrmプリント範囲
                     .Left = gudt項目Data(C_年月日).mintPosX + C_Left_B + 2
 
                     If IsDate(Format(CType(Replace(txt年月日From.Text, "/", ""), Integer), "0000/00/00")) Then
-                        .mclMCalender1.SelectionEnd = Format(Format(CType(Replace(txt年月日From.Text, "/", ""), Integer), "0000/00/00"), "")
+                        .mclMCalender1.SelectionEnd = Format(CType(Replace(txt年月日From.Text, "/", ""), Integer), "0000/00/00")
                     Else
                         .mclMCalender1.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
                     End If
@@ -321,7 +321,7 @@ Partial Public Class mFrmプリント範囲
                     .Left = gudt項目Data(C_年月日).mintPosX + C_Left_E + 10
 
                     If IsDate(Format(CType(Replace(txt年月日To.Text, "/", ""), Integer), "0000/00/00")) Then
-                        .mclMCalender1.SelectionEnd = Format(Format(CType(Replace(txt年月日To.Text, "/", ""), Integer), "0000/00/00"), "")
+                        .mclMCalender1.SelectionEnd = Format(CType(Replace(txt年月日To.Text, "/", ""), Integer), "0000/00/00")
                     Else
                         .mclMCalender1.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
                     End If
@@ -334,7 +334,7 @@ Partial Public Class mFrmプリント範囲
                     .Left = gudt項目Data(C_年月日２).mintPosX + C_Left_B + 2
 
                     If IsDate(Format(CType(Replace(txt年月日２From.Text, "/", ""), Integer), "0000/00/00")) Then
-                        .mclMCalender1.SelectionEnd = Format(Format(CType(Replace(txt年月日２From.Text, "/", ""), Integer), "0000/00/00"), "")
+                        .mclMCalender1.SelectionEnd = Format(CType(Replace(txt年月日２From.Text, "/", ""), Integer), "0000/00/00")
                     Else
                         .mclMCalender1.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
                     End If
@@ -348,7 +348,7 @@ Partial Public Class mFrmプリント範囲
                     .Left = gudt項目Data(C_年月日２).mintPosX + C_Left_E + 10
 
                     If IsDate(Format(CType(Replace(txt年月日２To.Text, "/", ""), Integer), "0000/00/00")) Then
-                        .mclMCalender1.SelectionEnd = Format(Format(CType(Replace(txt年月日２To.Text, "/", ""), Integer), "0000/00/00"), "")
+                        .mclMCalender1.SelectionEnd = Format(CType(Replace(txt年月日２To.Text, "/", ""), Integer), "0000/00/00")
                     Else
                         .mclMCalender1.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
                     End If
@@ -361,7 +361,7 @@ Partial Public Class mFrmプリント範囲
                     .Left = gudt項目Data(C_年月日３).mintPosX + C_Left_B + 2
 
                     If IsDate(Format(CType(Replace(txt年月日３From.Text, "/", ""), Integer), "0000/00/00")) Then
-                        .mclMCalender1.SelectionEnd = Format(Format(CType(Replace(txt年月日３From.Text, "/", ""), Integer), "0000/00/00"), "")
+                        .mclMCalender1.SelectionEnd = Format(CType(Replace(txt年月日３From.Text, "/", ""), Integer), "0000/00/00")
                     Else
                         .mclMCalender1.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
                     End If
@@ -375,7 +375,7 @@ Partial Public Class mFrmプリント範囲
                     .Left = gudt項目Data(C_年月日３).mintPosX + C_Left_E + 10
 
                     If IsDate(Format(CType(Replace(txt年月日３To.Text, "/", ""), Integer), "0000/00/00")) Then
-                        .mclMCalender1.SelectionEnd = Format(Format(CType(Replace(txt年月日３To.Text, "/", ""), Integer), "0000/00/00"), "")
+                        .mclMCalender1.SelectionEnd = Format(CType(Replace(txt年月日３To.Text, "/", ""), Integer), "0000/00/00")
                     Else
                         .mclMCalender1.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
                     End If
@@ -388,7 +388,7 @@ Partial Public Class mFrmプリント範囲
                     .Left = gudt項目Data(C_年月日４).mintPosX + C_Left_B + 2
 
                     If IsDate(Format(CType(Replace(txt年月日４From.Text, "/", ""), Integer), "0000/00/00")) Then
-                        .mclMCalender1.SelectionEnd = Format(Format(CType(Replace(txt年月日４From.Text, "/", ""), Integer), "0000/00/00"), "")
+                        .mclMCalender1.SelectionEnd = Format(CType(Replace(txt年月日４From.Text, "/", ""), Integer), "0000/00/00")
                     Else
                         .mclMCalender1.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
                     End If
@@ -401,7 +401,7 @@ Partial Public Class mFrmプリント範囲
                     .Left = gudt項目Data(C_年月日４).mintPosX + C_Left_E + 10
 
                     If IsDate(Format(CType(Replace(txt年月日４To.Text, "/", ""), Integer), "0000/00/00")) Then
-                        .mclMCalender1.SelectionEnd = Format(Format(CType(Replace(txt年月日４To.Text, "/", ""), Integer), "0000/00/00"), "")
+                        .mclMCalender1.SelectionEnd = Format(CType(Replace(txt年月日４To.Text, "/", ""), Integer), "0000/00/00")
                     Else
                         .mclMCalender1.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
                     End If
@@ -414,7 +414,7 @@ Partial Public Class mFrmプリント範囲
                     .Left = gudt項目Data(C_年月日５).mintPosX + C_Left_B + 2
 
                     If IsDate(Format(CType(Replace(txt年月日５From.Text, "/", ""), Integer), "0000/00/00")) Then
-                        .mclMCalender1.SelectionEnd = Format(Format(CType(Replace(txt年月日５From.Text, "/", ""), Integer), "0000/00/00"), "")
+                        .mclMCalender1.SelectionEnd = Format(CType(Replace(txt年月日５From.Text, "/", ""), Integer), "0000/00/00")
                     Else
                         .mclMCalender1.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
                     End If
@@ -428,7 +428,7 @@ Partial Public Class mFrmプリント範囲
                     .Left = gudt項目Data(C_年月日５).mintPosX + C_Left_E + 10
 
                     If IsDate(Format(CType(Replace(txt年月日５To.Text, "/", ""), Integer), "0000/00/00")) Then
-                        .mclMCalender1.SelectionEnd = Format(Format(CType(Replace(txt年月日５To.Text, "/", ""), Integer), "0000/00/00"), "")
+                        .mclMCalender1.SelectionEnd = Format(CType(Replace(txt年月日５To.Text, "/", ""), Integer), "0000/00/00")
                     Else
                         .mclMCalender1.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
                     End If

@@ -8,12 +8,6 @@ Imports System.Data.OracleClient
 Partial Public Class mFrmプリント範囲
     Inherits System.Windows.Forms.Form
 
-    Private Sub cbo年月日２To_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
-    End Sub
-
-    Private Sub ComboBox1_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
-    End Sub
-
     '*********************************************************************************
     '　機能：指定されたカラーコードに対するカラー名称を取得する関数
     '　引数：　LONG   :カラーコード
@@ -854,14 +848,11 @@ Partial Public Class mFrmプリント範囲
         ' Opens the manufacturer picker only when item 8's flag is 10 or 11, then writes the
         ' chosen names to lblメーカーNmFrom.
         Dim ii As Integer
-        Dim strCD As String
         Dim strNM As String
-        Dim frmCommDBX As Frmメーカー選択.mFrmメーカー選択
 
         'メーカーがオプション項目の場合
         If gudt項目Data(C_メーカー).mintFlag = 10 Or gudt項目Data(C_メーカー).mintFlag = 11 Then
-            frmCommDBX = gFrmメーカー選択
-            With frmCommDBX
+            With gFrmメーカー選択
                 .gobjcommDB = gobjCommDB 'サブシステムのインスタンス取得
                 .mintメーカー選択 = gudt項目Data(C_メーカー).mintFlag
                 ' The picker receives the label caption with "*" and ":" removed.
@@ -887,13 +878,10 @@ Partial Public Class mFrmプリント範囲
                 .ShowDialog()
                 ' When the picker closes without a choice, the label keeps its previous text.
                 If .mblnOutFlag = True Then '受注コードを取得した場合
-                    strCD = ""
                     strNM = ""
-                    ' Selected entries are joined with a trailing comma. Codes 12 and 305 named
-                    ' "A" and "B" give "12,305," and "A,B,".
+                    ' Selected names are joined with a trailing comma: "A" and "B" give "A,B,".
                     For ii = 0 To .mintmaker_Max - 1
                         If .mudtmaker_SET(ii).blnSEL = True Then
-                            strCD = strCD & Format(.mudtmaker_SET(ii).intCd, "####0") & ","
                             strNM = strNM & .mudtmaker_SET(ii).strNM.Trim & ","
                         End If
                     Next ii
@@ -901,8 +889,6 @@ Partial Public Class mFrmプリント範囲
                 End If
                 ' Focus moves past txtメーカーFree whether or not anything was chosen.
                 Call Me.SelectNextControl(txtメーカーFree, True, True, True, True)
-                ' Only the local reference is cleared. gFrmメーカー選択 still holds the form.
-                frmCommDBX = Nothing
 
             End With
         End If

@@ -17,15 +17,13 @@ Partial Public Class mFrmプリント範囲
     Private Sub mclMCalender_Get(ByVal dtmOutdate As Date)
         Select Case mintTag
             Case C_年月F '１　年月
-                Dim uswYYMM As Integer
+                Dim int年月 As Integer
                 ' Format gives text such as "202403", which Option Strict Off turns into the
                 ' Integer 202403.
-                uswYYMM = Format(dtmOutdate, "yyyyMM")
-
-                uswYYMM = Format(dtmOutdate, "yyyyMM")
+                int年月 = Format(dtmOutdate, "yyyyMM")
 
                 ' Format(202403, "0000/00") gives "2024/03".
-                txt年月From.Text = Format(uswYYMM, "0000/00")
+                txt年月From.Text = Format(int年月, "0000/00")
                 ' The From month must be in the text box before this call, because the start date
                 ' is derived from it.
                 Call subSYyyyMm_To_SDate() '開始ＹＹＹＹＭＭから開始年月日に
@@ -42,10 +40,10 @@ Partial Public Class mFrmプリント範囲
                 SelectNextControl(ActiveControl, True, True, True, True)
             Case C_年月T
                 '１　年月
-                Dim uswYYMM As Integer
-                uswYYMM = Format(dtmOutdate, "yyyyMM")
+                Dim int年月 As Integer
+                int年月 = Format(dtmOutdate, "yyyyMM")
 
-                txt年月To.Text = Format(uswYYMM, "0000/00")
+                txt年月To.Text = Format(int年月, "0000/00")
                 Call subEYyyyMm_To_EDate()
 
                 txt年月To.Focus()
@@ -145,7 +143,6 @@ Partial Public Class mFrmプリント範囲
     ''' Builds the store code-to-name table and fills it for the configured company.
     ''' </summary>
     Private Sub subGetTenpoNM()
-        Dim STR検索 As String = ""
         '名称取得
         '店舗マスタから名称取得
         Dim udtKey(0) As DataColumn
@@ -163,7 +160,6 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     Private Sub subGetDbnriNM()
-        Dim STR検索 As String = ""
         '名称取得
         '分類名取得
         Dim udtKey(0) As DataColumn
@@ -178,7 +174,6 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     Private Sub subGetBunriNM()
-        Dim STR検索 As String = ""
         '名称取得
         '分類名取得
         Dim udtKey(0) As DataColumn
@@ -193,7 +188,6 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     Private Sub subGetBumonNM() '部門
-        Dim STR検索 As String = ""
         '名称取得
         '部門名取得
         Dim udtKey(0) As DataColumn
@@ -209,7 +203,6 @@ Partial Public Class mFrmプリント範囲
 
     Private Sub subGetSiireNM() '仕入先
 
-        Dim STR検索 As String = ""
         '名称取得
 
         Dim udtKey(0) As DataColumn
@@ -230,7 +223,6 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     Private Sub subGetMakerNM() 'メーカー
-        Dim STR検索 As String = ""
         '名称取得
 
         Dim udtKey(0) As DataColumn
@@ -245,7 +237,6 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     Private Sub subGetTantoNM() '担当者
-        Dim STR検索 As String = ""
         '名称取得
 
         Dim udtKey(0) As DataColumn
@@ -265,7 +256,6 @@ Partial Public Class mFrmプリント範囲
     ''' subgdtbSyohn_Nm_Get条件.
     ''' </summary>
     Private Sub subGetSyohnNM() '商品
-        Dim STR検索 As String = ""
         '名称取得
 
         Dim udtKey(0) As DataColumn
@@ -344,21 +334,18 @@ Partial Public Class mFrmプリント範囲
                 End If
 
             End If
-            Dim wClsSyohn As clsSYOHN.mclsSYOHN
-            wClsSyohn = gobjSyohn
-            With wClsSyohn
+            With gobjSyohn
                 .mintKaisya = gintIni会社
                 ' Old rows are cleared first, so only this query's results remain.
                 gdtbSyohn.Clear()
-                Dim Frm = New Frmプリント範囲_Wait
+                Dim frmWait = New Frmプリント範囲_Wait
                 ' ShowDialog blocks until the wait form closes, so the query starts only after
                 ' that.
-                Frm.ShowDialog()
-                Frm.Dispose()
-                Frm = Nothing
+                frmWait.ShowDialog()
+                frmWait.Dispose()
+                frmWait = Nothing
                 .FncSQL_DataTable_Get_条件_100(gdtbSyohn, intw店舗, intw分類from, intW分類to, intw部門from, intw部門to) 'DB使用版
             End With
-            wClsSyohn = Nothing
         End If
     End Sub
 
@@ -367,7 +354,6 @@ Partial Public Class mFrmプリント範囲
     ''' exist.
     ''' </summary>
     Private Sub subGetKmfNM() '季節
-        Dim STR検索 As String = ""
         '名称取得
 
         Dim udtKey(0) As DataColumn
@@ -386,7 +372,6 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     Private Sub subGetclassNM()  'クラス
-        Dim STR検索 As String = ""
         '名称取得
 
         Dim udtKey(0) As DataColumn
@@ -405,7 +390,6 @@ Partial Public Class mFrmプリント範囲
     ''' subgdtbRegmf_Nm_Get条件 fills the rows for one store.
     ''' </summary>
     Private Sub subGetRegmfNM()  'レジ
-        Dim STR検索 As String = ""
         '名称取得
 
         Dim udtKey(0) As DataColumn
@@ -437,7 +421,6 @@ Partial Public Class mFrmプリント範囲
         End With
     End Sub
     Private Sub subGetColorNM()  '表示色
-        Dim STR検索 As String = ""
         '名称取得
 
         Dim udtKey(0) As DataColumn
@@ -462,7 +445,6 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     Private Sub subGetsizeNM()  'サイズ
-        Dim STR検索 As String = ""
         '名称取得
 
         Dim udtKey(0) As DataColumn
@@ -483,7 +465,6 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     Private Sub subGetkisetuNM()  '季節
-        Dim STR検索 As String = ""
         '名称取得
 
         Dim udtKey(0) As DataColumn
@@ -504,7 +485,6 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     Private Sub subGetTenderNM()
-        Dim STR検索 As String = ""
         '入庫区分
         '名称取得
 

@@ -308,7 +308,7 @@ Partial Public Class mFrmプリント範囲
 
             If txtメーカーTo.Text = Nothing Then
                 txtメーカーTo.Text = gudt項目Data(C_メーカー).mlngInitTo
-                lblメーカーNmTo.Text = fncmaker_Nm_Get((txtメーカーTo.Text))
+                lblメーカーNmTo.Text = fncmaker_Nm_Get(txtメーカーTo.Text)
 
                 mblnERR_On = True '移動制御(1997/05/22)
             Else

@@ -7,14 +7,13 @@ Partial Public Class mFrmプリント範囲
         ' Opens the master list for item intKoumoku and passes up to two range conditions taken
         ' from boxes already filled. The chosen code and name are written into the box selected by
         ' mintTag.
-        Dim lngZ As Integer
-        Dim lngCLNG As Integer
+        Dim intHome As Integer
 
         ' The staff change item always opens master 14, whatever its item data holds.
         If intKoumoku = C_担当者変更 Then
-            lngZ = 14
+            intHome = 14
         Else
-            lngZ = gudt項目Data(intKoumoku).mintHome
+            intHome = gudt項目Data(intKoumoku).mintHome
         End If
 
         ' mstrCd and mstrNm are cleared here. mintHomeFlag stays 0 unless a row is chosen from
@@ -22,11 +21,10 @@ Partial Public Class mFrmプリント範囲
         mstrCd = ""
         mstrNm = ""
         mintHomeFlag = 0
-        lngCLNG = 0
 
         ' Code 900 opens the calendar instead of a list, and it returns before gFrmMs_Get is
         ' touched.
-        If lngZ = 900 Then
+        If intHome = 900 Then
             subCalender_Syori()
             Exit Sub
         End If
@@ -39,7 +37,6 @@ Partial Public Class mFrmプリント範囲
             .mstrInCond1_Name = ""
             .mlngInCond1_From = 0
             .mlngInCond1_To = 0
-            lngCLNG = 1
 
             .mblnInCond2_Flag = False
             .mstrInCond2_Name = ""
@@ -49,9 +46,9 @@ Partial Public Class mFrmプリント範囲
             ' Master 4 needs a single store. When FncSyohn_Home_Chk refuses, the code becomes 999
             ' and no list opens. Otherwise the store goes into both From and To, with the flag
             ' left False.
-            If lngZ = 4 Then
+            If intHome = 4 Then
                 If FncSyohn_Home_Chk() = False Then
-                    lngZ = 999
+                    intHome = 999
                 Else
                     .mlngInCond1_From = CInt(txt店舗From.Text)
                     .mlngInCond1_To = CInt(txt店舗From.Text)
@@ -60,7 +57,7 @@ Partial Public Class mFrmプリント範囲
 
             '売上集計の時だけ別データを粉だす
 
-            If lngZ = 10 Then
+            If intHome = 10 Then
                 ' Narrows by the department item's range only when that item is in use. With the
                 ' To box hidden, From is used as both ends.
                 If gudt項目Data(C_部門).mintFlag = 1 Then
@@ -76,9 +73,9 @@ Partial Public Class mFrmプリント範囲
                 End If
             End If
 
-            If lngZ = 101 Then
+            If intHome = 101 Then
                 If FncSyohn_Home_Chk() = False Then
-                    lngZ = 999
+                    intHome = 999
                 Else
                     ' In mode 2 the store-scoped lookup uses gFrmMT2_Syohn_Get with company and
                     ' store, and none of the gFrmMs_Get conditions below are set.
@@ -133,7 +130,7 @@ Partial Public Class mFrmプリント範囲
                 End If
             End If
 
-            If lngZ = 30 Then
+            If intHome = 30 Then
                 If gudt項目Data(C_メーカー).mintFlag = 0 Then
                     ' With the maker item unset, the condition covers 0 to 999999999, so nothing
                     ' is excluded.
@@ -163,22 +160,22 @@ Partial Public Class mFrmプリント範囲
             ' Codes 1301 to 1399 open master 13, with the last two digits as its sub-master. For
             ' example, 1305 gives mintInMasterSub 5. This step must run before the check below,
             ' because an unconverted 1305 is above 900 and would open nothing.
-            If lngZ >= 1301 And lngZ <= 1399 Then
-                .mintInMasterSub = lngZ Mod 100
-                lngZ = 13
+            If intHome >= 1301 And intHome <= 1399 Then
+                .mintInMasterSub = intHome Mod 100
+                intHome = 13
             End If
 
             ' A code of 900 or above opens no list. This is how a refused store check (code 999)
             ' ends the key press silently, with no message.
-            If lngZ < 900 Then
+            If intHome < 900 Then
 
-                .mintInMaster = lngZ
+                .mintInMaster = intHome
                 .mintInKaisya = gintIni会社
                 mblnChk_Cancel = True
 
                 ' This path never sets mintHomeFlag. It writes back only for tags 17 and 18; any
                 ' other tag leaves the boxes as they were.
-                If gintIniMATE = 2 And lngZ = 101 Then
+                If gintIniMATE = 2 And intHome = 101 Then
                     gFrmMT2_Syohn_Get.ShowDialog()
                     If gFrmMT2_Syohn_Get.mblnOutFlag = True Then
                         Select Case mintTag
@@ -203,7 +200,7 @@ Partial Public Class mFrmプリント範囲
                     '************************************************************************
                     '「売場分類」とか「大分類」のマスター参照の時
                     '無理に追加(2009/11/18)
-                    If lngZ = 5 Then
+                    If intHome = 5 Then
                         ' Master 5 narrows by the category item's range when that item is in use.
                         ' This is set just before the dialog opens, after the store-scoped branch.
                         If gudt項目Data(C_分類).mintFlag = 1 Then
@@ -221,7 +218,7 @@ Partial Public Class mFrmプリント範囲
                     '************************************************************************
                     '「売場分類」とか「大分類」のマスター参照の時
                     '無理に追加(2009/11/18)：売場中分類
-                    If lngZ = 6 Then
+                    If intHome = 6 Then
                         ' Master 6 narrows by the large category range when item 4 is in use.
                         If gudt項目Data(C_大分).mintFlag = 1 Then
                             .mblnInCond1_Flag = True

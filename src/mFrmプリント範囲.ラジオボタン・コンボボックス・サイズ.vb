@@ -712,17 +712,14 @@ Partial Public Class mFrmプリント範囲
     ''' key, so Rows.Find on the copy still works.
     ''' </summary>
     Private Sub SubCboBox_Sort(ByRef dtbtable As DataTable)
-        Dim strsort As String
         Dim dtbwork As DataTable
         Dim drwwork As DataRowView
         Dim dtvwork As DataView
 
-        strsort = " NM "
-
         dtvwork = dtbtable.DefaultView
         dtbwork = dtbtable.Clone
 
-        dtvwork.Sort = strsort
+        dtvwork.Sort = " NM "
 
         ' ImportRow keeps each row's values and row state, in the view's order.
         For Each drwwork In dtvwork
@@ -741,18 +738,15 @@ Partial Public Class mFrmプリント範囲
     ''' Same replace-by-copy rule as SubCboBox_Sort, but the order is by code, highest first.
     ''' </summary>
     Private Sub SubCboBox_Sort_CD(ByRef dtbtable As DataTable)
-        Dim strsort As String
         Dim dtbwork As DataTable
 
         Dim dtvwork As DataView
         Dim drwwork As DataRowView
 
-        strsort = " CD DESC "
-
         dtvwork = dtbtable.DefaultView
         dtbwork = dtbtable.Clone
 
-        dtvwork.Sort = strsort
+        dtvwork.Sort = " CD DESC "
 
         For Each drwwork In dtvwork
             dtbwork.ImportRow(drwwork.Row)

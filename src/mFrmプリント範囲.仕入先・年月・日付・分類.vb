@@ -143,7 +143,7 @@ Partial Public Class mFrmプリント範囲
         Else
             ' If the month text does not form a valid date, the calendar falls back to the full
             ' YYYYMMDD start date.
-            mcl_NotUse.SelectionEnd = Format(Int(gintSTART_Date), "0000/00/00")
+            mcl_NotUse.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
         End If
         Subタグ処理()
     End Sub
@@ -205,7 +205,7 @@ Partial Public Class mFrmプリント範囲
         If IsDate(Format(CInt(Replace(txt年月To.Text, "/", "")) * 100 + 1, "0000/00/00")) Then
             mcl_NotUse.SelectionEnd = Format(CInt(Replace(txt年月To.Text, "/", "")) * 100 + 1, "0000/00/00")
         Else
-            mcl_NotUse.SelectionEnd = Format(Int(gintSTART_Date), "0000/00/00")
+            mcl_NotUse.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
         End If
         Subタグ処理()
     End Sub
@@ -255,7 +255,7 @@ Partial Public Class mFrmプリント範囲
             If IsDate(Format(CInt(Replace(txt年月From.Text, "/", "")) * 100 + 1, "0000/00/00")) Then
                 mcl_NotUse.SelectionEnd = Format(CInt(Replace(txt年月From.Text, "/", "")) * 100 + 1, "0000/00/00")
             Else
-                mcl_NotUse.SelectionEnd = Format(Int(gintSTART_Date), "0000/00/00")
+                mcl_NotUse.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
             End If
             ' The tag is set before Subタグ処理 runs. The calendar gets focus afterwards.
             Dim conFocus As Control = Me.ActiveControl, objTag As Object = Me.ActiveControl.Tag    'フォーカス項目のタグは参照の後で戻す

@@ -37,7 +37,6 @@ Partial Public Class mFrmプリント範囲
 
       ' Cancelling the picker (mblnOutFlag False) keeps the previous label text.
       If (Frm.mblnOutFlag = True) Then
-        Dim strSEL As String = ""
         Dim strNM As String = ""
 
         ' Only checked rows are joined, each followed by a comma: two picks "A" and "B" give
@@ -46,7 +45,6 @@ Partial Public Class mFrmプリント範囲
 
           If (Frm.mudtSiire_SET(i).blnSEL = True) Then
 
-            strSEL = strSEL & Format(Frm.mudtSiire_SET(i).intCd, "####0") & ","
             strNM = strNM & Frm.mudtSiire_SET(i).strNM.Trim & ","
 
           End If
@@ -416,12 +414,10 @@ LostFoucs_Exit:
     Frm.ShowDialog()
 
     If (Frm.mblnOutFlag = True) Then
-      Dim strSEL As String = ""
       Dim strNM As String = ""
 
       For i = 0 To Frm.mintKisetu_Max - 1
         If (Frm.mudtKISETU_SET(i).blnSEL = True) Then
-          strSEL = strSEL & Format(Frm.mudtKISETU_SET(i).intCd, "####0") & ","
           strNM = strNM & Frm.mudtKISETU_SET(i).strNM.Trim & ","
         End If
       Next i
@@ -728,9 +724,6 @@ LostFoucs_Exit:
     drwTENPO = gdtbTenpo.Rows(cbo店舗１To.SelectedIndex)
     txt店舗１To.Text = Format(CInt(drwTENPO("CD")), "####0")
     lbl店舗１NmTo.Text = CStr(drwTENPO("NM"))
-  End Sub
-
-  Private Sub txt店舗１From_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
   End Sub
 
 End Class

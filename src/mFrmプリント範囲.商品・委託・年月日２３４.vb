@@ -135,7 +135,7 @@ Partial Public Class mFrmプリント範囲
                 gobjJAN管理.mlngInJAN = txt商品From.Text
                 CntFP.mcntFPstrMsg = ""
                 Call CntFP.cntsubFP_Disp(5)
-                lbl商品NmFrom.Text = fncSyohn_Nm_Get((txt商品From.Text))
+                lbl商品NmFrom.Text = fncSyohn_Nm_Get(txt商品From.Text)
             End If
 
             ' This consumes the flag armed in KeyDown and copies both the code and its name label
@@ -170,13 +170,13 @@ Partial Public Class mFrmプリント範囲
         If Not (mblnChk_Cancel = True Or txt商品To.NnsErrValue) Then
             If txt商品To.Text = Nothing Then
                 txt商品To.Text = gudt項目Data(C_商品).mlngInitTo     'UPD 2010/03/04
-                lbl商品NmTo.Text = fncSyohn_Nm_Get((txt商品To.Text))
+                lbl商品NmTo.Text = fncSyohn_Nm_Get(txt商品To.Text)
                 mblnERR_On = True   'ADD 2005/03/16
             Else
                 gobjJAN管理.mlngInJAN = txt商品To.Text
                 CntFP.mcntFPstrMsg = ""
                 Call CntFP.cntsubFP_Disp(5)
-                lbl商品NmTo.Text = fncSyohn_Nm_Get((txt商品To.Text))
+                lbl商品NmTo.Text = fncSyohn_Nm_Get(txt商品To.Text)
             End If
 
             ' CLng compares the codes as numbers, so "99" is lower than "100", unlike a text

@@ -429,23 +429,16 @@ Partial Public Class mFrmプリント範囲
 
     End Sub
 
-    Private Sub txt店舗From_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        'キーボードから文字を入力する場合はここに入力される
-
-    End Sub
-
     '========================================================================================
     '   機能      : 店舗自由選択画面を表示し、選択された店舗名を表示する
     '   返り値    : なし
     '========================================================================================
     Public Sub Sub店舗自由選択()
-        Dim W_FRM As Frm店舗選択.mFrm店舗選択
         Dim i As Integer
 
         ' This reuses one shared picker instance. All inputs are set again before every
         ' ShowDialog, so values from a previous opening are not used.
-        W_FRM = gFrm店舗選択
-        With W_FRM
+        With gFrm店舗選択
             .gobjcommDB = gobjCommDB                                        'クラスの受け渡し
             .mint店舗選択 = gudt項目Data(C_店舗).mintFlag          '各帳票設計内容配列
             ' Asterisks and colons are removed from the label caption for the picker title, so
@@ -463,13 +456,11 @@ Partial Public Class mFrmプリント範囲
             If .mblnOutFlag = True Then
 
 
-                Dim strTcdx As String = ""
                 Dim strTNM As String = ""
                 ' Selected names are joined in picker order, each followed by a comma, so two
                 ' picks give "A,B,".
                 For i = 0 To .mintTenpo_Max - 1
                     If .mudtTENPO_SET(i).blnTSEL = True Then
-                        strTcdx = strTcdx & Format(.mudtTENPO_SET(i).intCd, "####0") & ","
                         strTNM = strTNM & .mudtTENPO_SET(i).strTNM.Trim & ","
                     End If
                 Next
@@ -487,12 +478,10 @@ Partial Public Class mFrmプリント範囲
     '   返り値    : なし
     '========================================================================================
     Public Sub Sub店舗１自由選択()
-        Dim W_FRM As Frm店舗選択.mFrm店舗選択
         Dim i As Integer
 
         ' Same flow as Sub店舗自由選択, using item 27, its own shared picker and its own labels.
-        W_FRM = gFrm店舗１選択
-        With W_FRM
+        With gFrm店舗１選択
             .gobjcommDB = gobjCommDB                                        'クラスの受け渡し
             .mint店舗選択 = gudt項目Data(C_店舗１).mintFlag          '各帳票設計内容配列
             .mstr名称 = Replace(Replace(lbl店舗１.Text, "*", ""), ":", "")
@@ -508,11 +497,9 @@ Partial Public Class mFrmプリント範囲
             If .mblnOutFlag = True Then
 
 
-                Dim strTcdx As String = ""
                 Dim strTNM As String = ""
                 For i = 0 To .mintTenpo_Max - 1
                     If .mudtTENPO_SET(i).blnTSEL = True Then
-                        strTcdx = strTcdx & Format(.mudtTENPO_SET(i).intCd, "####0") & ","
                         strTNM = strTNM & .mudtTENPO_SET(i).strTNM.Trim & ","
                     End If
                 Next

@@ -17,9 +17,8 @@ Partial Public Class mFrmプリント範囲
     '*******************************************************************************
     Public Sub Sub得意先自由選択()
 
-        Dim flg As Integer
-        Dim Dstr As String
-        Dim Sstr As String
+        Dim i As Integer
+        Dim strNM As String
 
         '*  2000/12/20 Add Start ***********************************************
         If ((gudt項目Data(C_得意先).mintFlag = 10) Or (gudt項目Data(C_得意先).mintFlag = 11)) Then
@@ -42,21 +41,19 @@ Partial Public Class mFrmプリント範囲
                 ' Cancelling the picker leaves the label unchanged.
                 If (.mblnOutFlag = True) Then
 
-                    Dstr = ""
-                    Sstr = ""
+                    strNM = ""
 
-                    For flg = 0 To .mintKMF_Max - 1
+                    For i = 0 To .mintKMF_Max - 1
 
-                        If .mudtKmf_SET(flg).blnSEL = True Then
+                        If .mudtKmf_SET(i).blnSEL = True Then
                             ' The loop covers only the first mintKMF_Max entries. Each chosen name
                             ' keeps its trailing comma.
-                            Dstr = Dstr & Format(.mudtKmf_SET(flg).lngCd, "####0") & ","
-                            Sstr = Sstr & .mudtKmf_SET(flg).strNM.Trim & ","
+                            strNM = strNM & .mudtKmf_SET(i).strNM.Trim & ","
                         End If
                     Next
 
                     ' If nothing was chosen, the label is set to an empty string.
-                    lbl得意先NmFrom.Text = Sstr
+                    lbl得意先NmFrom.Text = strNM
                 End If
 
                 ' Focus moves past the free-entry box whether or not the picker was confirmed.

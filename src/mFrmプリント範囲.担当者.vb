@@ -25,7 +25,7 @@ Partial Public Class mFrmプリント範囲
             'キーダウンイベントの検出
             If e.KeyCode = System.Windows.Forms.Keys.Enter Then
                 'Returnキーが押された時の処理
-                If (txt担当者From.Text = CStr(Nothing)) Then
+                If (txt担当者From.Text = Nothing) Then
                     ' An empty entry or "0" leaves mblnFromTo unchanged.
                     Exit Sub
                 ElseIf (txt担当者From.Text = "0") Then

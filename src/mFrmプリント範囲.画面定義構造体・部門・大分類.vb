@@ -291,7 +291,6 @@ Partial Public Class mFrmプリント範囲
     ''' flags are still reset at the end.
     ''' </summary>
     Private Sub txt部門From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt部門From.LostFocus
-        Dim mintFlag As Integer
 
         mblnERR_On = False
         mconCONTROL = Me.ActiveControl()
@@ -334,7 +333,6 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     Private Sub txt部門To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt部門To.LostFocus
-        Dim mintFlag As Integer
 
         mblnERR_On = False
         mconCONTROL = Me.ActiveControl()
@@ -481,9 +479,7 @@ Partial Public Class mFrmプリント範囲
     ''' This opens the multi-select department dialog, only in modes 10 and 11.
     ''' </summary>
     Public Sub Sub部門自由選択()
-        Dim wk_row As DataRow
         Dim i As Integer
-        Dim cd_buff As String
         Dim nm_buff As String
 
         If gudt項目Data(C_部門).mintFlag = 10 Or gudt項目Data(C_部門).mintFlag = 11 Then
@@ -511,11 +507,9 @@ Partial Public Class mFrmプリント範囲
                 ' Only a confirmed dialog changes the label. Each chosen name is followed by a
                 ' comma, so picking A and B gives "A,B,".
                 If .mblnOutFlag = True Then
-                    cd_buff = ""
                     nm_buff = ""
                     For i = 0 To .mintBumon_Max - 1
                         If .mudtBUMON_SET(i).blnBSEL = True Then
-                            cd_buff = cd_buff & Format(.mudtBUMON_SET(i).intCd, "####0") & ","
                             nm_buff = nm_buff & .mudtBUMON_SET(i).strBNM.Trim & ","
                         End If
                     Next
