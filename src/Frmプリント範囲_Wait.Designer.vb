@@ -23,25 +23,25 @@ Partial Class Frmプリント範囲_Wait
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-        Me.Label1 = New System.Windows.Forms.Label
-        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.lblメッセージ = New System.Windows.Forms.Label
+        Me.tmr自動終了 = New System.Windows.Forms.Timer(Me.components)
         Me.SuspendLayout()
         '
-        'Label1
+        'lblメッセージ
         '
-        Me.Label1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.Label1.Font = New System.Drawing.Font("MS UI Gothic", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Label1.ForeColor = System.Drawing.Color.Red
-        Me.Label1.Location = New System.Drawing.Point(4, 4)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(492, 56)
-        Me.Label1.TabIndex = 0
-        Me.Label1.Text = "検索商品が多い場合は、１００件を表示します。"
-        Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblメッセージ.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.lblメッセージ.Font = New System.Drawing.Font("MS UI Gothic", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblメッセージ.ForeColor = System.Drawing.Color.Red
+        Me.lblメッセージ.Location = New System.Drawing.Point(4, 4)
+        Me.lblメッセージ.Name = "lblメッセージ"
+        Me.lblメッセージ.Size = New System.Drawing.Size(492, 56)
+        Me.lblメッセージ.TabIndex = 0
+        Me.lblメッセージ.Text = "検索商品が多い場合は、１００件を表示します。"
+        Me.lblメッセージ.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'Timer1
+        'tmr自動終了
         '
-        Me.Timer1.Interval = 1500
+        Me.tmr自動終了.Interval = 1500
         '
         'Frmプリント範囲_Wait
         '
@@ -49,13 +49,13 @@ Partial Class Frmプリント範囲_Wait
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(499, 68)
         Me.ControlBox = False
-        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.lblメッセージ)
         Me.Name = "Frmプリント範囲_Wait"
         Me.SizeGripStyle = System.Windows.Forms.SizeGripStyle.Hide
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents lblメッセージ As System.Windows.Forms.Label
+    Friend WithEvents tmr自動終了 As System.Windows.Forms.Timer
 End Class

@@ -21,7 +21,7 @@ Partial Class mFrmMCalender
     Private Sub InitializeComponent()
         Me.mclMCalender1 = New System.Windows.Forms.MonthCalendar
         Me.btnCancel = New System.Windows.Forms.Button
-        Me.Label1 = New System.Windows.Forms.Label
+        Me.lbl操作キー = New System.Windows.Forms.Label
         Me.SuspendLayout()
         '
         'mclMCalender1
@@ -52,21 +52,21 @@ Partial Class mFrmMCalender
         Me.btnCancel.Text = "キャンセル(F3)"
         Me.btnCancel.UseVisualStyleBackColor = True
         '
-        'Label1
+        'lbl操作キー
         '
-        Me.Label1.Location = New System.Drawing.Point(4, 192)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(172, 16)
-        Me.Label1.TabIndex = 2
-        Me.Label1.Text = "↑,↓,←,→,PgUp,PgDn,Enter"
-        Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbl操作キー.Location = New System.Drawing.Point(4, 192)
+        Me.lbl操作キー.Name = "lbl操作キー"
+        Me.lbl操作キー.Size = New System.Drawing.Size(172, 16)
+        Me.lbl操作キー.TabIndex = 2
+        Me.lbl操作キー.Text = "↑,↓,←,→,PgUp,PgDn,Enter"
+        Me.lbl操作キー.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'mFrmMCalender
         '
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Inherit
         Me.ClientSize = New System.Drawing.Size(181, 258)
         Me.ControlBox = False
-        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.lbl操作キー)
         Me.Controls.Add(Me.mclMCalender1)
         Me.Controls.Add(Me.btnCancel)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
@@ -81,5 +81,5 @@ Partial Class mFrmMCalender
     End Sub
     Friend WithEvents btnCancel As System.Windows.Forms.Button
     Public WithEvents mclMCalender1 As System.Windows.Forms.MonthCalendar
-    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lbl操作キー As System.Windows.Forms.Label
 End Class

@@ -19,9 +19,9 @@ Partial Public Class mFrmMCalender
     ''' </summary>
     Private Sub mFrmMCalender_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
 
-        Dim mdtmMinDate As Date
+        Dim dtmMinDate As Date
         ' Must match the calendar MinDate set in the designer.
-        mdtmMinDate = CDate("1900/01/01")
+        dtmMinDate = CDate("1900/01/01")
 
         With e
 
@@ -37,16 +37,16 @@ Partial Public Class mFrmMCalender
                     ' Backward steps are clamped to MinDate, because setting SelectionEnd below
                     ' MinDate throws. For example, 1900/01/05 minus 7 days would give 1899/12/29,
                     ' so the selection goes to 1900/01/01.
-                    If mclMCalender1.SelectionEnd.AddDays(-7) < mdtmMinDate Then
-                        mclMCalender1.SelectionEnd = mdtmMinDate
+                    If mclMCalender1.SelectionEnd.AddDays(-7) < dtmMinDate Then
+                        mclMCalender1.SelectionEnd = dtmMinDate
                     Else
                         mclMCalender1.SelectionEnd = mclMCalender1.SelectionEnd.AddDays(-7)
                     End If
                 Case Keys.Down
                     mclMCalender1.SelectionEnd = mclMCalender1.SelectionEnd.AddDays(7)
                 Case Keys.PageUp
-                    If mclMCalender1.SelectionEnd.AddMonths(-1) < mdtmMinDate Then
-                        mclMCalender1.SelectionEnd = mdtmMinDate
+                    If mclMCalender1.SelectionEnd.AddMonths(-1) < dtmMinDate Then
+                        mclMCalender1.SelectionEnd = dtmMinDate
                     Else
                         mclMCalender1.SelectionEnd = mclMCalender1.SelectionEnd.AddMonths(-1)
                     End If
@@ -55,8 +55,8 @@ Partial Public Class mFrmMCalender
                 Case Keys.Right
                     mclMCalender1.SelectionEnd = mclMCalender1.SelectionEnd.AddDays(1)
                 Case Keys.Left
-                    If mclMCalender1.SelectionEnd.AddDays(-1) < mdtmMinDate Then
-                        mclMCalender1.SelectionEnd = mdtmMinDate
+                    If mclMCalender1.SelectionEnd.AddDays(-1) < dtmMinDate Then
+                        mclMCalender1.SelectionEnd = dtmMinDate
                     Else
                         mclMCalender1.SelectionEnd = mclMCalender1.SelectionEnd.AddDays(-1)
                     End If

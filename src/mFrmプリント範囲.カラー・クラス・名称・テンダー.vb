@@ -17,7 +17,7 @@ Partial Public Class mFrmプリント範囲
         ' Returns the colour name for a code. It returns an empty string when item 17 is not
         ' enabled (mintFlag other than 1) or no row has that code, so callers can assign the
         ' result to a label without checks.
-        Dim udt_key(0) As Object
+        Dim objKey(0) As Object
         Dim dr As DataRow
 
         fncColor_Nm_Get = ""
@@ -27,8 +27,8 @@ Partial Public Class mFrmプリント範囲
         End If
         ' Rows.Find needs a primary key on gdtbColor. The one-element key array matches a
         ' single-column key.
-        udt_key(0) = intCd
-        dr = gdtbColor.Rows.Find(udt_key)
+        objKey(0) = intCd
+        dr = gdtbColor.Rows.Find(objKey)
         If dr Is Nothing Then Exit Function
         Return dr.Item("NM").ToString()
     End Function
@@ -344,7 +344,7 @@ Partial Public Class mFrmプリント範囲
     '*********************************************************************************
     Public Function fncclass_Nm_Get(ByVal intCd As Long) As String
         ' Same rules as fncColor_Nm_Get, using item 12 and gdtbClass.
-        Dim udt_key(0) As Object
+        Dim objKey(0) As Object
         Dim dr As DataRow
 
         fncclass_Nm_Get = ""
@@ -352,8 +352,8 @@ Partial Public Class mFrmプリント範囲
         If gudt項目Data(C_クラス).mintFlag <> 1 Then
             Exit Function
         End If
-        udt_key(0) = intCd
-        dr = gdtbClass.Rows.Find(udt_key)
+        objKey(0) = intCd
+        dr = gdtbClass.Rows.Find(objKey)
         If dr Is Nothing Then Exit Function
         Return dr.Item("NM").ToString()
     End Function
@@ -642,7 +642,7 @@ Partial Public Class mFrmプリント範囲
     '*********************************************************************************
     Public Function fncTender_Nm_Get(ByVal intCd As Long) As String
         ' Same rules as fncColor_Nm_Get, using item 28 and gdtbTender.
-        Dim udt_key(0) As Object
+        Dim objKey(0) As Object
         Dim dr As DataRow
 
         fncTender_Nm_Get = ""
@@ -650,8 +650,8 @@ Partial Public Class mFrmプリント範囲
         If gudt項目Data(C_テンダー).mintFlag <> 1 Then
             Exit Function
         End If
-        udt_key(0) = intCd
-        dr = gdtbTender.Rows.Find(udt_key)
+        objKey(0) = intCd
+        dr = gdtbTender.Rows.Find(objKey)
         If dr Is Nothing Then Exit Function
         Return dr.Item("NM").ToString()
     End Function

@@ -120,16 +120,16 @@ Partial Public Class mFrmプリント範囲
         Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
     End Sub
     Private Sub cboサイズFrom_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboサイズFrom.SelectionChangeCommitted
-        Dim rowTENPO As DataRow
+        Dim rowSIZE As DataRow
 
         ' The list position is used as the row index. The combo items must therefore stay in the
         ' same order as the gdtbSize rows.
-        rowTENPO = gdtbSize.Rows(cboサイズFrom.SelectedIndex)
+        rowSIZE = gdtbSize.Rows(cboサイズFrom.SelectedIndex)
 
         ' The "###0" format drops leading zeros and shows 0 as "0". The maker and register rows
         ' use longer patterns of the same form.
-        txtサイズFrom.Text = Format(CInt(rowTENPO("CD")), "###0")
-        lblサイズNmFrom.Text = CStr(rowTENPO("NM"))
+        txtサイズFrom.Text = Format(CInt(rowSIZE("CD")), "###0")
+        lblサイズNmFrom.Text = CStr(rowSIZE("NM"))
 
         ' With the copy flag set, a code picked for From is also placed in To right away, without
         ' waiting for Enter.
@@ -140,12 +140,12 @@ Partial Public Class mFrmプリント範囲
 
     End Sub
     Private Sub cboサイズTo_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboサイズTo.SelectionChangeCommitted
-        Dim rowTENPO As DataRow
+        Dim rowSIZE As DataRow
 
-        rowTENPO = gdtbSize.Rows(cboサイズTo.SelectedIndex)
+        rowSIZE = gdtbSize.Rows(cboサイズTo.SelectedIndex)
 
-        txtサイズTo.Text = Format(CInt(rowTENPO("CD")), "###0")
-        lblサイズNmTo.Text = CStr(rowTENPO("NM"))
+        txtサイズTo.Text = Format(CInt(rowSIZE("CD")), "###0")
+        lblサイズNmTo.Text = CStr(rowSIZE("NM"))
 
     End Sub
     ''' <summary>

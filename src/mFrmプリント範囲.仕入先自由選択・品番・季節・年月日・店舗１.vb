@@ -218,15 +218,15 @@ LostFoucs_Exit:
   ''' <summary>季節名称を取得します</summary>
   ''' <remarks>該当がない場合は ”” を返す</remarks>
   Public Function fncKisetu_Nm_Get(ByVal intCd As Long) As String
-    Dim drwSerch(0) As Object
+    Dim objKey(0) As Object
     Dim drwFind As DataRow
 
     ' Rows.Find searches by primary key, so gdtbKisetu must have one on the code column. No match,
     ' or a flag other than 1, returns "".
     fncKisetu_Nm_Get = ""
     If gudt項目Data(C_季節).mintFlag = 1 Then
-      drwSerch(0) = intCd
-      drwFind = gdtbKisetu.Rows.Find(drwSerch)
+      objKey(0) = intCd
+      drwFind = gdtbKisetu.Rows.Find(objKey)
       If drwFind Is Nothing Then Exit Function
       fncKisetu_Nm_Get = drwFind("NM").ToString
     End If
@@ -567,14 +567,14 @@ LostFoucs_Exit:
   ''' <summary>店舗１名称を取得します</summary>
   ''' <remarks>該当がない場合は ”” を返す</remarks>
   Public Function fncTenpo1_Nm_Get(ByVal intCd As Integer) As String
-    Dim drwSerch(0) As Object
+    Dim objKey(0) As Object
     Dim drwFind As DataRow
 
     fncTenpo1_Nm_Get = ""
     ' Store names are looked up for any positive flag, while seasons need exactly 1.
     If gudt項目Data(C_店舗１).mintFlag > 0 Then
-      drwSerch(0) = intCd
-      drwFind = gdtbTenpo.Rows.Find(drwSerch)
+      objKey(0) = intCd
+      drwFind = gdtbTenpo.Rows.Find(objKey)
       If drwFind Is Nothing Then Exit Function
       fncTenpo1_Nm_Get = drwFind("NM").ToString
     End If

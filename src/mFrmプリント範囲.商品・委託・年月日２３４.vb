@@ -23,17 +23,17 @@ Partial Public Class mFrmプリント範囲
 
     '--- add 2004/02/18 ----------------------------------------
     Private Sub SubBUNRI_To_BUMON_From()
-        Dim lngCODE_SOEJI As Integer
+        Dim int部門CD As Integer
 
 
         ' A 分類 From of 0 is left as the open lower bound, and no department is derived from it. A
         ' negative lookup result leaves the department fields unchanged.
         If CInt(txt分類From.Text) <> 0 Then   'UPD 2017/09/05
-            lngCODE_SOEJI = gobjBumon.FncBUNRI_From_Get(gintIni会社, txt分類From.Text)
-            If lngCODE_SOEJI >= 0 Then
+            int部門CD = gobjBumon.FncBUNRI_From_Get(gintIni会社, txt分類From.Text)
+            If int部門CD >= 0 Then
                 ' "#0" writes at least one digit, so department 0 shows as "0" rather than blank.
-                txt部門From.Text = Format(lngCODE_SOEJI, "#0")
-                lbl部門NmFrom.Text = fncBumon_Nm_Get(lngCODE_SOEJI)
+                txt部門From.Text = Format(int部門CD, "#0")
+                lbl部門NmFrom.Text = fncBumon_Nm_Get(int部門CD)
             End If
         End If
 
@@ -41,14 +41,14 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     Private Sub SubBUNRI_To_BUMON_To()
-        Dim lngCODE_SOEJI As Integer
+        Dim int部門CD As Integer
 
         ' A 分類 To of 9999 is treated as the open upper bound, so no department is derived from it.
         If CInt(txt分類To.Text) <> 9999 Then   'UPD 2017/09/05
-            lngCODE_SOEJI = gobjBumon.FncBUNRI_To_Get(gintIni会社, txt分類To.Text)
-            If lngCODE_SOEJI >= 0 Then
-                txt部門To.Text = Format(lngCODE_SOEJI, "#0")
-                lbl部門NmTo.Text = fncBumon_Nm_Get(lngCODE_SOEJI)
+            int部門CD = gobjBumon.FncBUNRI_To_Get(gintIni会社, txt分類To.Text)
+            If int部門CD >= 0 Then
+                txt部門To.Text = Format(int部門CD, "#0")
+                lbl部門NmTo.Text = fncBumon_Nm_Get(int部門CD)
             End If
         End If
 
@@ -261,15 +261,15 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     Private Sub cbo商品From_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cbo商品From.SelectionChangeCommitted
-        Dim drwSTR As DataRow
+        Dim drw商品 As DataRow
         If Cbo商品From.SelectedIndex < 0 Then Exit Sub
         ' The combo's SelectedIndex is used directly as a row index into gdtbSyohn, so the combo
         ' items must stay in the same order as the gdtbSyohn rows they were loaded from.
-        drwSTR = gdtbSyohn.Rows(Cbo商品From.SelectedIndex)
+        drw商品 = gdtbSyohn.Rows(Cbo商品From.SelectedIndex)
         ' "################0" writes the code without leading zeros or separators and with at
         ' least one digit. For example, CD 4901 gives "4901" and CD 0 gives "0".
-        txt商品From.Text = Format(CLng(drwSTR("CD")), "################0")
-        lbl商品NmFrom.Text = CStr(drwSTR("NM"))
+        txt商品From.Text = Format(CLng(drw商品("CD")), "################0")
+        lbl商品NmFrom.Text = CStr(drw商品("NM"))
 
         ' Choosing from the combo copies to the To side at once when item 9's copy flag is 1, with
         ' no Enter needed.
@@ -280,11 +280,11 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     Private Sub cbo商品To_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo商品To.SelectionChangeCommitted
-        Dim drwSTR As DataRow
+        Dim drw商品 As DataRow
         If cbo商品To.SelectedIndex < 0 Then Exit Sub
-        drwSTR = gdtbSyohn.Rows(cbo商品To.SelectedIndex)
-        txt商品To.Text = Format(CLng(drwSTR("CD")), "################0")
-        lbl商品NmTo.Text = CStr(drwSTR("NM"))
+        drw商品 = gdtbSyohn.Rows(cbo商品To.SelectedIndex)
+        txt商品To.Text = Format(CLng(drw商品("CD")), "################0")
+        lbl商品NmTo.Text = CStr(drw商品("NM"))
     End Sub
 
 #Region "本部商品コードTextBox変更イベント      Add 2001/08/09"

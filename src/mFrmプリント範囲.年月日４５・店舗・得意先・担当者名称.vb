@@ -217,15 +217,15 @@ Partial Public Class mFrmプリント範囲
     ''' </summary>
     Public Function fncTenpo_Nm_Get(ByVal intCd As Integer) As String
 
-        Dim row(0) As Object
-        Dim drwkSNAME As DataRow
+        Dim objKey(0) As Object
+        Dim drwFind As DataRow
 
         fncTenpo_Nm_Get = ""
         If gudt項目Data(C_店舗).mintFlag > 0 Then
-            row(0) = intCd
-            drwkSNAME = gdtbTenpo.Rows.Find(row)
-            If Not drwkSNAME Is Nothing Then
-                fncTenpo_Nm_Get = drwkSNAME("NM").ToString
+            objKey(0) = intCd
+            drwFind = gdtbTenpo.Rows.Find(objKey)
+            If Not drwFind Is Nothing Then
+                fncTenpo_Nm_Get = drwFind("NM").ToString
             End If
         End If
     End Function
@@ -514,17 +514,17 @@ Partial Public Class mFrmプリント範囲
     '２００６／１１／２７
     Public Function fnckmf_Nm_Get(ByVal intCd As Long) As String
 
-        Dim row(0) As Object
-        Dim drwkSNAME As DataRow
+        Dim objKey(0) As Object
+        Dim drwFind As DataRow
 
         ' Only mintFlag = 1 enables the lookup here, unlike the store lookup, which accepts
         ' any positive flag. Rows.Find needs a primary key on gdtbKmf.
         fnckmf_Nm_Get = ""
         If gudt項目Data(C_得意先).mintFlag = 1 Then
-            row(0) = intCd
-            drwkSNAME = gdtbKmf.Rows.Find(row)
-            If Not drwkSNAME Is Nothing Then
-                fnckmf_Nm_Get = drwkSNAME("NM").ToString
+            objKey(0) = intCd
+            drwFind = gdtbKmf.Rows.Find(objKey)
+            If Not drwFind Is Nothing Then
+                fnckmf_Nm_Get = drwFind("NM").ToString
             End If
         End If
     End Function
@@ -718,16 +718,16 @@ Partial Public Class mFrmプリント範囲
     '担当者コード・名称取得処理
     '２００６／１１／２７
     Public Function fncTanto_Nm_Get(ByVal intCd As Long) As String
-        Dim row(0) As Object
-        Dim drwkSNAME As DataRow
+        Dim objKey(0) As Object
+        Dim drwFind As DataRow
 
         ' Only mintFlag = 1 enables the lookup. Rows.Find needs a primary key on gdtbTanto.
         fncTanto_Nm_Get = ""
         If gudt項目Data(C_担当者).mintFlag = 1 Then
-            row(0) = intCd
-            drwkSNAME = gdtbTanto.Rows.Find(row)
-            If Not drwkSNAME Is Nothing Then
-                fncTanto_Nm_Get = drwkSNAME("NM").ToString
+            objKey(0) = intCd
+            drwFind = gdtbTanto.Rows.Find(objKey)
+            If Not drwFind Is Nothing Then
+                fncTanto_Nm_Get = drwFind("NM").ToString
             End If
         End If
     End Function

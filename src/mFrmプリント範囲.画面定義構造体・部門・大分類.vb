@@ -256,8 +256,8 @@ Partial Public Class mFrmプリント範囲
     ''' </summary>
     Public Function fncBumon_Nm_Get(ByVal intCd As Integer) As String
 
-        Dim strFind(0) As Object
-        Dim dtrow As DataRow
+        Dim objKey(0) As Object
+        Dim drwFind As DataRow
         Dim wk_Nm As String
 
         wk_Nm = ""
@@ -265,12 +265,12 @@ Partial Public Class mFrmプリント範囲
         ' Any positive flag enables the lookup. The major-category lookup below needs the flag
         ' to be exactly 1.
         If gudt項目Data(C_部門).mintFlag > 0 Then
-            strFind(0) = intCd
-            dtrow = gdtbBumon.Rows.Find(strFind)
-            If dtrow Is Nothing Then
+            objKey(0) = intCd
+            drwFind = gdtbBumon.Rows.Find(objKey)
+            If drwFind Is Nothing Then
                 wk_Nm = ""
             Else
-                wk_Nm = dtrow("NM").ToString
+                wk_Nm = drwFind("NM").ToString
             End If
         End If
 
@@ -527,19 +527,19 @@ Partial Public Class mFrmプリント範囲
     ''' </summary>
     Public Function fncDbnri_Nm_Get(ByVal intCd As Integer) As String
 
-        Dim strFind(0) As Object
-        Dim dtrow As DataRow
+        Dim objKey(0) As Object
+        Dim drwFind As DataRow
         Dim wk_NM As String
 
         wk_NM = ""
 
         If gudt項目Data(C_大分).mintFlag = 1 Then
-            strFind(0) = intCd
-            dtrow = gdtbDbnri.Rows.Find(strFind)
-            If dtrow Is Nothing Then
+            objKey(0) = intCd
+            drwFind = gdtbDbnri.Rows.Find(objKey)
+            If drwFind Is Nothing Then
                 Return wk_NM
             End If
-            wk_NM = dtrow("NM").ToString
+            wk_NM = drwFind("NM").ToString
         End If
 
         Return wk_NM
