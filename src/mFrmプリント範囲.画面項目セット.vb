@@ -44,7 +44,7 @@ Partial Public Class mFrmプリント範囲
                         ' mintIndex n. For example, mintIndex 3 gives 5 and 6, and mintIndex 1
                         ' gives 1 and 2. Two rows with the same mintIndex end up with the same tab
                         ' numbers.
-                        Me.txt店舗From.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txt店舗From.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         ' mintTabStop is an Integer read as a Boolean: 0 gives False, any other
                         ' value True. From and To always share it.
                         Me.txt店舗From.TabStop = gudt項目Data(itest).mintTabStop
@@ -208,7 +208,7 @@ Partial Public Class mFrmプリント範囲
                         ' nonzero mintFlag, including values other than 1, is laid out as a normal
                         ' row.
                         Me.lbl年月.Text = gudt項目Data(itest).mstrName
-                        Me.txt年月From.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txt年月From.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         Me.txt年月From.TabStop = gudt項目Data(itest).mintTabStop
                         Me.txt年月To.TabIndex = (gudt項目Data(itest).mintIndex * 2)
                         Me.txt年月To.TabStop = gudt項目Data(itest).mintTabStop
@@ -445,7 +445,7 @@ Partial Public Class mFrmプリント範囲
                         ' The 大分類 row uses the standard layout. No mintFlag value other than 0
                         ' changes its handling.
                         Me.lbl大分類.Text = gudt項目Data(itest).mstrName
-                        Me.txt大分類From.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txt大分類From.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         Me.txt大分類From.TabStop = gudt項目Data(itest).mintTabStop
                         Me.txt大分類To.TabIndex = (gudt項目Data(itest).mintIndex * 2)
                         Me.txt大分類To.TabStop = gudt項目Data(itest).mintTabStop
@@ -550,7 +550,7 @@ Partial Public Class mFrmプリント範囲
                         ' The 分類 row follows the same rules as 大分類: standard layout, no alternate
                         ' routine.
                         Me.lbl分類.Text = gudt項目Data(itest).mstrName
-                        Me.txt分類From.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txt分類From.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         Me.txt分類From.TabStop = gudt項目Data(itest).mintTabStop
                         Me.txt分類To.TabIndex = (gudt項目Data(itest).mintIndex * 2)
                         Me.txt分類To.TabStop = gudt項目Data(itest).mintTabStop
@@ -652,11 +652,11 @@ Partial Public Class mFrmプリント範囲
                         ' Unlike the plain rows, 部門 has a separate Free box and an alternate
                         ' routine for mintFlag values other than 1.
                         Me.lbl部門.Text = gudt項目Data(itest).mstrName
-                        Me.txt部門From.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txt部門From.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         ' The Free box shares the From box's tab slot 2n-1 and, further down, its
                         ' exact position. Showing both at once would stack them in one spot. Its
                         ' TabStop is not set here.
-                        Me.txt部門Free.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txt部門Free.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         Me.txt部門From.TabStop = gudt項目Data(itest).mintTabStop
                         Me.txt部門To.TabIndex = (gudt項目Data(itest).mintIndex * 2)
                         Me.txt部門To.TabStop = gudt項目Data(itest).mintTabStop
@@ -777,10 +777,10 @@ Partial Public Class mFrmプリント範囲
                         ' 仕入先 follows the 部門 pattern: a Free box on the From spot and an alternate
                         ' routine for mintFlag other than 1.
                         Me.lbl仕入先.Text = gudt項目Data(itest).mstrName
-                        Me.txt仕入先From.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txt仕入先From.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         ' The Free box takes the From tab slot 2n-1 and the From position, so the
                         ' two overlap if both are shown.
-                        Me.txt仕入先Free.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txt仕入先Free.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         Me.txt仕入先From.TabStop = gudt項目Data(itest).mintTabStop
                         Me.txt仕入先To.TabIndex = (gudt項目Data(itest).mintIndex * 2)
                         Me.txt仕入先To.TabStop = gudt項目Data(itest).mintTabStop
@@ -896,9 +896,9 @@ Partial Public Class mFrmプリント範囲
                         ' メーカー follows the 部門 and 仕入先 pattern, with a Free box and an alternate
                         ' routine.
                         Me.lblメーカー.Text = gudt項目Data(itest).mstrName
-                        Me.txtメーカーFrom.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txtメーカーFrom.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         ' The Free box shares the From tab slot and the From position.
-                        Me.txtメーカーFree.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txtメーカーFree.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         Me.txtメーカーFrom.TabStop = gudt項目Data(itest).mintTabStop
                         Me.txtメーカーTo.TabIndex = (gudt項目Data(itest).mintIndex * 2)
                         Me.txtメーカーTo.TabStop = gudt項目Data(itest).mintTabStop
@@ -1012,7 +1012,7 @@ Partial Public Class mFrmプリント範囲
                             ' 商品 uses the standard layout. Any nonzero mintFlag is laid out as a
                             ' normal row; there is no alternate routine.
                             Me.lbl商品.Text = gudt項目Data(itest).mstrName
-                            Me.txt商品From.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                            Me.txt商品From.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                             Me.txt商品From.TabStop = gudt項目Data(itest).mintTabStop
                             Me.txt商品To.TabIndex = (gudt項目Data(itest).mintIndex * 2)
                             Me.txt商品To.TabStop = gudt項目Data(itest).mintTabStop
@@ -1122,7 +1122,7 @@ Partial Public Class mFrmプリント範囲
                         ' 得意先 has a Free box and an alternate routine like 部門, but it shows the
                         ' From box and combo for any nonzero mintFlag.
                         Me.lbl得意先.Text = gudt項目Data(itest).mstrName
-                        Me.txt得意先From.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txt得意先From.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         Me.txt得意先From.TabStop = gudt項目Data(itest).mintTabStop
                         Me.txt得意先To.TabIndex = (gudt項目Data(itest).mintIndex * 2)
                         Me.txt得意先To.TabStop = gudt項目Data(itest).mintTabStop
@@ -1240,7 +1240,7 @@ Partial Public Class mFrmプリント範囲
                         ' 担当者 uses the standard layout with no alternate routine, so any nonzero
                         ' mintFlag is treated as 1.
                         Me.lbl担当者.Text = gudt項目Data(itest).mstrName
-                        Me.txt担当者From.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txt担当者From.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         Me.txt担当者From.TabStop = gudt項目Data(itest).mintTabStop
                         Me.txt担当者To.TabIndex = (gudt項目Data(itest).mintIndex * 2)
                         Me.txt担当者To.TabStop = gudt項目Data(itest).mintTabStop
@@ -1339,7 +1339,7 @@ Partial Public Class mFrmプリント範囲
                         End If
                         ' クラス follows the same standard pattern as 担当者.
                         Me.lblクラス.Text = gudt項目Data(itest).mstrName
-                        Me.txtクラスFrom.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txtクラスFrom.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         Me.txtクラスFrom.TabStop = gudt項目Data(itest).mintTabStop
                         Me.txtクラスTo.TabIndex = (gudt項目Data(itest).mintIndex * 2)
                         Me.txtクラスTo.TabStop = gudt項目Data(itest).mintTabStop
@@ -1438,7 +1438,7 @@ Partial Public Class mFrmプリント範囲
                         ' "から" and the note. Its positions use C_Left_A, C_Left_C and C_Left_D
                         ' only.
                         Me.lbl委託.Text = gudt項目Data(itest).mstrName
-                        Me.txt委託From.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txt委託From.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         Me.txt委託From.TabStop = gudt項目Data(itest).mintTabStop
                         Me.txt委託To.TabIndex = (gudt項目Data(itest).mintIndex * 2)
                         Me.txt委託To.TabStop = gudt項目Data(itest).mintTabStop
@@ -1517,7 +1517,7 @@ Partial Public Class mFrmプリント範囲
                         ' レポート has the same reduced control set as 委託: label, two boxes, "から" and
                         ' note, with no combos.
                         Me.lblレポート.Text = gudt項目Data(itest).mstrName
-                        Me.txtレポートFrom.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txtレポートFrom.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         Me.txtレポートFrom.TabStop = gudt項目Data(itest).mintTabStop
                         Me.txtレポートTo.TabIndex = (gudt項目Data(itest).mintIndex * 2)
                         Me.txtレポートTo.TabStop = gudt項目Data(itest).mintTabStop
@@ -1598,7 +1598,7 @@ Partial Public Class mFrmプリント範囲
                         ' レジ uses the standard layout with combos and name labels, and no
                         ' alternate routine.
                         Me.lblレジ.Text = gudt項目Data(itest).mstrName
-                        Me.txtレジFrom.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txtレジFrom.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         Me.txtレジFrom.TabStop = gudt項目Data(itest).mintTabStop
                         Me.txtレジTo.TabIndex = (gudt項目Data(itest).mintIndex * 2)
                         Me.txtレジTo.TabStop = gudt項目Data(itest).mintTabStop
@@ -1697,7 +1697,7 @@ Partial Public Class mFrmプリント範囲
                         ' from the string fields mstrInitFrom and mstrInitTo as they are, with no
                         ' numeric formatting.
                         Me.lbl品番.Text = gudt項目Data(itest).mstrName
-                        Me.txt品番From.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txt品番From.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         Me.txt品番From.TabStop = gudt項目Data(itest).mintTabStop
                         Me.txt品番to.TabIndex = (gudt項目Data(itest).mintIndex * 2)
                         Me.txt品番to.TabStop = gudt項目Data(itest).mintTabStop
@@ -1795,7 +1795,7 @@ Partial Public Class mFrmプリント範囲
 
                         ' カラー uses the standard numeric layout with combos.
                         Me.lblカラー.Text = gudt項目Data(itest).mstrName
-                        Me.txtカラーFrom.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txtカラーFrom.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         Me.txtカラーFrom.TabStop = gudt項目Data(itest).mintTabStop
                         Me.txtカラーTo.TabIndex = (gudt項目Data(itest).mintIndex * 2)
                         Me.txtカラーTo.TabStop = gudt項目Data(itest).mintTabStop
@@ -1891,7 +1891,7 @@ Partial Public Class mFrmプリント範囲
                         End If
                         ' サイズ uses the standard numeric layout with combos.
                         Me.lblサイズ.Text = gudt項目Data(itest).mstrName
-                        Me.txtサイズFrom.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txtサイズFrom.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         Me.txtサイズFrom.TabStop = gudt項目Data(itest).mintTabStop
                         Me.txtサイズTo.TabIndex = (gudt項目Data(itest).mintIndex * 2)
                         Me.txtサイズTo.TabStop = gudt項目Data(itest).mintTabStop
@@ -1988,9 +1988,9 @@ Partial Public Class mFrmプリント範囲
                         ' 季節 follows the 部門 pattern, with a Free box and an alternate routine for
                         ' mintFlag other than 1.
                         Me.lbl季節.Text = gudt項目Data(itest).mstrName '季節
-                        Me.txt季節From.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txt季節From.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         ' The Free box takes the From tab slot 2n-1 and the From position.
-                        Me.txt季節Free.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txt季節Free.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         Me.txt季節From.TabStop = gudt項目Data(itest).mintTabStop
                         Me.txt季節To.TabIndex = (gudt項目Data(itest).mintIndex * 2)
                         Me.txt季節To.TabStop = gudt項目Data(itest).mintTabStop
@@ -2101,7 +2101,7 @@ Partial Public Class mFrmプリント範囲
                         ' 年月日 rows 20 to 24 are five date rows built the same way, each with its
                         ' own controls and its own array entry.
                         Me.lbl年月日.Text = gudt項目Data(itest).mstrName
-                        Me.txt年月日From.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txt年月日From.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         Me.txt年月日From.TabStop = gudt項目Data(itest).mintTabStop
                         Me.txt年月日To.TabIndex = (gudt項目Data(itest).mintIndex * 2)
                         Me.txt年月日To.TabStop = gudt項目Data(itest).mintTabStop
@@ -2199,7 +2199,7 @@ Partial Public Class mFrmプリント範囲
                         End If
                         ' Second date row of the group, built like 年月日.
                         Me.lbl年月日２.Text = gudt項目Data(itest).mstrName
-                        Me.txt年月日２From.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txt年月日２From.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         Me.txt年月日２From.TabStop = gudt項目Data(itest).mintTabStop
                         Me.txt年月日２To.TabIndex = (gudt項目Data(itest).mintIndex * 2)
                         Me.txt年月日２To.TabStop = gudt項目Data(itest).mintTabStop
@@ -2295,7 +2295,7 @@ Partial Public Class mFrmプリント範囲
                         End If
                         ' Third date row of the group, built like 年月日.
                         Me.lbl年月日３.Text = gudt項目Data(itest).mstrName
-                        Me.txt年月日３From.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txt年月日３From.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         Me.txt年月日３From.TabStop = gudt項目Data(itest).mintTabStop
                         Me.txt年月日３To.TabIndex = (gudt項目Data(itest).mintIndex * 2)
                         Me.txt年月日３To.TabStop = gudt項目Data(itest).mintTabStop
@@ -2392,7 +2392,7 @@ Partial Public Class mFrmプリント範囲
                         End If
                         ' Fourth date row of the group, built like 年月日.
                         Me.lbl年月日４.Text = gudt項目Data(itest).mstrName
-                        Me.txt年月日４From.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txt年月日４From.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         Me.txt年月日４From.TabStop = gudt項目Data(itest).mintTabStop
                         Me.txt年月日４To.TabIndex = (gudt項目Data(itest).mintIndex * 2)
                         Me.txt年月日４To.TabStop = gudt項目Data(itest).mintTabStop
@@ -2489,7 +2489,7 @@ Partial Public Class mFrmプリント範囲
                         End If
                         ' Fifth date row of the group, built like 年月日.
                         Me.lbl年月日５.Text = gudt項目Data(itest).mstrName
-                        Me.txt年月日５From.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txt年月日５From.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         Me.txt年月日５From.TabStop = gudt項目Data(itest).mintTabStop
                         Me.txt年月日５To.TabIndex = (gudt項目Data(itest).mintIndex * 2)
                         Me.txt年月日５To.TabStop = gudt項目Data(itest).mintTabStop
@@ -2587,7 +2587,7 @@ Partial Public Class mFrmプリント範囲
                         ' カラー名称 is a text row like 品番: there is no NnsMaxValue and no combos, and
                         ' the initial values come from the string fields as they are.
                         Me.lblカラー名称.Text = gudt項目Data(itest).mstrName
-                        Me.txtカラー名称From.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txtカラー名称From.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         Me.txtカラー名称From.TabStop = gudt項目Data(itest).mintTabStop
                         Me.txtカラー名称To.TabIndex = (gudt項目Data(itest).mintIndex * 2)
                         Me.txtカラー名称To.TabStop = gudt項目Data(itest).mintTabStop
@@ -2657,7 +2657,7 @@ Partial Public Class mFrmプリント範囲
                         End If
                         ' サイズ名称 is the same text-row pattern as カラー名称.
                         Me.lblサイズ名称.Text = gudt項目Data(itest).mstrName
-                        Me.txtサイズ名称From.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txtサイズ名称From.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         Me.txtサイズ名称From.TabStop = gudt項目Data(itest).mintTabStop
                         Me.txtサイズ名称To.TabIndex = (gudt項目Data(itest).mintIndex * 2)
                         Me.txtサイズ名称To.TabStop = gudt項目Data(itest).mintTabStop
@@ -2729,7 +2729,7 @@ Partial Public Class mFrmプリント範囲
                         ' range test comes after the note handling, so the note state is set
                         ' before the To side is decided.
                         Me.lbl店舗１.Text = gudt項目Data(itest).mstrName
-                        Me.txt店舗１From.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txt店舗１From.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         Me.txt店舗１From.TabStop = gudt項目Data(itest).mintTabStop
                         Me.txt店舗１To.TabIndex = (gudt項目Data(itest).mintIndex * 2)
                         Me.txt店舗１To.TabStop = gudt項目Data(itest).mintTabStop
@@ -2843,7 +2843,7 @@ Partial Public Class mFrmプリント範囲
                         ' テンダー uses the standard numeric layout with combos and no alternate
                         ' routine.
                         Me.lblテンダー.Text = gudt項目Data(itest).mstrName
-                        Me.txtテンダーFrom.TabIndex = (((gudt項目Data(itest).mintIndex * 2) - 1))
+                        Me.txtテンダーFrom.TabIndex = (gudt項目Data(itest).mintIndex * 2) - 1
                         Me.txtテンダーFrom.TabStop = gudt項目Data(itest).mintTabStop
                         Me.txtテンダーTo.TabIndex = (gudt項目Data(itest).mintIndex * 2)
                         Me.txtテンダーTo.TabStop = gudt項目Data(itest).mintTabStop
